@@ -1,0 +1,54 @@
+Partial Class MDIdenture
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripButtonFichierOptions As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonFichierA_Propos As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator_02 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButtonFichierQuitter As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TableLayoutPanel13 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents ToolStripAccueilOutilsComplements2 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripButtonAccueilCalculsPartic As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripDropDownButtonAccueilCompl As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripMenuAccueilOutilsGeometrie As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuAccueilOutilsResistance As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripAccueilOutilsComplements1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripButtonAccueilHauteurDent As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonRapportEngrenement As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonRapportResistance As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonRapportCarter As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TableLayoutPanel23 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel32 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel_600 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents ToolStrip600 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripDropDownButton600 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripMenuItem601 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem602 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem603 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem604 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem605 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem606 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label600 As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanel_500 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents ToolStrip500 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripDropDownButton500 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripMenuItem501 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem502 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem503 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem504 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem505 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem506 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TableLayoutPanel_400 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents ToolStrip400 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripDropDownButton400 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripMenuItem401 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem402 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem403 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem404 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem405 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem406 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label400 As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanel_300 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents ToolStrip300 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripDropDownButton300 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripMenuItem301 As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,51 @@
+Partial Class MDIdenture
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripMenuItem302 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem303 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem304 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem305 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem306 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label300 As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanel_200 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents ToolStrip200 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripDropDownButton200 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripMenuItem201 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem202 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem203 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem204 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem205 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem206 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label200 As System.Windows.Forms.Label
+    Friend WithEvents Label003 As System.Windows.Forms.Label
+    Friend WithEvents Label001 As System.Windows.Forms.Label
+    Friend WithEvents Label002 As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanel_100 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Label100 As System.Windows.Forms.Label
+    Friend WithEvents ToolStrip100 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripDropDownButton100 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripMenuItem101 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem102 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem103 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem104 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem105 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem106 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripButtonRapportPignon As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripMenuExportMouleDXF As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuExportMouleDxf1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuExportMouleDxf2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuOutilsGeneralUnites As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuOutilsBasicExpert As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripSplitButton1 As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripButtonAccueilRayon_pied As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonAccueilOptionOpti_gs As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Label000 As System.Windows.Forms.Label
+    Friend WithEvents Label500 As System.Windows.Forms.Label
+    Friend WithEvents ToolStripMenuAccueilTraceEngrenement As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuOutilsGeneralInfo1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuOutilsGeneralInfo2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuOutilsGeneralInfo3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuOutilsGeneralInfo4 As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,50 @@
+Partial Class MDIdenture
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripButtonAccueilCouronne As System.Windows.Forms.ToolStripButton
+    Public WithEvents zone_information_image As System.Windows.Forms.Panel
+    Public WithEvents zone_information_texte As System.Windows.Forms.ListBox
+    Friend WithEvents ToolStripMenuItem110 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem210 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem610 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem510 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem410 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem310 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuOutilsQualiteISOFi As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem107 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem108 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents zone_information As System.Windows.Forms.TableLayoutPanel
+    Public WithEvents LogoLogiciel11 As System.Windows.Forms.PictureBox
+    Public WithEvents LogoLogiciel21 As System.Windows.Forms.PictureBox
+    Public WithEvents LogoLogiciel31 As System.Windows.Forms.PictureBox
+    Public WithEvents LogoLogiciel41 As System.Windows.Forms.PictureBox
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents ContextMenuStrip0 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItemCtrF1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemCtrF2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemCtrF3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents marge_droite_MDI As System.Windows.Forms.Panel
+    Friend WithEvents ToolStripButtonRapportControle As System.Windows.Forms.ToolStripButton
+    Friend WithEvents LabelRapportRapports2 As System.Windows.Forms.Label
+    Friend WithEvents ToolStripMenuItem111 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem311 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem211 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem411 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem511 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem611 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripButtonRapportExport As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripDropDownButtonParamDxf As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator_42 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuOutilsLangue As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripDropDownButtonOutilLangue As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripDropDownButtonOutilLangueFR As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripDropDownButtonOutilLangueEN As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator_03 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItemAltF1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemAltF2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemAltF3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripAccueilAide As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripSeparator_15 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButtonAccueilAide As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonAccueilTraceElement3 As System.Windows.Forms.ToolStripButton
+End Class

@@ -1,0 +1,55 @@
+Partial Class frm1_pignon
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents affichage_texte_3016 As System.Windows.Forms.Label
+    Public WithEvents image_icone As System.Windows.Forms.PictureBox
+    Public WithEvents affichage_texte_2288 As System.Windows.Forms.Label
+    Public WithEvents aff_formePied1 As System.Windows.Forms.ComboBox
+    Public WithEvents aff_chTete1 As System.Windows.Forms.ComboBox
+    Public WithEvents affichage_texte_2278 As System.Windows.Forms.Label
+    Public WithEvents aff_formeTete1 As System.Windows.Forms.ComboBox
+    Public WithEvents aff_Px As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte1_3256 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_3256 As System.Windows.Forms.Label
+    Public WithEvents aff_sta1 As System.Windows.Forms.TextBox
+    Public WithEvents aff_pz1 As System.Windows.Forms.TextBox
+    Public WithEvents aff_db1 As System.Windows.Forms.TextBox
+    Public WithEvents aff_dp1 As System.Windows.Forms.TextBox
+    Public WithEvents aff_hf1 As System.Windows.Forms.TextBox
+    Public WithEvents aff_ha1 As System.Windows.Forms.TextBox
+    Public WithEvents aff_df1 As System.Windows.Forms.TextBox
+    Public WithEvents aff_da1 As System.Windows.Forms.TextBox
+    Public WithEvents aff_b1 As System.Windows.Forms.TextBox
+    Public WithEvents aff_rf1 As System.Windows.Forms.ComboBox
+    Public WithEvents aff_ra1 As System.Windows.Forms.ComboBox
+    Public WithEvents aff_sens1 As System.Windows.Forms.ComboBox
+    Public WithEvents affichage_texte_3040 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_3038 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_3030 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_3032 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_3042 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_3026 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_3028 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_3036 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_3034 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_3048 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3048 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3040 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3038 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3036 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3034 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3032 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3030 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3028 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3026 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3042 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_4400 As System.Windows.Forms.Label
+    Public WithEvents aff_delta_1 As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte_4400 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_4440 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_4440 As System.Windows.Forms.Label
+    Public WithEvents aff_teta_a1 As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte2_4430 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_4410 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_4420 As System.Windows.Forms.Label
+End Class

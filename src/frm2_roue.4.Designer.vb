@@ -1,0 +1,54 @@
+Partial Class frm2_roue
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents image_icone As PictureBox
+    Public WithEvents affichage_texte_3002 As Label
+    Public WithEvents affichage_texte_3004 As Label
+    Public WithEvents affichage_texte_3000 As Label
+    Public WithEvents aff_wkt2 As TextBox
+    Public WithEvents aff_wkn2 As TextBox
+    Public WithEvents aff_k2 As TextBox
+    Public WithEvents aff_st2 As TextBox
+    Public WithEvents aff_sn2 As TextBox
+    Public WithEvents aff_At As TextBox
+    Public WithEvents aff_mt As TextBox
+    Public WithEvents aff_x2 As TextBox
+    Public WithEvents aff_mn As ComboBox
+    Public WithEvents aff_An As ComboBox
+    Public WithEvents aff_beta As ComboBox
+    Public WithEvents affichage_texte1_3022 As Label
+    Public WithEvents affichage_texte1_3020 As Label
+    Public WithEvents affichage_texte1_3018 As Label
+    Public WithEvents affichage_texte1_3016 As Label
+    Public WithEvents affichage_texte1_3014 As Label
+    Public WithEvents affichage_texte1_3012 As Label
+    Public WithEvents affichage_texte1_3010 As Label
+    Public WithEvents affichage_texte1_3006 As Label
+    Public WithEvents affichage_texte1_3004 As Label
+    Public WithEvents affichage_texte1_3002 As Label
+    Public WithEvents affichage_texte1_3000 As Label
+    Public WithEvents affichage_texte_3006 As Label
+    Public WithEvents affichage_texte_3008 As Label
+    Public WithEvents affichage_texte_3010 As Label
+    Public WithEvents affichage_texte_3012 As Label
+    Public WithEvents affichage_texte_3014 As Label
+    Public WithEvents affichage_texte_3022 As Label
+    Public WithEvents affichage_texte_3020 As Label
+    Public WithEvents affichage_texte_3018 As Label
+    Public WithEvents affichage_texte_3016 As Label
+    Public WithEvents aff_sta2 As TextBox
+    Public WithEvents aff_pz2 As TextBox
+    Public WithEvents aff_db2 As TextBox
+    Public WithEvents aff_dp2 As TextBox
+    Public WithEvents aff_hf2 As TextBox
+    Public WithEvents aff_ha2 As TextBox
+    Public WithEvents aff_df2 As TextBox
+    Public WithEvents aff_da2 As TextBox
+    Public WithEvents aff_b2 As TextBox
+    Public WithEvents aff_sens2 As ComboBox
+    Public WithEvents affichage_texte_3040 As Label
+    Public WithEvents affichage_texte_3038 As Label
+    Public WithEvents affichage_texte_3030 As Label
+    Public WithEvents affichage_texte_3032 As Label
+    Public WithEvents affichage_texte_3042 As Label
+End Class

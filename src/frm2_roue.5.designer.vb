@@ -1,0 +1,51 @@
+Partial Class frm2_roue
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents affichage_texte_3026 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_3028 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_3036 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_3034 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_3048 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3048 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3040 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3038 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3036 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3034 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3032 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3030 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3028 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3026 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3042 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_3006 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_3008 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3008 As System.Windows.Forms.Label
+    Public WithEvents aff_nbkt As System.Windows.Forms.TextBox
+    Public WithEvents aff_Z2 As System.Windows.Forms.ComboBox
+    Public WithEvents affichage_texte_2288 As System.Windows.Forms.Label
+    Public WithEvents aff_formePied2 As System.Windows.Forms.ComboBox
+    Public WithEvents aff_chTete2 As System.Windows.Forms.ComboBox
+    Public WithEvents affichage_texte_2278 As System.Windows.Forms.Label
+    Public WithEvents aff_formeTete2 As System.Windows.Forms.ComboBox
+    Public WithEvents aff_rf2 As System.Windows.Forms.ComboBox
+    Public WithEvents aff_ra2 As System.Windows.Forms.ComboBox
+    Public WithEvents affichage_texte1_4400 As System.Windows.Forms.Label
+    Public WithEvents aff_delta_2 As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte_4400 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_4440 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_4440 As System.Windows.Forms.Label
+    Public WithEvents aff_teta_a2 As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte2_4430 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_4410 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_4420 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_4430 As System.Windows.Forms.Label
+    Public WithEvents aff_teta_f2 As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte2_4420 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_4430 As System.Windows.Forms.Label
+    Public WithEvents aff_delta_a2 As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte1_4420 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_4440 As System.Windows.Forms.Label
+    Public WithEvents aff_delta_f2 As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte2_4410 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_4410 As System.Windows.Forms.Label
+    Public WithEvents Command13 As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,63 @@
+Partial Class frm_analyse
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Public WithEvents index_3038 As System.Windows.Forms.Label
+    Friend WithEvents affichage_texte_3038 As System.Windows.Forms.Label
+    Public WithEvents index_3046 As System.Windows.Forms.Label
+    Friend WithEvents affichage_texte_3046 As System.Windows.Forms.Label
+    Public WithEvents index_3066 As System.Windows.Forms.Label
+    Public WithEvents index_3060 As System.Windows.Forms.Label
+    Public WithEvents index_3055 As System.Windows.Forms.Label
+    Public WithEvents index_3052 As System.Windows.Forms.Label
+    Friend WithEvents affichage_texte_3052 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_3056 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_3058 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3058 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_3064 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3064 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_3060 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3060 As System.Windows.Forms.Label
+    Public WithEvents aff_interference_second As System.Windows.Forms.TextBox
+    Public WithEvents aff_epsilonB As System.Windows.Forms.TextBox
+    Public WithEvents aff_epsilonA As System.Windows.Forms.TextBox
+    Public WithEvents aff_interference As System.Windows.Forms.TextBox
+    Public WithEvents aff_jeu_b As System.Windows.Forms.TextBox
+    Public WithEvents aff_Alphaw As System.Windows.Forms.TextBox
+    Public WithEvents aff_epsilonG As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte_3064 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3066 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3055 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_3055 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_3066 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_3060 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_3058 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_3056 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3056 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_4310 As System.Windows.Forms.Label
+    Public WithEvents index_4310 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_4300 As System.Windows.Forms.Label
+    Public WithEvents index_4300 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_4290 As System.Windows.Forms.Label
+    Public WithEvents index_4290 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_4250 As System.Windows.Forms.Label
+    Public WithEvents index_3056 As System.Windows.Forms.Label
+    Public WithEvents image_icone As System.Windows.Forms.PictureBox
+    Public WithEvents affichage_texte1_3046 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3052 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3038 As System.Windows.Forms.Label
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Public WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Public WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+
+    Public WithEvents aff_approche As System.Windows.Forms.Label
+    Public WithEvents aff_jeu_rap2 As System.Windows.Forms.TextBox
+    Public WithEvents aff_jeu_rap1 As System.Windows.Forms.TextBox
+    Public WithEvents aff_rap2 As System.Windows.Forms.TextBox
+    Public WithEvents aff_rap1 As System.Windows.Forms.TextBox
+    Public WithEvents aff_jeu_fd2 As System.Windows.Forms.TextBox
+    Public WithEvents aff_jeu_fd1 As System.Windows.Forms.TextBox
+    Public WithEvents aff_rat2 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,60 @@
+Partial Class frm_controle
+    Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+    Public WithEvents aff_C2_1 As System.Windows.Forms.TextBox
+    Public WithEvents aff_C4_1 As System.Windows.Forms.TextBox
+    Public WithEvents aff_L1_1 As System.Windows.Forms.TextBox
+    Public WithEvents aff_C1_1 As System.Windows.Forms.TextBox
+    Public WithEvents aff_dpigep1 As System.Windows.Forms.TextBox
+    Public WithEvents aff_dpiget1 As System.Windows.Forms.TextBox
+    Public WithEvents aff_wkt1 As System.Windows.Forms.TextBox
+    Public WithEvents aff_wkn1 As System.Windows.Forms.TextBox
+    Public WithEvents aff_dc_1 As System.Windows.Forms.TextBox
+    Public WithEvents aff_nbkt1 As System.Windows.Forms.TextBox
+    Public WithEvents aff_nbkp1 As System.Windows.Forms.ComboBox
+    Public WithEvents affichage_texte1_3158 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3146 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3148 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3022 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3020 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3150 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3152 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3153 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3154 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3156 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3160 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_1_3022 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_1_3020 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_1_3148 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_1_3146 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_1_3160 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_1_3158 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_1_3156 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_1_3154 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_1_3153 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_1_3152 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_1_3150 As System.Windows.Forms.Label
+    Public WithEvents Command1 As System.Windows.Forms.Button
+    Public WithEvents Command2 As System.Windows.Forms.Button
+    Public WithEvents aff_C2_2 As System.Windows.Forms.TextBox
+    Public WithEvents aff_C4_2 As System.Windows.Forms.TextBox
+    Public WithEvents aff_L1_2 As System.Windows.Forms.TextBox
+    Public WithEvents aff_C1_2 As System.Windows.Forms.TextBox
+    Public WithEvents aff_dpigep2 As System.Windows.Forms.TextBox
+    Public WithEvents aff_dpiget2 As System.Windows.Forms.TextBox
+    Public WithEvents aff_wkt2 As System.Windows.Forms.TextBox
+    Public WithEvents aff_wkn2 As System.Windows.Forms.TextBox
+    Public WithEvents aff_dc_2 As System.Windows.Forms.TextBox
+    Public WithEvents aff_nbkt2 As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte2_1_3160 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_1_3158 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_1_3156 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_1_3154 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_1_3153 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_1_3152 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_1_3150 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_1_3022 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_1_3020 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_1_3148 As System.Windows.Forms.Label
+#End Region 
+End Class

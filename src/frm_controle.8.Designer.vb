@@ -1,0 +1,54 @@
+Partial Class frm_controle
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents affichage_texte2_1_3146 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_3158 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_3146 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_3148 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_3022 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_3020 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_3150 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_3152 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_3153 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_3154 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_3156 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_3160 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3162 As System.Windows.Forms.Label
+    Public WithEvents image_icone1_2 As System.Windows.Forms.PictureBox
+    Public WithEvents image_icone2_2 As System.Windows.Forms.PictureBox
+    Public WithEvents affichage_texte1_3980 As System.Windows.Forms.Label
+    Public WithEvents aff_wkn1_max As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte1_3981 As System.Windows.Forms.Label
+    Public WithEvents aff_C2max_1 As System.Windows.Forms.TextBox
+    Public WithEvents aff_C4max_1 As System.Windows.Forms.TextBox
+    Public WithEvents aff_L1max_1 As System.Windows.Forms.TextBox
+    Public WithEvents aff_C1max_1 As System.Windows.Forms.TextBox
+    Public WithEvents aff_wkt1_max As System.Windows.Forms.TextBox
+    Public WithEvents aff_dcmax_1 As System.Windows.Forms.TextBox
+    Public WithEvents aff_tol_wk1_max As System.Windows.Forms.ComboBox
+    Public WithEvents aff_wkn1_min As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte1_3982 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3986 As System.Windows.Forms.Label
+    Public WithEvents aff_C2min_1 As System.Windows.Forms.TextBox
+    Public WithEvents aff_C4min_1 As System.Windows.Forms.TextBox
+    Public WithEvents aff_L1min_1 As System.Windows.Forms.TextBox
+    Public WithEvents aff_C1min_1 As System.Windows.Forms.TextBox
+    Public WithEvents aff_wkt1_min As System.Windows.Forms.TextBox
+    Public WithEvents aff_dcmin_1 As System.Windows.Forms.TextBox
+    Public WithEvents aff_tol_wk1_min As System.Windows.Forms.ComboBox
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents chk_utilisation_tol_Wk1 As System.Windows.Forms.CheckBox
+    Public WithEvents affichage_texte1_3012 As System.Windows.Forms.Label
+    Public WithEvents aff_C_deport1_max As System.Windows.Forms.TextBox
+    Public WithEvents aff_C_deport1 As System.Windows.Forms.TextBox
+    Public WithEvents aff_C_deport1_min As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte1_1_3012 As System.Windows.Forms.Label
+    Public WithEvents GroupBox41 As System.Windows.Forms.GroupBox
+    Public WithEvents aff4_distance_pied1 As System.Windows.Forms.TextBox
+    Public WithEvents aff4_distance_tete1 As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte44_2398 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte44_2396 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_3012 As System.Windows.Forms.Label
+    Public WithEvents aff_C_deport2 As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte2_1_3012 As System.Windows.Forms.Label
+End Class

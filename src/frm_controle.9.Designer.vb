@@ -1,0 +1,56 @@
+Partial Class frm_controle
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents affichage_texte2_3980 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_3986 As System.Windows.Forms.Label
+    Public WithEvents aff_C_deport2_max As System.Windows.Forms.TextBox
+    Public WithEvents aff_C_deport2_min As System.Windows.Forms.TextBox
+    Friend WithEvents chk_utilisation_tol_Wk2 As System.Windows.Forms.CheckBox
+    Public WithEvents aff_wkn2_max As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte2_3981 As System.Windows.Forms.Label
+    Public WithEvents aff_C2max_2 As System.Windows.Forms.TextBox
+    Public WithEvents aff_C4max_2 As System.Windows.Forms.TextBox
+    Public WithEvents aff_L1max_2 As System.Windows.Forms.TextBox
+    Public WithEvents aff_C1max_2 As System.Windows.Forms.TextBox
+    Public WithEvents aff_wkt2_max As System.Windows.Forms.TextBox
+    Public WithEvents aff_dcmax_2 As System.Windows.Forms.TextBox
+    Public WithEvents aff_tol_wk2_max As System.Windows.Forms.ComboBox
+    Public WithEvents aff_wkn2_min As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte2_3982 As System.Windows.Forms.Label
+    Public WithEvents aff_C2min_2 As System.Windows.Forms.TextBox
+    Public WithEvents aff_C4min_2 As System.Windows.Forms.TextBox
+    Public WithEvents aff_L1min_2 As System.Windows.Forms.TextBox
+    Public WithEvents aff_C1min_2 As System.Windows.Forms.TextBox
+    Public WithEvents aff_wkt2_min As System.Windows.Forms.TextBox
+    Public WithEvents aff_dcmin_2 As System.Windows.Forms.TextBox
+    Public WithEvents aff_tol_wk2_min As System.Windows.Forms.ComboBox
+    Public WithEvents GroupBox42 As System.Windows.Forms.GroupBox
+    Public WithEvents aff4_distance_pied2 As System.Windows.Forms.TextBox
+    Public WithEvents aff4_distance_tete2 As System.Windows.Forms.TextBox
+    Public WithEvents image_icone4_1 As System.Windows.Forms.PictureBox
+    Public WithEvents aff4_TR1_min As System.Windows.Forms.TextBox
+    Public WithEvents aff4_TR1_max As System.Windows.Forms.TextBox
+    Public WithEvents aff4_TR1_moy As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte41_3985 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte411_3985 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte41_1506 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte41_3981 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte41_3982 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte41_3986 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte41_3984 As System.Windows.Forms.Label
+    Public WithEvents aff4_x1_etalon As System.Windows.Forms.ComboBox
+    Public WithEvents affichage_texte411_3984 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte41_3983 As System.Windows.Forms.Label
+    Public WithEvents aff4_Z1_etalon As System.Windows.Forms.ComboBox
+    Public WithEvents affichage_texte411_3983 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte41_3990 As System.Windows.Forms.Label
+    Public WithEvents aff4_Fi1 As System.Windows.Forms.ComboBox
+    Public WithEvents affichage_texte411_3990 As System.Windows.Forms.Label
+    Public WithEvents image_icone4_2 As System.Windows.Forms.PictureBox
+    Public WithEvents affichage_texte42_3990 As System.Windows.Forms.Label
+    Public WithEvents aff4_Fi2 As System.Windows.Forms.ComboBox
+    Public WithEvents aff4_TR2_min As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte421_3990 As System.Windows.Forms.Label
+    Public WithEvents aff4_TR2_max As System.Windows.Forms.TextBox
+    Public WithEvents aff4_TR2_moy As System.Windows.Forms.TextBox
+End Class

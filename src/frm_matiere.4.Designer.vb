@@ -1,0 +1,53 @@
+Partial Class frm_matiere
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RadioButton2_20 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton2_15 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton2_14 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton2_12 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton2_11 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton2_10 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton2_9 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton2_8 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton2_7 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton2_6 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton2_5 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton2_4 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton2_19 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton2_18 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton2_16 As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents RadioButton1_P9 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton1_P4 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton1_P6 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents RadioButton1_A1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton3 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents graphique_SigmaH As System.Windows.Forms.Panel
+    Friend WithEvents RadioButton1_A2 As System.Windows.Forms.RadioButton
+    Friend WithEvents graphique_SigmaF As System.Windows.Forms.Panel
+    Friend WithEvents RadioButton1_A6 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton1_A11 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton1_A10 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton1_A9 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton1_A8 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton1_A7 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton1_A5 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton1_A4 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton1_A3 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton1_A14 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton1_A13 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton1_A12 As System.Windows.Forms.RadioButton
+    Friend WithEvents aff_info1 As System.Windows.Forms.TextBox
+    Friend WithEvents RadioButton1_P0 As System.Windows.Forms.RadioButton
+    Friend WithEvents aff_info2 As System.Windows.Forms.TextBox
+    Friend WithEvents RadioButton2_17 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton2_13 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton1_P10 As System.Windows.Forms.RadioButton
+End Class

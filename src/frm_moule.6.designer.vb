@@ -1,0 +1,57 @@
+Partial Class frm_moule
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents affichage_texte1_1_3620 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3615 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_1_3615 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3610 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_1_3610 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3605 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_1_3605 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3600 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_1_3600 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte0_3635 As System.Windows.Forms.Label
+    Public WithEvents aff_b_M_1 As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte0_1_3655 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte0_3630 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte0_1_3630 As System.Windows.Forms.Label
+    Public WithEvents aff_teta_1 As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte0_3645 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte0_3650 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte0_3640 As System.Windows.Forms.Label
+    Public WithEvents aff_delta4_1 As System.Windows.Forms.TextBox
+    Public WithEvents aff_delta3_1 As System.Windows.Forms.TextBox
+    Public WithEvents aff_delta2_1 As System.Windows.Forms.TextBox
+    Public WithEvents aff_delta1_1 As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte0_1_3650 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte0_1_3645 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte0_1_3640 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte0_3655 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte0_1_3635 As System.Windows.Forms.Label
+    Private WithEvents Panel21 As System.Windows.Forms.Panel
+    Public WithEvents affichage_texte2_3620 As System.Windows.Forms.Label
+    Public WithEvents aff_cor_dpied2 As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte2_1_3620 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_3615 As System.Windows.Forms.Label
+    Public WithEvents aff_retraitD2 As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte2_1_3615 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_3610 As System.Windows.Forms.Label
+    Public WithEvents aff_cor_dtete2 As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte2_1_3610 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_3605 As System.Windows.Forms.Label
+    Public WithEvents aff_retraitE2 As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte2_1_3605 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_3600 As System.Windows.Forms.Label
+    Public WithEvents aff_cor_Wk2 As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte2_1_3600 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_3309 As System.Windows.Forms.Label
+    Public WithEvents aff_matiere2_M As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte2_1_3008_bis As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_1_3008 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_1_3006_bis As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_3002 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_3004 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_3000 As System.Windows.Forms.Label
+    Public WithEvents aff_at2_M As System.Windows.Forms.TextBox
+    Public WithEvents aff_an2_M As System.Windows.Forms.TextBox
+End Class

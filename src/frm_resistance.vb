@@ -1,0 +1,17 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Friend Class frm_resistance
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Container for non-visual components the designer may add. It holds no reference until
+    ''' something assigns it, so code that reads it must allow for Nothing.
+    ''' </summary>
+    Private components As System.ComponentModel.IContainer
+
+    ''' <summary>
+    ''' Dim at class level makes this field Private, so only this class can reach it. It starts as
+    ''' False until code sets it.
+    ''' </summary>
+    Dim IsInitializing As Boolean
+
+End Class

@@ -1,0 +1,51 @@
+Partial Friend Class frm_simulation
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents increment_5 As System.Windows.Forms.TextBox
+    Public WithEvents maxi_5 As System.Windows.Forms.TextBox
+    Public WithEvents mini_5 As System.Windows.Forms.TextBox
+    Public WithEvents Check1_6 As System.Windows.Forms.CheckBox
+    Public WithEvents increment_6 As System.Windows.Forms.TextBox
+    Public WithEvents maxi_6 As System.Windows.Forms.TextBox
+    Public WithEvents mini_6 As System.Windows.Forms.TextBox
+    Public WithEvents Check1_7 As System.Windows.Forms.CheckBox
+    Public WithEvents increment_7 As System.Windows.Forms.TextBox
+    Public WithEvents maxi_7 As System.Windows.Forms.TextBox
+    Public WithEvents mini_7 As System.Windows.Forms.TextBox
+    Public WithEvents mini_10 As System.Windows.Forms.TextBox
+    Public WithEvents maxi_10 As System.Windows.Forms.TextBox
+    Public WithEvents increment_10 As System.Windows.Forms.TextBox
+    Public WithEvents Check1_10 As System.Windows.Forms.CheckBox
+    Public WithEvents affichage_texte_2944 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_2946 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_2948 As System.Windows.Forms.Label
+    Public WithEvents GroupBox1_2 As System.Windows.Forms.GroupBox
+    Public WithEvents Check3_12 As System.Windows.Forms.CheckBox
+    Public WithEvents Check3_11 As System.Windows.Forms.CheckBox
+    Public WithEvents Check3_10 As System.Windows.Forms.CheckBox
+    Public WithEvents Check3_9 As System.Windows.Forms.CheckBox
+    Public WithEvents Check3_8 As System.Windows.Forms.CheckBox
+    Public WithEvents Check3_7 As System.Windows.Forms.CheckBox
+    Public WithEvents Check3_6 As System.Windows.Forms.CheckBox
+    Public WithEvents Check3_5 As System.Windows.Forms.CheckBox
+    Public WithEvents Check3_4 As System.Windows.Forms.CheckBox
+    Public WithEvents Check3_3 As System.Windows.Forms.CheckBox
+    Public WithEvents Check3_2 As System.Windows.Forms.CheckBox
+    Public WithEvents Check3_1 As System.Windows.Forms.CheckBox
+    Public WithEvents Shape3_101 As System.Windows.Forms.Label
+    Public WithEvents Shape3_91 As System.Windows.Forms.Label
+    Public WithEvents Shape3_92 As System.Windows.Forms.Label
+    Public WithEvents Shape3_81 As System.Windows.Forms.Label
+    Public WithEvents Shape3_82 As System.Windows.Forms.Label
+    Public WithEvents Shape3_6 As System.Windows.Forms.Label
+    Public WithEvents Shape3_7 As System.Windows.Forms.Label
+    Public WithEvents Shape3_42 As System.Windows.Forms.Label
+    Public WithEvents Shape3_32 As System.Windows.Forms.Label
+    Public WithEvents Shape3_41 As System.Windows.Forms.Label
+    Public WithEvents Shape3_31 As System.Windows.Forms.Label
+    Public WithEvents Shape3_2 As System.Windows.Forms.Label
+    Public WithEvents Shape3_1 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_2934 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_2940 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_2942 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,55 @@
+Partial Class frm_tolerance
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents affichage_texte2_3992 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_3020 As System.Windows.Forms.Label
+    Public WithEvents aff_Fi2 As System.Windows.Forms.ComboBox
+    Public WithEvents aff_da2_max As System.Windows.Forms.ComboBox
+    Public WithEvents aff_df2_max As System.Windows.Forms.ComboBox
+    Public WithEvents aff_da2_min As System.Windows.Forms.ComboBox
+    Public WithEvents aff_df2_min As System.Windows.Forms.ComboBox
+    Public WithEvents aff_wk2_max As System.Windows.Forms.ComboBox
+    Public WithEvents aff_wk2_min As System.Windows.Forms.ComboBox
+    Public WithEvents affichage_texte22_3981 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte22_3982 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte23_3981 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte23_3982 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte21_3981 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte21_3982 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_3990 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_3028 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_3026 As System.Windows.Forms.Label
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Public WithEvents GroupBox2_3 As System.Windows.Forms.GroupBox
+    Public WithEvents affichage_texte1_3760 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte0_3760 As System.Windows.Forms.Label
+    Public WithEvents aff_reprise_humidite_2_RH100 As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte0_3790 As System.Windows.Forms.Label
+    Public WithEvents aff_reprise_humidite_0_RH50 As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte0_1_3760 As System.Windows.Forms.Label
+    Public WithEvents aff_reprise_humidite_2_RH50 As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte0_1_3790 As System.Windows.Forms.Label
+    Public WithEvents aff_reprise_humidite_0_RH100 As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte2_3760 As System.Windows.Forms.Label
+    Public WithEvents aff_reprise_humidite_1_RH100 As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte1_3790 As System.Windows.Forms.Label
+    Public WithEvents aff_reprise_humidite_1_RH50 As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte_3820 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_1_3790 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_3790 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_1_3760 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_1_3760 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_1_3790 As System.Windows.Forms.Label
+    Public WithEvents GroupBox2_2 As System.Windows.Forms.GroupBox
+    Public WithEvents aff_dilatation_1 As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte1_1_3755 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_1_3755 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte0_1_3755 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte2_3755 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte0_3755 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_3755 As System.Windows.Forms.Label
+    Public WithEvents aff_dilatation_0 As System.Windows.Forms.TextBox
+    Public WithEvents aff_dilatation_2 As System.Windows.Forms.TextBox
+    Public WithEvents GroupBox2_1 As System.Windows.Forms.GroupBox
+    Public WithEvents aff_temp_min As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,65 @@
+Partial Class frm_tracage
+    Inherits System.Windows.Forms.Form
+
+
+    Public WithEvents image_dent As System.Windows.Forms.Panel
+    Public WithEvents Line1_0 As System.Windows.Forms.Label
+    Public WithEvents index_echelle As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_0 As System.Windows.Forms.Label
+    Public WithEvents Line1_1 As System.Windows.Forms.Label
+    Public WithEvents Line1_2 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox12 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox18 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox16 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox13 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox17 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox19 As System.Windows.Forms.CheckBox
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents CheckBox14 As System.Windows.Forms.CheckBox
+    Public WithEvents affichage_texte_1952 As System.Windows.Forms.Label
+    Public WithEvents TextBox4 As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte_1953 As System.Windows.Forms.Label
+    Public WithEvents TextBox5 As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte2_1955 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_1955 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte1_1957 As System.Windows.Forms.Label
+    Public WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte1_1956 As System.Windows.Forms.Label
+    Public WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Public WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte_1955 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_1957 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_1956 As System.Windows.Forms.Label
+    Public WithEvents Button50 As System.Windows.Forms.Button
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton37 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton39 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton38 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton33 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton32 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton31 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton36 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton35 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton34 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Public WithEvents echelle_initiale As System.Windows.Forms.TextBox
+    Public WithEvents increment_base_angle As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte_2170 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_2150 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_2140 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_2120 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox31 As System.Windows.Forms.CheckBox
+    Friend WithEvents TrackBar4 As System.Windows.Forms.TrackBar
+    Public WithEvents nb_cremaillere As System.Windows.Forms.TextBox
+    Public WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Public WithEvents rayon_pied_outil As System.Windows.Forms.TextBox
+    Public WithEvents rayon_sommet_outil As System.Windows.Forms.TextBox
+    Public WithEvents affichage_texte_1974 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_1972 As System.Windows.Forms.Label
+    Public WithEvents affichage_texte_2300 As System.Windows.Forms.Label
+End Class

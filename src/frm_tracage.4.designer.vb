@@ -1,0 +1,56 @@
+Partial Class frm_tracage
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents ColorDbase2 As System.Windows.Forms.Label
+    Public WithEvents ColorDprimitif2 As System.Windows.Forms.Label
+    Public WithEvents ColorOutilTaillage As System.Windows.Forms.Label
+    Public WithEvents ColorLigneAction As System.Windows.Forms.Label
+    Public WithEvents ColorDactifPied1 As System.Windows.Forms.Label
+    Public WithEvents ColorDbase1 As System.Windows.Forms.Label
+    Public WithEvents ColorDprimitif1 As System.Windows.Forms.Label
+    Public WithEvents ColorCercle2 As System.Windows.Forms.Label
+    Public WithEvents ColorCercle1 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox11 As System.Windows.Forms.CheckBox
+    Public WithEvents affichage_texte_1976 As System.Windows.Forms.Label
+    Public WithEvents nb_dents_outil As System.Windows.Forms.ComboBox
+    Friend WithEvents CheckBox32 As System.Windows.Forms.CheckBox
+    Public WithEvents CheckBox26 As System.Windows.Forms.CheckBox
+    Private WithEvents RadioButton22 As System.Windows.Forms.RadioButton
+    Private WithEvents RadioButton21 As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel30 As System.Windows.Forms.Panel
+    Friend WithEvents Button24 As System.Windows.Forms.Button
+    Friend WithEvents Button22 As System.Windows.Forms.Button
+    Friend WithEvents affichage_texte_7011 As System.Windows.Forms.Label
+    Friend WithEvents Panel50 As System.Windows.Forms.Panel
+    Friend WithEvents affichage_texte_1950 As System.Windows.Forms.Label
+    Friend WithEvents Button51 As System.Windows.Forms.Button
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
+    Public WithEvents HScroll1 As System.Windows.Forms.HScrollBar
+    Friend WithEvents Panel31 As System.Windows.Forms.Panel
+    Public WithEvents ColorDactifPied3 As System.Windows.Forms.Label
+    Public WithEvents ColorDbase3 As System.Windows.Forms.Label
+    Public WithEvents ColorDprimitif3 As System.Windows.Forms.Label
+    Public WithEvents ColorRaccordPied3 As System.Windows.Forms.Label
+    Public WithEvents ColorRaccordTete3 As System.Windows.Forms.Label
+    Public WithEvents ColorDpied3 As System.Windows.Forms.Label
+    Public WithEvents ColorDev3 As System.Windows.Forms.Label
+    Public WithEvents ColorDtete3 As System.Windows.Forms.Label
+    Friend WithEvents Panel20 As System.Windows.Forms.Panel
+    Public WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents RadioButton03 As System.Windows.Forms.RadioButton
+    Public WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents RadioButton02 As System.Windows.Forms.RadioButton
+    Public WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents RadioButton01 As System.Windows.Forms.RadioButton
+    Friend WithEvents Button_1 As System.Windows.Forms.Button
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents RadioButton43 As System.Windows.Forms.RadioButton
+    Public WithEvents affichage_texte_2310 As System.Windows.Forms.Label
+    Friend WithEvents Panel8 As System.Windows.Forms.Panel
+End Class
