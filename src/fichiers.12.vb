@@ -15,7 +15,7 @@ Partial Module fichiers
         With My.Forms.frm_reducteur
             ' The bitmap and CopyFromScreen must use this same size; the margin is cut from both.
             ecran_fantome = New Size(.Width * echelle_ecran - marge_ecran, .Height * echelle_ecran - marge_ecran)
-            fantome = New Bitmap(.Width * echelle_ecran - marge_ecran, .Height * echelle_ecran - marge_ecran)
+            fantome = New Bitmap(CInt(.Width * echelle_ecran - marge_ecran), CInt(.Height * echelle_ecran - marge_ecran))
             g = Graphics.FromImage(fantome)
             ' Screen origin of the child area: the MDI left edge plus the side panel width, offset
             ' by the margin, then scaled.
@@ -54,7 +54,7 @@ Partial Module fichiers
 
 
         Dim ecran_principal = New Size(My.Forms.frm_tracage.image_dent.Width * echelle_ecran - marge_ecran, My.Forms.frm_tracage.image_dent.Height * echelle_ecran - marge_ecran)
-        Dim fantome = New Bitmap(My.Forms.frm_tracage.image_dent.Width * echelle_ecran - marge_ecran, My.Forms.frm_tracage.image_dent.Height * echelle_ecran - marge_ecran)
+        Dim fantome = New Bitmap(CInt(My.Forms.frm_tracage.image_dent.Width * echelle_ecran - marge_ecran), CInt(My.Forms.frm_tracage.image_dent.Height * echelle_ecran - marge_ecran))
         Dim g As Graphics = Graphics.FromImage(fantome)
         ' The picture box sits inside frm_tracage inside the MDI, so every enclosing offset is
         ' added.

@@ -34,7 +34,7 @@ Partial Module fichiers
 
             ' Must stay the same size as taille, because CopyFromScreen fills it from 0,0 with
             ' exactly that many pixels.
-            Dim Bmp As New Bitmap(.Width * echelle_ecran - marge_ecran, .Height * echelle_ecran - marge_ecran - 100)
+            Dim Bmp As New Bitmap(CInt(.Width * echelle_ecran - marge_ecran), CInt(.Height * echelle_ecran - marge_ecran - 100))
             Dim g As Graphics = Graphics.FromImage(Bmp)
 
 

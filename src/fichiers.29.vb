@@ -39,7 +39,7 @@ Partial Module fichiers
             ' One bitmap serves every capture. Each CopyFromScreen copies exactly the bitmap's
             ' size, so it overwrites all pixels and nothing is left over from the previous
             ' capture.
-            Dim bm As New Bitmap(.Width * echelle_ecran - marge_ecran, .Height * echelle_ecran - marge_ecran)
+            Dim bm As New Bitmap(CInt(.Width * echelle_ecran - marge_ecran), CInt(.Height * echelle_ecran - marge_ecran))
             Dim g As Graphics = Graphics.FromImage(bm)
             ' Screen X of the capture origin: the MDI left edge, plus the width of
             ' TableLayoutPanel_001, plus the margin, all scaled. With Left 0, a panel 200 wide, a

@@ -162,8 +162,8 @@ Partial Friend Class frm_aide_definition
                     Dim stylo = New Pen(Color.Green, 3)
                     ' Marks X1 values whose tip thickness is between 0 and 0.05 * module_n
                     ' (0.1 for module 2); the line for X2 is drawn horizontally.
-                    If sta1 >= 0 And sta1 <= 0.05 * module_n Then Dessin2.DrawLine(stylo, scrx1 + i * sca1, scry1 + 1.5 * sca1, scrx1 + i * sca1, scry1 - 1.5 * sca1)
-                    If sta2 >= 0 And sta2 <= 0.05 * module_n Then Dessin2.DrawLine(stylo, scrx1 + 1.5 * sca1, scry1 - j * sca1, scrx1 - 1.5 * sca1, scry1 - j * sca1)
+                    If sta1 >= 0 And sta1 <= 0.05 * module_n Then Dessin2.DrawLine(stylo, CSng(scrx1 + i * sca1), CSng(scry1 + 1.5 * sca1), CSng(scrx1 + i * sca1), CSng(scry1 - 1.5 * sca1))
+                    If sta2 >= 0 And sta2 <= 0.05 * module_n Then Dessin2.DrawLine(stylo, CSng(scrx1 + 1.5 * sca1), CSng(scry1 - j * sca1), CSng(scrx1 - 1.5 * sca1), CSng(scry1 - j * sca1))
                 End If
 
                 If Check_61.CheckState = 1 Then

@@ -2,6 +2,7 @@ Option Strict Off
 Option Explicit On
 
 Imports VB = Microsoft.VisualBasic
+Imports System.Math
 Partial Public Class frm_outils_divers
 	Inherits System.Windows.Forms.Form
 

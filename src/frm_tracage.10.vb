@@ -311,13 +311,13 @@ Partial Friend Class frm_tracage
                 dessinBufferred.Graphics.DrawLine(crayonDmobile, scrx - valeur * sca, scry, scrx + valeur * sca, scry)
             End If
             If CheckBox12.CheckState = CheckState.Checked Then
-                dessinBufferred.Graphics.DrawLine(crayon1, scrx - valeur * sca, scry + rprimitif * sca, scrx + valeur * sca, scry + rprimitif * sca)
+                dessinBufferred.Graphics.DrawLine(crayon1, CSng(scrx - valeur * sca), CSng(scry + rprimitif * sca), CSng(scrx + valeur * sca), CSng(scry + rprimitif * sca))
             End If
             If CheckBox14.CheckState = CheckState.Checked Then
-                dessinBufferred.Graphics.DrawLine(crayonDactifPied, scrx - valeur * sca, scry + rActifPied * sca, scrx + valeur * sca, scry + rActifPied * sca)
+                dessinBufferred.Graphics.DrawLine(crayonDactifPied, CSng(scrx - valeur * sca), CSng(scry + rActifPied * sca), CSng(scrx + valeur * sca), CSng(scry + rActifPied * sca))
             End If
             If CheckBox15.CheckState = CheckState.Checked Then
-                dessinBufferred.Graphics.DrawLine(styleCercle2, scrx - valeur * sca, scry + long_P0_P3_1 * sca, scrx + valeur * sca, scry + long_P0_P3_1 * sca)
+                dessinBufferred.Graphics.DrawLine(styleCercle2, CSng(scrx - valeur * sca), CSng(scry + long_P0_P3_1 * sca), CSng(scrx + valeur * sca), CSng(scry + long_P0_P3_1 * sca))
             End If
             If CheckBox211.CheckState = CheckState.Checked Then
                 dessinBufferred.Graphics.DrawLine(StyleCercle1, scrx - valeur * sca, scry + Rcustom1 * 2 * sca, scrx + valeur * sca, scry + Rcustom1 * 2 * sca)
@@ -358,7 +358,7 @@ Partial Friend Class frm_tracage
                 dessinBufferred.Graphics.DrawLine(crayonDmobile, scrx, scry - valeur * sca, scrx, scry + valeur * sca)
             End If
             If CheckBox12.CheckState = CheckState.Checked Then
-                dessinBufferred.Graphics.DrawLine(crayon1, scrx + rprimitif * sca, scry - valeur * sca, scrx + rprimitif * sca, scry + valeur * sca)
+                dessinBufferred.Graphics.DrawLine(crayon1, CSng(scrx + rprimitif * sca), CSng(scry - valeur * sca), CSng(scrx + rprimitif * sca), CSng(scry + valeur * sca))
             End If
 
         End If

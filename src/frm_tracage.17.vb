@@ -518,7 +518,7 @@ Partial Class frm_tracage
 
                         Dim Fonte As New Font("Arial", 6)
                         For i = 0 To 10 Step 1
-                            dessinBufferred.Graphics.DrawLine(Pens.Black, i * sca2 + scry2, 155 + 5, i * sca2 + scry2, 160 + 5)
+                            dessinBufferred.Graphics.DrawLine(Pens.Black, CSng(i * sca2 + scry2), CSng(155 + 5), CSng(i * sca2 + scry2), CSng(160 + 5))
                         Next
                         dessinBufferred.Graphics.DrawString("0", Fonte, Brushes.Black, 0 * sca2 + (scry2 - 4), 165 + 5)
                         dessinBufferred.Graphics.DrawString("50%", Fonte, Brushes.Black, 5 * sca2 + (scry2 - 4), 165 + 5)
@@ -690,7 +690,7 @@ Partial Class frm_tracage
                             If sigmaH0_NF_ISO >= 100000 Then increment = 1
 
                             For i = 0 To sigmaH0_NF_ISO + 50 Step increment
-                                dessinBufferred.Graphics.DrawLine(Pens.Black, i * hauteur_pas + scry2, 45 + 5, i * hauteur_pas + scry2, 50 + 30)
+                                dessinBufferred.Graphics.DrawLine(Pens.Black, CSng(i * hauteur_pas + scry2), CSng(45 + 5), CSng(i * hauteur_pas + scry2), CSng(50 + 30))
                                 dessinBufferred.Graphics.DrawString(Format(i, "0"), Fonte, Brushes.Black, i * hauteur_pas + (scry2 - 4), 35)
                             Next
 

@@ -458,10 +458,10 @@ Partial Friend Class frm_tracage
         ' redrawing.
         While Button8.Focused
             decal_rot += incr_base_angle / 2
-            Dim maxTimer As Double = Timer + 0.1
+            Dim maxTimer As Double = DateAndTime.Timer + 0.1
             Dim j As Integer
             j = j + 1
-            Do Until Timer >= maxTimer
+            Do Until DateAndTime.Timer >= maxTimer
                 If j > 100 Then Exit Sub
             Loop
             retracage_dessin(Nothing, New System.EventArgs)

@@ -381,15 +381,15 @@ Partial Class frm_tracage
             End If
 
             If CheckBox12.CheckState = CheckState.Checked Then
-                dessinBufferred.Graphics.DrawLine(Crayondprim, scrx - valeur * sca, scry + rprimitif * sca, scrx + valeur * sca, scry + rprimitif * sca)
-                dessinBufferred.Graphics.DrawLine(Crayondprim, scrx - valeur * sca, scry - rprimitif * sca, scrx + valeur * sca, scry - rprimitif * sca)
+                dessinBufferred.Graphics.DrawLine(Crayondprim, CSng(scrx - valeur * sca), CSng(scry + rprimitif * sca), CSng(scrx + valeur * sca), CSng(scry + rprimitif * sca))
+                dessinBufferred.Graphics.DrawLine(Crayondprim, CSng(scrx - valeur * sca), CSng(scry - rprimitif * sca), CSng(scrx + valeur * sca), CSng(scry - rprimitif * sca))
             End If
             If CheckBox14.CheckState = CheckState.Checked Then
                 ' This line is drawn only at +rActifPied, the side below the axis on screen.
-                dessinBufferred.Graphics.DrawLine(CrayonDactifPied, scrx - valeur * sca, scry + rActifPied * sca, scrx + valeur * sca, scry + rActifPied * sca)
+                dessinBufferred.Graphics.DrawLine(CrayonDactifPied, CSng(scrx - valeur * sca), CSng(scry + rActifPied * sca), CSng(scrx + valeur * sca), CSng(scry + rActifPied * sca))
             End If
             If CheckBox15.CheckState = CheckState.Checked Then
-                dessinBufferred.Graphics.DrawLine(Crayondprim4, scrx - valeur * sca, scry + long_P0_P3_1 * sca, scrx + valeur * sca, scry + long_P0_P3_1 * sca)
+                dessinBufferred.Graphics.DrawLine(Crayondprim4, CSng(scrx - valeur * sca), CSng(scry + long_P0_P3_1 * sca), CSng(scrx + valeur * sca), CSng(scry + long_P0_P3_1 * sca))
             End If
 
             If CheckBox211.CheckState = CheckState.Checked Then
@@ -457,7 +457,7 @@ Partial Class frm_tracage
 
             If CheckBox12.CheckState = CheckState.Checked Then
                 ' In the rotated view only the +rprimitif pitch line is drawn.
-                dessinBufferred.Graphics.DrawLine(Crayondprim, scrx + rprimitif * sca, scry - valeur * sca, scrx + rprimitif * sca, scry + valeur * sca)
+                dessinBufferred.Graphics.DrawLine(Crayondprim, CSng(scrx + rprimitif * sca), CSng(scry - valeur * sca), CSng(scrx + rprimitif * sca), CSng(scry + valeur * sca))
             End If
 
 
