@@ -73,6 +73,14 @@ Partial Public Class MDIdenture
     ''' code in this class assigns it.
     ''' </summary>
     Dim IsInitializing As Boolean
+
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Public Sub New()
+        MyBase.New()
+        IsInitializing = True
+        InitializeComponent()
+        IsInitializing = False
+    End Sub
     ''' <summary>
     ''' Typed as Object, so calls through frm_actif are late-bound. They compile only with Option
     ''' Strict Off, and a member the object lacks raises MissingMemberException at run time. It

@@ -47,10 +47,10 @@ Partial Module fichiers
         fcontenu_variable_etage6 = My.Computer.FileSystem.ReadAllText(My.Application.Info.DirectoryPath & "\DOCS\etage6_" & NoLogicielOuvert & ".tmp", System.Text.Encoding.Default) 'étage 6
 
         ' Empties the combined file first, because the writer below opens it in append mode.
-        My.Computer.FileSystem.WriteAllText(My.Application.Info.DirectoryPath & "\DOCS\etage_all_" & NoLogicielOuvert & ".tmp", "", False, System.Text.Encoding.Default)
+        My.Computer.FileSystem.WriteAllText(My.Application.Info.DirectoryPath & "\DOCS\etage_all_" & NoLogicielOuvert & ".tmp", "", False, New System.Text.UTF8Encoding(False))
 
         Dim objWrite As System.IO.StreamWriter 'déclare le fichier
-        objWrite = My.Computer.FileSystem.OpenTextFileWriter(My.Application.Info.DirectoryPath & "\DOCS\etage_all_" & NoLogicielOuvert & ".tmp", True, System.Text.Encoding.Default) 'ouvre le fichier
+        objWrite = My.Computer.FileSystem.OpenTextFileWriter(My.Application.Info.DirectoryPath & "\DOCS\etage_all_" & NoLogicielOuvert & ".tmp", True, New System.Text.UTF8Encoding(False)) 'ouvre le fichier
 
         ' The N° numbers give each line's position. Keep the order and the blank placeholder
         ' lines, or every later position shifts.

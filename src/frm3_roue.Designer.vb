@@ -26,4 +26,12 @@ Partial Class frm3_roue
     Friend WithEvents aff_type_ISO53 As Windows.Forms.ComboBox
     Friend WithEvents aff_ISO53 As Windows.Forms.CheckBox
     Private IsInitializing As Boolean
+
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Public Sub New()
+        MyBase.New()
+        IsInitializing = True
+        InitializeComponent()
+        IsInitializing = False
+    End Sub
 End Class

@@ -61,7 +61,7 @@ Partial Public Class frm_reducteur
     Public WithEvents Button_0 As System.Windows.Forms.Button
     Public WithEvents affichage_texte0_1322 As System.Windows.Forms.Label
 
-    Private Sub frm_reducteur_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frm_reducteur_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' The colour is copied once at load. A later change to the main window's BackColor does
         ' not reach this form until it loads again.
@@ -70,7 +70,7 @@ Partial Public Class frm_reducteur
 
     End Sub
 
-    Private Sub frm_reducteur_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frm_reducteur_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         MDIdenture.clean_affichage_info(Nothing, New System.EventArgs())
 
 
@@ -81,7 +81,7 @@ Partial Public Class frm_reducteur
 
     End Sub
 
-    Private Sub frm_reducteur_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frm_reducteur_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
 
         ' Each stage box is placed 20 pixels right of the one before. Stage 1 and stage 4 are the
         ' anchors and are never moved, so each row starts where they sit.
