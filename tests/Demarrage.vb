@@ -1,0 +1,81 @@
+Imports System.Collections.Concurrent
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Test helper: every form of the program lives on one thread (My.Forms is per thread), so all
+''' test work runs on a single UI thread. A timer on that thread closes any modal box (MsgBox,
+''' ShowDialog) and records its title and text, so that no test waits on a click. Start() runs
+''' the start-up steps of MDIdenture_Load on the real forms; Shown, and so the licence check, is
+''' never raised.
+''' </summary>
+Public Module Demarrage
+
+    Private ReadOnly travaux As New BlockingCollection(Of Action)
+    Private fil As Thread
+    Private veilleur As System.Windows.Forms.Timer
+    Private demarre As Boolean
+    ''' <summary>Texts of the modal windows closed by the watchdog, in order.</summary>
+    Public ReadOnly BoitesFermees As New List(Of String)
+
+    Public Sub SurUI(ByVal travail As Action)
+        SyncLock travaux
+            If fil Is Nothing Then
+                fil = New Thread(Sub()
+                                     For Each t In travaux.GetConsumingEnumerable()
+                                         t()
+                                     Next
+                                 End Sub)
+                fil.IsBackground = True
+                fil.SetApartmentState(ApartmentState.STA)
+                fil.Start()
+            End If
+        End SyncLock
+        Dim erreur As Exception = Nothing
+        Dim fini As New ManualResetEventSlim(False)
+        travaux.Add(Sub()
+                        Try
+                            If veilleur Is Nothing Then
+                                veilleur = New System.Windows.Forms.Timer With {.Interval = 150}
+                                AddHandler veilleur.Tick, AddressOf FermerBoites
+                                veilleur.Start()
+                            End If
+                            travail()
+                        Catch ex As Exception
+                            erreur = ex
+                        Finally
+                            fini.Set()
+                        End Try
+                    End Sub)
+        If Not fini.Wait(TimeSpan.FromMinutes(5)) Then Throw New TimeoutException("UI work did not end")
+        If erreur IsNot Nothing Then Throw New Exception(erreur.Message, erreur)
+    End Sub
+
+    Private Sub FermerBoites(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.Modal Then
+                Dim texte As String = f.Text
+                For Each c As Control In f.Controls
+                    texte &= " | " & c.Text
+                Next
+                BoitesFermees.Add(texte)
+                f.Close()
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Runs the start-up steps once, on the UI thread, behind the licence check.</summary>
+    Public Sub Demarrer()
+        SurUI(Sub()
+                  If demarre Then Return
+                  Global.SelleLia.My.MyProject.Forms.MDIdenture.MDIdenture_Load(Nothing, EventArgs.Empty)
+                  demarre = True
+              End Sub)
+    End Sub
+
+    Public Function Dossier() As String
+        Return Global.SelleLia.My.MyProject.Application.Info.DirectoryPath
+    End Function
+
+End Module
