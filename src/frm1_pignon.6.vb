@@ -96,7 +96,7 @@ Partial Friend Class frm1_pignon
 		' expose Text, and valeur holds only the result for the most recent edit.
 		valeur = calculs.F_ContValNum(sender.Text, sender)
 	End Sub
-	Private Sub aff_sta1_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub aff_sta1_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles aff_sta1.TextChanged
 		' The threshold scales with the normal module. For example, with module_n = 2 the limit is
 		' 0.4: sta1 = 0.4 turns the box red and 0.41 turns it white. The test reads sta1, not the
 		' box text.

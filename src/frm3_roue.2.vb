@@ -531,7 +531,7 @@ Partial Friend Class frm3_roue
     ''' code at the end of its name, or the wrong help entry is requested. Under Option Strict Off,
     ''' sender.Name is bound late and resolved at run time.
     ''' </summary>
-    Private Sub affichage_info(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub affichage_info(ByVal sender As Object, ByVal e As System.EventArgs) Handles affichage_texte_3002.Click, affichage_texte_3004.Click, affichage_texte_3000.Click, affichage_texte_3006.Click, affichage_texte_3008.Click, affichage_texte_3010.Click, affichage_texte_3012.Click, affichage_texte_3014.Click, affichage_texte_3022.Click, affichage_texte_3020.Click, affichage_texte_3018.Click, affichage_texte_3016.Click, affichage_texte_3040.Click, affichage_texte_3038.Click, affichage_texte_3030.Click, affichage_texte_3032.Click, affichage_texte_3042.Click, affichage_texte_3026.Click, affichage_texte_3028.Click, affichage_texte_3036.Click, affichage_texte_3034.Click, affichage_texte_3048.Click, affichage_texte_2288.Click, affichage_texte_2278.Click, affichage_texte_4400.Click, affichage_texte_4410.Click, affichage_texte_4420.Click, affichage_texte_4430.Click, affichage_texte_4440.Click, affichage_texte_3308.Click, affichage_texte_4490.Click, affichage_texte_4480.Click, affichage_texte_4470.Click, affichage_texte_4460.Click
         index_information = Microsoft.VisualBasic.Right(sender.Name, 4)
 
         MDIdenture.affichage_information(index_information)
