@@ -27,7 +27,7 @@ Partial Class frm_aide_definition
         Me.button14.Location = New System.Drawing.Point(170, 40)
         Me.button14.Name = "button14"
         Me.button14.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.button14.Size = New System.Drawing.Size(120, 30)
+        Me.button14.Size = New System.Drawing.Size(180, 30)
         Me.button14.TabIndex = 4
         Me.button14.Text = "3376 RAZ graphique"
         Me.button14.UseVisualStyleBackColor = False
@@ -495,10 +495,10 @@ Partial Class frm_aide_definition
         Me.RadioButton4.BackColor = System.Drawing.Color.Transparent
         Me.RadioButton4.Cursor = System.Windows.Forms.Cursors.Default
         Me.RadioButton4.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.RadioButton4.Location = New System.Drawing.Point(310, 70)
+        Me.RadioButton4.Location = New System.Drawing.Point(370, 70)
         Me.RadioButton4.Name = "RadioButton4"
         Me.RadioButton4.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.RadioButton4.Size = New System.Drawing.Size(300, 20)
+        Me.RadioButton4.Size = New System.Drawing.Size(450, 20)
         Me.RadioButton4.TabIndex = 163
         Me.RadioButton4.Text = "3382 cercles primitifs et cercles de tête"
         Me.RadioButton4.UseVisualStyleBackColor = False
@@ -509,10 +509,10 @@ Partial Class frm_aide_definition
         Me.RadioButton3.Checked = True
         Me.RadioButton3.Cursor = System.Windows.Forms.Cursors.Default
         Me.RadioButton3.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.RadioButton3.Location = New System.Drawing.Point(310, 45)
+        Me.RadioButton3.Location = New System.Drawing.Point(370, 45)
         Me.RadioButton3.Name = "RadioButton3"
         Me.RadioButton3.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.RadioButton3.Size = New System.Drawing.Size(300, 20)
+        Me.RadioButton3.Size = New System.Drawing.Size(450, 20)
         Me.RadioButton3.TabIndex = 162
         Me.RadioButton3.TabStop = True
         Me.RadioButton3.Text = "3380 cercles primitifs"
@@ -805,10 +805,10 @@ Partial Class frm_aide_definition
         Me.Button32.BackColor = System.Drawing.Color.Transparent
         Me.Button32.Cursor = System.Windows.Forms.Cursors.Default
         Me.Button32.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Button32.Location = New System.Drawing.Point(190, 680)
+        Me.Button32.Location = New System.Drawing.Point(0, 675)
         Me.Button32.Name = "Button32"
         Me.Button32.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Button32.Size = New System.Drawing.Size(30, 25)
+        Me.Button32.Size = New System.Drawing.Size(40, 30)
         Me.Button32.TabIndex = 181
         Me.Button32.Text = "-"
         Me.Button32.UseVisualStyleBackColor = False
@@ -1040,7 +1040,7 @@ Partial Class frm_aide_definition
         Me.chk_calcul_avec_rendement.Location = New System.Drawing.Point(560, 200)
         Me.chk_calcul_avec_rendement.Name = "chk_calcul_avec_rendement"
         Me.chk_calcul_avec_rendement.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.chk_calcul_avec_rendement.Size = New System.Drawing.Size(340, 20)
+        Me.chk_calcul_avec_rendement.Size = New System.Drawing.Size(355, 20)
         Me.chk_calcul_avec_rendement.TabIndex = 14
         Me.chk_calcul_avec_rendement.Text = "1906 calculs en tenant compte du rendement"
         Me.chk_calcul_avec_rendement.UseVisualStyleBackColor = False
