@@ -152,6 +152,13 @@ Partial Public Class MDIdenture
 
         End Select
 
+        ' The choice is saved through the options box that SaveFile_parametrage writes. While
+        ' DENTURE.INI is read, the box is set first, so nothing is written then.
+        If frm_option.aff_taille_ecran.Text <> ToolStripComboBox_TailleEcran.Text Then
+            frm_option.aff_taille_ecran.Text = ToolStripComboBox_TailleEcran.Text
+            SaveFile_parametrage()
+        End If
+
     End Sub
 
     ' Choix de l'épure: cercle de pied pignon, cercle de pied roue, cercle de pied couronne, points pignon, points roue, points couronne

@@ -107,6 +107,13 @@ Partial Class MDIdenture
 		' After the dialog closes, disposing the default instance makes the next click build a new
 		' one, so it opens with freshly initialised fields.
 		Dialog3.ShowDialog()
+		' The choices are kept in DENTURE.INI through the options form's boxes, which SaveFile_parametrage writes.
+		If Dialog3.DialogResult = DialogResult.OK Then
+			frm_option.OptionExportDxf1Dent.Checked = (NbDentsTraceDXF = "1")
+			frm_option.OptionExportDxfToutesDent.Checked = (NbDentsTraceDXF = "all")
+			frm_option.OptionExportDxfNbPoints.Text = NbPointsTraceDXF
+			SaveFile_parametrage()
+		End If
 		Dialog3.Dispose()
 	End Sub
 	
