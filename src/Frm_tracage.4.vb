@@ -213,7 +213,7 @@ Partial Friend Class frm_tracage
         End Select
         ' The temporary file name includes NoLogicielOuvert. Modif_Nb_Cercles_Points reuses this
         ' path.
-        FileTMP = My.Application.Info.DirectoryPath & "\docs\export_" & NoLogicielOuvert & ".tmp"
+        FileTMP = My.Application.Info.DirectoryPath & "\DOCS\export_" & NoLogicielOuvert & ".tmp"
         Call tracage_rayons_tangents(FileTMP)
         Call retracage_dessin(Nothing, New System.EventArgs())
     End Sub

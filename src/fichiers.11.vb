@@ -4,8 +4,8 @@ Partial Module fichiers
         ' FileCopy needs an existing source, hence the blank-logo fallback above. The page refers
         ' to both images by bare file name, so they must sit next to rapport.htm in the PRINT
         ' folder.
-        FileCopy(fileCompanyLogo, My.Application.Info.DirectoryPath & "\DOCS\PRINT\company_logo.bmp")
-        FileCopy(My.Application.Info.DirectoryPath & "\DOCS\AIDE\logo_logiciel.bmp", My.Application.Info.DirectoryPath & "\DOCS\PRINT\logo_logiciel.bmp")
+        FileCopy(fileCompanyLogo, My.Application.Info.DirectoryPath & "\DOCS\print\company_logo.bmp")
+        FileCopy(My.Application.Info.DirectoryPath & "\DOCS\AIDE\logo_logiciel.bmp", My.Application.Info.DirectoryPath & "\DOCS\print\logo_logiciel.bmp")
         FileFichier = My.Application.Info.DirectoryPath & "\DOCS\print\rapport.htm"
         ' F is taken and released within each sub, so no file handle stays open between the three
         ' calls.
@@ -30,8 +30,8 @@ Partial Module fichiers
         End If
         ' FileFichier now holds the logo path, so the later subs set the report path again before
         ' opening it.
-        FileFichier = My.Application.Info.DirectoryPath & "\DOCS\PRINT\company_logo.bmp"
-        If Dir(FileFichier) = "\DOCS\PRINT\company_logo.bmp" Then
+        FileFichier = My.Application.Info.DirectoryPath & "\DOCS\print\company_logo.bmp"
+        If Dir(FileFichier) = "\DOCS\print\company_logo.bmp" Then
         Else
             PrintLine(F, "<td width=""50%"" align=""right"" valign=""bottom""><img src=""company_logo.bmp""></td>")
         End If

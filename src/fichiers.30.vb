@@ -118,7 +118,7 @@ Partial Module fichiers
         PrintLine(F, "<table style=""width:100%"" >")
         PrintLine(F, "  <tr>")
         PrintLine(F, "  <td style=""width: 100px; text-align: center; vertical-align: middle; background-color: rgb(240, 240, 240);"">")
-        PrintLine(F, "  <img src=""logo_sellelia.jpg"" alt=""logo SelleLia"" height=""30px""></img></td>")
+        PrintLine(F, "  <img src=""logo_SelleLia.jpg"" alt=""logo SelleLia"" height=""30px""></img></td>")
         PrintLine(F, "  <td style=""font-family: Comic Sans MS; font-size: 20px; font-weight: bold; font-style: italic; color: rgb(255, 0, 0); text-align: left; "">" & "SelleLia" & "</td>")
         PrintLine(F, "  <td style=""font-family: Verdana; font-size: 20px; font-weight: bold;  color: rgb(0, 0, 0); text-align: left;"">", texte_objets(7200), "</td>")
         PrintLine(F, "  </tr>")

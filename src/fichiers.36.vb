@@ -13,7 +13,7 @@ Partial Module fichiers
         F = FreeFile()
         ' The simulation file is skipped without loading anything, and the status label keeps its
         ' previous file name.
-        If FileName = My.Application.Info.DirectoryPath & "\docs\simulation1.tmp" Then
+        If FileName = My.Application.Info.DirectoryPath & "\DOCS\simulation1.tmp" Then
             'rien à afficher
             Exit Sub
         Else

@@ -240,7 +240,7 @@ Save_Err:
                 ' The source is docs\export_<NoLogicielOuvert>.tmp under the application
                 ' directory. If it does not exist or cannot be read, or the target cannot be
                 ' written, control goes to Save_Err.
-                FileCopy(My.Application.Info.DirectoryPath & "\docs\export_" & NoLogicielOuvert & ".tmp", FileTMP)
+                FileCopy(My.Application.Info.DirectoryPath & "\DOCS\export_" & NoLogicielOuvert & ".tmp", FileTMP)
             End If
         Else
             message = texte_objets(6080)

@@ -153,7 +153,7 @@ Partial Friend Class frm_matiere
 			Acier = "A1"
 		End If
 		
-		FileFichier = My.Application.Info.DirectoryPath & "\DOCS\MATIERE\aciers_ISO6336_5.txt"
+		FileFichier = My.Application.Info.DirectoryPath & "\DOCS\matiere\aciers_ISO6336_5.txt"
 		' Without the data file, the message is shown and neither chart is redrawn.
 		If Dir(FileFichier) = "" Then
 			message = texte_objets(6230)

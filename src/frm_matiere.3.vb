@@ -99,7 +99,7 @@ Partial Friend Class frm_matiere
 
         ' With nothing checked, the first property's block is shown.
         If Materiau = "" Then Materiau = "P1"
-        FileFichier = My.Application.Info.DirectoryPath & "\DOCS\MATIERE\comparatif_plastiques.txt"
+        FileFichier = My.Application.Info.DirectoryPath & "\DOCS\matiere\comparatif_plastiques.txt"
 
         ' Dir returns an empty string when the file does not exist. In that case only a message is
         ' shown and the chart keeps its current contents.

@@ -294,7 +294,7 @@ ErrorHandler:
     Private Sub Affiche_Coef_VDI2736(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click, Button2.Click, Button1.Click, Button4.Click
         'pour affichage le fichier coef_vdi2736
 
-        FileFichier = My.Application.Info.DirectoryPath & "\docs\Coef_VDI2736.TXT"
+        FileFichier = My.Application.Info.DirectoryPath & "\DOCS\Coef_VDI2736.TXT"
         frm_information.affichage_fichier(FileFichier, New System.EventArgs())
 
     End Sub

@@ -238,7 +238,7 @@ End Sub
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' The path is built from the program directory, so the docs folder must sit beside the
         ' executable.
-        FileFichier = My.Application.Info.DirectoryPath + "\docs\Coef_VDI2736.TXT"
+        FileFichier = My.Application.Info.DirectoryPath + "\DOCS\Coef_VDI2736.TXT"
         frm_information.affichage_fichier(FileFichier, New System.EventArgs())
     End Sub
 

@@ -21,7 +21,7 @@ Partial Friend Class frm_simulation
         ProgressBar2.Visible = True
 
 
-        FileFichier = My.Application.Info.DirectoryPath & "\docs\simulation1.tmp"
+        FileFichier = My.Application.Info.DirectoryPath & "\DOCS\simulation1.tmp"
         Call SaveFile_Fichier(FileFichier)
 
 
@@ -120,9 +120,9 @@ Partial Friend Class frm_simulation
             valeur101 = jeu_entraxe
             valeur102 = valeur101
         End If
-        Call SaveFile_Simulation_TXT1(My.Application.Info.DirectoryPath & "\docs\simulation3.tmp")
+        Call SaveFile_Simulation_TXT1(My.Application.Info.DirectoryPath & "\DOCS\simulation3.tmp")
 
-        FileFichier = My.Application.Info.DirectoryPath & "\docs\simulation2.tmp"
+        FileFichier = My.Application.Info.DirectoryPath & "\DOCS\simulation2.tmp"
         F = FreeFile()
         FileOpen(F, FileFichier, OpenMode.Output)
 
@@ -518,7 +518,7 @@ Partial Friend Class frm_simulation
                                                     ProgressBar2.Value = CInt(affichage_barre)
                                                 End If
 
-                                                Call SaveFile_Simulation_TXT2(My.Application.Info.DirectoryPath & "\docs\simulation3.tmp")
+                                                Call SaveFile_Simulation_TXT2(My.Application.Info.DirectoryPath & "\DOCS\simulation3.tmp")
 
                                             Next i100
                                         Next i90
@@ -533,7 +533,7 @@ Partial Friend Class frm_simulation
         FileClose(F)
 
 
-        FileFichier = My.Application.Info.DirectoryPath & "\docs\simulation1.tmp"
+        FileFichier = My.Application.Info.DirectoryPath & "\DOCS\simulation1.tmp"
         Call OpenFile_Fichier(FileFichier)
 
         ' Runs after the reopen, so it works on the reopened values rather than on the last swept

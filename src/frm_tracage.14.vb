@@ -255,7 +255,7 @@ Partial Class frm_tracage
 
             ' FileNameExport is ByRef, so the caller receives this path. OpenMode.Output replaces
             ' the file on each call.
-            FileNameExport = My.Application.Info.DirectoryPath & "\docs\export_" & NoLogicielOuvert & ".tmp"
+            FileNameExport = My.Application.Info.DirectoryPath & "\DOCS\export_" & NoLogicielOuvert & ".tmp"
             FileOpen(F, FileNameExport, OpenMode.Output)
             PrintLine(F, "coordonnées des cercles")
             PrintLine(F, "X", "Y", "rayon")
@@ -381,7 +381,7 @@ Partial Class frm_tracage
         If index_export = "points" Then
             F = FreeFile()
 
-            FileNameExport = My.Application.Info.DirectoryPath & "\docs\export_" & NoLogicielOuvert & ".tmp"
+            FileNameExport = My.Application.Info.DirectoryPath & "\DOCS\export_" & NoLogicielOuvert & ".tmp"
             FileOpen(F, FileNameExport, OpenMode.Output)
             PrintLine(F, "coordonnées des points")
             PrintLine(F, "X", "Y")
