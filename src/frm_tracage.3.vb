@@ -190,7 +190,7 @@ Partial Friend Class frm_tracage
     ''' <summary>
     ''' Every repaint of the picture re-runs the whole drawing routine.
     ''' </summary>
-    Private Sub image_dent_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+    Private Sub image_dent_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles image_dent.Paint
 
         'relance la routine de tracé
         retracage_dessin(Nothing, New System.EventArgs)
