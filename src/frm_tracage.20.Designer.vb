@@ -700,7 +700,6 @@ Partial Class frm_tracage
         Me.TextBox14.Name = "TextBox14"
         Me.TextBox14.Size = New System.Drawing.Size(70, 22)
         Me.TextBox14.TabIndex = 33
-        Me.TextBox14.Text = "0"
         Me.TextBox14.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'ColorCercle1
@@ -729,7 +728,6 @@ Partial Class frm_tracage
         Me.TextBox15.Name = "TextBox15"
         Me.TextBox15.Size = New System.Drawing.Size(70, 22)
         Me.TextBox15.TabIndex = 36
-        Me.TextBox15.Text = "0"
         Me.TextBox15.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'ColorCercle2
