@@ -448,9 +448,9 @@ Partial Class frm_tracage
         Me.Panel2.Controls.Add(Me.GroupBox7)
         Me.Panel2.Controls.Add(Me.GroupBox54)
         Me.Panel2.Controls.Add(Me.GroupBox51)
-        Me.Panel2.Location = New System.Drawing.Point(130, 3)
+        Me.Panel2.Location = New System.Drawing.Point(76, 3)
         Me.Panel2.Name = "Panel2"
-        Me.Panel2.Size = New System.Drawing.Size(1100, 138)
+        Me.Panel2.Size = New System.Drawing.Size(1210, 138)
         Me.Panel2.TabIndex = 9
         '
         'GroupBox51
@@ -474,7 +474,7 @@ Partial Class frm_tracage
         Me.GroupBox51.Controls.Add(Me.CheckBox11)
         Me.GroupBox51.Location = New System.Drawing.Point(3, 3)
         Me.GroupBox51.Name = "GroupBox51"
-        Me.GroupBox51.Size = New System.Drawing.Size(640, 132)
+        Me.GroupBox51.Size = New System.Drawing.Size(766, 132)
         Me.GroupBox51.TabIndex = 10
         Me.GroupBox51.Text = "1951 Eléments tracés"
         '
@@ -484,7 +484,7 @@ Partial Class frm_tracage
         Me.CheckBox11.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox11.Location = New System.Drawing.Point(8, 18)
         Me.CheckBox11.Name = "CheckBox11"
-        Me.CheckBox11.Size = New System.Drawing.Size(124, 24)
+        Me.CheckBox11.Size = New System.Drawing.Size(149, 24)
         Me.CheckBox11.TabIndex = 11
         Me.CheckBox11.Text = "3268 Axes"
         Me.CheckBox11.UseVisualStyleBackColor = True
@@ -493,9 +493,9 @@ Partial Class frm_tracage
         '
         Me.CheckBox12.Checked = True
         Me.CheckBox12.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBox12.Location = New System.Drawing.Point(134, 18)
+        Me.CheckBox12.Location = New System.Drawing.Point(159, 18)
         Me.CheckBox12.Name = "CheckBox12"
-        Me.CheckBox12.Size = New System.Drawing.Size(124, 24)
+        Me.CheckBox12.Size = New System.Drawing.Size(149, 24)
         Me.CheckBox12.TabIndex = 12
         Me.CheckBox12.Text = "3034 Cercle primitif"
         Me.CheckBox12.UseVisualStyleBackColor = True
@@ -504,9 +504,9 @@ Partial Class frm_tracage
         '
         Me.CheckBox13.Checked = True
         Me.CheckBox13.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBox13.Location = New System.Drawing.Point(260, 18)
+        Me.CheckBox13.Location = New System.Drawing.Point(310, 18)
         Me.CheckBox13.Name = "CheckBox13"
-        Me.CheckBox13.Size = New System.Drawing.Size(124, 24)
+        Me.CheckBox13.Size = New System.Drawing.Size(149, 24)
         Me.CheckBox13.TabIndex = 13
         Me.CheckBox13.Text = "3036 Cercle de base"
         Me.CheckBox13.UseVisualStyleBackColor = True
@@ -515,9 +515,9 @@ Partial Class frm_tracage
         '
         Me.CheckBox14.Checked = True
         Me.CheckBox14.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBox14.Location = New System.Drawing.Point(386, 18)
+        Me.CheckBox14.Location = New System.Drawing.Point(461, 18)
         Me.CheckBox14.Name = "CheckBox14"
-        Me.CheckBox14.Size = New System.Drawing.Size(124, 24)
+        Me.CheckBox14.Size = New System.Drawing.Size(149, 24)
         Me.CheckBox14.TabIndex = 14
         Me.CheckBox14.Text = "3077 Cercle de tête"
         Me.CheckBox14.UseVisualStyleBackColor = True
@@ -526,9 +526,9 @@ Partial Class frm_tracage
         '
         Me.CheckBox15.Checked = True
         Me.CheckBox15.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBox15.Location = New System.Drawing.Point(512, 18)
+        Me.CheckBox15.Location = New System.Drawing.Point(612, 18)
         Me.CheckBox15.Name = "CheckBox15"
-        Me.CheckBox15.Size = New System.Drawing.Size(124, 24)
+        Me.CheckBox15.Size = New System.Drawing.Size(149, 24)
         Me.CheckBox15.TabIndex = 15
         Me.CheckBox15.Text = "3079 Cercle de pied"
         Me.CheckBox15.UseVisualStyleBackColor = True
@@ -537,43 +537,43 @@ Partial Class frm_tracage
         '
         Me.CheckBox16.Location = New System.Drawing.Point(8, 45)
         Me.CheckBox16.Name = "CheckBox16"
-        Me.CheckBox16.Size = New System.Drawing.Size(124, 24)
+        Me.CheckBox16.Size = New System.Drawing.Size(149, 24)
         Me.CheckBox16.TabIndex = 16
         Me.CheckBox16.Text = "3272 Droite de face"
         Me.CheckBox16.UseVisualStyleBackColor = True
         '
         'CheckBox17
         '
-        Me.CheckBox17.Location = New System.Drawing.Point(134, 45)
+        Me.CheckBox17.Location = New System.Drawing.Point(159, 45)
         Me.CheckBox17.Name = "CheckBox17"
-        Me.CheckBox17.Size = New System.Drawing.Size(124, 24)
+        Me.CheckBox17.Size = New System.Drawing.Size(149, 24)
         Me.CheckBox17.TabIndex = 17
         Me.CheckBox17.Text = "3274 Droite de pied"
         Me.CheckBox17.UseVisualStyleBackColor = True
         '
         'CheckBox18
         '
-        Me.CheckBox18.Location = New System.Drawing.Point(260, 45)
+        Me.CheckBox18.Location = New System.Drawing.Point(310, 45)
         Me.CheckBox18.Name = "CheckBox18"
-        Me.CheckBox18.Size = New System.Drawing.Size(124, 24)
+        Me.CheckBox18.Size = New System.Drawing.Size(149, 24)
         Me.CheckBox18.TabIndex = 18
         Me.CheckBox18.Text = "3276 Chanfrein de tête"
         Me.CheckBox18.UseVisualStyleBackColor = True
         '
         'CheckBox19
         '
-        Me.CheckBox19.Location = New System.Drawing.Point(386, 45)
+        Me.CheckBox19.Location = New System.Drawing.Point(461, 45)
         Me.CheckBox19.Name = "CheckBox19"
-        Me.CheckBox19.Size = New System.Drawing.Size(124, 24)
+        Me.CheckBox19.Size = New System.Drawing.Size(149, 24)
         Me.CheckBox19.TabIndex = 19
         Me.CheckBox19.Text = "3278 Chanfrein de pied"
         Me.CheckBox19.UseVisualStyleBackColor = True
         '
         'CheckBox21
         '
-        Me.CheckBox21.Location = New System.Drawing.Point(512, 45)
+        Me.CheckBox21.Location = New System.Drawing.Point(612, 45)
         Me.CheckBox21.Name = "CheckBox21"
-        Me.CheckBox21.Size = New System.Drawing.Size(124, 24)
+        Me.CheckBox21.Size = New System.Drawing.Size(149, 24)
         Me.CheckBox21.TabIndex = 20
         Me.CheckBox21.Text = "3280 Segment actif"
         Me.CheckBox21.UseVisualStyleBackColor = True
@@ -582,43 +582,43 @@ Partial Class frm_tracage
         '
         Me.CheckBox22.Location = New System.Drawing.Point(8, 72)
         Me.CheckBox22.Name = "CheckBox22"
-        Me.CheckBox22.Size = New System.Drawing.Size(124, 24)
+        Me.CheckBox22.Size = New System.Drawing.Size(149, 24)
         Me.CheckBox22.TabIndex = 21
         Me.CheckBox22.Text = "3284 Ligne d'action"
         Me.CheckBox22.UseVisualStyleBackColor = True
         '
         'CheckBox23
         '
-        Me.CheckBox23.Location = New System.Drawing.Point(134, 72)
+        Me.CheckBox23.Location = New System.Drawing.Point(159, 72)
         Me.CheckBox23.Name = "CheckBox23"
-        Me.CheckBox23.Size = New System.Drawing.Size(124, 24)
+        Me.CheckBox23.Size = New System.Drawing.Size(149, 24)
         Me.CheckBox23.TabIndex = 22
         Me.CheckBox23.Text = "3282 Ligne des centres"
         Me.CheckBox23.UseVisualStyleBackColor = True
         '
         'CheckBox24
         '
-        Me.CheckBox24.Location = New System.Drawing.Point(260, 72)
+        Me.CheckBox24.Location = New System.Drawing.Point(310, 72)
         Me.CheckBox24.Name = "CheckBox24"
-        Me.CheckBox24.Size = New System.Drawing.Size(124, 24)
+        Me.CheckBox24.Size = New System.Drawing.Size(149, 24)
         Me.CheckBox24.TabIndex = 23
         Me.CheckBox24.Text = "3286 Cinématique"
         Me.CheckBox24.UseVisualStyleBackColor = True
         '
         'CheckBox25
         '
-        Me.CheckBox25.Location = New System.Drawing.Point(386, 72)
+        Me.CheckBox25.Location = New System.Drawing.Point(461, 72)
         Me.CheckBox25.Name = "CheckBox25"
-        Me.CheckBox25.Size = New System.Drawing.Size(124, 24)
+        Me.CheckBox25.Size = New System.Drawing.Size(149, 24)
         Me.CheckBox25.TabIndex = 24
         Me.CheckBox25.Text = "3270 Cercles de référence"
         Me.CheckBox25.UseVisualStyleBackColor = True
         '
         'CheckBox26
         '
-        Me.CheckBox26.Location = New System.Drawing.Point(512, 72)
+        Me.CheckBox26.Location = New System.Drawing.Point(612, 72)
         Me.CheckBox26.Name = "CheckBox26"
-        Me.CheckBox26.Size = New System.Drawing.Size(124, 24)
+        Me.CheckBox26.Size = New System.Drawing.Size(149, 24)
         Me.CheckBox26.TabIndex = 25
         Me.CheckBox26.Text = "1860 Deux faces"
         Me.CheckBox26.UseVisualStyleBackColor = True
@@ -627,16 +627,16 @@ Partial Class frm_tracage
         '
         Me.CheckBox27.Location = New System.Drawing.Point(8, 99)
         Me.CheckBox27.Name = "CheckBox27"
-        Me.CheckBox27.Size = New System.Drawing.Size(124, 24)
+        Me.CheckBox27.Size = New System.Drawing.Size(149, 24)
         Me.CheckBox27.TabIndex = 26
         Me.CheckBox27.Text = "2314 Ligne de montage"
         Me.CheckBox27.UseVisualStyleBackColor = True
         '
         'CheckBox28
         '
-        Me.CheckBox28.Location = New System.Drawing.Point(134, 99)
+        Me.CheckBox28.Location = New System.Drawing.Point(159, 99)
         Me.CheckBox28.Name = "CheckBox28"
-        Me.CheckBox28.Size = New System.Drawing.Size(124, 24)
+        Me.CheckBox28.Size = New System.Drawing.Size(149, 24)
         Me.CheckBox28.TabIndex = 27
         Me.CheckBox28.Text = "2312 Norme vilebrequin"
         Me.CheckBox28.UseVisualStyleBackColor = True
@@ -645,9 +645,9 @@ Partial Class frm_tracage
         '
         Me.GroupBox54.Controls.Add(Me.RadioButton22)
         Me.GroupBox54.Controls.Add(Me.RadioButton21)
-        Me.GroupBox54.Location = New System.Drawing.Point(649, 3)
+        Me.GroupBox54.Location = New System.Drawing.Point(775, 3)
         Me.GroupBox54.Name = "GroupBox54"
-        Me.GroupBox54.Size = New System.Drawing.Size(200, 132)
+        Me.GroupBox54.Size = New System.Drawing.Size(196, 132)
         Me.GroupBox54.TabIndex = 28
         Me.GroupBox54.Text = "1954 Cercles de tête et de pied"
         '
@@ -679,9 +679,9 @@ Partial Class frm_tracage
         Me.GroupBox7.Controls.Add(Me.ColorCercle1)
         Me.GroupBox7.Controls.Add(Me.TextBox14)
         Me.GroupBox7.Controls.Add(Me.CheckBox211)
-        Me.GroupBox7.Location = New System.Drawing.Point(855, 3)
+        Me.GroupBox7.Location = New System.Drawing.Point(977, 3)
         Me.GroupBox7.Name = "GroupBox7"
-        Me.GroupBox7.Size = New System.Drawing.Size(242, 132)
+        Me.GroupBox7.Size = New System.Drawing.Size(230, 132)
         Me.GroupBox7.TabIndex = 31
         Me.GroupBox7.Text = "1852 Cercles personnalisés"
         '
@@ -689,16 +689,16 @@ Partial Class frm_tracage
         '
         Me.CheckBox211.Location = New System.Drawing.Point(8, 22)
         Me.CheckBox211.Name = "CheckBox211"
-        Me.CheckBox211.Size = New System.Drawing.Size(110, 24)
+        Me.CheckBox211.Size = New System.Drawing.Size(105, 24)
         Me.CheckBox211.TabIndex = 32
         Me.CheckBox211.Text = "1854 Diamètre 1"
         Me.CheckBox211.UseVisualStyleBackColor = True
         '
         'TextBox14
         '
-        Me.TextBox14.Location = New System.Drawing.Point(120, 22)
+        Me.TextBox14.Location = New System.Drawing.Point(115, 22)
         Me.TextBox14.Name = "TextBox14"
-        Me.TextBox14.Size = New System.Drawing.Size(70, 22)
+        Me.TextBox14.Size = New System.Drawing.Size(62, 22)
         Me.TextBox14.TabIndex = 33
         Me.TextBox14.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -707,7 +707,7 @@ Partial Class frm_tracage
         Me.ColorCercle1.BackColor = System.Drawing.Color.Purple
         Me.ColorCercle1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ColorCercle1.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ColorCercle1.Location = New System.Drawing.Point(195, 24)
+        Me.ColorCercle1.Location = New System.Drawing.Point(183, 24)
         Me.ColorCercle1.Name = "ColorCercle1"
         Me.ColorCercle1.Size = New System.Drawing.Size(40, 18)
         Me.ColorCercle1.TabIndex = 34
@@ -717,16 +717,16 @@ Partial Class frm_tracage
         '
         Me.CheckBox212.Location = New System.Drawing.Point(8, 52)
         Me.CheckBox212.Name = "CheckBox212"
-        Me.CheckBox212.Size = New System.Drawing.Size(110, 24)
+        Me.CheckBox212.Size = New System.Drawing.Size(105, 24)
         Me.CheckBox212.TabIndex = 35
         Me.CheckBox212.Text = "1856 Diamètre 2"
         Me.CheckBox212.UseVisualStyleBackColor = True
         '
         'TextBox15
         '
-        Me.TextBox15.Location = New System.Drawing.Point(120, 52)
+        Me.TextBox15.Location = New System.Drawing.Point(115, 52)
         Me.TextBox15.Name = "TextBox15"
-        Me.TextBox15.Size = New System.Drawing.Size(70, 22)
+        Me.TextBox15.Size = New System.Drawing.Size(62, 22)
         Me.TextBox15.TabIndex = 36
         Me.TextBox15.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -735,7 +735,7 @@ Partial Class frm_tracage
         Me.ColorCercle2.BackColor = System.Drawing.Color.Brown
         Me.ColorCercle2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ColorCercle2.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ColorCercle2.Location = New System.Drawing.Point(195, 54)
+        Me.ColorCercle2.Location = New System.Drawing.Point(183, 54)
         Me.ColorCercle2.Name = "ColorCercle2"
         Me.ColorCercle2.Size = New System.Drawing.Size(40, 18)
         Me.ColorCercle2.TabIndex = 37
@@ -878,7 +878,7 @@ Partial Class frm_tracage
         '
         Me.Button8.Location = New System.Drawing.Point(755, 58)
         Me.Button8.Name = "Button8"
-        Me.Button8.Size = New System.Drawing.Size(130, 28)
+        Me.Button8.Size = New System.Drawing.Size(160, 28)
         Me.Button8.TabIndex = 51
         Me.Button8.Text = "Rotation continue"
         Me.Button8.UseVisualStyleBackColor = True
@@ -962,16 +962,16 @@ Partial Class frm_tracage
         '
         Me.affichage_texte_2300.Location = New System.Drawing.Point(230, 70)
         Me.affichage_texte_2300.Name = "affichage_texte_2300"
-        Me.affichage_texte_2300.Size = New System.Drawing.Size(150, 20)
+        Me.affichage_texte_2300.Size = New System.Drawing.Size(200, 20)
         Me.affichage_texte_2300.TabIndex = 60
         Me.affichage_texte_2300.Text = "2300 Nombre de positions"
         Me.affichage_texte_2300.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'nb_cremaillere
         '
-        Me.nb_cremaillere.Location = New System.Drawing.Point(385, 68)
+        Me.nb_cremaillere.Location = New System.Drawing.Point(435, 68)
         Me.nb_cremaillere.Name = "nb_cremaillere"
-        Me.nb_cremaillere.Size = New System.Drawing.Size(70, 22)
+        Me.nb_cremaillere.Size = New System.Drawing.Size(60, 22)
         Me.nb_cremaillere.TabIndex = 61
         Me.nb_cremaillere.Text = "20"
         Me.nb_cremaillere.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -987,7 +987,7 @@ Partial Class frm_tracage
         '
         'affichage_texte_2310
         '
-        Me.affichage_texte_2310.Location = New System.Drawing.Point(470, 70)
+        Me.affichage_texte_2310.Location = New System.Drawing.Point(520, 70)
         Me.affichage_texte_2310.Name = "affichage_texte_2310"
         Me.affichage_texte_2310.Size = New System.Drawing.Size(250, 20)
         Me.affichage_texte_2310.TabIndex = 63
@@ -996,7 +996,7 @@ Partial Class frm_tracage
         '
         'TrackBar4
         '
-        Me.TrackBar4.Location = New System.Drawing.Point(470, 90)
+        Me.TrackBar4.Location = New System.Drawing.Point(520, 90)
         Me.TrackBar4.Maximum = 100
         Me.TrackBar4.Name = "TrackBar4"
         Me.TrackBar4.Size = New System.Drawing.Size(250, 45)
@@ -1012,9 +1012,9 @@ Partial Class frm_tracage
         Me.GroupBox6.Controls.Add(Me.affichage_texte_1972)
         Me.GroupBox6.Controls.Add(Me.nb_dents_outil)
         Me.GroupBox6.Controls.Add(Me.affichage_texte_1976)
-        Me.GroupBox6.Location = New System.Drawing.Point(730, 3)
+        Me.GroupBox6.Location = New System.Drawing.Point(790, 3)
         Me.GroupBox6.Name = "GroupBox6"
-        Me.GroupBox6.Size = New System.Drawing.Size(330, 132)
+        Me.GroupBox6.Size = New System.Drawing.Size(370, 132)
         Me.GroupBox6.TabIndex = 65
         Me.GroupBox6.Text = "1970 Outil pignon"
         '
@@ -1022,7 +1022,7 @@ Partial Class frm_tracage
         '
         Me.affichage_texte_1976.Location = New System.Drawing.Point(8, 24)
         Me.affichage_texte_1976.Name = "affichage_texte_1976"
-        Me.affichage_texte_1976.Size = New System.Drawing.Size(220, 20)
+        Me.affichage_texte_1976.Size = New System.Drawing.Size(260, 20)
         Me.affichage_texte_1976.TabIndex = 66
         Me.affichage_texte_1976.Text = "1976 Nombre de dents de l'outil"
         Me.affichage_texte_1976.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1030,7 +1030,7 @@ Partial Class frm_tracage
         'nb_dents_outil
         '
         Me.nb_dents_outil.FormattingEnabled = True
-        Me.nb_dents_outil.Location = New System.Drawing.Point(235, 22)
+        Me.nb_dents_outil.Location = New System.Drawing.Point(275, 22)
         Me.nb_dents_outil.Name = "nb_dents_outil"
         Me.nb_dents_outil.Size = New System.Drawing.Size(80, 24)
         Me.nb_dents_outil.TabIndex = 67
@@ -1040,14 +1040,14 @@ Partial Class frm_tracage
         '
         Me.affichage_texte_1972.Location = New System.Drawing.Point(8, 56)
         Me.affichage_texte_1972.Name = "affichage_texte_1972"
-        Me.affichage_texte_1972.Size = New System.Drawing.Size(220, 20)
+        Me.affichage_texte_1972.Size = New System.Drawing.Size(260, 20)
         Me.affichage_texte_1972.TabIndex = 68
         Me.affichage_texte_1972.Text = "1972 Rayon de sommet de l'outil"
         Me.affichage_texte_1972.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'rayon_sommet_outil
         '
-        Me.rayon_sommet_outil.Location = New System.Drawing.Point(235, 54)
+        Me.rayon_sommet_outil.Location = New System.Drawing.Point(275, 54)
         Me.rayon_sommet_outil.Name = "rayon_sommet_outil"
         Me.rayon_sommet_outil.Size = New System.Drawing.Size(80, 22)
         Me.rayon_sommet_outil.TabIndex = 69
@@ -1058,14 +1058,14 @@ Partial Class frm_tracage
         '
         Me.affichage_texte_1974.Location = New System.Drawing.Point(8, 88)
         Me.affichage_texte_1974.Name = "affichage_texte_1974"
-        Me.affichage_texte_1974.Size = New System.Drawing.Size(220, 20)
+        Me.affichage_texte_1974.Size = New System.Drawing.Size(260, 20)
         Me.affichage_texte_1974.TabIndex = 70
         Me.affichage_texte_1974.Text = "1974 Rayon de pied de l'outil"
         Me.affichage_texte_1974.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'rayon_pied_outil
         '
-        Me.rayon_pied_outil.Location = New System.Drawing.Point(235, 86)
+        Me.rayon_pied_outil.Location = New System.Drawing.Point(275, 86)
         Me.rayon_pied_outil.Name = "rayon_pied_outil"
         Me.rayon_pied_outil.Size = New System.Drawing.Size(80, 22)
         Me.rayon_pied_outil.TabIndex = 71
@@ -1190,7 +1190,7 @@ Partial Class frm_tracage
         Me.GroupBox3.Dock = System.Windows.Forms.DockStyle.Left
         Me.GroupBox3.Location = New System.Drawing.Point(3, 3)
         Me.GroupBox3.Name = "GroupBox3"
-        Me.GroupBox3.Size = New System.Drawing.Size(200, 140)
+        Me.GroupBox3.Size = New System.Drawing.Size(230, 140)
         Me.GroupBox3.TabIndex = 84
         Me.GroupBox3.Text = "Température"
         '
@@ -1198,7 +1198,7 @@ Partial Class frm_tracage
         '
         Me.RadioButton35.Location = New System.Drawing.Point(10, 22)
         Me.RadioButton35.Name = "RadioButton35"
-        Me.RadioButton35.Size = New System.Drawing.Size(180, 24)
+        Me.RadioButton35.Size = New System.Drawing.Size(210, 24)
         Me.RadioButton35.TabIndex = 85
         Me.RadioButton35.Text = "3955 Température mini"
         Me.RadioButton35.UseVisualStyleBackColor = True
@@ -1208,7 +1208,7 @@ Partial Class frm_tracage
         Me.RadioButton34.Checked = True
         Me.RadioButton34.Location = New System.Drawing.Point(10, 50)
         Me.RadioButton34.Name = "RadioButton34"
-        Me.RadioButton34.Size = New System.Drawing.Size(180, 24)
+        Me.RadioButton34.Size = New System.Drawing.Size(210, 24)
         Me.RadioButton34.TabIndex = 86
         Me.RadioButton34.TabStop = True
         Me.RadioButton34.Text = "3956 Température 20°C"
@@ -1218,7 +1218,7 @@ Partial Class frm_tracage
         '
         Me.RadioButton36.Location = New System.Drawing.Point(10, 78)
         Me.RadioButton36.Name = "RadioButton36"
-        Me.RadioButton36.Size = New System.Drawing.Size(180, 24)
+        Me.RadioButton36.Size = New System.Drawing.Size(210, 24)
         Me.RadioButton36.TabIndex = 87
         Me.RadioButton36.Text = "3957 Température maxi"
         Me.RadioButton36.UseVisualStyleBackColor = True
@@ -1229,9 +1229,9 @@ Partial Class frm_tracage
         Me.GroupBox4.Controls.Add(Me.RadioButton37)
         Me.GroupBox4.Controls.Add(Me.RadioButton38)
         Me.GroupBox4.Dock = System.Windows.Forms.DockStyle.Left
-        Me.GroupBox4.Location = New System.Drawing.Point(203, 3)
+        Me.GroupBox4.Location = New System.Drawing.Point(233, 3)
         Me.GroupBox4.Name = "GroupBox4"
-        Me.GroupBox4.Size = New System.Drawing.Size(200, 140)
+        Me.GroupBox4.Size = New System.Drawing.Size(150, 140)
         Me.GroupBox4.TabIndex = 88
         Me.GroupBox4.Text = "Humidité"
         '
@@ -1239,7 +1239,7 @@ Partial Class frm_tracage
         '
         Me.RadioButton38.Location = New System.Drawing.Point(10, 22)
         Me.RadioButton38.Name = "RadioButton38"
-        Me.RadioButton38.Size = New System.Drawing.Size(180, 24)
+        Me.RadioButton38.Size = New System.Drawing.Size(130, 24)
         Me.RadioButton38.TabIndex = 89
         Me.RadioButton38.Text = "HR 0%"
         Me.RadioButton38.UseVisualStyleBackColor = True
@@ -1249,7 +1249,7 @@ Partial Class frm_tracage
         Me.RadioButton37.Checked = True
         Me.RadioButton37.Location = New System.Drawing.Point(10, 50)
         Me.RadioButton37.Name = "RadioButton37"
-        Me.RadioButton37.Size = New System.Drawing.Size(180, 24)
+        Me.RadioButton37.Size = New System.Drawing.Size(130, 24)
         Me.RadioButton37.TabIndex = 90
         Me.RadioButton37.TabStop = True
         Me.RadioButton37.Text = "HR 50%"
@@ -1259,7 +1259,7 @@ Partial Class frm_tracage
         '
         Me.RadioButton39.Location = New System.Drawing.Point(10, 78)
         Me.RadioButton39.Name = "RadioButton39"
-        Me.RadioButton39.Size = New System.Drawing.Size(180, 24)
+        Me.RadioButton39.Size = New System.Drawing.Size(130, 24)
         Me.RadioButton39.TabIndex = 91
         Me.RadioButton39.Text = "HR 100%"
         Me.RadioButton39.UseVisualStyleBackColor = True
@@ -1271,9 +1271,9 @@ Partial Class frm_tracage
         Me.Panel8.Controls.Add(Me.CheckBox_Prf_Milieu_Tol)
         Me.Panel8.Controls.Add(Me.CheckBox_Prf_Nominal)
         Me.Panel8.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.Panel8.Location = New System.Drawing.Point(403, 3)
+        Me.Panel8.Location = New System.Drawing.Point(383, 3)
         Me.Panel8.Name = "Panel8"
-        Me.Panel8.Size = New System.Drawing.Size(957, 140)
+        Me.Panel8.Size = New System.Drawing.Size(977, 140)
         Me.Panel8.TabIndex = 92
         '
         'CheckBox_Prf_Nominal
@@ -1318,9 +1318,9 @@ Partial Class frm_tracage
         '
         Me.Panel9.Controls.Add(Me.GroupBox2)
         Me.Panel9.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.Panel9.Location = New System.Drawing.Point(403, 3)
+        Me.Panel9.Location = New System.Drawing.Point(383, 3)
         Me.Panel9.Name = "Panel9"
-        Me.Panel9.Size = New System.Drawing.Size(957, 140)
+        Me.Panel9.Size = New System.Drawing.Size(977, 140)
         Me.Panel9.TabIndex = 97
         Me.Panel9.Visible = False
         '
@@ -1382,7 +1382,7 @@ Partial Class frm_tracage
         Me.Panel7.Controls.Add(Me.Rbtn_rotation)
         Me.Panel7.Location = New System.Drawing.Point(3, 3)
         Me.Panel7.Name = "Panel7"
-        Me.Panel7.Size = New System.Drawing.Size(590, 66)
+        Me.Panel7.Size = New System.Drawing.Size(620, 66)
         Me.Panel7.TabIndex = 102
         '
         'Rbtn_rotation
@@ -1390,7 +1390,7 @@ Partial Class frm_tracage
         Me.Rbtn_rotation.Appearance = System.Windows.Forms.Appearance.Button
         Me.Rbtn_rotation.Location = New System.Drawing.Point(3, 3)
         Me.Rbtn_rotation.Name = "Rbtn_rotation"
-        Me.Rbtn_rotation.Size = New System.Drawing.Size(94, 28)
+        Me.Rbtn_rotation.Size = New System.Drawing.Size(100, 28)
         Me.Rbtn_rotation.TabIndex = 103
         Me.Rbtn_rotation.Text = "Rotation"
         Me.Rbtn_rotation.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1399,9 +1399,9 @@ Partial Class frm_tracage
         'Rbtn_deplacer
         '
         Me.Rbtn_deplacer.Appearance = System.Windows.Forms.Appearance.Button
-        Me.Rbtn_deplacer.Location = New System.Drawing.Point(99, 3)
+        Me.Rbtn_deplacer.Location = New System.Drawing.Point(105, 3)
         Me.Rbtn_deplacer.Name = "Rbtn_deplacer"
-        Me.Rbtn_deplacer.Size = New System.Drawing.Size(94, 28)
+        Me.Rbtn_deplacer.Size = New System.Drawing.Size(100, 28)
         Me.Rbtn_deplacer.TabIndex = 104
         Me.Rbtn_deplacer.Text = "Déplacer"
         Me.Rbtn_deplacer.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1410,9 +1410,9 @@ Partial Class frm_tracage
         'Rbtn_zoom_fenetre
         '
         Me.Rbtn_zoom_fenetre.Appearance = System.Windows.Forms.Appearance.Button
-        Me.Rbtn_zoom_fenetre.Location = New System.Drawing.Point(195, 3)
+        Me.Rbtn_zoom_fenetre.Location = New System.Drawing.Point(207, 3)
         Me.Rbtn_zoom_fenetre.Name = "Rbtn_zoom_fenetre"
-        Me.Rbtn_zoom_fenetre.Size = New System.Drawing.Size(94, 28)
+        Me.Rbtn_zoom_fenetre.Size = New System.Drawing.Size(100, 28)
         Me.Rbtn_zoom_fenetre.TabIndex = 105
         Me.Rbtn_zoom_fenetre.Text = "Zoom fenêtre"
         Me.Rbtn_zoom_fenetre.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1421,9 +1421,9 @@ Partial Class frm_tracage
         'Rbtn_zoom
         '
         Me.Rbtn_zoom.Appearance = System.Windows.Forms.Appearance.Button
-        Me.Rbtn_zoom.Location = New System.Drawing.Point(291, 3)
+        Me.Rbtn_zoom.Location = New System.Drawing.Point(309, 3)
         Me.Rbtn_zoom.Name = "Rbtn_zoom"
-        Me.Rbtn_zoom.Size = New System.Drawing.Size(94, 28)
+        Me.Rbtn_zoom.Size = New System.Drawing.Size(100, 28)
         Me.Rbtn_zoom.TabIndex = 106
         Me.Rbtn_zoom.Text = "Zoom"
         Me.Rbtn_zoom.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1431,18 +1431,18 @@ Partial Class frm_tracage
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(387, 3)
+        Me.Button1.Location = New System.Drawing.Point(411, 3)
         Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(96, 28)
+        Me.Button1.Size = New System.Drawing.Size(100, 28)
         Me.Button1.TabIndex = 107
         Me.Button1.Text = "Réinitialiser"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button4
         '
-        Me.Button4.Location = New System.Drawing.Point(487, 3)
+        Me.Button4.Location = New System.Drawing.Point(513, 3)
         Me.Button4.Name = "Button4"
-        Me.Button4.Size = New System.Drawing.Size(96, 28)
+        Me.Button4.Size = New System.Drawing.Size(100, 28)
         Me.Button4.TabIndex = 108
         Me.Button4.Text = "Train complet"
         Me.Button4.UseVisualStyleBackColor = True
@@ -1452,7 +1452,7 @@ Partial Class frm_tracage
         Me.Button2.AutoEllipsis = True
         Me.Button2.Location = New System.Drawing.Point(3, 33)
         Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(95, 28)
+        Me.Button2.Size = New System.Drawing.Size(100, 28)
         Me.Button2.TabIndex = 109
         Me.Button2.Text = "Imprimer"
         Me.Button2.UseVisualStyleBackColor = True
@@ -1460,9 +1460,9 @@ Partial Class frm_tracage
         'Button3
         '
         Me.Button3.AutoEllipsis = True
-        Me.Button3.Location = New System.Drawing.Point(100, 33)
+        Me.Button3.Location = New System.Drawing.Point(105, 33)
         Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(95, 28)
+        Me.Button3.Size = New System.Drawing.Size(100, 28)
         Me.Button3.TabIndex = 110
         Me.Button3.Text = "Enregistrer"
         Me.Button3.UseVisualStyleBackColor = True
@@ -1470,9 +1470,9 @@ Partial Class frm_tracage
         'Button6
         '
         Me.Button6.AutoEllipsis = True
-        Me.Button6.Location = New System.Drawing.Point(197, 33)
+        Me.Button6.Location = New System.Drawing.Point(207, 33)
         Me.Button6.Name = "Button6"
-        Me.Button6.Size = New System.Drawing.Size(95, 28)
+        Me.Button6.Size = New System.Drawing.Size(100, 28)
         Me.Button6.TabIndex = 111
         Me.Button6.Text = "3D"
         Me.Button6.UseVisualStyleBackColor = True
@@ -1480,9 +1480,9 @@ Partial Class frm_tracage
         'Button5
         '
         Me.Button5.AutoEllipsis = True
-        Me.Button5.Location = New System.Drawing.Point(294, 33)
+        Me.Button5.Location = New System.Drawing.Point(309, 33)
         Me.Button5.Name = "Button5"
-        Me.Button5.Size = New System.Drawing.Size(95, 28)
+        Me.Button5.Size = New System.Drawing.Size(100, 28)
         Me.Button5.TabIndex = 112
         Me.Button5.Text = "3D réglages"
         Me.Button5.UseVisualStyleBackColor = True
@@ -1490,9 +1490,9 @@ Partial Class frm_tracage
         'Button24
         '
         Me.Button24.AutoEllipsis = True
-        Me.Button24.Location = New System.Drawing.Point(391, 33)
+        Me.Button24.Location = New System.Drawing.Point(411, 33)
         Me.Button24.Name = "Button24"
-        Me.Button24.Size = New System.Drawing.Size(95, 28)
+        Me.Button24.Size = New System.Drawing.Size(100, 28)
         Me.Button24.TabIndex = 113
         Me.Button24.Text = "7010 Epure"
         Me.Button24.UseVisualStyleBackColor = True
@@ -1500,9 +1500,9 @@ Partial Class frm_tracage
         'Button25
         '
         Me.Button25.AutoEllipsis = True
-        Me.Button25.Location = New System.Drawing.Point(488, 33)
+        Me.Button25.Location = New System.Drawing.Point(513, 33)
         Me.Button25.Name = "Button25"
-        Me.Button25.Size = New System.Drawing.Size(95, 28)
+        Me.Button25.Size = New System.Drawing.Size(100, 28)
         Me.Button25.TabIndex = 114
         Me.Button25.Text = "7011 Trait"
         Me.Button25.UseVisualStyleBackColor = True
@@ -1526,9 +1526,9 @@ Partial Class frm_tracage
         '
         'Button_1
         '
-        Me.Button_1.Location = New System.Drawing.Point(2, 2)
+        Me.Button_1.Location = New System.Drawing.Point(1, 1)
         Me.Button_1.Name = "Button_1"
-        Me.Button_1.Size = New System.Drawing.Size(22, 22)
+        Me.Button_1.Size = New System.Drawing.Size(30, 28)
         Me.Button_1.TabIndex = 116
         Me.Button_1.Text = "<"
         Me.Button_1.UseVisualStyleBackColor = True
@@ -1537,7 +1537,7 @@ Partial Class frm_tracage
         '
         Me.PictureBox1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PictureBox1.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PictureBox1.Location = New System.Drawing.Point(28, 2)
+        Me.PictureBox1.Location = New System.Drawing.Point(34, 2)
         Me.PictureBox1.Name = "PictureBox1"
         Me.PictureBox1.Size = New System.Drawing.Size(110, 80)
         Me.PictureBox1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
@@ -1547,7 +1547,7 @@ Partial Class frm_tracage
         'RadioButton01
         '
         Me.RadioButton01.Checked = True
-        Me.RadioButton01.Location = New System.Drawing.Point(28, 88)
+        Me.RadioButton01.Location = New System.Drawing.Point(34, 88)
         Me.RadioButton01.Name = "RadioButton01"
         Me.RadioButton01.Size = New System.Drawing.Size(110, 24)
         Me.RadioButton01.TabIndex = 118
@@ -1559,7 +1559,7 @@ Partial Class frm_tracage
         '
         Me.PictureBox2.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PictureBox2.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PictureBox2.Location = New System.Drawing.Point(144, 2)
+        Me.PictureBox2.Location = New System.Drawing.Point(148, 2)
         Me.PictureBox2.Name = "PictureBox2"
         Me.PictureBox2.Size = New System.Drawing.Size(110, 80)
         Me.PictureBox2.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
@@ -1568,7 +1568,7 @@ Partial Class frm_tracage
         '
         'RadioButton02
         '
-        Me.RadioButton02.Location = New System.Drawing.Point(144, 88)
+        Me.RadioButton02.Location = New System.Drawing.Point(148, 88)
         Me.RadioButton02.Name = "RadioButton02"
         Me.RadioButton02.Size = New System.Drawing.Size(110, 24)
         Me.RadioButton02.TabIndex = 120
@@ -1579,7 +1579,7 @@ Partial Class frm_tracage
         '
         Me.PictureBox3.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PictureBox3.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PictureBox3.Location = New System.Drawing.Point(260, 2)
+        Me.PictureBox3.Location = New System.Drawing.Point(262, 2)
         Me.PictureBox3.Name = "PictureBox3"
         Me.PictureBox3.Size = New System.Drawing.Size(110, 80)
         Me.PictureBox3.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
@@ -1588,7 +1588,7 @@ Partial Class frm_tracage
         '
         'RadioButton03
         '
-        Me.RadioButton03.Location = New System.Drawing.Point(260, 88)
+        Me.RadioButton03.Location = New System.Drawing.Point(262, 88)
         Me.RadioButton03.Name = "RadioButton03"
         Me.RadioButton03.Size = New System.Drawing.Size(110, 24)
         Me.RadioButton03.TabIndex = 122
@@ -1621,7 +1621,7 @@ Partial Class frm_tracage
         Me.Panel50.Controls.Add(Me.affichage_texte_1950)
         Me.Panel50.Location = New System.Drawing.Point(100, 10)
         Me.Panel50.Name = "Panel50"
-        Me.Panel50.Size = New System.Drawing.Size(560, 215)
+        Me.Panel50.Size = New System.Drawing.Size(590, 215)
         Me.Panel50.TabIndex = 123
         Me.Panel50.Visible = False
         '
@@ -1637,9 +1637,9 @@ Partial Class frm_tracage
         '
         'Button51
         '
-        Me.Button51.Location = New System.Drawing.Point(522, 3)
+        Me.Button51.Location = New System.Drawing.Point(550, 2)
         Me.Button51.Name = "Button51"
-        Me.Button51.Size = New System.Drawing.Size(30, 24)
+        Me.Button51.Size = New System.Drawing.Size(34, 28)
         Me.Button51.TabIndex = 125
         Me.Button51.Text = "X"
         Me.Button51.UseVisualStyleBackColor = True
@@ -1648,14 +1648,14 @@ Partial Class frm_tracage
         '
         Me.affichage_texte_1955.Location = New System.Drawing.Point(5, 34)
         Me.affichage_texte_1955.Name = "affichage_texte_1955"
-        Me.affichage_texte_1955.Size = New System.Drawing.Size(200, 20)
+        Me.affichage_texte_1955.Size = New System.Drawing.Size(232, 20)
         Me.affichage_texte_1955.TabIndex = 126
         Me.affichage_texte_1955.Text = "1955 Angle de pression de l'outil"
         Me.affichage_texte_1955.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'TextBox1
         '
-        Me.TextBox1.Location = New System.Drawing.Point(210, 32)
+        Me.TextBox1.Location = New System.Drawing.Point(240, 32)
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(80, 22)
         Me.TextBox1.TabIndex = 127
@@ -1664,7 +1664,7 @@ Partial Class frm_tracage
         '
         'affichage_texte1_1955
         '
-        Me.affichage_texte1_1955.Location = New System.Drawing.Point(293, 34)
+        Me.affichage_texte1_1955.Location = New System.Drawing.Point(323, 34)
         Me.affichage_texte1_1955.Name = "affichage_texte1_1955"
         Me.affichage_texte1_1955.Size = New System.Drawing.Size(20, 20)
         Me.affichage_texte1_1955.TabIndex = 128
@@ -1673,7 +1673,7 @@ Partial Class frm_tracage
         '
         'affichage_texte2_1955
         '
-        Me.affichage_texte2_1955.Location = New System.Drawing.Point(313, 34)
+        Me.affichage_texte2_1955.Location = New System.Drawing.Point(343, 34)
         Me.affichage_texte2_1955.Name = "affichage_texte2_1955"
         Me.affichage_texte2_1955.Size = New System.Drawing.Size(30, 20)
         Me.affichage_texte2_1955.TabIndex = 129
@@ -1684,14 +1684,14 @@ Partial Class frm_tracage
         '
         Me.affichage_texte_1956.Location = New System.Drawing.Point(5, 62)
         Me.affichage_texte_1956.Name = "affichage_texte_1956"
-        Me.affichage_texte_1956.Size = New System.Drawing.Size(200, 20)
+        Me.affichage_texte_1956.Size = New System.Drawing.Size(232, 20)
         Me.affichage_texte_1956.TabIndex = 130
         Me.affichage_texte_1956.Text = "1956 Module de l'outil"
         Me.affichage_texte_1956.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'TextBox2
         '
-        Me.TextBox2.Location = New System.Drawing.Point(210, 60)
+        Me.TextBox2.Location = New System.Drawing.Point(240, 60)
         Me.TextBox2.Name = "TextBox2"
         Me.TextBox2.ReadOnly = True
         Me.TextBox2.Size = New System.Drawing.Size(80, 22)
@@ -1701,7 +1701,7 @@ Partial Class frm_tracage
         '
         'affichage_texte1_1956
         '
-        Me.affichage_texte1_1956.Location = New System.Drawing.Point(293, 62)
+        Me.affichage_texte1_1956.Location = New System.Drawing.Point(323, 62)
         Me.affichage_texte1_1956.Name = "affichage_texte1_1956"
         Me.affichage_texte1_1956.Size = New System.Drawing.Size(40, 20)
         Me.affichage_texte1_1956.TabIndex = 132
@@ -1712,14 +1712,14 @@ Partial Class frm_tracage
         '
         Me.affichage_texte_1957.Location = New System.Drawing.Point(5, 90)
         Me.affichage_texte_1957.Name = "affichage_texte_1957"
-        Me.affichage_texte_1957.Size = New System.Drawing.Size(200, 20)
+        Me.affichage_texte_1957.Size = New System.Drawing.Size(232, 20)
         Me.affichage_texte_1957.TabIndex = 133
         Me.affichage_texte_1957.Text = "1957 Pas axial de l'outil"
         Me.affichage_texte_1957.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'TextBox3
         '
-        Me.TextBox3.Location = New System.Drawing.Point(210, 88)
+        Me.TextBox3.Location = New System.Drawing.Point(240, 88)
         Me.TextBox3.Name = "TextBox3"
         Me.TextBox3.ReadOnly = True
         Me.TextBox3.Size = New System.Drawing.Size(80, 22)
@@ -1729,7 +1729,7 @@ Partial Class frm_tracage
         '
         'affichage_texte1_1957
         '
-        Me.affichage_texte1_1957.Location = New System.Drawing.Point(293, 90)
+        Me.affichage_texte1_1957.Location = New System.Drawing.Point(323, 90)
         Me.affichage_texte1_1957.Name = "affichage_texte1_1957"
         Me.affichage_texte1_1957.Size = New System.Drawing.Size(40, 20)
         Me.affichage_texte1_1957.TabIndex = 135
@@ -1740,14 +1740,14 @@ Partial Class frm_tracage
         '
         Me.affichage_texte_1952.Location = New System.Drawing.Point(5, 118)
         Me.affichage_texte_1952.Name = "affichage_texte_1952"
-        Me.affichage_texte_1952.Size = New System.Drawing.Size(200, 20)
+        Me.affichage_texte_1952.Size = New System.Drawing.Size(232, 20)
         Me.affichage_texte_1952.TabIndex = 136
         Me.affichage_texte_1952.Text = "1952 Diamètre de la pige"
         Me.affichage_texte_1952.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'TextBox4
         '
-        Me.TextBox4.Location = New System.Drawing.Point(210, 116)
+        Me.TextBox4.Location = New System.Drawing.Point(240, 116)
         Me.TextBox4.Name = "TextBox4"
         Me.TextBox4.Size = New System.Drawing.Size(80, 22)
         Me.TextBox4.TabIndex = 137
@@ -1758,14 +1758,14 @@ Partial Class frm_tracage
         '
         Me.affichage_texte_1953.Location = New System.Drawing.Point(5, 146)
         Me.affichage_texte_1953.Name = "affichage_texte_1953"
-        Me.affichage_texte_1953.Size = New System.Drawing.Size(200, 20)
+        Me.affichage_texte_1953.Size = New System.Drawing.Size(232, 20)
         Me.affichage_texte_1953.TabIndex = 138
         Me.affichage_texte_1953.Text = "1953 Cote sur pige"
         Me.affichage_texte_1953.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'TextBox5
         '
-        Me.TextBox5.Location = New System.Drawing.Point(210, 144)
+        Me.TextBox5.Location = New System.Drawing.Point(240, 144)
         Me.TextBox5.Name = "TextBox5"
         Me.TextBox5.ReadOnly = True
         Me.TextBox5.Size = New System.Drawing.Size(80, 22)
@@ -1777,14 +1777,14 @@ Partial Class frm_tracage
         '
         Me.Button50.Location = New System.Drawing.Point(5, 178)
         Me.Button50.Name = "Button50"
-        Me.Button50.Size = New System.Drawing.Size(285, 28)
+        Me.Button50.Size = New System.Drawing.Size(315, 28)
         Me.Button50.TabIndex = 140
         Me.Button50.Text = "1958 Tracer la pige"
         Me.Button50.UseVisualStyleBackColor = True
         '
         'PictureBox4
         '
-        Me.PictureBox4.Location = New System.Drawing.Point(350, 34)
+        Me.PictureBox4.Location = New System.Drawing.Point(380, 40)
         Me.PictureBox4.Name = "PictureBox4"
         Me.PictureBox4.Size = New System.Drawing.Size(60, 60)
         Me.PictureBox4.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
@@ -1793,7 +1793,7 @@ Partial Class frm_tracage
         '
         'PictureBox5
         '
-        Me.PictureBox5.Location = New System.Drawing.Point(418, 34)
+        Me.PictureBox5.Location = New System.Drawing.Point(448, 40)
         Me.PictureBox5.Name = "PictureBox5"
         Me.PictureBox5.Size = New System.Drawing.Size(60, 60)
         Me.PictureBox5.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
@@ -1802,7 +1802,7 @@ Partial Class frm_tracage
         '
         'PictureBox6
         '
-        Me.PictureBox6.Location = New System.Drawing.Point(486, 34)
+        Me.PictureBox6.Location = New System.Drawing.Point(516, 40)
         Me.PictureBox6.Name = "PictureBox6"
         Me.PictureBox6.Size = New System.Drawing.Size(60, 60)
         Me.PictureBox6.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
@@ -2039,7 +2039,7 @@ Partial Class frm_tracage
         '
         Me.affichage_texte_7020.Location = New System.Drawing.Point(10, 40)
         Me.affichage_texte_7020.Name = "affichage_texte_7020"
-        Me.affichage_texte_7020.Size = New System.Drawing.Size(80, 34)
+        Me.affichage_texte_7020.Size = New System.Drawing.Size(58, 34)
         Me.affichage_texte_7020.TabIndex = 161
         Me.affichage_texte_7020.Text = "7020 Couleur"
         Me.affichage_texte_7020.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -2048,7 +2048,7 @@ Partial Class frm_tracage
         '
         Me.affichage_texte_7030.Location = New System.Drawing.Point(70, 40)
         Me.affichage_texte_7030.Name = "affichage_texte_7030"
-        Me.affichage_texte_7030.Size = New System.Drawing.Size(80, 34)
+        Me.affichage_texte_7030.Size = New System.Drawing.Size(88, 34)
         Me.affichage_texte_7030.TabIndex = 162
         Me.affichage_texte_7030.Text = "7030 Transparence"
         Me.affichage_texte_7030.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -2057,7 +2057,7 @@ Partial Class frm_tracage
         '
         Me.affichage_texte_7040.Location = New System.Drawing.Point(160, 40)
         Me.affichage_texte_7040.Name = "affichage_texte_7040"
-        Me.affichage_texte_7040.Size = New System.Drawing.Size(80, 34)
+        Me.affichage_texte_7040.Size = New System.Drawing.Size(83, 34)
         Me.affichage_texte_7040.TabIndex = 163
         Me.affichage_texte_7040.Text = "7040 Elément"
         Me.affichage_texte_7040.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -2066,7 +2066,7 @@ Partial Class frm_tracage
         '
         Me.affichage_texte_7050.Location = New System.Drawing.Point(245, 40)
         Me.affichage_texte_7050.Name = "affichage_texte_7050"
-        Me.affichage_texte_7050.Size = New System.Drawing.Size(80, 34)
+        Me.affichage_texte_7050.Size = New System.Drawing.Size(73, 34)
         Me.affichage_texte_7050.TabIndex = 164
         Me.affichage_texte_7050.Text = "7050 Dents"
         Me.affichage_texte_7050.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -2075,7 +2075,7 @@ Partial Class frm_tracage
         '
         Me.affichage_texte_7060.Location = New System.Drawing.Point(320, 40)
         Me.affichage_texte_7060.Name = "affichage_texte_7060"
-        Me.affichage_texte_7060.Size = New System.Drawing.Size(80, 34)
+        Me.affichage_texte_7060.Size = New System.Drawing.Size(73, 34)
         Me.affichage_texte_7060.TabIndex = 165
         Me.affichage_texte_7060.Text = "7060 Faces"
         Me.affichage_texte_7060.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -2084,7 +2084,7 @@ Partial Class frm_tracage
         '
         Me.affichage_texte_7100.Location = New System.Drawing.Point(395, 40)
         Me.affichage_texte_7100.Name = "affichage_texte_7100"
-        Me.affichage_texte_7100.Size = New System.Drawing.Size(80, 34)
+        Me.affichage_texte_7100.Size = New System.Drawing.Size(83, 34)
         Me.affichage_texte_7100.TabIndex = 166
         Me.affichage_texte_7100.Text = "7100 Primitif"
         Me.affichage_texte_7100.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -2093,7 +2093,7 @@ Partial Class frm_tracage
         '
         Me.affichage_texte_7110.Location = New System.Drawing.Point(480, 40)
         Me.affichage_texte_7110.Name = "affichage_texte_7110"
-        Me.affichage_texte_7110.Size = New System.Drawing.Size(120, 34)
+        Me.affichage_texte_7110.Size = New System.Drawing.Size(140, 34)
         Me.affichage_texte_7110.TabIndex = 167
         Me.affichage_texte_7110.Text = "7110 Décalage Z"
         Me.affichage_texte_7110.TextAlign = System.Drawing.ContentAlignment.BottomLeft
