@@ -1049,7 +1049,7 @@ Partial Public Class frm_outils_divers
         Me.frame_calculs_particuliers.Location = New System.Drawing.Point(0, 0)
         Me.frame_calculs_particuliers.Name = "frame_calculs_particuliers"
         Me.frame_calculs_particuliers.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.frame_calculs_particuliers.Size = New System.Drawing.Size(640, 640)
+        Me.frame_calculs_particuliers.Size = New System.Drawing.Size(640, 590)
         Me.frame_calculs_particuliers.TabIndex = 54
         Me.frame_calculs_particuliers.TabStop = False
         Me.frame_calculs_particuliers.Text = ""
@@ -1421,7 +1421,7 @@ Partial Public Class frm_outils_divers
         Me.Frame23.Location = New System.Drawing.Point(10, 290)
         Me.Frame23.Name = "Frame23"
         Me.Frame23.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Frame23.Size = New System.Drawing.Size(620, 300)
+        Me.Frame23.Size = New System.Drawing.Size(620, 250)
         Me.Frame23.TabIndex = 80
         Me.Frame23.TabStop = False
         Me.Frame23.Text = "3660 Denture ""pseudo-hélicoidale"" découpée avec machine à fil"
@@ -1492,7 +1492,7 @@ Partial Public Class frm_outils_divers
         Me.affichage_texte_3630.Location = New System.Drawing.Point(10, 42)
         Me.affichage_texte_3630.Name = "affichage_texte_3630"
         Me.affichage_texte_3630.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.affichage_texte_3630.Size = New System.Drawing.Size(285, 30)
+        Me.affichage_texte_3630.Size = New System.Drawing.Size(285, 20)
         Me.affichage_texte_3630.TabIndex = 85
         Me.affichage_texte_3630.Text = "3630 Hauteur de découpe ( largeur b )"
         Me.affichage_texte_3630.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -1522,7 +1522,7 @@ Partial Public Class frm_outils_divers
         Me.aff2_b_decoupe1.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.aff2_b_decoupe1.Size = New System.Drawing.Size(100, 23)
         Me.aff2_b_decoupe1.TabIndex = 87
-        Me.aff2_b_decoupe1.Text = "10"
+        Me.aff2_b_decoupe1.Text = "0"
         Me.aff2_b_decoupe1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'aff2_b_decoupe2
@@ -1537,7 +1537,7 @@ Partial Public Class frm_outils_divers
         Me.aff2_b_decoupe2.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.aff2_b_decoupe2.Size = New System.Drawing.Size(100, 23)
         Me.aff2_b_decoupe2.TabIndex = 88
-        Me.aff2_b_decoupe2.Text = "10"
+        Me.aff2_b_decoupe2.Text = "0"
         Me.aff2_b_decoupe2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'affichage_texte_3635
@@ -1548,9 +1548,9 @@ Partial Public Class frm_outils_divers
         Me.affichage_texte_3635.Location = New System.Drawing.Point(10, 75)
         Me.affichage_texte_3635.Name = "affichage_texte_3635"
         Me.affichage_texte_3635.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.affichage_texte_3635.Size = New System.Drawing.Size(285, 30)
+        Me.affichage_texte_3635.Size = New System.Drawing.Size(285, 20)
         Me.affichage_texte_3635.TabIndex = 89
-        Me.affichage_texte_3635.Text = "3635 Angle de rotation entre les 2 profils haut et bas"
+        Me.affichage_texte_3635.Text = "3635 Angle entre profils haut et bas"
         Me.affichage_texte_3635.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'affichage_texte1_3635
@@ -1604,9 +1604,9 @@ Partial Public Class frm_outils_divers
         Me.affichage_texte_3640.Location = New System.Drawing.Point(10, 108)
         Me.affichage_texte_3640.Name = "affichage_texte_3640"
         Me.affichage_texte_3640.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.affichage_texte_3640.Size = New System.Drawing.Size(285, 30)
+        Me.affichage_texte_3640.Size = New System.Drawing.Size(285, 20)
         Me.affichage_texte_3640.TabIndex = 93
-        Me.affichage_texte_3640.Text = "3640 Défaut approximatif sur profil vers diametre de tête"
+        Me.affichage_texte_3640.Text = "3640 Défaut vers diamètre de tête"
         Me.affichage_texte_3640.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'affichage_texte1_3640
@@ -1660,9 +1660,9 @@ Partial Public Class frm_outils_divers
         Me.affichage_texte_3645.Location = New System.Drawing.Point(10, 141)
         Me.affichage_texte_3645.Name = "affichage_texte_3645"
         Me.affichage_texte_3645.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.affichage_texte_3645.Size = New System.Drawing.Size(285, 30)
+        Me.affichage_texte_3645.Size = New System.Drawing.Size(285, 20)
         Me.affichage_texte_3645.TabIndex = 97
-        Me.affichage_texte_3645.Text = "3645 Défaut approximatif sur profil vers diametre primitif"
+        Me.affichage_texte_3645.Text = "3645 Défaut vers diamètre primitif"
         Me.affichage_texte_3645.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'affichage_texte1_3645
@@ -1716,9 +1716,9 @@ Partial Public Class frm_outils_divers
         Me.affichage_texte_3650.Location = New System.Drawing.Point(10, 174)
         Me.affichage_texte_3650.Name = "affichage_texte_3650"
         Me.affichage_texte_3650.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.affichage_texte_3650.Size = New System.Drawing.Size(285, 30)
+        Me.affichage_texte_3650.Size = New System.Drawing.Size(285, 20)
         Me.affichage_texte_3650.TabIndex = 101
-        Me.affichage_texte_3650.Text = "3650 Défaut approximatif sur profil vers diametre de pied"
+        Me.affichage_texte_3650.Text = "3650 Défaut vers diamètre de pied"
         Me.affichage_texte_3650.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'affichage_texte1_3650
@@ -1772,9 +1772,9 @@ Partial Public Class frm_outils_divers
         Me.affichage_texte_3655.Location = New System.Drawing.Point(10, 207)
         Me.affichage_texte_3655.Name = "affichage_texte_3655"
         Me.affichage_texte_3655.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.affichage_texte_3655.Size = New System.Drawing.Size(285, 30)
+        Me.affichage_texte_3655.Size = New System.Drawing.Size(285, 20)
         Me.affichage_texte_3655.TabIndex = 105
-        Me.affichage_texte_3655.Text = "3655 Creux sur diametre de tête à mi-hauteur denture"
+        Me.affichage_texte_3655.Text = "3655 Creux sur diamètre de tête"
         Me.affichage_texte_3655.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'affichage_texte1_3655
@@ -1825,7 +1825,7 @@ Partial Public Class frm_outils_divers
         Me.Button23.BackColor = System.Drawing.SystemColors.Control
         Me.Button23.Cursor = System.Windows.Forms.Cursors.Default
         Me.Button23.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Button23.Location = New System.Drawing.Point(510, 600)
+        Me.Button23.Location = New System.Drawing.Point(510, 550)
         Me.Button23.Name = "Button23"
         Me.Button23.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.Button23.Size = New System.Drawing.Size(120, 30)
@@ -1995,7 +1995,7 @@ Partial Public Class frm_outils_divers
         Me.affichage_texte_46.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.affichage_texte_46.Size = New System.Drawing.Size(175, 20)
         Me.affichage_texte_46.TabIndex = 117
-        Me.affichage_texte_46.Text = "(degrés, minutes, secondes)"
+        Me.affichage_texte_46.Text = "°  '  ''"
         Me.affichage_texte_46.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'angle_deg
@@ -3192,10 +3192,10 @@ Partial Public Class frm_outils_divers
         Me.Button1.BackColor = System.Drawing.SystemColors.Control
         Me.Button1.Cursor = System.Windows.Forms.Cursors.Default
         Me.Button1.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Button1.Location = New System.Drawing.Point(590, 339)
+        Me.Button1.Location = New System.Drawing.Point(590, 337)
         Me.Button1.Name = "Button1"
         Me.Button1.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Button1.Size = New System.Drawing.Size(30, 23)
+        Me.Button1.Size = New System.Drawing.Size(40, 27)
         Me.Button1.TabIndex = 202
         Me.Button1.Text = "?"
         Me.Button1.UseVisualStyleBackColor = False
@@ -3245,10 +3245,10 @@ Partial Public Class frm_outils_divers
         Me.Button2.BackColor = System.Drawing.SystemColors.Control
         Me.Button2.Cursor = System.Windows.Forms.Cursors.Default
         Me.Button2.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Button2.Location = New System.Drawing.Point(590, 371)
+        Me.Button2.Location = New System.Drawing.Point(590, 369)
         Me.Button2.Name = "Button2"
         Me.Button2.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Button2.Size = New System.Drawing.Size(30, 23)
+        Me.Button2.Size = New System.Drawing.Size(40, 27)
         Me.Button2.TabIndex = 206
         Me.Button2.Text = "?"
         Me.Button2.UseVisualStyleBackColor = False
@@ -3298,10 +3298,10 @@ Partial Public Class frm_outils_divers
         Me.Button3.BackColor = System.Drawing.SystemColors.Control
         Me.Button3.Cursor = System.Windows.Forms.Cursors.Default
         Me.Button3.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Button3.Location = New System.Drawing.Point(590, 403)
+        Me.Button3.Location = New System.Drawing.Point(590, 401)
         Me.Button3.Name = "Button3"
         Me.Button3.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Button3.Size = New System.Drawing.Size(30, 23)
+        Me.Button3.Size = New System.Drawing.Size(40, 27)
         Me.Button3.TabIndex = 210
         Me.Button3.Text = "?"
         Me.Button3.UseVisualStyleBackColor = False
@@ -3352,10 +3352,10 @@ Partial Public Class frm_outils_divers
         Me.Button4.BackColor = System.Drawing.SystemColors.Control
         Me.Button4.Cursor = System.Windows.Forms.Cursors.Default
         Me.Button4.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Button4.Location = New System.Drawing.Point(590, 435)
+        Me.Button4.Location = New System.Drawing.Point(590, 433)
         Me.Button4.Name = "Button4"
         Me.Button4.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Button4.Size = New System.Drawing.Size(30, 23)
+        Me.Button4.Size = New System.Drawing.Size(40, 27)
         Me.Button4.TabIndex = 214
         Me.Button4.Text = "?"
         Me.Button4.UseVisualStyleBackColor = False
@@ -3406,7 +3406,7 @@ Partial Public Class frm_outils_divers
         Me.affichage_texte_1216.BackColor = System.Drawing.Color.Transparent
         Me.affichage_texte_1216.Cursor = System.Windows.Forms.Cursors.Default
         Me.affichage_texte_1216.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.affichage_texte_1216.Location = New System.Drawing.Point(410, 500)
+        Me.affichage_texte_1216.Location = New System.Drawing.Point(400, 500)
         Me.affichage_texte_1216.Name = "affichage_texte_1216"
         Me.affichage_texte_1216.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.affichage_texte_1216.Size = New System.Drawing.Size(100, 20)
@@ -3419,7 +3419,7 @@ Partial Public Class frm_outils_divers
         Me.affichage_texte_1221.BackColor = System.Drawing.Color.Transparent
         Me.affichage_texte_1221.Cursor = System.Windows.Forms.Cursors.Default
         Me.affichage_texte_1221.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.affichage_texte_1221.Location = New System.Drawing.Point(515, 500)
+        Me.affichage_texte_1221.Location = New System.Drawing.Point(495, 500)
         Me.affichage_texte_1221.Name = "affichage_texte_1221"
         Me.affichage_texte_1221.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.affichage_texte_1221.Size = New System.Drawing.Size(100, 20)
@@ -3446,12 +3446,12 @@ Partial Public Class frm_outils_divers
         Me.aff_VDI_teta_FuB1.BackColor = System.Drawing.Color.White
         Me.aff_VDI_teta_FuB1.Cursor = System.Windows.Forms.Cursors.IBeam
         Me.aff_VDI_teta_FuB1.ForeColor = System.Drawing.Color.Black
-        Me.aff_VDI_teta_FuB1.Location = New System.Drawing.Point(410, 525)
+        Me.aff_VDI_teta_FuB1.Location = New System.Drawing.Point(405, 525)
         Me.aff_VDI_teta_FuB1.MaxLength = 0
         Me.aff_VDI_teta_FuB1.Name = "aff_VDI_teta_FuB1"
         Me.aff_VDI_teta_FuB1.ReadOnly = True
         Me.aff_VDI_teta_FuB1.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.aff_VDI_teta_FuB1.Size = New System.Drawing.Size(100, 23)
+        Me.aff_VDI_teta_FuB1.Size = New System.Drawing.Size(90, 23)
         Me.aff_VDI_teta_FuB1.TabIndex = 221
         Me.aff_VDI_teta_FuB1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -3461,12 +3461,12 @@ Partial Public Class frm_outils_divers
         Me.aff_VDI_teta_FuB2.BackColor = System.Drawing.Color.White
         Me.aff_VDI_teta_FuB2.Cursor = System.Windows.Forms.Cursors.IBeam
         Me.aff_VDI_teta_FuB2.ForeColor = System.Drawing.Color.Black
-        Me.aff_VDI_teta_FuB2.Location = New System.Drawing.Point(515, 525)
+        Me.aff_VDI_teta_FuB2.Location = New System.Drawing.Point(500, 525)
         Me.aff_VDI_teta_FuB2.MaxLength = 0
         Me.aff_VDI_teta_FuB2.Name = "aff_VDI_teta_FuB2"
         Me.aff_VDI_teta_FuB2.ReadOnly = True
         Me.aff_VDI_teta_FuB2.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.aff_VDI_teta_FuB2.Size = New System.Drawing.Size(100, 23)
+        Me.aff_VDI_teta_FuB2.Size = New System.Drawing.Size(90, 23)
         Me.aff_VDI_teta_FuB2.TabIndex = 222
         Me.aff_VDI_teta_FuB2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -3489,12 +3489,12 @@ Partial Public Class frm_outils_divers
         Me.aff_VDI_teta_Fla1.BackColor = System.Drawing.Color.White
         Me.aff_VDI_teta_Fla1.Cursor = System.Windows.Forms.Cursors.IBeam
         Me.aff_VDI_teta_Fla1.ForeColor = System.Drawing.Color.Black
-        Me.aff_VDI_teta_Fla1.Location = New System.Drawing.Point(410, 557)
+        Me.aff_VDI_teta_Fla1.Location = New System.Drawing.Point(405, 557)
         Me.aff_VDI_teta_Fla1.MaxLength = 0
         Me.aff_VDI_teta_Fla1.Name = "aff_VDI_teta_Fla1"
         Me.aff_VDI_teta_Fla1.ReadOnly = True
         Me.aff_VDI_teta_Fla1.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.aff_VDI_teta_Fla1.Size = New System.Drawing.Size(100, 23)
+        Me.aff_VDI_teta_Fla1.Size = New System.Drawing.Size(90, 23)
         Me.aff_VDI_teta_Fla1.TabIndex = 224
         Me.aff_VDI_teta_Fla1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -3504,12 +3504,12 @@ Partial Public Class frm_outils_divers
         Me.aff_VDI_teta_Fla2.BackColor = System.Drawing.Color.White
         Me.aff_VDI_teta_Fla2.Cursor = System.Windows.Forms.Cursors.IBeam
         Me.aff_VDI_teta_Fla2.ForeColor = System.Drawing.Color.Black
-        Me.aff_VDI_teta_Fla2.Location = New System.Drawing.Point(515, 557)
+        Me.aff_VDI_teta_Fla2.Location = New System.Drawing.Point(500, 557)
         Me.aff_VDI_teta_Fla2.MaxLength = 0
         Me.aff_VDI_teta_Fla2.Name = "aff_VDI_teta_Fla2"
         Me.aff_VDI_teta_Fla2.ReadOnly = True
         Me.aff_VDI_teta_Fla2.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.aff_VDI_teta_Fla2.Size = New System.Drawing.Size(100, 23)
+        Me.aff_VDI_teta_Fla2.Size = New System.Drawing.Size(90, 23)
         Me.aff_VDI_teta_Fla2.TabIndex = 225
         Me.aff_VDI_teta_Fla2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -3518,10 +3518,10 @@ Partial Public Class frm_outils_divers
         Me.affichage_texte1_3880.BackColor = System.Drawing.Color.Transparent
         Me.affichage_texte1_3880.Cursor = System.Windows.Forms.Cursors.Default
         Me.affichage_texte1_3880.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.affichage_texte1_3880.Location = New System.Drawing.Point(620, 525)
+        Me.affichage_texte1_3880.Location = New System.Drawing.Point(595, 525)
         Me.affichage_texte1_3880.Name = "affichage_texte1_3880"
         Me.affichage_texte1_3880.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.affichage_texte1_3880.Size = New System.Drawing.Size(20, 20)
+        Me.affichage_texte1_3880.Size = New System.Drawing.Size(40, 20)
         Me.affichage_texte1_3880.TabIndex = 226
         Me.affichage_texte1_3880.Text = "°C"
         Me.affichage_texte1_3880.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -3531,10 +3531,10 @@ Partial Public Class frm_outils_divers
         Me.affichage_texte1_3890.BackColor = System.Drawing.Color.Transparent
         Me.affichage_texte1_3890.Cursor = System.Windows.Forms.Cursors.Default
         Me.affichage_texte1_3890.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.affichage_texte1_3890.Location = New System.Drawing.Point(620, 557)
+        Me.affichage_texte1_3890.Location = New System.Drawing.Point(595, 557)
         Me.affichage_texte1_3890.Name = "affichage_texte1_3890"
         Me.affichage_texte1_3890.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.affichage_texte1_3890.Size = New System.Drawing.Size(20, 20)
+        Me.affichage_texte1_3890.Size = New System.Drawing.Size(40, 20)
         Me.affichage_texte1_3890.TabIndex = 227
         Me.affichage_texte1_3890.Text = "°C"
         Me.affichage_texte1_3890.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
