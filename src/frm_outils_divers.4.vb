@@ -4,7 +4,7 @@ Partial Public Class frm_outils_divers
     Inherits System.Windows.Forms.Form
 
 #Region "Moyens de calculs"
-    Public Sub CalculEgalisationGlissement(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles aff1_ecart_gs.TextChanged, aff1_ha2.TextChanged, aff1_ha1.TextChanged, aff1_somme_X.TextChanged, aff1_jeu_entraxe.TextChanged
+    Public Sub CalculEgalisationGlissement(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles aff1_ecart_gs.TextChanged, aff1_ha2.TextChanged, aff1_ha1.TextChanged, aff1_somme_X.TextChanged, aff1_jeu_entraxe.TextChanged, types.SelectedIndexChanged
         'le soucis de cette subroutine, c'est de rechercher la valeur de x1 (et donc x2), qui va annuler la différence de glissement (gs) entre
         'le pignon et la roue et donner un engrènement égal
 
