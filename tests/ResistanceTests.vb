@@ -20,10 +20,13 @@ Public Class ResistanceTests
 
     <Fact>
     Public Sub AffichageElementsSuitLeTypeEngrenage()
-        Demarrage.Demarrer()
         SurUI(Sub()
-                  Dim f As frm_resistance = Global.SelleLia.My.MyProject.Forms.frm_resistance
                   Dim type_avant As String = type_engrenage
+                  Dim boucle_avant As Integer = index_calcul_boucle
+                  ' A form of its own, built while a calculation loop is "running", so that the
+                  ' designer's TextChanged events start no gear calculation.
+                  index_calcul_boucle = 1
+                  Dim f As New frm_resistance()
                   Try
                       ' Epicyclic train: third and fourth elements and the planet / ring stresses.
                       type_engrenage = "epicycloidal"
@@ -43,6 +46,8 @@ Public Class ResistanceTests
                       Assert.False(Affiche(f.aff_ep_jante1))
                   Finally
                       type_engrenage = type_avant
+                      index_calcul_boucle = boucle_avant
+                      f.Dispose()
                   End Try
               End Sub)
     End Sub
