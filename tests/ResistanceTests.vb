@@ -1,0 +1,55 @@
+Imports System.Reflection
+
+Public Class ResistanceTests
+
+    ''' <summary>
+    ''' Own visibility of a control and of its containers up to the form: Visible itself reads
+    ''' False while the MDI parent is not on screen (the tests never show it).
+    ''' </summary>
+    Private Shared Function Affiche(ByVal c As Control) As Boolean
+        Dim mono As PropertyInfo = GetType(Control).GetProperty("VisibleInternal", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Dim net As MethodInfo = GetType(Control).GetMethod("GetState", BindingFlags.NonPublic Or BindingFlags.Instance)
+        While c IsNot Nothing AndAlso Not TypeOf c Is Form
+            Dim vu As Boolean
+            If mono IsNot Nothing Then vu = CBool(mono.GetValue(c, Nothing)) Else vu = CBool(net.Invoke(c, New Object() {2}))
+            If Not vu Then Return False
+            c = c.Parent
+        End While
+        Return True
+    End Function
+
+    <Fact>
+    Public Sub AffichageElementsSuitLeTypeEngrenage()
+        SurUI(Sub()
+                  Dim type_avant As String = type_engrenage
+                  Dim boucle_avant As Integer = index_calcul_boucle
+                  ' A form of its own, built while a calculation loop is "running", so that the
+                  ' designer's TextChanged events start no gear calculation.
+                  index_calcul_boucle = 1
+                  Dim f As New frm_resistance()
+                  Try
+                      ' Epicyclic train: third and fourth elements and the planet / ring stresses.
+                      type_engrenage = "epicycloidal"
+                      f.affichage_elements()
+                      Assert.True(Affiche(f.aff_w3))
+                      Assert.True(Affiche(f.aff_sigmaF0_3epi_ISO))
+                      Assert.True(Affiche(f.aff_sigmaF0_1_ISO))
+                      Assert.False(Affiche(f.aff_Rm1))
+
+                      ' Bevel gears: the bevel panel only, no third gear, no rim.
+                      type_engrenage = "conique"
+                      f.affichage_elements()
+                      Assert.False(Affiche(f.aff_w3))
+                      Assert.False(Affiche(f.aff_sigmaF0_3epi_ISO))
+                      Assert.False(Affiche(f.aff_sigmaF0_1_ISO))
+                      Assert.True(Affiche(f.aff_sigmaF0_1_ISO_conique))
+                      Assert.False(Affiche(f.aff_ep_jante1))
+                  Finally
+                      type_engrenage = type_avant
+                      index_calcul_boucle = boucle_avant
+                      f.Dispose()
+                  End Try
+              End Sub)
+    End Sub
+
+End Class
