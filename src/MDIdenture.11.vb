@@ -152,12 +152,10 @@ Partial Public Class MDIdenture
 
         End Select
 
-        ' The choice is saved through the options box that SaveFile_parametrage writes. While
-        ' DENTURE.INI is read, the box is set first, so nothing is written then.
-        If frm_option.aff_taille_ecran.Text <> ToolStripComboBox_TailleEcran.Text Then
-            frm_option.aff_taille_ecran.Text = ToolStripComboBox_TailleEcran.Text
-            SaveFile_parametrage()
-        End If
+        ' The choice is saved through the options box that SaveFile_parametrage writes; only a
+        ' choice made in the combo itself is saved, not the value set while DENTURE.INI is read.
+        frm_option.aff_taille_ecran.Text = ToolStripComboBox_TailleEcran.Text
+        If ToolStripComboBox_TailleEcran.Focused Then SaveFile_parametrage()
 
     End Sub
 
