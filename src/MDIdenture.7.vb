@@ -146,7 +146,7 @@ Partial Public Class MDIdenture
         zone_information_texte.Items.Clear()                                         'nettoyage de la LISTBOX
         ' The blank picture is set before the search, so a key that is not found never leaves the
         ' previous topic's image.
-        zone_information_image.BackgroundImage = System.Drawing.Image.FromFile(My.Application.Info.DirectoryPath & "\DOCS\AIDE\0000 VIDE.JPG")
+        zone_information_image.BackgroundImage = System.Drawing.Image.FromFile(Replace(My.Application.Info.DirectoryPath & "\DOCS\AIDE\0000 VIDE.JPG", "\", System.IO.Path.DirectorySeparatorChar))
         zone_information.Visible = True
 
         FileRessource = My.Application.Info.DirectoryPath & "\DOCS\AIDE\ressource_textes.TXT"
@@ -175,7 +175,7 @@ Partial Public Class MDIdenture
                 textimage = LineInput(2)
                 If textimage <> "" Then
                     zone_information_image.Visible = True
-                    zone_information_image.BackgroundImage = System.Drawing.Image.FromFile(My.Application.Info.DirectoryPath & "\DOCS\AIDE" & textimage)
+                    zone_information_image.BackgroundImage = System.Drawing.Image.FromFile(Replace(My.Application.Info.DirectoryPath & "\DOCS\AIDE" & textimage, "\", System.IO.Path.DirectorySeparatorChar))
                 Else
                     zone_information_image.Visible = False
                 End If
@@ -230,7 +230,7 @@ Partial Public Class MDIdenture
             valeur = texte_objets(4830)
             zone_information_texte.Items.Add(valeur)
             zone_information_image.Visible = False
-            zone_information_image.BackgroundImage = System.Drawing.Image.FromFile(My.Application.Info.DirectoryPath & "\DOCS\AIDE\0000 VIDE.JPG")
+            zone_information_image.BackgroundImage = System.Drawing.Image.FromFile(Replace(My.Application.Info.DirectoryPath & "\DOCS\AIDE\0000 VIDE.JPG", "\", System.IO.Path.DirectorySeparatorChar))
             Exit Sub
         End If
 
@@ -247,7 +247,7 @@ Partial Public Class MDIdenture
         ' recalculated.
         zone_information.Visible = False
         zone_information_texte.Items.Clear()                                         'nettoyage de la LISTBOX
-        zone_information_image.BackgroundImage = System.Drawing.Image.FromFile(My.Application.Info.DirectoryPath & "\DOCS\AIDE\0000 VIDE.JPG")
+        zone_information_image.BackgroundImage = System.Drawing.Image.FromFile(Replace(My.Application.Info.DirectoryPath & "\DOCS\AIDE\0000 VIDE.JPG", "\", System.IO.Path.DirectorySeparatorChar))
         Call calcul_engrenage()
 
 	End Sub

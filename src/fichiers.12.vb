@@ -28,7 +28,7 @@ Partial Module fichiers
         ' content.
         My.Forms.MDIdenture.ActiveMdiChild.Refresh()
         g.CopyFromScreen(point1, point2, 0, 0, ecran_fantome)
-        fantome.Save(My.Application.Info.DirectoryPath & "\DOCS\print\page_0.bmp", ImageFormat.Bmp)
+        fantome.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_0.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
         My.Forms.MDIdenture.ActiveMdiChild.BackColor = My.Forms.MDIdenture.BackColor
         FileFichier = My.Application.Info.DirectoryPath & "\DOCS\print\rapport.htm"
         F = FreeFile()
@@ -61,7 +61,7 @@ Partial Module fichiers
         point1 = (marge_ecran + My.Forms.MDIdenture.Left + My.Forms.MDIdenture.TableLayoutPanel_001.Width + My.Forms.frm_tracage.Left + My.Forms.frm_tracage.image_dent.Left) * echelle_ecran
         point2 = (marge_ecran + My.Forms.MDIdenture.Top + My.Forms.MDIdenture.TabControlMenu1.Height + My.Forms.MDIdenture.TabControlMenu1.ItemSize.Height + My.Forms.frm_tracage.Top + My.Forms.frm_tracage.image_dent.Top) * echelle_ecran
         g.CopyFromScreen(point1, point2, 0, 0, ecran_principal)
-        fantome.Save(My.Application.Info.DirectoryPath & "\DOCS\print\image.bmp", ImageFormat.Bmp)
+        fantome.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\image.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
         ' Only Panel7 is shown again; Panel20 stays hidden.
         My.Forms.frm_tracage.Panel7.Visible = True
         My.Forms.frm_tracage.affichage_elements()

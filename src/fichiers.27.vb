@@ -117,7 +117,7 @@ Partial Module fichiers
                         ' example stage 2, item 10, condition 3 gives page_2_641103.bmp. The same
                         ' Bmp is reused, so each Save writes only the latest capture. The
                         ' DOCS\print folder must exist.
-                        Bmp.Save(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_641" & NoItem & "0.bmp", Imaging.ImageFormat.Bmp)
+                        Bmp.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_641" & NoItem & "0.bmp", "\", System.IO.Path.DirectorySeparatorChar), Imaging.ImageFormat.Bmp)
                         ' The IMG path is relative and has no folder, so it resolves only because
                         ' rapport.htm is written in the same DOCS\print folder.
                         PrintLine(F, ("<p align=""center""><IMG SRC=""page_" & No_etage_train & "_641" & NoItem & "0.bmp"" width=""820""></p>"))
@@ -127,7 +127,7 @@ Partial Module fichiers
                         frm_tolerance.Cbo_abcisse.Text = "température (RH50)"
 
                         g.CopyFromScreen(point1, point2, 0, 0, taille)
-                        Bmp.Save(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_641" & NoItem & "1.bmp", Imaging.ImageFormat.Bmp)
+                        Bmp.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_641" & NoItem & "1.bmp", "\", System.IO.Path.DirectorySeparatorChar), Imaging.ImageFormat.Bmp)
                         PrintLine(F, ("<p align=""center""><IMG SRC=""page_" & No_etage_train & "_641" & NoItem & "1.bmp"" width=""820""></p>"))
                     End If
 
@@ -135,7 +135,7 @@ Partial Module fichiers
                         frm_tolerance.Cbo_abcisse.Text = "température (RH100)"
 
                         g.CopyFromScreen(point1, point2, 0, 0, taille)
-                        Bmp.Save(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_641" & NoItem & "2.bmp", Imaging.ImageFormat.Bmp)
+                        Bmp.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_641" & NoItem & "2.bmp", "\", System.IO.Path.DirectorySeparatorChar), Imaging.ImageFormat.Bmp)
                         PrintLine(F, ("<p align=""center""><IMG SRC=""page_" & No_etage_train & "_641" & NoItem & "2.bmp"" width=""820""></p>"))
                     End If
 
@@ -143,7 +143,7 @@ Partial Module fichiers
                         frm_tolerance.Cbo_abcisse.Text = "humidité (T min)"
 
                         g.CopyFromScreen(point1, point2, 0, 0, taille)
-                        Bmp.Save(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_641" & NoItem & "3.bmp", Imaging.ImageFormat.Bmp)
+                        Bmp.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_641" & NoItem & "3.bmp", "\", System.IO.Path.DirectorySeparatorChar), Imaging.ImageFormat.Bmp)
                         PrintLine(F, ("<p align=""center""><IMG SRC=""page_" & No_etage_train & "_641" & NoItem & "3.bmp"" width=""820""></p>"))
                     End If
 
@@ -151,7 +151,7 @@ Partial Module fichiers
                         frm_tolerance.Cbo_abcisse.Text = "humidité (T 20)"
 
                         g.CopyFromScreen(point1, point2, 0, 0, taille)
-                        Bmp.Save(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_641" & NoItem & "4.bmp", Imaging.ImageFormat.Bmp)
+                        Bmp.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_641" & NoItem & "4.bmp", "\", System.IO.Path.DirectorySeparatorChar), Imaging.ImageFormat.Bmp)
                         PrintLine(F, ("<p align=""center""><IMG SRC=""page_" & No_etage_train & "_641" & NoItem & "4.bmp"" width=""820""></p>"))
                     End If
 
@@ -159,7 +159,7 @@ Partial Module fichiers
                         frm_tolerance.Cbo_abcisse.Text = "humidité (T max)"
 
                         g.CopyFromScreen(point1, point2, 0, 0, taille)
-                        Bmp.Save(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_641" & NoItem & "5.bmp", Imaging.ImageFormat.Bmp)
+                        Bmp.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_641" & NoItem & "5.bmp", "\", System.IO.Path.DirectorySeparatorChar), Imaging.ImageFormat.Bmp)
                         PrintLine(F, ("<p align=""center""><IMG SRC=""page_" & No_etage_train & "_641" & NoItem & "5.bmp"" width=""820""></p>"))
                     End If
 
@@ -215,7 +215,7 @@ Partial Module fichiers
                             frm_tolerance.Cbo_abcisse.Text = "température (RH0)"
 
                             g.CopyFromScreen(point1, point2, 0, 0, taille)
-                            Bmp.Save(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_642" & NoItem & "0.bmp", Imaging.ImageFormat.Bmp)
+                            Bmp.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_642" & NoItem & "0.bmp", "\", System.IO.Path.DirectorySeparatorChar), Imaging.ImageFormat.Bmp)
                             PrintLine(F, ("<p align=""center""><IMG SRC=""page_" & No_etage_train & "_642" & NoItem & "0.bmp"" width=""820""></p>"))
                         End If
 
@@ -223,7 +223,7 @@ Partial Module fichiers
                             frm_tolerance.Cbo_abcisse.Text = "température (RH50)"
 
                             g.CopyFromScreen(point1, point2, 0, 0, taille)
-                            Bmp.Save(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_642" & NoItem & "1.bmp", Imaging.ImageFormat.Bmp)
+                            Bmp.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_642" & NoItem & "1.bmp", "\", System.IO.Path.DirectorySeparatorChar), Imaging.ImageFormat.Bmp)
                             PrintLine(F, ("<p align=""center""><IMG SRC=""page_" & No_etage_train & "_642" & NoItem & "1.bmp"" width=""820""></p>"))
                         End If
 
@@ -231,7 +231,7 @@ Partial Module fichiers
                             frm_tolerance.Cbo_abcisse.Text = "température (RH100)"
 
                             g.CopyFromScreen(point1, point2, 0, 0, taille)
-                            Bmp.Save(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_642" & NoItem & "2.bmp", Imaging.ImageFormat.Bmp)
+                            Bmp.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_642" & NoItem & "2.bmp", "\", System.IO.Path.DirectorySeparatorChar), Imaging.ImageFormat.Bmp)
                             PrintLine(F, ("<p align=""center""><IMG SRC=""page_" & No_etage_train & "_642" & NoItem & "2.bmp"" width=""820""></p>"))
                         End If
 
@@ -239,7 +239,7 @@ Partial Module fichiers
                             frm_tolerance.Cbo_abcisse.Text = "humidité (T min)"
 
                             g.CopyFromScreen(point1, point2, 0, 0, taille)
-                            Bmp.Save(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_642" & NoItem & "3.bmp", Imaging.ImageFormat.Bmp)
+                            Bmp.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_642" & NoItem & "3.bmp", "\", System.IO.Path.DirectorySeparatorChar), Imaging.ImageFormat.Bmp)
                             PrintLine(F, ("<p align=""center""><IMG SRC=""page_" & No_etage_train & "_642" & NoItem & "3.bmp"" width=""820""></p>"))
                         End If
 
@@ -247,7 +247,7 @@ Partial Module fichiers
                             frm_tolerance.Cbo_abcisse.Text = "humidité (T 20)"
 
                             g.CopyFromScreen(point1, point2, 0, 0, taille)
-                            Bmp.Save(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_642" & NoItem & "4.bmp", Imaging.ImageFormat.Bmp)
+                            Bmp.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_642" & NoItem & "4.bmp", "\", System.IO.Path.DirectorySeparatorChar), Imaging.ImageFormat.Bmp)
                             PrintLine(F, ("<p align=""center""><IMG SRC=""page_" & No_etage_train & "_642" & NoItem & "4.bmp"" width=""820""></p>"))
                         End If
 
@@ -255,7 +255,7 @@ Partial Module fichiers
                             frm_tolerance.Cbo_abcisse.Text = "humidité (T max)"
 
                             g.CopyFromScreen(point1, point2, 0, 0, taille)
-                            Bmp.Save(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_642" & NoItem & "5.bmp", Imaging.ImageFormat.Bmp)
+                            Bmp.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_642" & NoItem & "5.bmp", "\", System.IO.Path.DirectorySeparatorChar), Imaging.ImageFormat.Bmp)
                             PrintLine(F, ("<p align=""center""><IMG SRC=""page_" & No_etage_train & "_642" & NoItem & "5.bmp"" width=""820""></p>"))
                         End If
 

@@ -72,7 +72,7 @@ Partial Module fichiers
                 ' The file name is page_<stage>_<code>.bmp, and the code starts with the checkbox
                 ' number. Running again for the same stage overwrites the image, while rapport.htm
                 ' keeps its older links to that same name because it is opened for Append.
-                bm.Save(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_11.bmp", ImageFormat.Bmp)
+                bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_11.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
 
                 'ouverture
                 PrintLine(F, "<p align=""left""><font face=""Arial,Helvetica,sans-serif"" size=""2""><b><u>" & MDIdenture.aff1_reference_etage.Text & " - " & MDIdenture.aff1_type_engrenage.Text & "</u></b></font></p>")
@@ -94,7 +94,7 @@ Partial Module fichiers
 
                 MDIdenture.ActiveMdiChild.Refresh()
                 g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
-                bm.Save(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_12.bmp", ImageFormat.Bmp)
+                bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_12.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
 
                 'ouverture
                 PrintLine(F, "<p align=""left""><font face=""Arial,Helvetica,sans-serif"" size=""2""><b><u>" & MDIdenture.aff1_reference_etage.Text & " - " & MDIdenture.aff1_type_engrenage.Text & "</u></b></font></p>")
@@ -114,7 +114,7 @@ Partial Module fichiers
 
                     MDIdenture.ActiveMdiChild.Refresh()
                     g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
-                    bm.Save(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_13.bmp", ImageFormat.Bmp)
+                    bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_13.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
 
                     'ouverture
                     PrintLine(F, "<p align=""left""><font face=""Arial,Helvetica,sans-serif"" size=""2""><b><u>" & MDIdenture.aff1_reference_etage.Text & " - " & MDIdenture.aff1_type_engrenage.Text & "</u></b></font></p>")
@@ -133,7 +133,7 @@ Partial Module fichiers
 
                 MDIdenture.ActiveMdiChild.Refresh()
                 g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
-                bm.Save(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_10.bmp", ImageFormat.Bmp)
+                bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_10.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
 
                 'ouverture
                 PrintLine(F, "<p align=""left""><font face=""Arial,Helvetica,sans-serif"" size=""2""><b><u>" & MDIdenture.aff1_reference_etage.Text & " - " & MDIdenture.aff1_type_engrenage.Text & "</u></b></font></p>")
@@ -154,7 +154,7 @@ Partial Module fichiers
 
                 MDIdenture.ActiveMdiChild.Refresh()
                 g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
-                bm.Save(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_141.bmp", ImageFormat.Bmp)
+                bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_141.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
 
                 'ouverture
                 PrintLine(F, "<p align=""left""><font face=""Arial,Helvetica,sans-serif"" size=""2""><b><u>" & MDIdenture.aff1_reference_etage.Text & " - " & MDIdenture.aff1_type_engrenage.Text & "</u></b></font></p>")
@@ -169,7 +169,7 @@ Partial Module fichiers
 
                     MDIdenture.ActiveMdiChild.Refresh()
                     g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
-                    bm.Save(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_142.bmp", ImageFormat.Bmp)
+                    bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_142.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
 
                     'ouverture
                     PrintLine(F, "<p align=""left""><font face=""Arial,Helvetica,sans-serif"" size=""2""><b><u>" & MDIdenture.aff1_reference_etage.Text & " - " & MDIdenture.aff1_type_engrenage.Text & "</u></b></font></p>")
@@ -191,7 +191,7 @@ Partial Module fichiers
 
                 MDIdenture.ActiveMdiChild.Refresh()
                 g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
-                bm.Save(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_15.bmp", ImageFormat.Bmp)
+                bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_15.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
 
                 'ouverture
                 PrintLine(F, "<p align=""left""><font face=""Arial,Helvetica,sans-serif"" size=""2""><b><u>" & MDIdenture.aff1_reference_etage.Text & " - " & MDIdenture.aff1_type_engrenage.Text & "</u></b></font></p>")
@@ -221,7 +221,7 @@ Partial Module fichiers
 
                     MDIdenture.ActiveMdiChild.Refresh()
                     g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
-                    bm.Save(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_31.bmp", ImageFormat.Bmp)
+                    bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_31.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
                     PrintLine(F, "<p align=""center""><IMG SRC=""page_" & No_etage_train & "_31.bmp"" width=""820""></p>")
                     PrintLine(F, "<hr align=""center"" noshade width=""100%"" size=""1"">")
 
@@ -233,7 +233,7 @@ Partial Module fichiers
 
                     MDIdenture.ActiveMdiChild.Refresh()
                     g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
-                    bm.Save(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_32.bmp", ImageFormat.Bmp)
+                    bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_32.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
                     PrintLine(F, "<p align=""center""><IMG SRC=""page_" & No_etage_train & "_32.bmp"" width=""820""></p>")
                     PrintLine(F, "<hr align=""center"" noshade width=""100%"" size=""1"">")
 
@@ -245,7 +245,7 @@ Partial Module fichiers
 
                     MDIdenture.ActiveMdiChild.Refresh()
                     g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
-                    bm.Save(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_33.bmp", ImageFormat.Bmp)
+                    bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_33.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
                     PrintLine(F, "<p align=""center""><IMG SRC=""page_" & No_etage_train & "_33.bmp"" width=""820""></p>")
                     PrintLine(F, "<hr align=""center"" noshade width=""100%"" size=""1"">")
 
@@ -258,7 +258,7 @@ Partial Module fichiers
 
                         MDIdenture.ActiveMdiChild.Refresh()
                         g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
-                        bm.Save(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_34.bmp", ImageFormat.Bmp)
+                        bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_34.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
                         PrintLine(F, "<p align=""center""><IMG SRC=""page_" & No_etage_train & "_34.bmp"" width=""820""></p>")
                         PrintLine(F, "<hr align=""center"" noshade width=""100%"" size=""1"">")
                     End If
@@ -280,7 +280,7 @@ Partial Module fichiers
 
                     MDIdenture.ActiveMdiChild.Refresh()
                     g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
-                    bm.Save(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_35.bmp", ImageFormat.Bmp)
+                    bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_35.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
                     PrintLine(F, "<p align=""center""><IMG SRC=""page_" & No_etage_train & "_35.bmp"" width=""820""></p>")
                     PrintLine(F, "<hr align=""center"" noshade width=""100%"" size=""1"">")
 
@@ -309,7 +309,7 @@ Partial Module fichiers
 
                 MDIdenture.ActiveMdiChild.Refresh()
                 g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
-                bm.Save(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_51.bmp", ImageFormat.Bmp)
+                bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_51.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
 
                 'ouverture
                 PrintLine(F, "<p align=""left""><font face=""Arial,Helvetica,sans-serif"" size=""2""><b><u>" & MDIdenture.aff1_reference_etage.Text & " - " & MDIdenture.aff1_type_engrenage.Text & "</u></b></font></p>")
@@ -334,7 +334,7 @@ Partial Module fichiers
 
                 MDIdenture.ActiveMdiChild.Refresh()
                 g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
-                bm.Save(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_52.bmp", ImageFormat.Bmp)
+                bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_52.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
 
                 'ouverture
                 PrintLine(F, "<p align=""left""><font face=""Arial,Helvetica,sans-serif"" size=""2""><b><u>" & MDIdenture.aff1_reference_etage.Text & " - " & MDIdenture.aff1_type_engrenage.Text & "</u></b></font></p>")
@@ -359,7 +359,7 @@ Partial Module fichiers
 
                     MDIdenture.ActiveMdiChild.Refresh()
                     g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
-                    bm.Save(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_53.bmp", ImageFormat.Bmp)
+                    bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_53.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
 
                     'ouverture
                     PrintLine(F, "<p align=""left""><font face=""Arial,Helvetica,sans-serif"" size=""2""><b><u>" & MDIdenture.aff1_reference_etage.Text & " - " & MDIdenture.aff1_type_engrenage.Text & "</u></b></font></p>")
@@ -394,7 +394,7 @@ Partial Module fichiers
 
                     MDIdenture.ActiveMdiChild.Refresh()
                     g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
-                    bm.Save(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_21.bmp", ImageFormat.Bmp)
+                    bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_21.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
                     PrintLine(F, "<p align=""left""><font face=""Arial,Helvetica,sans-serif"" size=""2""><b>" & frm_tolerance.TabControl1.TabPages(0).Text & "</b></font></p>")
                     PrintLine(F, "<p align=""center""><IMG SRC=""page_" & No_etage_train & "_21.bmp"" width=""820""></p>")
                     PrintLine(F, "<hr align=""center"" noshade width=""100%"" size=""1"">")
@@ -406,7 +406,7 @@ Partial Module fichiers
 
                     MDIdenture.ActiveMdiChild.Refresh()
                     g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
-                    bm.Save(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_22.bmp", ImageFormat.Bmp)
+                    bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_22.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
                     PrintLine(F, "<p align=""left""><font face=""Arial,Helvetica,sans-serif"" size=""2""><b>" & frm_tolerance.TabControl1.TabPages(1).Text & "</b></font></p>")
                     PrintLine(F, "<p align=""center""><IMG SRC=""page_" & No_etage_train & "_22.bmp"" width=""820""></p>")
                     PrintLine(F, "<hr align=""center"" noshade width=""100%"" size=""1"">")
@@ -430,7 +430,7 @@ Partial Module fichiers
 
                     MDIdenture.ActiveMdiChild.Refresh()
                     g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
-                    bm.Save(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_2311.bmp", ImageFormat.Bmp)
+                    bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_2311.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
 
                     PrintLine(F, "<p align=""center""><IMG SRC=""page_" & No_etage_train & "_2311.bmp"" width=""820""></p>")
 
@@ -439,7 +439,7 @@ Partial Module fichiers
 
                     MDIdenture.ActiveMdiChild.Refresh()
                     g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
-                    bm.Save(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_2321.bmp", ImageFormat.Bmp)
+                    bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_2321.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
 
                     PrintLine(F, "<p align=""center""><IMG SRC=""page_" & No_etage_train & "_2321.bmp"" width=""820""></p>")
 
@@ -448,7 +448,7 @@ Partial Module fichiers
 
                     MDIdenture.ActiveMdiChild.Refresh()
                     g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
-                    bm.Save(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_2331.bmp", ImageFormat.Bmp)
+                    bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_2331.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
 
                     PrintLine(F, "<p align=""center""><IMG SRC=""page_" & No_etage_train & "_2331.bmp"" width=""820""></p>")
                     ' A single rule follows the three temperature images, so they read as one
@@ -471,7 +471,7 @@ Partial Module fichiers
 
                         MDIdenture.ActiveMdiChild.Refresh()
                         g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
-                        bm.Save(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_2312.bmp", ImageFormat.Bmp)
+                        bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_2312.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
 
                         PrintLine(F, "<p align=""center""><IMG SRC=""page_" & No_etage_train & "_2312.bmp"" width=""820""></p>")
 
@@ -480,7 +480,7 @@ Partial Module fichiers
 
                         MDIdenture.ActiveMdiChild.Refresh()
                         g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
-                        bm.Save(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_2322.bmp", ImageFormat.Bmp)
+                        bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_2322.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
 
                         PrintLine(F, "<p align=""center""><IMG SRC=""page_" & No_etage_train & "_2322.bmp"" width=""820""></p>")
 
@@ -489,7 +489,7 @@ Partial Module fichiers
 
                         MDIdenture.ActiveMdiChild.Refresh()
                         g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
-                        bm.Save(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_2332.bmp", ImageFormat.Bmp)
+                        bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_2332.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
 
                         PrintLine(F, "<p align=""center""><IMG SRC=""page_" & No_etage_train & "_2332.bmp"" width=""820""></p>")
                         PrintLine(F, "<hr align=""center"" noshade width=""100%"" size=""1"">")

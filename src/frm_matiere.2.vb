@@ -72,39 +72,39 @@ Partial Friend Class frm_matiere
 		Select Case eventSender.Name
 			Case RadioButton1_P0.Name
 				' No error handler here: a missing bitmap raises an exception from Image.FromFile.
-				Picture1.Image = Drawing.Image.FromFile(My.Application.Info.DirectoryPath & "\DOCS\matiere\flex_acier.bmp")
-				Picture2.Image = Drawing.Image.FromFile(My.Application.Info.DirectoryPath & "\DOCS\matiere\comp_acier.bmp")
+				Picture1.Image = Drawing.Image.FromFile(Replace(My.Application.Info.DirectoryPath & "\DOCS\matiere\flex_acier.bmp", "\", System.IO.Path.DirectorySeparatorChar))
+				Picture2.Image = Drawing.Image.FromFile(Replace(My.Application.Info.DirectoryPath & "\DOCS\matiere\comp_acier.bmp", "\", System.IO.Path.DirectorySeparatorChar))
 			Case RadioButton1_P1.Name
-				Picture1.Image = Drawing.Image.FromFile(My.Application.Info.DirectoryPath & "\DOCS\matiere\flex_pom.bmp")
-				Picture2.Image = Drawing.Image.FromFile(My.Application.Info.DirectoryPath & "\DOCS\matiere\comp_pom.bmp")
+				Picture1.Image = Drawing.Image.FromFile(Replace(My.Application.Info.DirectoryPath & "\DOCS\matiere\flex_pom.bmp", "\", System.IO.Path.DirectorySeparatorChar))
+				Picture2.Image = Drawing.Image.FromFile(Replace(My.Application.Info.DirectoryPath & "\DOCS\matiere\comp_pom.bmp", "\", System.IO.Path.DirectorySeparatorChar))
 			Case RadioButton1_P2.Name
-				Picture1.Image = Drawing.Image.FromFile(My.Application.Info.DirectoryPath & "\DOCS\matiere\flex_PA.bmp")
-				Picture2.Image = Drawing.Image.FromFile(My.Application.Info.DirectoryPath & "\DOCS\matiere\comp_PA.bmp")
+				Picture1.Image = Drawing.Image.FromFile(Replace(My.Application.Info.DirectoryPath & "\DOCS\matiere\flex_PA.bmp", "\", System.IO.Path.DirectorySeparatorChar))
+				Picture2.Image = Drawing.Image.FromFile(Replace(My.Application.Info.DirectoryPath & "\DOCS\matiere\comp_PA.bmp", "\", System.IO.Path.DirectorySeparatorChar))
 			Case RadioButton1_P3.Name
-				Picture1.Image = Drawing.Image.FromFile(My.Application.Info.DirectoryPath & "\DOCS\matiere\flex_PA66GF30.bmp")
+				Picture1.Image = Drawing.Image.FromFile(Replace(My.Application.Info.DirectoryPath & "\DOCS\matiere\flex_PA66GF30.bmp", "\", System.IO.Path.DirectorySeparatorChar))
 				' P3 to P10 all show comp_vide.bmp in the second picture.
-				Picture2.Image = Drawing.Image.FromFile(My.Application.Info.DirectoryPath & "\DOCS\matiere\comp_vide.bmp")
+				Picture2.Image = Drawing.Image.FromFile(Replace(My.Application.Info.DirectoryPath & "\DOCS\matiere\comp_vide.bmp", "\", System.IO.Path.DirectorySeparatorChar))
 			Case RadioButton1_P4.Name
-				Picture1.Image = Drawing.Image.FromFile(My.Application.Info.DirectoryPath & "\DOCS\matiere\flex_PA66GF50.bmp")
-				Picture2.Image = Drawing.Image.FromFile(My.Application.Info.DirectoryPath & "\DOCS\matiere\comp_vide.bmp")
+				Picture1.Image = Drawing.Image.FromFile(Replace(My.Application.Info.DirectoryPath & "\DOCS\matiere\flex_PA66GF50.bmp", "\", System.IO.Path.DirectorySeparatorChar))
+				Picture2.Image = Drawing.Image.FromFile(Replace(My.Application.Info.DirectoryPath & "\DOCS\matiere\comp_vide.bmp", "\", System.IO.Path.DirectorySeparatorChar))
 			Case RadioButton1_P5.Name
-				Picture1.Image = Drawing.Image.FromFile(My.Application.Info.DirectoryPath & "\DOCS\matiere\flex_PPA.bmp")
-				Picture2.Image = Drawing.Image.FromFile(My.Application.Info.DirectoryPath & "\DOCS\matiere\comp_vide.bmp")
+				Picture1.Image = Drawing.Image.FromFile(Replace(My.Application.Info.DirectoryPath & "\DOCS\matiere\flex_PPA.bmp", "\", System.IO.Path.DirectorySeparatorChar))
+				Picture2.Image = Drawing.Image.FromFile(Replace(My.Application.Info.DirectoryPath & "\DOCS\matiere\comp_vide.bmp", "\", System.IO.Path.DirectorySeparatorChar))
 			Case RadioButton1_P6.Name
-				Picture1.Image = Drawing.Image.FromFile(My.Application.Info.DirectoryPath & "\DOCS\matiere\flex_PPAGF30.bmp")
-				Picture2.Image = Drawing.Image.FromFile(My.Application.Info.DirectoryPath & "\DOCS\matiere\comp_vide.bmp")
+				Picture1.Image = Drawing.Image.FromFile(Replace(My.Application.Info.DirectoryPath & "\DOCS\matiere\flex_PPAGF30.bmp", "\", System.IO.Path.DirectorySeparatorChar))
+				Picture2.Image = Drawing.Image.FromFile(Replace(My.Application.Info.DirectoryPath & "\DOCS\matiere\comp_vide.bmp", "\", System.IO.Path.DirectorySeparatorChar))
 			Case RadioButton1_P7.Name
-				Picture1.Image = Drawing.Image.FromFile(My.Application.Info.DirectoryPath & "\DOCS\matiere\flex_PPAGF50.bmp")
-				Picture2.Image = Drawing.Image.FromFile(My.Application.Info.DirectoryPath & "\DOCS\matiere\comp_vide.bmp")
+				Picture1.Image = Drawing.Image.FromFile(Replace(My.Application.Info.DirectoryPath & "\DOCS\matiere\flex_PPAGF50.bmp", "\", System.IO.Path.DirectorySeparatorChar))
+				Picture2.Image = Drawing.Image.FromFile(Replace(My.Application.Info.DirectoryPath & "\DOCS\matiere\comp_vide.bmp", "\", System.IO.Path.DirectorySeparatorChar))
 			Case RadioButton1_P8.Name
-				Picture1.Image = Drawing.Image.FromFile(My.Application.Info.DirectoryPath & "\DOCS\matiere\flex_PAAGF50.bmp")
-				Picture2.Image = Drawing.Image.FromFile(My.Application.Info.DirectoryPath & "\DOCS\matiere\comp_vide.bmp")
+				Picture1.Image = Drawing.Image.FromFile(Replace(My.Application.Info.DirectoryPath & "\DOCS\matiere\flex_PAAGF50.bmp", "\", System.IO.Path.DirectorySeparatorChar))
+				Picture2.Image = Drawing.Image.FromFile(Replace(My.Application.Info.DirectoryPath & "\DOCS\matiere\comp_vide.bmp", "\", System.IO.Path.DirectorySeparatorChar))
 			Case RadioButton1_P9.Name
-				Picture1.Image = Drawing.Image.FromFile(My.Application.Info.DirectoryPath & "\DOCS\matiere\flex_PPSGF40.bmp")
-				Picture2.Image = Drawing.Image.FromFile(My.Application.Info.DirectoryPath & "\DOCS\matiere\comp_vide.bmp")
+				Picture1.Image = Drawing.Image.FromFile(Replace(My.Application.Info.DirectoryPath & "\DOCS\matiere\flex_PPSGF40.bmp", "\", System.IO.Path.DirectorySeparatorChar))
+				Picture2.Image = Drawing.Image.FromFile(Replace(My.Application.Info.DirectoryPath & "\DOCS\matiere\comp_vide.bmp", "\", System.IO.Path.DirectorySeparatorChar))
 			Case RadioButton1_P10.Name
-				Picture1.Image = Drawing.Image.FromFile(My.Application.Info.DirectoryPath & "\DOCS\matiere\flex_PA9T.bmp")
-				Picture2.Image = Drawing.Image.FromFile(My.Application.Info.DirectoryPath & "\DOCS\matiere\comp_vide.bmp")
+				Picture1.Image = Drawing.Image.FromFile(Replace(My.Application.Info.DirectoryPath & "\DOCS\matiere\flex_PA9T.bmp", "\", System.IO.Path.DirectorySeparatorChar))
+				Picture2.Image = Drawing.Image.FromFile(Replace(My.Application.Info.DirectoryPath & "\DOCS\matiere\comp_vide.bmp", "\", System.IO.Path.DirectorySeparatorChar))
 		End Select
 		
 	End Sub

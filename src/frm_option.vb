@@ -51,7 +51,7 @@ Partial Friend Class frm_option
         End If
 
         '   Logo entreprise :
-        company_Logo.Image = Image.FromFile(fileCompanyLogo)
+        company_Logo.Image = Image.FromFile(Replace(fileCompanyLogo, "\", System.IO.Path.DirectorySeparatorChar))
         company_logo_file.Text = fileCompanyLogo
 
     End Sub
@@ -255,7 +255,7 @@ Partial Friend Class frm_option
 
         fileCompanyLogo = My.Application.Info.DirectoryPath & "\DOCS\company_logo_vide.bmp"
         Me.company_logo_file.Text = fileCompanyLogo
-        company_Logo.Image = Image.FromFile(fileCompanyLogo)
+        company_Logo.Image = Image.FromFile(Replace(fileCompanyLogo, "\", System.IO.Path.DirectorySeparatorChar))
 
         OptionAfficherPleinEcran.CheckState = CheckState.Checked
         OptionMsgChangementEtage.CheckState = CheckState.Unchecked
@@ -279,7 +279,7 @@ Partial Friend Class frm_option
 
             '   Logo entreprise :
             company_logo_file.Text = fileCompanyLogo
-            company_Logo.Image = Image.FromFile(fileCompanyLogo)
+            company_Logo.Image = Image.FromFile(Replace(fileCompanyLogo, "\", System.IO.Path.DirectorySeparatorChar))
 
         End If
     End Sub

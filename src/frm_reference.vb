@@ -22,7 +22,7 @@ Friend Class frm_reference
         aff_fichier.Text = MDIdenture.ToolStripStatusLabel2.Text
         ' The fallback is stored back in fileCompanyLogo, so later activations reuse it.
         If fileCompanyLogo = "" Then fileCompanyLogo = My.Application.Info.DirectoryPath & "\DOCS\company_logo_vide.bmp"
-        company_Logo.Image = System.Drawing.Image.FromFile(fileCompanyLogo)
+        company_Logo.Image = System.Drawing.Image.FromFile(Replace(fileCompanyLogo, "\", System.IO.Path.DirectorySeparatorChar))
         company_Name.Text = nom_entreprise
     End Sub
     '------------------------------------------------------------------------------

@@ -58,7 +58,7 @@ Partial Friend Class frm_tolerance
 			mygraph.CopyFromScreen(CInt(point1), CInt(point2), 0, 0, ImageSize)
 			' The image is always written to the fixed print file first. Choosing a path in the
 			' dialog only copies that file.
-			mybitmap.Save(My.Application.Info.DirectoryPath + "\DOCS\print\image.bmp", System.Drawing.Imaging.ImageFormat.Bmp)
+			mybitmap.Save(Replace(My.Application.Info.DirectoryPath + "\DOCS\print\image.bmp", "\", System.IO.Path.DirectorySeparatorChar), System.Drawing.Imaging.ImageFormat.Bmp)
 
 			With MDIdenture.SaveFileDialog0
 				.Filter = "Fichiers image(*.bmp)|*.bmp|Tous fichiers (*.*)|*.*"
