@@ -226,7 +226,13 @@ Partial Module calculs
                     invalpha_wt0 = invalpha_t + 2 * Math.Tan(alpha_n) * (deport1 + deport2) / (nbdent1 + nbdent2)
                     a0 = module_t * (nbdent1 + nbdent2) / 2
                 End If
-                alpha_wt0 = F_involute(invalpha_wt0)
+                ' F_involute searches upwards from 0 and would never end on an infinite or NaN
+                ' target (for instance a ring with as many teeth as its pinion).
+                If Double.IsNaN(invalpha_wt0) Or Double.IsInfinity(invalpha_wt0) Then
+                    alpha_wt0 = alpha_t
+                Else
+                    alpha_wt0 = F_involute(invalpha_wt0)
+                End If
                 entraxe_min = a0 * Math.Cos(alpha_t) / Math.Cos(alpha_wt0)
                 ' Working pressure angle at the given centre distance: cos(alpha_wt) = a0 cos(alpha_t) / aw.
                 alpha_wt1 = alpha_t
@@ -330,7 +336,7 @@ Partial Module calculs
         Else
             IT1 = rb1 * Math.Tan(alpha_wt1)
             IT2 = rb2 * Math.Tan(alpha_wt1)
-            If (dtete1 > dbase1) And (dtete2 > 0) Then
+            If (dtete1 > dbase1) And ((dtete2 > dbase2) Or (type_engrenage = "inter" And dtete2 > 0)) Then
                 IB = Math.Sqrt(rt1 ^ 2 - rb1 ^ 2) - IT1
                 If type_engrenage = "inter" Then
                     ' The ring tip circle lies inside its pitch circle: its part of the path runs
