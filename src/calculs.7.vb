@@ -38,7 +38,7 @@ Partial Module calculs
         Dim rb1 As Double, rb2 As Double, rt1 As Double, rt2 As Double, rp1 As Double, rp2 As Double
         Dim rw1 As Double, rw2 As Double, cos_awt As Double, a0 As Double
         Dim sw1 As Double, sw2 As Double, invalpha_wt As Double
-        Dim Lt As Double, Lp As Double, Lf As Double, hauteur_tete As Double
+        Dim Lt As Double, Lf As Double, hauteur_tete As Double
         Dim L As Double, rho1 As Double, rho2 As Double, rapport_z As Double
         Dim tan_rho As Double, ha_vis As Double
         Dim moteur As Integer
@@ -284,14 +284,12 @@ Partial Module calculs
         ' element 1), IB the part due to the tip of element 1; IT1 and IT2 run from the pitch
         ' point to the points of tangency on the base circles.
         If cremaillere_vis Then
-            ' Distances from the wheel centre to the rack (worm axial section) pitch, tip and
-            ' root lines.
+            ' Distances from the wheel centre to the rack (worm axial section) tip and root lines;
+            ' the line of action crosses the wheel's reference circle whatever the distance.
             If type_engrenage = "roue-vis" Then
-                Lp = entraxe_w - dprimitif1 / 2
                 Lt = entraxe_w - dtete1 / 2
                 Lf = entraxe_w - dpied1 / 2
             Else
-                Lp = entraxe_w - dprimitif1
                 Lt = entraxe_w - dtete1
                 Lf = entraxe_w - dpied1
             End If
