@@ -38,7 +38,7 @@ Partial Module calculs
         Dim rb1 As Double, rb2 As Double, rt1 As Double, rt2 As Double, rp1 As Double, rp2 As Double
         Dim rw1 As Double, rw2 As Double, cos_awt As Double, a0 As Double
         Dim sw1 As Double, sw2 As Double, invalpha_wt As Double
-        Dim Lt As Double, Lp As Double, Lf As Double, hauteur_tete As Double
+        Dim Lt As Double, Lf As Double, hauteur_tete As Double
         Dim L As Double, rho1 As Double, rho2 As Double, rapport_z As Double
         Dim tan_rho As Double, ha_vis As Double
         Dim moteur As Integer
@@ -226,7 +226,13 @@ Partial Module calculs
                     invalpha_wt0 = invalpha_t + 2 * Math.Tan(alpha_n) * (deport1 + deport2) / (nbdent1 + nbdent2)
                     a0 = module_t * (nbdent1 + nbdent2) / 2
                 End If
-                alpha_wt0 = F_involute(invalpha_wt0)
+                ' F_involute searches upwards from 0 and would never end on an infinite or NaN
+                ' target (for instance a ring with as many teeth as its pinion).
+                If Double.IsNaN(invalpha_wt0) Or Double.IsInfinity(invalpha_wt0) Then
+                    alpha_wt0 = alpha_t
+                Else
+                    alpha_wt0 = F_involute(invalpha_wt0)
+                End If
                 entraxe_min = a0 * Math.Cos(alpha_t) / Math.Cos(alpha_wt0)
                 ' Working pressure angle at the given centre distance: cos(alpha_wt) = a0 cos(alpha_t) / aw.
                 alpha_wt1 = alpha_t
@@ -278,14 +284,12 @@ Partial Module calculs
         ' element 1), IB the part due to the tip of element 1; IT1 and IT2 run from the pitch
         ' point to the points of tangency on the base circles.
         If cremaillere_vis Then
-            ' Distances from the wheel centre to the rack (worm axial section) pitch, tip and
-            ' root lines.
+            ' Distances from the wheel centre to the rack (worm axial section) tip and root lines;
+            ' the line of action crosses the wheel's reference circle whatever the distance.
             If type_engrenage = "roue-vis" Then
-                Lp = entraxe_w - dprimitif1 / 2
                 Lt = entraxe_w - dtete1 / 2
                 Lf = entraxe_w - dpied1 / 2
             Else
-                Lp = entraxe_w - dprimitif1
                 Lt = entraxe_w - dtete1
                 Lf = entraxe_w - dpied1
             End If
@@ -330,7 +334,7 @@ Partial Module calculs
         Else
             IT1 = rb1 * Math.Tan(alpha_wt1)
             IT2 = rb2 * Math.Tan(alpha_wt1)
-            If (dtete1 > dbase1) And (dtete2 > 0) Then
+            If (dtete1 > dbase1) And ((dtete2 > dbase2) Or (type_engrenage = "inter" And dtete2 > 0)) Then
                 IB = Math.Sqrt(rt1 ^ 2 - rb1 ^ 2) - IT1
                 If type_engrenage = "inter" Then
                     ' The ring tip circle lies inside its pitch circle: its part of the path runs
