@@ -129,7 +129,7 @@ Partial Module fichiers
                 ' set before them. The stage is then written back as a per-instance temp file:
                 ' with NoLogicielOuvert = 2 this gives ...\DOCS\etage6_2.tmp.
                 OpenFile_Fichier_etage_V6(FileName)     ' ouvre le fichier etages selon la mise en page de la V6
-                SaveFile_Fichier_etage_V6(System.AppDomain.CurrentDomain.BaseDirectory & "DOCS\etage6_" & NoLogicielOuvert & ".tmp") ' sauvegarde le fichier etage selon la mise en page de la V7
+                SaveFile_Fichier_etage_V6(My.Application.Info.DirectoryPath & "\DOCS\etage6_" & NoLogicielOuvert & ".tmp") ' sauvegarde le fichier etage selon la mise en page de la V7
 
                 ' An unrecognised type_engrenage leaves the stage icon and caption as they were
                 ' before the load.
@@ -186,7 +186,7 @@ Partial Module fichiers
                 ' Same sequence as stage 6: set the stage, read it from the project file, then
                 ' write its temp file.
                 OpenFile_Fichier_etage_V6(FileName)
-                SaveFile_Fichier_etage_V6(System.AppDomain.CurrentDomain.BaseDirectory & "DOCS\etage5_" & NoLogicielOuvert & ".tmp")
+                SaveFile_Fichier_etage_V6(My.Application.Info.DirectoryPath & "\DOCS\etage5_" & NoLogicielOuvert & ".tmp")
 
                 Select Case (type_engrenage)
 
@@ -235,7 +235,7 @@ Partial Module fichiers
                 ' Stages are loaded from 6 down to 1.
                 OpenFile_Fichier_etage_V6(FileName)
 
-                SaveFile_Fichier_etage_V6(System.AppDomain.CurrentDomain.BaseDirectory & "DOCS\etage4_" & NoLogicielOuvert & ".tmp")
+                SaveFile_Fichier_etage_V6(My.Application.Info.DirectoryPath & "\DOCS\etage4_" & NoLogicielOuvert & ".tmp")
 
                 Select Case (type_engrenage)
 
@@ -283,7 +283,7 @@ Partial Module fichiers
                 ' The array index in each ratio label must match the stage being loaded.
                 OpenFile_Fichier_etage_V6(FileName)
 
-                SaveFile_Fichier_etage_V6(System.AppDomain.CurrentDomain.BaseDirectory & "DOCS\etage3_" & NoLogicielOuvert & ".tmp")
+                SaveFile_Fichier_etage_V6(My.Application.Info.DirectoryPath & "\DOCS\etage3_" & NoLogicielOuvert & ".tmp")
 
                 Select Case (type_engrenage)
                     Case ("exter")
@@ -329,7 +329,7 @@ Partial Module fichiers
                 ' Stage 2 is loaded only after stages 6 to 3 have been calculated.
                 OpenFile_Fichier_etage_V6(FileName)
 
-                SaveFile_Fichier_etage_V6(System.AppDomain.CurrentDomain.BaseDirectory & "DOCS\etage2_" & NoLogicielOuvert & ".tmp")
+                SaveFile_Fichier_etage_V6(My.Application.Info.DirectoryPath & "\DOCS\etage2_" & NoLogicielOuvert & ".tmp")
 
                 Select Case (type_engrenage)
 
@@ -378,7 +378,7 @@ Partial Module fichiers
                 ' the load finishes.
                 OpenFile_Fichier_etage_V6(FileName)
 
-                SaveFile_Fichier_etage_V6(System.AppDomain.CurrentDomain.BaseDirectory & "DOCS\etage1_" & NoLogicielOuvert & ".tmp")
+                SaveFile_Fichier_etage_V6(My.Application.Info.DirectoryPath & "\DOCS\etage1_" & NoLogicielOuvert & ".tmp")
 
                 Select Case (type_engrenage)
 
@@ -425,7 +425,7 @@ Partial Module fichiers
             Case Else '<------- lorsque le fichier .gxp est vide sauf lors de la création d'un nouveau fichier
 
                 Dim FileTMP_bis As String = ""
-                FileTMP_bis = System.AppDomain.CurrentDomain.BaseDirectory & "DOCS\startfile.gxp"
+                FileTMP_bis = My.Application.Info.DirectoryPath & "\DOCS\startfile.gxp"
                 ' The project is reset from DOCS\startfile.gxp first, so stages 2 to 6 and the
                 ' header hold the start-file values before the single stage is read.
                 Call OpenFile_Fichier_complet_V6(FileTMP_bis)
@@ -439,7 +439,7 @@ Partial Module fichiers
 
                 '------------------------------------sauvegarde l'étage
 
-                SaveFile_Fichier_etage_V6(System.AppDomain.CurrentDomain.BaseDirectory & "DOCS\etage1_" & NoLogicielOuvert & ".tmp")
+                SaveFile_Fichier_etage_V6(My.Application.Info.DirectoryPath & "\DOCS\etage1_" & NoLogicielOuvert & ".tmp")
 
                 '------------------------------------sauvegarde du fichier complet
 
@@ -470,7 +470,7 @@ Partial Module fichiers
 
                 '------------------------------------cree un fichier .gxp à partir du .ext
 
-                FileCopy(System.AppDomain.CurrentDomain.BaseDirectory & "DOCS\etage_all_" & NoLogicielOuvert & ".tmp", FileTMP)
+                FileCopy(My.Application.Info.DirectoryPath & "\DOCS\etage_all_" & NoLogicielOuvert & ".tmp", FileTMP)
 
                 '------------------------------------
 

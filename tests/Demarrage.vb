@@ -59,7 +59,7 @@ Public Module Demarrage
                 For Each c As Control In f.Controls
                     texte &= " | " & c.Text
                 Next
-                BoitesFermees.Add(texte)
+                BoitesFermees.Add(texte & " | " & message)
                 f.Close()
             End If
         Next
