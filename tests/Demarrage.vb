@@ -69,10 +69,17 @@ Public Module Demarrage
     Public Sub Demarrer()
         SurUI(Sub()
                   If demarre Then Return
+                  ' A first start: the shipped DENTURE.INI (langue 0), not the one an earlier run saved.
+                  IO.File.Copy(Dossier() & "/../../../../src/DOCS/DENTURE.INI", Dossier() & "/DOCS/DENTURE.INI", True)
                   Global.SelleLia.My.MyProject.Forms.MDIdenture.MDIdenture_Load(Nothing, EventArgs.Empty)
                   demarre = True
               End Sub)
     End Sub
+
+    ''' <summary>The program's default form instances (My.Forms of SelleLia), on the UI thread.</summary>
+    Friend Function Formes() As Global.SelleLia.My.MyProject.MyForms
+        Return Global.SelleLia.My.MyProject.Forms
+    End Function
 
     Public Function Dossier() As String
         Return Global.SelleLia.My.MyProject.Application.Info.DirectoryPath

@@ -1,9 +1,33 @@
 Public Class DemarrageTests
+
+    ' First start of the shipped data: Dialog1 asks the language (the watchdog closes it, so
+    ' English is taken and saved), the start project is read and computed: m = 1, z = 20 / 50,
+    ' no shift: a = m (z1 + z2) / 2 = 35 and da1 = m (z1 + 2) = 22.
     <Fact>
-    Public Sub LeProjetDeDemarrageEstCalcule()
+    Public Sub LeProjetDeDemarrageEstCalculeEtLaLangueEnregistree()
         Demarrage.Demarrer()
         SurUI(Sub()
-                  Assert.True(entraxe_w > 0)
+                  Assert.Contains(BoitesFermees, Function(b) b.Contains("Choose the language"))
+                  Assert.Equal(2000, langue)
+                  Assert.Equal("2000", IO.File.ReadAllLines(Dossier() & "/DOCS/DENTURE.INI")(5))
+                  Assert.Equal(35.0, CDbl(entraxe_w), 6)
+                  Assert.Equal(22.0, CDbl(dtete1), 6)
+                  Assert.Equal(22.0, Val(Formes().frm1_pignon.aff_da1.Text), 6)
               End Sub)
     End Sub
+
+    ' Every form that reads its images or texts through a ComponentResourceManager is built.
+    <Fact>
+    Public Sub LesFormulairesTrouventLeursRessources()
+        SurUI(Sub()
+                  For Each t In {GetType(MDIdenture), GetType(frm0_carter), GetType(frm1_pignon), GetType(frm2_roue), GetType(frm3_roue),
+                                 GetType(frm_a_propos), GetType(frm_aide_definition), GetType(frm_analyse), GetType(frm_controle),
+                                 GetType(frm_information), GetType(frm_option), GetType(frm_simulation), GetType(frm_tolerance)}
+                      Dim f = CType(Activator.CreateInstance(t), Form)
+                      f.Dispose()
+                  Next
+                  Assert.NotNull(Global.SelleLia.My.Resources.Resources.BTN_BASIC)
+              End Sub)
+    End Sub
+
 End Class
