@@ -44,6 +44,13 @@ Public Class TrainTests
         End Try
     End Sub
 
+    ''' <summary>Own visibility of a control (Visible reads False while the MDI parent is hidden).</summary>
+    Private Shared Function Affiche(ByVal c As Control) As Boolean
+        Dim mono As PropertyInfo = GetType(Control).GetProperty("VisibleInternal", BindingFlags.NonPublic Or BindingFlags.Instance)
+        If mono IsNot Nothing Then Return CBool(mono.GetValue(c, Nothing))
+        Return CBool(GetType(Control).GetMethod("GetState", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {2}))
+    End Function
+
     ''' <summary>A global value clicked on the reducer window, typed in the entry box and confirmed.</summary>
     Private Shared Sub SaisirGlobal(ByVal champ As TextBox, ByVal texte As String)
         GetType(frm_reducteur).GetMethod("AfficherBoiteChoixValeurs", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(R, New Object() {champ, EventArgs.Empty})
@@ -69,6 +76,8 @@ Public Class TrainTests
                   Try
                       MsgChangementEtage = "MsgChangementEtageNO"
                       M.NumUpDownNbEtage.Value = 3
+                      Assert.True(Affiche(R.GroupBox_etage_3))
+                      Assert.False(Affiche(R.GroupBox_etage_4))
                       M.SelectionEngrenageParEtage(M.ToolStripMenuItem101, EventArgs.Empty)
                       M.SelectionEngrenageParEtage(M.ToolStripMenuItem202, EventArgs.Empty)
                       M.SelectionEngrenageParEtage(M.ToolStripMenuItem303, EventArgs.Empty)
