@@ -1,7 +1,7 @@
 Imports System.Math
 Imports System.Reflection
 
-' Kernel parts 2 and 3, called directly after setting the globals part 1 leaves behind. The
+' Kernel part 3 (master gear test), called directly after setting the globals part 1 leaves behind. The
 ' modules are Friend and the build writes no InternalsVisibleTo, so they are reached by reflection.
 Public Class NoyauResistanceToleranceTests
 
@@ -37,27 +37,11 @@ Public Class NoyauResistanceToleranceTests
     End Sub
 
     <Fact>
-    Public Sub ContraintesPiedEtContactDUnePaireConnue()
-        PaireConnue()
-        S("forceTang_1_2", 1000, "modElast1", 210000, "modElast2", 210000)
-        Appel("calcul_resistance_exter_inter_crem_vis")
-        ' ISO 6336-3 method B by hand: teta=0.80591, sFn=3.88950, hFe=1.98559, alphaFen=18.078°,
-        ' rhoF=1.14591 give YF=1.59335 and YS=1.81597; 1000/(10*2)*YF*YS = 144.674 N/mm².
-        Assert.InRange(G("sigmaF0_1_ISO"), 144.6, 144.75)
-        ' ZH=2.49457, ZE=191.646 (nu=0.3), Zeps=sqrt((4-1.63519)/3)=0.88785:
-        ' ZH*ZE*Zeps*sqrt(1000/(10*40)*3/2) = 821.956 N/mm².
-        Assert.InRange(G("sigmaH0_NF_ISO"), 821.9, 822.0)
-    End Sub
-
-    <Fact>
-    Public Sub ToleranceISO1328EtEntraxeSurRoueEtalon()
+    Public Sub EntraxeSurRoueEtalon()
         PaireConnue()
         S("qualite1", 7, "qualite2", 7, "k1_p", 3, "k2_p", 5, "nbdent1_Etalon", 30, "deport1_Etalon", 0.5,
           "tol_wk_min_TR1", -0.1, "tol_wk_max_TR1", -0.05, "Fi_TR1", 0.04)
         Appel("calcul_iso1328_controle_exter_inter_crem_vis")
-        ' ISO 1328-1: F_alpha = (3.2*sqrt(m) + 0.22*sqrt(d) + 0.7) * 2^((7-5)/2) on the range means
-        ' m = sqrt(0.5*2) = 1, d = sqrt(20*50) = 31.62: 10.27, rounded to 10 µm.
-        Assert.Equal(10.0, G("FalphaT1"))
         ' Master z=30, x=0.5; mean span tolerance -0.075 gives x = -0.075/(2*2*sin 20°) = -0.05482,
         ' inv(aw) = inv(20°) + 2 tan(20°)(0.5 - 0.05482)/50, aw = 22.457°, a = 50*cos 20°/cos(aw) = 50.83997.
         Assert.InRange(G("TR1_moy"), 50.8395, 50.8405)

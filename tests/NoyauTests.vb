@@ -1,0 +1,167 @@
+Imports System.Math
+
+' The kernel (calcul_exter_inter_crem_vis and its parts) as the program joins it: the type is
+' chosen from the stage menu, the form boxes are typed, calcul_engrenage runs as from the OK
+' button, and the results are read from the forms or the globals.
+Public Class NoyauTests
+
+    Private Shared ReadOnly an As Double = 20 * PI / 180
+
+    Private Shared Function Fo() As Global.SelleLia.My.MyProject.MyForms
+        Return Global.SelleLia.My.MyProject.Forms
+    End Function
+
+    Private Shared Function Md() As MDIdenture
+        Return Global.SelleLia.My.MyProject.Forms.MDIdenture
+    End Function
+
+    ''' <summary>Picks a type for stage 1 from its menu item, runs the work, puts stage 1 back to exter.</summary>
+    Private Shared Sub SurType(ByVal item As Func(Of MDIdenture, ToolStripMenuItem), ByVal travail As Action)
+        Demarrer()
+        SurUI(Sub()
+                  Try
+                      Md().SelectionEngrenageParEtage(item(Md()), EventArgs.Empty)
+                      travail()
+                  Finally
+                      Md().SelectionEngrenageParEtage(Md().ToolStripMenuItem101, EventArgs.Empty)
+                      calcul_engrenage()
+                  End Try
+              End Sub)
+    End Sub
+
+    Private Shared Function Val(ByVal t As TextBox) As Double
+        Return Double.Parse(t.Text, Globalization.CultureInfo.InvariantCulture)
+    End Function
+
+    <Fact>
+    Public Sub Exter_cote_sur_3_dents()
+        SurType(Function(m) m.ToolStripMenuItem101,
+                Sub()
+                    ' m=2, z=20/50: span over k=3 teeth = m cos20° (2.5 pi + z inv20°) = 15.321
+                    Fo.frm1_pignon.aff_mn.Text = "2"
+                    Fo.frm1_pignon.aff_da1.Text = "44" : Fo.frm1_pignon.aff_df1.Text = "35"
+                    Fo.frm2_roue.aff_da2.Text = "104" : Fo.frm2_roue.aff_df2.Text = "95"
+                    Fo.frm0_carter.aff_aw.Text = "70"
+                    calcul_engrenage()
+                    Assert.Equal("exter", type_engrenage)
+                    Assert.Equal("3", Fo.frm1_pignon.aff_k1.Text)
+                    Dim wk = 2 * Cos(an) * (2.5 * PI + 20 * (Tan(an) - an))
+                    Assert.Equal(wk, Val(Fo.frm1_pignon.aff_wkn1), 3)
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Inter_rapport_de_conduite()
+        SurType(Function(m) m.ToolStripMenuItem102,
+                Sub()
+                    calcul_engrenage()
+                    Assert.Equal("inter", type_engrenage)
+                    ' Ring da2=48: (sqrt(11² - rb1²) - sqrt(24² - rb2²) + 15 sin20°) / (pi cos20°) = 2.011
+                    Dim rb1 = 10 * Cos(an), rb2 = 25 * Cos(an)
+                    Dim eps = (Sqrt(121 - rb1 ^ 2) - Sqrt(576 - rb2 ^ 2) + 15 * Sin(an)) / (PI * Cos(an))
+                    Assert.Equal(eps, epsilonA, 3)
+                    Assert.Equal(Format(eps, "0.000"), Fo.frm_analyse.aff_epsilonA.Text)
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Cremaillere_rapport_de_conduite()
+        SurType(Function(m) m.ToolStripMenuItem106,
+                Sub()
+                    ' Rack pitch line at 20, addendum 1 (da1=21); pinion z=44 (da2=46) at 20+22=42.
+                    Fo.frm2_roue.aff_Z2.Text = "44" : Fo.frm2_roue.aff_da2.Text = "46" : Fo.frm2_roue.aff_df2.Text = "41.5"
+                    Fo.frm0_carter.aff_aw.Text = "42"
+                    calcul_engrenage()
+                    Assert.Equal("cremaillere", type_engrenage)
+                    ' (ha / sin20° + sqrt(23² - rb2²) - 22 sin20°) / (pi cos20°)
+                    Dim rb2 = 22 * Cos(an)
+                    Dim eps = (1 / Sin(an) + Sqrt(23 ^ 2 - rb2 ^ 2) - 22 * Sin(an)) / (PI * Cos(an))
+                    Assert.Equal(eps, epsilonA, 4)
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RoueVis_diametre_de_la_vis()
+        SurType(Function(m) m.ToolStripMenuItem103,
+                Sub()
+                    ' Two starts, lead angle 8°, mn=1: d1 = mn z1 / sin(gamma) = 14.371
+                    Fo.frm1_pignon.aff_Z1.Text = "1"
+                    Fo.frm1_pignon.aff_beta.Text = "8"
+                    calcul_engrenage()
+                    Assert.Equal("roue-vis", type_engrenage)
+                    Assert.Equal(1 / Sin(8 * PI / 180), Val(Fo.frm1_pignon.aff_dp1), 3)
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Epicycloidal_rapport_et_montage_4_ou_3_satellites()
+        SurType(Function(m) m.ToolStripMenuItem107,
+                Sub()
+                    Fo.frm1_pignon.aff_Z1.Text = "14" : Fo.frm1_pignon.aff_da1.Text = "16" : Fo.frm1_pignon.aff_df1.Text = "11.5"
+                    Fo.frm2_roue.aff_Z2.Text = "20" : Fo.frm2_roue.aff_da2.Text = "22" : Fo.frm2_roue.aff_df2.Text = "17.5"
+                    Fo.frm0_carter.aff_aw.Text = "17"
+                    Fo.frm0_carter.Rbt_1_couronne.Checked = True
+                    Fo.frm0_carter.Rbt_2_pignon.Checked = True
+                    Fo.frm0_carter.aff_NbSatellites.Text = "4"
+                    calcul_engrenage()
+                    Assert.Equal("epicycloidal", type_engrenage)
+                    ' Ring fixed, sun driving the carrier: i = 1 + z3/z1 = 1 + 54/14 = 4.8571
+                    Assert.Equal(1 + 54 / 14, GearRatio_u_epic, 6)
+                    ' (z1 + z3) / 4 = 17 teeth: equally spaced planets fit
+                    Assert.Equal("OK", Fo.frm0_carter.aff_montage_OK.Text)
+                    Fo.frm0_carter.aff_NbSatellites.Text = "3"
+                    calcul_engrenage()
+                    ' 68 / 3 = 22.67: they do not
+                    Assert.Equal("Not OK", Fo.frm0_carter.aff_montage_OK.Text)
+                    Assert.Equal(1 + 54 / 14, GearRatio_u_epic, 6)
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Pression_de_contact_suit_la_racine_du_couple()
+        SurType(Function(m) m.ToolStripMenuItem101,
+                Sub()
+                    element_moteur = 1
+                    Fo.frm_resistance.aff_C1.Text = "100"
+                    calcul_engrenage()
+                    Dim s1 = sigmaH0_NF_ISO
+                    Assert.Equal(Format(s1, "0.00"), Fo.frm_resistance.aff_sigmaH0_NF_ISO.Text)
+                    ' sigmaH = ZH ZE Zeps sqrt(Ft/(b d1) (u+1)/u), Ft = 2 C / d1: 4 times the torque, twice the stress
+                    Fo.frm_resistance.aff_C1.Text = "400"
+                    calcul_engrenage()
+                    Assert.True(s1 > 0)
+                    Assert.Equal(2 * s1, sigmaH0_NF_ISO, 6)
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ISO1328_F_alpha_suit_la_qualite()
+        SurType(Function(m) m.ToolStripMenuItem101,
+                Sub()
+                    ' m=1 (range 0.5-2, mean 1), d1=20 (range 5-20, mean 10):
+                    ' F_alpha = (3.2 + 0.22 sqrt(10) + 0.7) 2^((Q-5)/2) = 4.5957 2^((Q-5)/2)
+                    Fo.frm_controle.aff_qualite1.Text = "9"
+                    calcul_engrenage()
+                    Assert.Equal(18.0, FalphaT1)                    ' 18.38 -> 18 µm
+                    Assert.Equal("0.018", Fo.frm_controle.aff_FalphaT1.Text)
+                    Fo.frm_controle.aff_qualite1.Text = "6"
+                    calcul_engrenage()
+                    Assert.Equal(6.5, FalphaT1)                     ' 6.499 -> nearest 0.5 µm
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Module_nul_pris_a_0_1()
+        SurType(Function(m) m.ToolStripMenuItem101,
+                Sub()
+                    ' A zero module is taken as 0.1 (as calcul_gauche does): no error box (6400), d1 = 0.1 * 20.
+                    Dim n = BoitesFermees.Count
+                    Fo.frm1_pignon.aff_mn.Text = "0"
+                    calcul_engrenage()
+                    Assert.Equal(n, BoitesFermees.Count)
+                    Assert.Equal(0.1, module_n, 9)
+                    Assert.Equal("2.000", Fo.frm1_pignon.aff_dp1.Text)
+                End Sub)
+    End Sub
+
+End Class
