@@ -14,4 +14,10 @@ Partial Friend Class frm_resistance
     ''' </summary>
     Dim IsInitializing As Boolean
 
+    Public Sub New()
+        IsInitializing = True
+        InitializeComponent()
+        IsInitializing = False
+    End Sub
+
 End Class

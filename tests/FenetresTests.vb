@@ -1,90 +1,217 @@
 Imports System.Reflection
 
+''' <summary>
+''' Housing, analysis, tolerance, strength, element pop-up and mould windows: each job run from its
+''' button on the start project (exter, z 20/50, m 1, alpha 20, beta 0, x 0).
+''' </summary>
 Public Class FenetresTests
 
     ''' <summary>Runs a private handler of a form as its event would.</summary>
     Private Shared Sub Appel(ByVal f As Object, ByVal nom As String, ByVal sender As Object)
-        f.GetType().GetMethod(nom, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Public).Invoke(f, New Object() {sender, EventArgs.Empty})
+        f.GetType().GetMethod(nom, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {sender, EventArgs.Empty})
     End Sub
 
-    Private Shared Sub Log(ByVal s As String)
-        IO.File.AppendAllText("/tmp/fen/log.txt", s & vbLf)
-    End Sub
+    Private Shared Function MDI() As MDIdenture
+        Return Global.SelleLia.My.MyProject.Forms.MDIdenture
+    End Function
+
+    Private Shared Function Boite(ByVal n As Integer) As Boolean
+        Return BoitesFermees.Count > n AndAlso BoitesFermees(BoitesFermees.Count - 1).Contains(message)
+    End Function
 
     <Fact>
-    Public Sub Carter()
+    Public Sub CarterEntraxeImposeEtControles()
         Demarrage.Demarrer()
         SurUI(Sub()
-                  Dim m = Global.SelleLia.My.MyProject.Forms.MDIdenture
-                  m.mnuAffichGeoCarter(Nothing, EventArgs.Empty)
+                  MDI.mnuAffichGeoCarter(Nothing, EventArgs.Empty)
                   Dim c = Global.SelleLia.My.MyProject.Forms.frm0_carter
-                  Log("type=" & type_engrenage & " a=" & c.aff_a.Text & " aw=" & c.aff_aw.Text & " w=" & entraxe_w & " da1=" & dtete1 & " da2=" & dtete2)
-                  Appel(c, "AfficherBoiteEntraxe", c.aff_aw)
-                  c.aff_jeu_entraxe.Text = "0.1"
-                  Log("aff2_aw=" & c.aff2_aw.Text)
-                  Appel(c, "CalculerBoiteEntraxe", c.Command8)
-                  Log("aw=" & c.aff_aw.Text & " w=" & entraxe_w)
-                  c.aff2_aw.Text = "1"
-                  Appel(c, "CalculerBoiteEntraxe", c.Command8)
-                  Log("msg=" & message & " aw=" & c.aff_aw.Text)
-                  For Each bf As String In BoitesFermees : Log("BOX " & bf) : Next
+                  Dim avant As String = c.aff_aw.Text
+                  Try
+                      ' Minimum plus backlash: a = m (z1 + z2) / 2 = 35, + 0.1.
+                      Appel(c, "AfficherBoiteEntraxe", c.aff_aw)
+                      c.aff_jeu_entraxe.Text = "0.1"
+                      Assert.Equal(Format(35.1, "0.000"), c.aff2_aw.Text)
+                      Appel(c, "CalculerBoiteEntraxe", c.Command8)
+                      Assert.Equal(35.1, entraxe_w, 6)
+                      ' Below the minimum: message 6520, the distance is kept.
+                      Dim n As Integer = BoitesFermees.Count
+                      c.aff2_aw.Text = "30"
+                      Appel(c, "CalculerBoiteEntraxe", c.Command8)
+                      Assert.Contains(texte_objets(6520), String.Join(" ## ", BoitesFermees.Skip(n)))
+                      Assert.Equal(35.1, entraxe_w, 6)
+                  Finally
+                      c.aff_aw.Text = avant
+                      calcul_engrenage()
+                  End Try
               End Sub)
     End Sub
 
     <Fact>
-    Public Sub Analyse()
+    Public Sub CarterSatellitesEtElementFixe()
         Demarrage.Demarrer()
         SurUI(Sub()
-                  Dim m = Global.SelleLia.My.MyProject.Forms.MDIdenture
-                  m.mnuAffichEngrenement(Nothing, EventArgs.Empty)
+                  MDI.mnuAffichGeoCarter(Nothing, EventArgs.Empty)
+                  Dim c = Global.SelleLia.My.MyProject.Forms.frm0_carter
+                  Dim sat As String = c.aff_NbSatellites.Text
+                  Try
+                      c.aff_NbSatellites.Text = "4"
+                      Assert.Equal(4, CInt(NbSatellites))
+                      Assert.Equal("4", Global.SelleLia.My.MyProject.Forms.frm2_roue.aff_NbSatellites.Text)
+                      ' The sun fixed while it also drives: its twin is disabled.
+                      c.Rbt_2_pignon.Checked = True
+                      c.Rbt_1_pignon.Checked = True
+                      Assert.Equal(1, CInt(element_fixe_epicycloidal))
+                      Assert.False(c.Rbt_2_pignon.Enabled)
+                  Finally
+                      c.Rbt_1_couronne.Checked = True
+                      c.aff_NbSatellites.Text = sat
+                  End Try
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AnalyseVoyants()
+        Demarrage.Demarrer()
+        SurUI(Sub()
+                  MDI.mnuAffichEngrenement(Nothing, EventArgs.Empty)
                   Dim f = Global.SelleLia.My.MyProject.Forms.frm_analyse
-                  Log("AI=" & AI & " IB=" & IB & " IT1=" & IT1 & " IT2=" & IT2 & " c3055=" & f.index_3055.BackColor.ToString() & " c3052=" & f.index_3052.BackColor.ToString())
+                  ' Tip gaps of both sides at least 0.1 m: green light.
+                  Assert.True(IT1 - AI >= 0.1 * module_n And IT2 - IB >= 0.1 * module_n)
+                  Assert.Equal(Color.Lime, f.index_3055.BackColor)
                   Appel(f, "Selection_index", f.index_3055)
-                  Log("info=" & String.Join("/", m.zone_information_texte.Items.Cast(Of Object).Select(Function(o) o.ToString()).Take(3)))
+                  Assert.True(MDI.zone_information_texte.Items.Count > 0)
               End Sub)
     End Sub
 
     <Fact>
-    Public Sub Tolerance()
+    Public Sub ToleranceNeufCasEtQualite()
         Demarrage.Demarrer()
         SurUI(Sub()
-                  Dim m = Global.SelleLia.My.MyProject.Forms.MDIdenture
-                  m.mnuAffichTolerance(Nothing, EventArgs.Empty)
+                  MDI.mnuAffichTolerance(Nothing, EventArgs.Empty)
                   Dim f = Global.SelleLia.My.MyProject.Forms.frm_tolerance
-                  f.TabControl1.SelectedIndex = 2
-                  Log("jb_moy5=" & jb_moy(5) & " aff=" & f.aff_jb_moy.Text & " epsA=" & f.aff_epsA_moy.Text & " amin=" & f.aff_jb_arith_min.Text & " stat=" & f.aff_jb_stat_min.Text)
-                  Log("d1=" & dprimitif1 & " m=" & module_n)
-                  f.aff_qualite_Fi1.Text = "8"
-                  Log("Fi1=" & f.aff_Fi1.Text)
-                  For Each bf As String In BoitesFermees : Log("BOX " & bf) : Next
+                  Try
+                      f.TabControl1.SelectedIndex = 2
+                      ' Ambient RH50 is case 5; the mean backlash is shown with 3 decimals.
+                      Assert.True(jb_moy(5) > 0)
+                      Assert.Equal(Format(jb_moy(5), "0.000"), f.aff_jb_moy.Text)
+                      Assert.True(jb_arith_min(5) < jb_moy(5) And jb_moy(5) < jb_arith_max(5))
+                      ' d1 = 20 in (5, 20], m = 1 in (0.8, 1]: grade 8 F''i = 35 µm.
+                      f.aff_qualite_Fi1.Text = "8"
+                      Assert.Equal(0.035, CDbl(f.aff_Fi1.Text), 6)
+                  Finally
+                      f.TabControl1.SelectedIndex = 0
+                  End Try
               End Sub)
     End Sub
 
     <Fact>
-    Public Sub Resistance()
+    Public Sub ResistanceCoupleEnSortie()
         Demarrage.Demarrer()
         SurUI(Sub()
-                  Dim m = Global.SelleLia.My.MyProject.Forms.MDIdenture
-                  m.mnuAffichResistance(Nothing, EventArgs.Empty)
+                  MDI.mnuAffichResistance(Nothing, EventArgs.Empty)
                   Dim f = Global.SelleLia.My.MyProject.Forms.frm_resistance
-                  Log("C1=" & f.aff_C1.Text & " w1=" & f.aff_w1.Text & " N1=" & f.aff_NbTours1.Text & " C2=" & f.aff_C2.Text & " ep1=" & f.aff_ep_jante1.Text)
-                  For Each bf As String In BoitesFermees : Log("BOX " & bf) : Next
+                  Dim avant As String = f.aff_C1.Text
+                  Try
+                      ' Output torque 500 through z2 / z1 = 2.5 gives 200 on the input.
+                      Appel(f, "AfficherBoiteChoixValeurs", f.aff_C2)
+                      f.aff_valeur_sortie.Text = "500"
+                      Appel(f, "CalculerBoiteChoixValeurs", f.Button_2010)
+                      Assert.Equal(200.0, CDbl(f.aff_C1.Text), 6)
+                      Assert.Equal(500.0, CDbl(f.aff_C2.Text), 6)
+                  Finally
+                      Appel(f, "AfficherBoiteChoixValeurs", f.aff_C1)
+                      f.aff_valeur_entree.Text = avant
+                      Appel(f, "CalculerBoiteChoixValeurs", f.Button_2010)
+                  End Try
               End Sub)
     End Sub
 
     <Fact>
-    Public Sub Moule()
+    Public Sub ResistanceEpaisseurJante()
         Demarrage.Demarrer()
         SurUI(Sub()
-                  Dim m = Global.SelleLia.My.MyProject.Forms.MDIdenture
+                  MDI.mnuAffichResistance(Nothing, EventArgs.Empty)
+                  Dim f = Global.SelleLia.My.MyProject.Forms.frm_resistance
+                  Dim coche As CheckState = f.CheckBox2.CheckState
+                  Try
+                      ' Proposed rim 1.2 x (da1 - df1) / 2 + 0.01 = 1.2 x 2.25 + 0.01 = 2.71.
+                      f.CheckBox2.CheckState = CheckState.Unchecked
+                      f.CheckBox2.CheckState = CheckState.Checked
+                      Assert.Equal("2.71", f.aff_ep_jante1.Text.Replace(",", "."))
+                      ' A rim of 1 is below half the tooth height: red.
+                      f.CheckBox2.CheckState = CheckState.Unchecked
+                      f.aff_ep_jante1.Text = "1"
+                      Assert.Equal(Drawing.Color.LightCoral, f.aff_ep_jante1.BackColor)
+                  Finally
+                      f.CheckBox2.CheckState = CheckState.Checked
+                      f.CheckBox2.CheckState = coche
+                  End Try
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PignonDeportParEpaisseur()
+        Demarrage.Demarrer()
+        SurUI(Sub()
+                  Dim p = Global.SelleLia.My.MyProject.Forms.frm1_pignon
+                  Try
+                      ' x = (sn - m pi / 2) / (2 m tan 20) = (1.7 - 1.5708) / 0.72794 = 0.1775.
+                      Appel(p, "AfficherBoiteDeport", p.aff_sn1)
+                      p.aff_sn.Text = "1.7"
+                      Appel(p, "CalculerBoiteDeport", p.Command9)
+                      Assert.Equal(Format(0.1775, "0.0000"), p.aff_x1.Text)
+                      Assert.Equal(0.1775, deport1, 4)
+                  Finally
+                      Appel(p, "AfficherBoiteDeport", p.aff_x1)
+                      p.aff_x.Text = "0"
+                      Appel(p, "CalculerBoiteDeport", p.Command9)
+                  End Try
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PignonHauteurDent()
+        Demarrage.Demarrer()
+        SurUI(Sub()
+                  Dim p = Global.SelleLia.My.MyProject.Forms.frm1_pignon
+                  Try
+                      ' ha 1.25, hf 1.5: da = 20 + 2.5 = 22.5, df = 20 - 3 = 17.
+                      p.AfficherBoiteHauteurDent(Nothing, EventArgs.Empty)
+                      p.RadioButton_1_25_1_50.Checked = True
+                      Appel(p, "changement_hauteur_dent", p.Button1)
+                      Assert.Equal(22.5, dtete1, 6)
+                      Assert.Equal(17.0, dpied1, 6)
+                  Finally
+                      p.AfficherBoiteHauteurDent(Nothing, EventArgs.Empty)
+                      Appel(p, "changement_hauteur_dent", p.Button1)
+                  End Try
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub MouleRetraitEtDecoupeFil()
+        Demarrage.Demarrer()
+        SurUI(Sub()
+                  Dim m = MDI()
+                  Dim p = Global.SelleLia.My.MyProject.Forms.frm1_pignon
                   m.mnuAffichMoule(m.ToolStripMenuOutilsMoule1, EventArgs.Empty)
                   Dim f = Global.SelleLia.My.MyProject.Forms.frm_moule
-                  Log("da1M=" & dtete1_M & " da1=" & dtete1 & " retrait=" & f.aff_retraitD1.Text & " b=" & beta1_M)
-                  f.aff_retraitD1.Text = "2"
-                  Log("da1M=" & dtete1_M)
-                  f.aff_b_M_1.Text = "0.2"
-                  Log("teta=" & f.aff_teta_1.Text & " d1=" & f.aff_delta1_1.Text)
-                  For Each bf As String In BoitesFermees : Log("BOX " & bf) : Next
+                  Dim retrait As String = f.aff_retraitD1.Text
+                  Try
+                      ' 2 % shrinkage on the 22 mm tip: 22.44 in the mould.
+                      f.aff_retraitD1.Text = "2"
+                      Assert.Equal(22.44, dtete1_M, 6)
+                      ' Helix 15 deg, wire 0.2: theta = 2 b tan(beta) / d_M in degrees.
+                      p.aff_beta.Text = "15"
+                      f.aff_b_M_1.Text = "0.2"
+                      Dim teta As Double = 2 * 0.2 * Math.Tan(beta1_M) / dprimitif1_M * 180 / Math.PI
+                      Assert.True(teta > 0.2)
+                      Assert.Equal(Format(teta, "0.000"), f.aff_teta_1.Text)
+                  Finally
+                      p.aff_beta.Text = "0"
+                      f.aff_retraitD1.Text = retrait
+                  End Try
               End Sub)
     End Sub
+
 End Class
