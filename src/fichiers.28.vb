@@ -68,6 +68,14 @@ Partial Module fichiers
 			Call HTML_affichage_carter()
 		End If
 		
+		If frm_information.CheckBox15.CheckState = 1 Then
+			Call HTML_affichage_rdm()
+		End If
+		
+		If frm_information.CheckBox30.CheckState = 1 Then
+			Call HTML_affichage_controle()
+		End If
+		
 		If frm_information.CheckBox51.CheckState = 1 Then
 			Call HTML_affichage_moule1()
 		End If
@@ -82,11 +90,24 @@ Partial Module fichiers
 			End If
 		End If
 		
-		If frm_information.CheckBox40.CheckState = 1 Then
+		If frm_information.CheckBox21.CheckState = 1 Then
+			Call HTML_affichage_tolerance1()
+		End If
+		
+		If frm_information.CheckBox22.CheckState = 1 Or frm_information.CheckBox23.CheckState = 1 Then
+			Call HTML_affichage_tolerance2()
+		End If
+		
+		If frm_information.CheckBox14.CheckState = 1 Or frm_information.CheckBox40.CheckState = 1 Then
 			Call HTML_affichage_engrenement()
 		End If
 		
 		FileClose(F)
+		
+		' The tolerance traces open and close the report file themselves.
+		If frm_information.CheckBox25.CheckState = 1 Then Call HTML_affichage_trace_milieu()
+		If frm_information.CheckBox26.CheckState = 1 Then Call HTML_affichage_trace_maxi()
+		If frm_information.CheckBox27.CheckState = 1 Then Call HTML_affichage_trace_mini()
 		
 	End Sub
 End Module
