@@ -81,12 +81,14 @@ Public Class ProjetsTests
     End Sub
 
     ''' <summary>
-    ''' Writes a V4 file of n fields ("0" unless given; field 1 empty, which marks the V4 layout)
-    ''' and imports it through OpenFile_Fichier_complet_V6, as the Open handler does.
+    ''' Writes a V4 file of n fields ("0" unless given; field 1 empty, which marks the V4 layout),
+    ''' imports it through OpenFile_Fichier_complet_V6 and computes it, as the Open handler does.
+    ''' The wheel's pitch diameter is then Z2 x mn / cos(beta).
     ''' </summary>
     Private Shared Sub Importer(ByVal ext As String, ByVal type As String, ByVal n As Integer,
-                                ByVal champs As Dictionary(Of Integer, String),
-                                ByVal z_lu As Func(Of String), ByVal z_attendu As String)
+                                ByVal champs As Dictionary(Of Integer, String), ByVal z_lu As Func(Of String),
+                                ByVal z_attendu As String, ByVal dp2_attendu As String)
+        Dim fo = Global.SelleLia.My.MyProject.Forms
         Dim source As String = Path.Combine(Dossier_tmp, "ancien." & ext)
         Dim gxp As String = Path.Combine(Dossier_tmp, "ancien.gxp")
         If File.Exists(gxp) Then File.Delete(gxp)
@@ -103,17 +105,23 @@ Public Class ProjetsTests
         File.WriteAllLines(source, lignes)
         BoitesFermees.Clear()
         OpenFile_Fichier_complet_V6(source)
-        Assert.Equal(type, type_engrenage)
         ' Only the V4 notice was shown, no read error (6220).
         Assert.Equal(texte_objets(6260) & " - Version V4", BoitesFermees.Single().Split("|"c).Last().Trim())
+        Assert.Equal(type, type_engrenage)
         Assert.Equal(z_attendu, z_lu())
-        Assert.Equal("1.25", Global.SelleLia.My.MyProject.Forms.frm1_pignon.aff_mn.Text)
-        Assert.Equal("20.0000", Global.SelleLia.My.MyProject.Forms.frm1_pignon.aff_An.Text)
-        Assert.Equal(New Date(2009, 6, 1), Global.SelleLia.My.MyProject.Forms.frm_reference.DateTimePicker.Value)
-        ' The converted project is written next to the source, and reads back as that type.
+        Assert.Equal("1.25", fo.frm1_pignon.aff_mn.Text)
+        Assert.Equal("20.0000", fo.frm1_pignon.aff_An.Text)
+        Assert.Equal(New Date(2009, 6, 1), fo.frm_reference.DateTimePicker.Value)
+        ' The converted project is written next to the source, with this type on stage 1.
         Dim texte As String = File.ReadAllText(gxp)
         Assert.StartsWith("Fichier de sauvegarde", texte)
         Assert.Contains("""etage_1""" & vbCrLf & """" & type & """", texte)
+        ' Then as mnuFileOpen goes on: the stage shown and computed.
+        fo.MDIdenture.mnuAffichGeoElement1(Nothing, EventArgs.Empty)
+        fo.frm1_pignon.frm1_pignon_Activated(Nothing, EventArgs.Empty)
+        calcul_engrenage()
+        Assert.Equal(dp2_attendu, fo.frm2_roue.aff_dp2.Text)
+        Assert.Empty(BoitesFermees.Skip(1))
     End Sub
 
     <Fact>
@@ -129,21 +137,26 @@ Public Class ProjetsTests
                   Dim z1 As Func(Of String) = Function() fo.frm1_pignon.aff_Z1.Text
                   Dim z2 As Func(Of String) = Function() fo.frm2_roue.aff_Z2.Text
                   Dim date4 As String = "2009-06-01"
-                  ' .ext and .int (OpenFile_inter): mn 2, An 3, beta 4, hands 5-6, Z 7-8, b 35-36, aw 38, materials 58-59, date 66
+                  ' .ext and .int (OpenFile_inter): mn 2, An 3, beta 4, hands 5-6, Z 7-8, b 35-36, aw 38,
+                  ' materials 58-59, date 66. dp2 = 41 x 1.25 = 51.25
                   Dim pair As New Dictionary(Of Integer, String) From {{2, "1.25"}, {3, an}, {5, "/"}, {6, "/"}, {7, "19"}, {8, "41"},
                       {35, "8"}, {36, "8"}, {38, "37.5"}, {58, m1}, {59, m2}, {66, date4}}
-                  Importer("ext", "exter", 129, pair, z1, "19")
-                  Importer("int", "inter", 129, pair, z1, "19")
-                  ' .gea (OpenFile_gauche): materials 7-8, date 12, mn 20, An 21, beta 22, hands 23-24, Z2 25, Z1 26, b 56-57, aw 59
+                  Importer("ext", "exter", 129, pair, z1, "19", "51.250")
+                  Importer("int", "inter", 129, pair, z1, "19", "51.250")
+                  ' .gea (OpenFile_gauche): materials 7-8, date 12, mn 20, An 21, beta 22, hands 23-24, Z2 25, Z1 26,
+                  ' b 56-57. dp2 = 30 x 1.25 / cos 45° = 53.033
                   Importer("gea", "gauche", 169, New Dictionary(Of Integer, String) From {{7, m1}, {8, m2}, {12, date4}, {20, "1.25"},
-                      {21, an}, {22, CStr(Math.PI / 4)}, {23, "right hand"}, {24, "right hand"}, {25, "30"}, {26, "21"}, {56, "8"}, {57, "8"}}, z1, "21")
-                  ' .rvs (OpenFile_vsf), .cre (OpenFile_cremaillere), .con (OpenFile_conique): materials 4-5, date 9
+                      {21, an}, {22, CStr(Math.PI / 4)}, {23, "right hand"}, {24, "right hand"}, {25, "30"}, {26, "21"}, {56, "8"}, {57, "8"}},
+                      z1, "21", "53.033")
+                  ' .rvs (OpenFile_vsf), .cre (OpenFile_cremaillere): materials 4-5, date 9, mn 10, An 11, beta 12,
+                  ' hands 13-14, Z2 15 (Z1 16 for the worm). dp2 = 33 x 1.25 / cos 10° = 41.886; 27 x 1.25 = 33.75
                   Importer("rvs", "roue-vis", 126, New Dictionary(Of Integer, String) From {{4, m1}, {5, m2}, {9, date4}, {10, "1.25"},
-                      {11, an}, {12, CStr(Math.PI / 18)}, {13, "right hand"}, {14, "right hand"}, {15, "33"}, {16, "1"}}, z2, "33")
+                      {11, an}, {12, CStr(Math.PI / 18)}, {13, "right hand"}, {14, "right hand"}, {15, "33"}, {16, "1"}}, z2, "33", "41.886")
                   Importer("cre", "cremaillere", 140, New Dictionary(Of Integer, String) From {{4, m1}, {5, m2}, {9, date4}, {10, "1.25"},
-                      {11, an}, {13, "/"}, {14, "/"}, {15, "27"}, {44, "8"}, {45, "8"}}, z2, "27")
+                      {11, an}, {13, "/"}, {14, "/"}, {15, "27"}, {44, "8"}, {45, "8"}}, z2, "27", "33.750")
+                  ' .con (OpenFile_conique): shaft angle 10, mn 11, An 12, Z 15-16, b1 20. dp2 = 34 x 1.25 = 42.5
                   Importer("con", "conique", 33, New Dictionary(Of Integer, String) From {{4, m1}, {5, m2}, {9, date4}, {10, CStr(Math.PI / 2)},
-                      {11, "1.25"}, {12, an}, {15, "17"}, {16, "34"}, {20, "8"}}, z1, "17")
+                      {11, "1.25"}, {12, an}, {15, "17"}, {16, "34"}, {20, "8"}}, z1, "17", "42.500")
                   fo.MDIdenture.mnuFileNew(Nothing, EventArgs.Empty)
               End Sub)
     End Sub
