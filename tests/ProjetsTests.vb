@@ -55,6 +55,11 @@ Public Class ProjetsTests
                   Enregistrer(f2)
                   Assert.Equal(File.ReadAllText(f1), File.ReadAllText(f2))
 
+                  ' Save itself stays behind the licence gate (6080) and writes nothing.
+                  BoitesFermees.Clear()
+                  fo.MDIdenture.mnuFileSave(Nothing, EventArgs.Empty)
+                  Assert.EndsWith(texte_objets(6080), BoitesFermees.Single())
+
                   ' A cancelled Open dialog leaves the project as it was.
                   fo.MDIdenture.mnuFileOpen(Nothing, EventArgs.Empty)
                   Assert.Equal("23", fo.frm1_pignon.aff_Z1.Text)
