@@ -43,20 +43,21 @@ Partial Module fichiers
                 Input(F, Etage_train_entier)
 
                 ' The reference fields go straight into the controls, with no intermediate
-                ' variables.
-                Input(F, frm_reference.aff_ref_calcul.Text)
-                Input(F, frm_reference.aff_projet.Text)
-                Input(F, frm_reference.aff_indice.Text)
-                Input(F, frm_reference.aff_client.Text)
-                Input(F, frm_reference.aff_auteur.Text)
-                Input(F, frm_reference.aff_remarque.Text)
+                ' variables. The writer puts them unquoted, one per line, so each is read as a
+                ' whole line: a comma in a remark stays in it.
+                frm_reference.aff_ref_calcul.Text = LineInput(F)
+                frm_reference.aff_projet.Text = LineInput(F)
+                frm_reference.aff_indice.Text = LineInput(F)
+                frm_reference.aff_client.Text = LineInput(F)
+                frm_reference.aff_auteur.Text = LineInput(F)
+                frm_reference.aff_remarque.Text = LineInput(F)
                 ' The field is parsed as a date. If it does not parse, the error goes to err_open.
                 Input(F, frm_reference.DateTimePicker.Value)
-                Input(F, frm_reference.aff_custom11.Text)
-                Input(F, frm_reference.aff_custom12.Text)
-                Input(F, frm_reference.aff_custom21.Text)
-                Input(F, frm_reference.aff_custom22.Text)
-                Input(F, MDIdenture.ToolStripStatusLabel2.Text)
+                frm_reference.aff_custom11.Text = LineInput(F)
+                frm_reference.aff_custom12.Text = LineInput(F)
+                frm_reference.aff_custom21.Text = LineInput(F)
+                frm_reference.aff_custom22.Text = LineInput(F)
+                MDIdenture.ToolStripStatusLabel2.Text = LineInput(F)
 
                 ' Six fields land in the same buffer. Only the sixth is kept and tested below; the
                 ' first five are skipped.

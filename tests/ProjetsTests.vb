@@ -27,7 +27,7 @@ Public Class ProjetsTests
                   Dim z_depart As String = fo.frm1_pignon.aff_Z1.Text
                   fo.frm1_pignon.aff_Z1.Text = "23"
                   fo.frm1_pignon.aff_mn.Text = "1.5"
-                  fo.frm_reference.aff_ref_calcul.Text = "REF 16"
+                  fo.frm_reference.aff_ref_calcul.Text = "REF 16, b"      ' a comma stays in the header field
                   fo.frm_reference.DateTimePicker.Value = New Date(2024, 3, 5)
                   Assert.True(fo.frm_reference.Check1.Checked)     ' CheckChange ticks the report header line
                   Dim dp1 As String = fo.frm1_pignon.aff_dp1.Text
@@ -45,7 +45,7 @@ Public Class ProjetsTests
                   OpenFile_Fichier_complet_V6(f1)
                   Assert.Equal("23", fo.frm1_pignon.aff_Z1.Text)
                   Assert.Equal("1.5", fo.frm1_pignon.aff_mn.Text)
-                  Assert.Equal("REF 16", fo.frm_reference.aff_ref_calcul.Text)
+                  Assert.Equal("REF 16, b", fo.frm_reference.aff_ref_calcul.Text)
                   Assert.Equal(New Date(2024, 3, 5), fo.frm_reference.DateTimePicker.Value)
                   Assert.Equal(dp1, fo.frm1_pignon.aff_dp1.Text)
                   Assert.Equal(da1, fo.frm1_pignon.aff_da1.Text)
@@ -63,7 +63,7 @@ Public Class ProjetsTests
                   ' A cancelled Open dialog leaves the project as it was.
                   fo.MDIdenture.mnuFileOpen(Nothing, EventArgs.Empty)
                   Assert.Equal("23", fo.frm1_pignon.aff_Z1.Text)
-                  Assert.Equal("REF 16", fo.frm_reference.aff_ref_calcul.Text)
+                  Assert.Equal("REF 16, b", fo.frm_reference.aff_ref_calcul.Text)
 
                   fo.MDIdenture.mnuFileNew(Nothing, EventArgs.Empty)
               End Sub)
