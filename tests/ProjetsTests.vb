@@ -62,6 +62,7 @@ Public Class ProjetsTests
 
                   ' A cancelled Open dialog leaves the project as it was.
                   fo.MDIdenture.mnuFileOpen(Nothing, EventArgs.Empty)
+                  Assert.StartsWith("Open", BoitesFermees.Last())
                   Assert.Equal("23", fo.frm1_pignon.aff_Z1.Text)
                   Assert.Equal("REF 16, b", fo.frm_reference.aff_ref_calcul.Text)
 
