@@ -1,0 +1,144 @@
+Imports System.Reflection
+Imports System.Reflection.Emit
+
+''' <summary>
+''' Drawings (frm_tracage) and drawing exports on the start project (exter, z 20 / 50, module 1,
+''' no shift): each job from its menu handler, checked on the drawing buffer or the written file.
+''' </summary>
+Public Class TracesTests
+
+    Private Shared ReadOnly Property M As MDIdenture
+        Get
+            Return Global.SelleLia.My.MyProject.Forms.MDIdenture
+        End Get
+    End Property
+    Private Shared ReadOnly Property T As frm_tracage
+        Get
+            Return Global.SelleLia.My.MyProject.Forms.frm_tracage
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The drawing routines ask MDIdenture.ActiveMdiChild which window they draw on; Mono answers
+    ''' only while the parent is shown. The parent is shown with Load and Shown marked as already
+    ''' raised (Demarrer ran the start-up steps), and hidden again afterwards.
+    ''' </summary>
+    Private Shared Sub AvecFenetre(ByVal travail As Action)
+        Demarrage.Demarrer()
+        SurUI(Sub()
+                  Dim bf = BindingFlags.NonPublic Or BindingFlags.Instance
+                  GetType(Form).GetField("is_loaded", bf).SetValue(M, True)
+                  GetType(Form).GetField("shown_raised", bf).SetValue(M, True)
+                  M.Show()
+                  Try
+                      travail()
+                  Finally
+                      M.Hide()
+                  End Try
+              End Sub)
+    End Sub
+
+    ''' <summary>The drawing buffer as it is rendered on image_dent.</summary>
+    Private Shared Function Dessin() As Bitmap
+        Dim bmp As New Bitmap(T.image_dent.Width, T.image_dent.Height)
+        Using g = Graphics.FromImage(bmp)
+            T.dessinBufferred.Render(g)
+        End Using
+        If Environment.GetEnvironmentVariable("TRACES_PNG") <> "" Then bmp.Save(Environment.GetEnvironmentVariable("TRACES_PNG") & "/" & T.nom_epure.Text & ".png", Imaging.ImageFormat.Png)
+        Return bmp
+    End Function
+
+    ''' <summary>
+    ''' Share of the points of a circle (radius r mm around the element centre cx, cy in pixels)
+    ''' lying in the picture (r in pixels) that have a drawn pixel within 2 px of them.
+    ''' </summary>
+    Private Shared Function SurCercle(ByVal bmp As Bitmap, ByVal cx As Double, ByVal cy As Double, ByVal r As Double) As Double
+        Dim vus, touches As Integer
+        For a = 0 To 3599
+            Dim x = cx + r * Math.Cos(a * Math.PI / 1800), y = cy - r * Math.Sin(a * Math.PI / 1800)
+            If x < 3 Or y < 3 Or x > bmp.Width - 4 Or y > bmp.Height - 4 Then Continue For
+            vus += 1
+            For d = -2 To 2
+                Dim px = bmp.GetPixel(CInt(x + d * Math.Cos(a * Math.PI / 1800)), CInt(y - d * Math.Sin(a * Math.PI / 1800)))
+                If px.R < 250 Or px.G < 250 Or px.B < 250 Then touches += 1 : Exit For
+            Next
+        Next
+        Return If(vus = 0, 0, touches / vus)
+    End Function
+
+    ''' <summary>
+    ''' Runs a drawing job from its menu, then the reset button (Button1, which puts back the
+    ''' initial scale and origin, as a user does after the full train changed them) and returns
+    ''' the share of drawn points on the circle of radius r mm and on the circle 0.5 mm outside it,
+    ''' around the element centre (largeur, hauteur in units of 3.4 px, as the routines place it).
+    ''' </summary>
+    Private Shared Function Trace(ByVal job As Action, ByVal r As Double) As Double()
+        Dim res As Double() = Nothing
+        AvecFenetre(Sub()
+                        job()
+                        T.Tracage_Reinitialisation(Nothing, EventArgs.Empty)
+                        Dim b = Dessin()
+                        Dim cx = largeur * 3.4, cy = hauteur * 3.4, s = echelle * 3.4
+                        res = {SurCercle(b, cx, cy, r * s), SurCercle(b, cx, cy, (r + 0.5) * s)}
+                    End Sub)
+        Return res
+    End Function
+
+    ' Pitch radii by hand: m z / 2 = 1 x 20 / 2 = 10 mm (pinion), 1 x 50 / 2 = 25 mm (wheel).
+    Private Shared Sub PasPrimitif(ByVal r As Double())
+        Assert.True(r(0) > 0.6, "pitch circle " & r(0))
+        Assert.True(r(1) < 0.3, "0.5 mm outside " & r(1))
+    End Sub
+
+    <Fact>
+    Public Sub ProfilDuPignon()
+        PasPrimitif(Trace(Sub() M.mnuTraceElement(M.ToolStripButtonAccueilTraceElement1, EventArgs.Empty), 10))
+    End Sub
+
+    <Fact>
+    Public Sub Engrenement()
+        ' The meshing drawing is placed on the wheel's centre.
+        PasPrimitif(Trace(Sub() M.mnuTraceElement(M.ToolStripButtonAccueilTraceEngrenement, EventArgs.Empty), 25))
+    End Sub
+
+    <Fact>
+    Public Sub EnveloppePige()
+        PasPrimitif(Trace(Sub() M.mnuTraceElement(M.ToolStripMenuAccueilTracePige1, EventArgs.Empty), 10))
+    End Sub
+
+    <Fact>
+    Public Sub Moule()
+        ' The mould outline runs outside the part profile, so 0.5 mm inside the pitch circle too.
+        Dim r = Trace(Sub() M.mnuTraceElement(M.ToolStripMenuAccueilTraceMoule1, EventArgs.Empty), 9.5)
+        Assert.True(r(0) > 0.6, "mould outline " & r(0))
+    End Sub
+
+    <Fact>
+    Public Sub GenerationParOutil()
+        PasPrimitif(Trace(Sub() M.mnuTraceGeneration(M.ToolStripMenuAccueilTraceGeneration1, EventArgs.Empty), 10))
+    End Sub
+
+    <Fact>
+    Public Sub ToleranceMiniMaxi()
+        PasPrimitif(Trace(Sub() M.mnuTraceTolerance(M.ToolStripMenuAccueilTraceTolerance1, EventArgs.Empty), 10))
+    End Sub
+
+    <Fact>
+    Public Sub EngrenementAvecTolerances()
+        PasPrimitif(Trace(Sub() M.mnuTraceTolerance(M.ToolStripMenuAccueilTraceEngrenement, EventArgs.Empty), 25))
+    End Sub
+
+    <Fact>
+    Public Sub TrainComplet()
+        AvecFenetre(Sub()
+                        M.mnuTraceElement(M.ToolStripMenuAccueilTraceTrain, EventArgs.Empty)
+                        Dim b = Dessin()
+                        ' Pinion centre at (largeur, hauteur) in pixels, wheel one centre distance
+                        ' (35 mm) to the right, echelle x 3.4 px per mm.
+                        Dim s = echelle * 3.4
+                        Assert.True(SurCercle(b, largeur, hauteur, 10 * s) > 0.5, "pinion")
+                        Assert.True(SurCercle(b, largeur + 35 * s, hauteur, 25 * s) > 0.5, "wheel")
+                    End Sub)
+    End Sub
+
+End Class
