@@ -141,4 +141,47 @@ Public Class TracesTests
                     End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Point contour export of the pinion from its menu: export_N.tmp holds the flank points from
+    ''' the root to the tip, each at a radius between rpied and rtete = 11 mm.
+    ''' </summary>
+    <Fact>
+    Public Sub ExportPoints()
+        Dim nom As String = Nothing
+        AvecFenetre(Sub()
+                        M.mnuExportCerclesPoints(M.ToolStripMenuExportDev_point1, EventArgs.Empty)
+                        nom = Replace(FileTMP, "\", IO.Path.DirectorySeparatorChar)
+                    End Sub)
+        Dim l = IO.File.ReadAllLines(nom)
+        Assert.StartsWith("coordonnées des points", l(0))
+        Dim rayons = l.Skip(2).Where(Function(x) x.Trim() <> "").Select(Function(x) x.Split({" "c, vbTab(0)}, StringSplitOptions.RemoveEmptyEntries).Select(Function(v) Double.Parse(v, Globalization.CultureInfo.InvariantCulture)).ToArray()).Select(Function(p) Math.Sqrt(p(0) ^ 2 + p(1) ^ 2)).ToList()
+        Assert.True(rayons.Count >= 9)
+        Assert.True(rayons.Max() <= 11.001 And rayons.Max() > 10.5, "tip " & rayons.Max())
+    End Sub
+
+    ''' <summary>3D page from its button: DOCS\X3D\dessin3D.xhtml is written with an X3D scene.</summary>
+    <Fact>
+    Public Sub Page3D()
+        Dim nom = IO.Path.Combine(Demarrage.Dossier(), "DOCS", "X3D", "dessin3D.xhtml")
+        If IO.File.Exists(nom) Then IO.File.Delete(nom)
+        AvecFenetre(Sub() M.mnuTraceElement(M.ToolStripButtonAccueilTrace3D, EventArgs.Empty))
+        Dim texte = IO.File.ReadAllText(nom)
+        Assert.Contains("<x3d", texte.ToLower())
+        Assert.Contains("</html>", texte.ToLower())
+    End Sub
+
+    ''' <summary>Save as BMP (Button3): the drawing is captured to DOCS\print\image.bmp before the dialog.</summary>
+    <Fact>
+    Public Sub SauvegardeBMP()
+        Dim nom = IO.Path.Combine(Demarrage.Dossier(), "DOCS", "print", "image.bmp")
+        If IO.File.Exists(nom) Then IO.File.Delete(nom)
+        AvecFenetre(Sub()
+                        M.mnuTraceElement(M.ToolStripButtonAccueilTraceElement1, EventArgs.Empty)
+                        HTML_creation_image()
+                    End Sub)
+        Using b As New Bitmap(nom)
+            Assert.True(b.Width > 100 And b.Height > 100)
+        End Using
+    End Sub
+
 End Class
