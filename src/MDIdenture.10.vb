@@ -159,7 +159,7 @@ Partial Public Class MDIdenture
         Dessin_3D = False
         ' The file path is built from the application folder. Process.Start opens it with whatever
         ' program is associated with .xhtml files.
-        System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath + "\DOCS\X3D\dessin3D.xhtml")
+        System.Diagnostics.Process.Start(Replace(My.Application.Info.DirectoryPath + "\DOCS\X3D\dessin3D.xhtml", "\", System.IO.Path.DirectorySeparatorChar))
     End Sub
 #End Region
 
