@@ -197,12 +197,12 @@ Partial Class MDIdenture
 	Public Sub mnuOutilsSimulations(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ToolStripButtonOutilsSimulations.Click
 		
 		Select Case type_engrenage
-			' An epicycloidal set matches neither case, so nothing opens and no message appears.
+			' There is no sweep for an epicycloidal set: it gets the same notice as a bevel pair.
 			Case "exter", "inter", "gauche", "roue-vis", "cremaillere"
 				frm_simulation.Show()
 				frm_simulation.Dock = System.Windows.Forms.DockStyle.Fill
 				frm_simulation.BringToFront()
-			Case "conique"
+			Case "conique", "epicycloidal"
 				message = texte_objets(6130)
 				MsgBox(message, MsgBoxStyle.Information, titre_logiciel)
 		End Select

@@ -11,11 +11,10 @@ Partial Module fichiers
         index_calcul_boucle = 1
         'attribuer un numéro de canal
         F = FreeFile()
-        ' The simulation file is skipped without loading anything, and the status label keeps its
-        ' previous file name.
+        ' The simulation file (the design saved before a sweep) is read back without the duplicate
+        ' question or the format message, and the status label keeps the user's file name.
         If FileName = My.Application.Info.DirectoryPath & "\DOCS\simulation1.tmp" Then
             'rien à afficher
-            Exit Sub
         Else
             ' inutile de charger 2 fichiers identiques
             If FileName = MDIdenture.ToolStripStatusLabel2.Text Then
@@ -25,6 +24,7 @@ Partial Module fichiers
                 reponse = MsgBox(message, vbYesNo + vbQuestion, titre_logiciel)
                 If reponse = vbNo Then Exit Sub
             End If
+        End If
             ' recupérer l'extension du fichier pour voir de quel type d'engrenage on parle
             If Right(FileName, 3) = "ext" Then type_engrenage = "exter"
             ' An extension that matches none of these tests leaves type_engrenage at whatever
@@ -85,7 +85,7 @@ Partial Module fichiers
             Or valeur = "cremaillere" Or valeur = "conique" Then
 
                 message = texte_objets(6260) & " - Version V5"
-                MsgBox(message, vbInformation, titre_logiciel)
+                If FileName <> My.Application.Info.DirectoryPath & "\DOCS\simulation1.tmp" Then MsgBox(message, vbInformation, titre_logiciel)
                 ' Reopening restarts at the first field, so the type field is read again and the
                 ' next one is skipped.
                 FileOpen(F, FileName, OpenMode.Input)
@@ -549,10 +549,9 @@ Partial Module fichiers
                 FileClose(F)
                 index_calcul_boucle = 0
             End If    'nouvelles version fichier
-        End If
 
         ' Recording the path here feeds the duplicate-load check at the top of this routine.
-        MDIdenture.ToolStripStatusLabel2.Text = FileName
+        If FileName <> My.Application.Info.DirectoryPath & "\DOCS\simulation1.tmp" Then MDIdenture.ToolStripStatusLabel2.Text = FileName
         Exit Sub
 
 error_openfile_fichier:

@@ -1143,6 +1143,7 @@ Partial Class frm_simulation
         Me.grille1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.grille1.AllowUserToAddRows = False
         Me.grille1.BackgroundColor = System.Drawing.SystemColors.Control
         Me.grille1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.grille1.Location = New System.Drawing.Point(3, 18)
