@@ -1,7 +1,8 @@
 Imports System.Collections.Concurrent
 Imports System.Threading
 
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+' One collection for the whole assembly: the tests run one after the other, always in the same order.
+<Assembly: CollectionBehavior(CollectionBehavior.CollectionPerAssembly, DisableTestParallelization:=True)>
 
 ''' <summary>
 ''' Test helper: every form of the program lives on one thread (My.Forms is per thread), so all
@@ -18,6 +19,13 @@ Public Module Demarrage
     Private demarre As Boolean
     ''' <summary>Texts of the modal windows closed by the watchdog, in order.</summary>
     Public ReadOnly BoitesFermees As New List(Of String)
+    ''' <summary>What the start-up left (other tests change the project afterwards): the boxes closed,
+    ''' DENTURE.INI as saved, the centre distance and the pinion's tip diameter (value and box).</summary>
+    Public BoitesDuDemarrage As List(Of String)
+    Public IniDuDemarrage As String()
+    Public EntraxeDuDemarrage, DteteDuDemarrage As Double
+    Public Da1AfficheDuDemarrage As String
+    Private ModeDuDemarrage As Boolean
 
     Public Sub SurUI(ByVal travail As Action)
         SyncLock travaux
@@ -30,6 +38,7 @@ Public Module Demarrage
                 fil.IsBackground = True
                 fil.SetApartmentState(ApartmentState.STA)
                 fil.Start()
+                AddHandler AppDomain.CurrentDomain.DomainUnload, AddressOf Arreter
             End If
         End SyncLock
         Dim erreur As Exception = Nothing
@@ -52,6 +61,24 @@ Public Module Demarrage
         If erreur IsNot Nothing Then Throw New Exception(erreur.Message, erreur)
     End Sub
 
+    ''' <summary>
+    ''' At the end of the run the forms are disposed on their own thread and that thread ends, so
+    ''' that no GDI+ object is left for the finalizers while the thread still draws.
+    ''' </summary>
+    Private Sub Arreter(ByVal sender As Object, ByVal e As EventArgs)
+        Try
+            SurUI(Sub()
+                      veilleur.Stop()
+                      For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                          f.Dispose()
+                      Next
+                  End Sub)
+        Catch
+        End Try
+        travaux.CompleteAdding()
+        fil.Join(10000)
+    End Sub
+
     Private Sub FermerBoites(ByVal sender As Object, ByVal e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If f.Modal Then
@@ -68,11 +95,25 @@ Public Module Demarrage
     ''' <summary>Runs the start-up steps once, on the UI thread, behind the licence check.</summary>
     Public Sub Demarrer()
         SurUI(Sub()
-                  If demarre Then Return
+                  If demarre Then
+                      ' Each later test starts from the same state: English texts, the mode of the
+                      ' start and the start project (File > New), as a user would get them.
+                      Dim m = Formes().MDIdenture
+                      If langue <> 2000 Then m.MenuOutilsLangue(m.ToolStripDropDownButtonOutilLangueEN, EventArgs.Empty)
+                      basic_expert = ModeDuDemarrage
+                      m.mnuFileNew(Nothing, EventArgs.Empty)
+                      Return
+                  End If
                   ' A first start: the shipped DENTURE.INI (langue 0), not the one an earlier run saved.
                   IO.File.Copy(Dossier() & "/../../../../src/DOCS/DENTURE.INI", Dossier() & "/DOCS/DENTURE.INI", True)
                   Global.SelleLia.My.MyProject.Forms.MDIdenture.MDIdenture_Load(Nothing, EventArgs.Empty)
                   demarre = True
+                  BoitesDuDemarrage = BoitesFermees.ToList()
+                  IniDuDemarrage = IO.File.ReadAllLines(Dossier() & "/DOCS/DENTURE.INI")
+                  ModeDuDemarrage = basic_expert
+                  EntraxeDuDemarrage = entraxe_w
+                  DteteDuDemarrage = dtete1
+                  Da1AfficheDuDemarrage = Formes().frm1_pignon.aff_da1.Text
               End Sub)
     End Sub
 

@@ -6,14 +6,11 @@ Public Class DemarrageTests
     <Fact>
     Public Sub LeProjetDeDemarrageEstCalculeEtLaLangueEnregistree()
         Demarrage.Demarrer()
-        SurUI(Sub()
-                  Assert.Contains(BoitesFermees, Function(b) b.Contains("Choose the language"))
-                  Assert.Equal(2000, langue)
-                  Assert.Equal("2000", IO.File.ReadAllLines(Dossier() & "/DOCS/DENTURE.INI")(5))
-                  Assert.Equal(35.0, CDbl(entraxe_w), 6)
-                  Assert.Equal(22.0, CDbl(dtete1), 6)
-                  Assert.Equal(22.0, Val(Formes().frm1_pignon.aff_da1.Text), 6)
-              End Sub)
+        Assert.Contains(BoitesDuDemarrage, Function(b) b.Contains("Choose the language"))
+        Assert.Equal("2000", IniDuDemarrage(5))
+        Assert.Equal(35.0, EntraxeDuDemarrage, 6)
+        Assert.Equal(22.0, DteteDuDemarrage, 6)
+        Assert.Equal(22.0, Val(Da1AfficheDuDemarrage), 6)
     End Sub
 
     ' Every form that reads its images or texts through a ComponentResourceManager is built.

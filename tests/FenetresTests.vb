@@ -91,6 +91,7 @@ Public Class FenetresTests
                   Dim f = Global.SelleLia.My.MyProject.Forms.frm_tolerance
                   Try
                       f.TabControl1.SelectedIndex = 2
+                      f.Rbt_Tamb_RH50.Checked = True
                       ' Ambient RH50 is case 5; the mean backlash is shown with 3 decimals.
                       Assert.True(jb_moy(5) > 0)
                       Assert.Equal(Format(jb_moy(5), "0.000"), f.aff_jb_moy.Text)
