@@ -118,19 +118,32 @@ Public Class NoyauTests
     End Sub
 
     <Fact>
-    Public Sub Pression_de_contact_suit_la_racine_du_couple()
+    Public Sub Contraintes_pied_et_contact_cas_connu()
         SurType(Function(m) m.ToolStripMenuItem101,
                 Sub()
+                    ' Steel spur pair m=2, z=20/40, x=0, da=44/84, df=35/75, a=60, b=10, trochoid roots
+                    ' from a rack with rho_fP=0.76, E=210000 (nu 0.3), C1=10000 N.mm on the pinion.
+                    Dim p = Fo.frm1_pignon, r = Fo.frm2_roue, s = Fo.frm_resistance
                     element_moteur = 1
-                    Fo.frm_resistance.aff_C1.Text = "100"
+                    p.aff_mn.Text = "2" : r.aff_Z2.Text = "40"
+                    p.aff_da1.Text = "44" : p.aff_df1.Text = "35" : r.aff_da2.Text = "84" : r.aff_df2.Text = "75"
+                    Fo.frm0_carter.aff_aw.Text = "60"
+                    p.aff_formePied1.Text = texte_objets(2284) : r.aff_formePied2.Text = texte_objets(2284)
+                    p.aff_rf1.Text = "0.76" : r.aff_rf2.Text = "0.76"
+                    s.aff_E1.Text = "210000" : s.aff_E2.Text = "210000" : s.aff_C1.Text = "10000"
                     calcul_engrenage()
-                    Dim s1 = sigmaH0_NF_ISO
-                    Assert.Equal(Format(s1, "0.00"), Fo.frm_resistance.aff_sigmaH0_NF_ISO.Text)
-                    ' sigmaH = ZH ZE Zeps sqrt(Ft/(b d1) (u+1)/u), Ft = 2 C / d1: 4 times the torque, twice the stress
-                    Fo.frm_resistance.aff_C1.Text = "400"
-                    calcul_engrenage()
-                    Assert.True(s1 > 0)
-                    Assert.Equal(2 * s1, sigmaH0_NF_ISO, 6)
+                    Assert.Equal("trocoide", FormePied1)
+                    Assert.Equal(500.0, forceTang_1_2, 6)                          ' Ft = 2 C1 / d1
+                    ' Hand calculation, ISO 6336-3 method B, load at the outer point of single contact
+                    ' (epsilon_alpha = 1.63519): theta = 0.80591, sFn = 3.88950, rhoF = 1.14591,
+                    ' hFe = 1.98559, alphaFen = 0.31552 -> YF = 1.59335, YS = 1.81597.
+                    ' sigmaF0 = Ft / (b m) YF YS = 25 x 1.59335 x 1.81597 = 72.34 (KA, KV, KFbeta,
+                    ' KFalpha, Ybeta, YB, YDT taken as 1 by the program).
+                    Assert.Equal(72.34, Val(s.aff_sigmaF0_1_ISO), 2)
+                    ' ISO 6336-2: ZH = 2.49457, ZE = 191.646, Zeps = sqrt((4 - 1.63519) / 3) = 0.88785,
+                    ' sigmaH0 = ZH ZE Zeps sqrt(Ft / (b d1) (u + 1) / u) = 581.21 (KA, KV, KHbeta,
+                    ' KHalpha, Zbeta, ZB/ZD taken as 1).
+                    Assert.Equal(581.21, Val(s.aff_sigmaH0_NF_ISO), 2)
                 End Sub)
     End Sub
 
