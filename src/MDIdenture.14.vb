@@ -287,8 +287,8 @@ Partial Public Class MDIdenture
                 frm_resistance.aff_w2.Text = "100"
                 frm_resistance.aff_C1.Text = "100"
                 frm_resistance.aff_C2.Text = "250"
-                frm_resistance.aff_nb_cycles1.Text = "2500"
-                frm_resistance.aff_nb_cycles2.Text = "1000"
+                frm_resistance.aff_NbTours1.Text = "2500"
+                frm_resistance.aff_NbTours2.Text = "1000"
 
                 frm1_pignon.RbtDentureDroit.Checked = True
 
@@ -326,8 +326,8 @@ Partial Public Class MDIdenture
                 frm_resistance.aff_w2.Text = "100"
                 frm_resistance.aff_C1.Text = "100"
                 frm_resistance.aff_C2.Text = "250"
-                frm_resistance.aff_nb_cycles1.Text = "2500"
-                frm_resistance.aff_nb_cycles2.Text = "1000"
+                frm_resistance.aff_NbTours1.Text = "2500"
+                frm_resistance.aff_NbTours2.Text = "1000"
 
                 frm1_pignon.RbtDentureDroit.Checked = True
 
@@ -368,8 +368,8 @@ Partial Public Class MDIdenture
                 frm_resistance.aff_w2.Text = "10"
                 frm_resistance.aff_C1.Text = "10"
                 frm_resistance.aff_C2.Text = "500"
-                frm_resistance.aff_nb_cycles1.Text = "50000"
-                frm_resistance.aff_nb_cycles2.Text = "1000"
+                frm_resistance.aff_NbTours1.Text = "50000"
+                frm_resistance.aff_NbTours2.Text = "1000"
 
                 frm1_pignon.RbtDentureHelical.Checked = True
 
@@ -449,8 +449,8 @@ Partial Public Class MDIdenture
                 frm_resistance.aff_w2.Text = "100"
                 frm_resistance.aff_C1.Text = "100"
                 frm_resistance.aff_C2.Text = "250"
-                frm_resistance.aff_nb_cycles1.Text = "2500"
-                frm_resistance.aff_nb_cycles2.Text = "1000"
+                frm_resistance.aff_NbTours1.Text = "2500"
+                frm_resistance.aff_NbTours2.Text = "1000"
 
                 frm1_pignon.RbtDentureHelical.Checked = True
 
@@ -489,8 +489,8 @@ Partial Public Class MDIdenture
                 frm_resistance.aff_w2.Text = "100"
                 frm_resistance.aff_C1.Text = "100"
                 frm_resistance.aff_C2.Text = "250"
-                frm_resistance.aff_nb_cycles1.Text = "2500"
-                frm_resistance.aff_nb_cycles2.Text = "1000"
+                frm_resistance.aff_NbTours1.Text = "2500"
+                frm_resistance.aff_NbTours2.Text = "1000"
 
                 frm1_pignon.RbtDentureDroit.Checked = True
 
@@ -536,8 +536,8 @@ Partial Public Class MDIdenture
                 frm_resistance.aff_w2.Text = "100"
                 frm_resistance.aff_C1.Text = "100"
                 frm_resistance.aff_C2.Text = "250"
-                frm_resistance.aff_nb_cycles1.Text = "2500"
-                frm_resistance.aff_nb_cycles2.Text = "1000"
+                frm_resistance.aff_NbTours1.Text = "2500"
+                frm_resistance.aff_NbTours2.Text = "1000"
 
                 frm1_pignon.RbtDentureDroit.Checked = True
                 frm1_pignon.aff_ISO53.Checked = False
