@@ -194,6 +194,7 @@ affichage_texte3_3040.Click, affichage_texte3_3042.Click, affichage_texte3_3044.
   Handles Button1_2.Click, Button2_2.Click, Button3_2.Click, aff_b_M_1.TextChanged, aff_b_M_2.TextChanged, aff_b_M_3.TextChanged
     ' Any runtime error shows message 6400 tagged "error 231". Elements computed before the
     ' failure keep their new values, and later ones keep their old ones.
+    If Me.IsInitializing = True Then Exit Sub
     On Error GoTo erreur
 
     ' Typing in a wire-diameter box also brings the defect panel up, not only the buttons.

@@ -15,6 +15,13 @@ Public Class FenetresTests
         Return Global.SelleLia.My.MyProject.Forms.MDIdenture
     End Function
 
+    ''' <summary>Own visibility flag of a control (Visible reads False while the MDI parent is not shown).</summary>
+    Private Shared Function Vu(ByVal c As Control) As Boolean
+        Dim mono As PropertyInfo = GetType(Control).GetProperty("VisibleInternal", BindingFlags.NonPublic Or BindingFlags.Instance)
+        If mono IsNot Nothing Then Return CBool(mono.GetValue(c, Nothing))
+        Return CBool(GetType(Control).GetMethod("GetState", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {2}))
+    End Function
+
     Private Shared Function Boite(ByVal n As Integer) As Boolean
         Return BoitesFermees.Count > n AndAlso BoitesFermees(BoitesFermees.Count - 1).Contains(message)
     End Function
@@ -211,6 +218,79 @@ Public Class FenetresTests
                   Finally
                       p.aff_beta.Text = "0"
                       f.aff_retraitD1.Text = retrait
+                  End Try
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CarterControle6530()
+        Demarrage.Demarrer()
+        SurUI(Sub()
+                  MDI.mnuAffichGeoCarter(Nothing, EventArgs.Empty)
+                  Dim c = Global.SelleLia.My.MyProject.Forms.frm0_carter
+                  Try
+                      ' Tips 22 and 52: beyond (22 + 52) / 2 = 37 the tip circles part, message 6530.
+                      Dim n As Integer = BoitesFermees.Count
+                      Appel(c, "AfficherBoiteEntraxe", c.aff_aw)
+                      c.aff2_aw.Text = "37.5"
+                      Appel(c, "CalculerBoiteEntraxe", c.Command8)
+                      Assert.Contains(texte_objets(6530), String.Join(" ## ", BoitesFermees.Skip(n)))
+                      Assert.Equal(35.0, entraxe_w, 6)
+                  Finally
+                      calcul_engrenage()
+                  End Try
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ResistanceToursParDefaut()
+        Demarrage.Demarrer()
+        SurUI(Sub()
+                  ' File > New sets 2500 turns on the pinion (250 rpm), 1000 on the wheel (z2 / z1 = 2.5).
+                  Dim f = Global.SelleLia.My.MyProject.Forms.frm_resistance
+                  Assert.Equal(2500.0, Nb_Tours_entree, 6)
+                  Assert.Equal(Format(1000.0, "0.00E+00"), f.aff_nb_cycles2.Text)
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ResistanceVDI2736()
+        Demarrage.Demarrer()
+        SurUI(Sub()
+                  MDI.mnuAffichResistance(Nothing, EventArgs.Empty)
+                  Dim f = Global.SelleLia.My.MyProject.Forms.frm_resistance
+                  Dim coche As CheckState = f.CheckBox6.CheckState
+                  Try
+                      f.CheckBox6.CheckState = CheckState.Checked
+                      f.CheckBox6.CheckState = CheckState.Unchecked
+                      Assert.False(Vu(f.aff_sigmaH0_VDI))
+                      f.CheckBox6.CheckState = CheckState.Checked
+                      Assert.True(Vu(f.aff_sigmaH0_VDI))
+                      ' The coefficient notes open from DOCS (no 6230 "file not found" box).
+                      Dim n As Integer = BoitesFermees.Count
+                      Appel(f, "Button3_Click", f.Button3)
+                      Assert.EndsWith("Coef_VDI2736.TXT", FileFichier)
+                      Assert.Equal(n, BoitesFermees.Count)
+                  Finally
+                      f.CheckBox6.CheckState = coche
+                  End Try
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub MouleSansNaNAvantCalcul()
+        Demarrage.Demarrer()
+        SurUI(Sub()
+                  ' The mould form is first built by calcul_engrenage before the kernel has the mould
+                  ' diameters (all 0): the wire-cut boxes must not show NaN.
+                  Dim d As Double = dprimitif1_M
+                  dprimitif1_M = 0
+                  Dim f As New frm_moule()
+                  Try
+                      Assert.DoesNotContain("NaN", f.aff_teta_1.Text & f.aff_delta1_1.Text)
+                  Finally
+                      dprimitif1_M = d
+                      f.Dispose()
                   End Try
               End Sub)
     End Sub
