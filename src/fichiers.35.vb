@@ -34,8 +34,8 @@ Module fichiers
 	End Sub
 	Public Sub F_DXF_arc(ByVal FileNameDXF As String, ByVal X1_DXF As Single, ByVal Y1_DXF As Single, ByVal R_DXF As Single, ByVal AngDepart_DXF As Single, ByVal AngFin_DXF As Single)
 		PrintLine(F, "ARC")
-		PrintLine(F, 5) 'tag 5 cad CalcMaPi
-		PrintLine(F, "0") 'valeur 5
+		PrintLine(F, 8) 'tag 8 cad CalcMaPi
+		PrintLine(F, "0") 'valeur 8
 		PrintLine(F, 10) 'tag 10
 		PrintLine(F, X1_DXF) 'valeur 10
 		PrintLine(F, 20) 'tag 20
@@ -51,8 +51,8 @@ Module fichiers
 	End Sub
 	Public Sub F_DXF_circle(ByVal FileNameDXF As String, ByVal X1_DXF As Single, ByVal Y1_DXF As Single, ByVal R_DXF As Single)
 		PrintLine(F, "CIRCLE")
-		PrintLine(F, 5) 'tag 5 cad CalcMaPi
-		PrintLine(F, "0") 'valeur 5
+		PrintLine(F, 8) 'tag 8 cad CalcMaPi
+		PrintLine(F, "0") 'valeur 8
 		PrintLine(F, 10) 'tag 10
 		PrintLine(F, X1_DXF) 'valeur 10
 		PrintLine(F, 20) 'tag 20
