@@ -23,7 +23,7 @@ Public Class TracesTests
     ''' only while the parent is shown. The parent is shown with Load and Shown marked as already
     ''' raised (Demarrer ran the start-up steps), and hidden again afterwards.
     ''' </summary>
-    Private Shared Sub AvecFenetre(ByVal travail As Action)
+    Friend Shared Sub AvecFenetre(ByVal travail As Action)
         Demarrage.Demarrer()
         SurUI(Sub()
                   Dim bf = BindingFlags.NonPublic Or BindingFlags.Instance
@@ -39,7 +39,7 @@ Public Class TracesTests
     End Sub
 
     ''' <summary>The drawing buffer as it is rendered on image_dent.</summary>
-    Private Shared Function Dessin() As Bitmap
+    Friend Shared Function Dessin() As Bitmap
         Dim bmp As New Bitmap(T.image_dent.Width, T.image_dent.Height)
         Using g = Graphics.FromImage(bmp)
             T.dessinBufferred.Render(g)
@@ -52,7 +52,7 @@ Public Class TracesTests
     ''' Share of the points of a circle (radius r mm around the element centre cx, cy in pixels)
     ''' lying in the picture (r in pixels) that have a drawn pixel within 2 px of them.
     ''' </summary>
-    Private Shared Function SurCercle(ByVal bmp As Bitmap, ByVal cx As Double, ByVal cy As Double, ByVal r As Double) As Double
+    Friend Shared Function SurCercle(ByVal bmp As Bitmap, ByVal cx As Double, ByVal cy As Double, ByVal r As Double) As Double
         Dim vus, touches As Integer
         For a = 0 To 3599
             Dim x = cx + r * Math.Cos(a * Math.PI / 1800), y = cy - r * Math.Sin(a * Math.PI / 1800)
