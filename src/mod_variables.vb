@@ -2860,7 +2860,7 @@ Module mod_variables
     Public NbPointsTraceDXF As Double
     Public NbCerclesTraceDXF As Double
     Public NbDentsTraceDXF As String
-    Public ExportDxfdeveloppante As String
+    Public ExportDxfdeveloppante As String = "lignes" ' the DXF options dialog shows the polygonal flank as its default
 
     'variables  ajoutees dans le cadre de la problematique rendu 3D
     Public X3D_element As Integer 'element traité
