@@ -482,7 +482,7 @@ Partial Module calculs
         ' phi_dyn for the stage comes from the carter form, while VDI_phi_dyn comes from
         ' frm_outils_divers. They are separate inputs.
         VDI_phi_dyn = F_ContValNum(frm_outils_divers.aff_VDI_phi_dyn.Text, frm_outils_divers.aff_VDI_phi_dyn)
-        VDI_Ag = F_ContValNum(frm_outils_divers.aff_VDI_Ag.Text, frm_outils_divers.aff_VDI_Ag)
+        VDI_Ag = F_ContValNum(frm_outils_divers.aff_VDI_Ag.Text, frm_outils_divers.aff_VDI_Ag) / 1000000
         VDI_kteta_FuB = F_ContValNum(frm_outils_divers.aff_VDI_kteta_FuB.Text, frm_outils_divers.aff_VDI_kteta_FuB)
         VDI_kteta_Fla = F_ContValNum(frm_outils_divers.aff_VDI_kteta_Fla.Text, frm_outils_divers.aff_VDI_kteta_Fla)
         VDI_RlambdaG = F_ContValNum(frm_outils_divers.aff_VDI_RlambdaG.Text, frm_outils_divers.aff_VDI_RlambdaG)

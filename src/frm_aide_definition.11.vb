@@ -26,6 +26,7 @@ Partial Friend Class frm_aide_definition
                 If X1_min < -1 Or X1_max > 1 Or X2_min < -1 Or X2_max > 1 Or increment_X < 0.04 Then
                     message = texte_objets(6500)
                     MsgBox(message, MsgBoxStyle.Information, titre_logiciel)
+                    Exit Sub
                 End If
 
                 Frame6.Visible = False

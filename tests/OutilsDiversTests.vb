@@ -41,4 +41,61 @@ Public Class OutilsDiversTests
         f.Dispose()
     End Sub
 
+    Private Const bf As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance
+
+    ''' <summary>
+    ''' Equal specific sliding from its toolbar button on the start project (exter, z 20 / 50,
+    ''' module 1, x1 = x2 = 0: gs1 4.37, gs2 1.29). Button11 writes the shifts found back to the
+    ''' forms; the kernel then keeps x1 + x2 = 0 and aw = 35 and gives gs1 = gs2 within 0.02.
+    ''' </summary>
+    <Fact>
+    Public Sub EgalisationGlissement_Button11_Gs1EgalGs2()
+        Demarrer()
+        SurUI(Sub()
+                  Dim fo = Formes()
+                  Assert.True(gs1 - gs2 > 3)
+                  GetType(MDIdenture).GetMethod("AffichageOptimisation_gs", bf).Invoke(fo.MDIdenture, New Object() {Nothing, EventArgs.Empty})
+                  Dim o = fo.frm_outils_divers
+                  Dim x1 As String = o.aff1_x1.Text
+                  GetType(frm_outils_divers).GetMethod("Command7_Click", bf).Invoke(o, New Object() {o.Button11, EventArgs.Empty})
+                  Assert.Equal(x1, fo.frm1_pignon.aff_x1.Text)
+                  Assert.Equal(0.288, deport1, 6)
+                  Assert.Equal(0.0, deport1 + deport2, 9)
+                  Assert.Equal(35.0, entraxe_w, 9)
+                  Assert.True(Math.Abs(gs1 - gs2) < 0.02, gs1 & " / " & gs2)
+              End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Flank temperature (VDI 2736) from frm_resistance Button_2640 on the start project
+    ''' (P = Ft.v, z 20 / 50, b 10, m 1, teta_0 20, mu 0.04, ED 1) with k_teta,Fla 2.4, housing
+    ''' 500000 mm² and R_lambda_G 0.1 typed: teta_Fla1 = teta_0 + P[kW].mu.136.(u+1)/(z2+5u).ED^0.64
+    ''' .(k.9000/(b.z1.(v.m)^0.75) + 6.3.R/A[m²]); reopened, the housing shows as typed.
+    ''' </summary>
+    <Fact>
+    Public Sub TemperatureFlancs_VDI2736_ValeursTapees()
+        Demarrer()
+        SurUI(Sub()
+                  Dim fo = Formes()
+                  Dim ouvrir = Sub() GetType(frm_resistance).GetMethod("AffichageCalculsParticuliers1", bf).Invoke(fo.frm_resistance, New Object() {Nothing, EventArgs.Empty})
+                  ouvrir()
+                  Dim o = fo.frm_outils_divers
+                  Try
+                      o.aff_VDI_kteta_Fla.Text = "2.4"
+                      o.aff_VDI_Ag.Text = "500000"
+                      o.aff_VDI_RlambdaG.Text = "0.1"
+                      Dim u As Double = 50 / 20, vm As Double = Math.Abs(vitTangentielle) * 1
+                      Dim attendu As Double = 20 + Math.Abs(puissance) / 1000 * 0.04 * 136 * (u + 1) / (50 + 5 * u) * (2.4 * 9000 / (10 * 20 * vm ^ 0.75) + 6.3 * 0.1 / 0.5)
+                      Assert.True(attendu > 20.1)
+                      Assert.Equal(attendu, VDI_teta_Fla1, 9)
+                      Assert.Equal(Format(attendu, "0.0"), o.aff_VDI_teta_Fla1.Text)
+                      ouvrir()
+                      o = fo.frm_outils_divers
+                      Assert.Equal("500000", o.aff_VDI_Ag.Text)
+                  Finally
+                      o.aff_VDI_kteta_Fla.Text = "" : o.aff_VDI_Ag.Text = "" : o.aff_VDI_RlambdaG.Text = "0"
+                  End Try
+              End Sub)
+    End Sub
+
 End Class
