@@ -1,4 +1,5 @@
 Imports System.Globalization
+Imports System.Reflection
 
 Public Class AideDefinitionTests
     ''' <summary>
@@ -33,6 +34,83 @@ Public Class AideDefinitionTests
                       Assert.Equal(32.0, Double.Parse(f.aff_a1o.Text, c), 2)
                   Finally
                       f.Dispose()
+                  End Try
+              End Sub)
+    End Sub
+
+    Private Const bf As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance
+
+    ''' <summary>
+    ''' Pre-definition from the tools menu (exter): sliders loads 5, wear 2, compact size 3, low
+    ''' noise 1, efficiency 4, the others 0. The module column of the shipped COEF_CDC_EXTER.TXT
+    ''' holds 1, 1, 0.3, 0, -1, -0.5, -0.3, -0.5, so trend 1 = 5 + 0.6 - 3 - 0.5 - 1.2 = 0.9.
+    ''' </summary>
+    <Fact>
+    Public Sub PreDefinition_TendanceModule()
+        Demarrer()
+        SurUI(Sub()
+                  Dim fo = Formes()
+                  fo.MDIdenture.mnuOutilsPreDefinition(Nothing, EventArgs.Empty)
+                  Dim a = fo.frm_aide_definition
+                  Dim curseurs = {a.TrackBar1, a.TrackBar2, a.TrackBar3, a.TrackBar4, a.TrackBar5, a.TrackBar6, a.TrackBar7, a.TrackBar8}
+                  Dim valeurs = {5, 0, 2, 0, 3, 1, 4, 0}
+                  For k = 0 To 7 : curseurs(k).Value = valeurs(k) : Next
+                  GetType(frm_aide_definition).GetMethod("TrackBar_Scroll", bf).Invoke(a, New Object() {a.TrackBar1, EventArgs.Empty})
+                  Assert.Equal(0.9, Double.Parse(a.valeur_1.Text, CultureInfo.CurrentCulture), 9)
+              End Sub)
+    End Sub
+
+    ''' <summary>Shift optimisation: a step below 0.04 typed in the range panel is refused with 6500.</summary>
+    <Fact>
+    Public Sub OptimisationDeports_PasTropFin_6500()
+        Demarrer()
+        SurUI(Sub()
+                  Dim fo = Formes()
+                  fo.MDIdenture.mnuOutilDeports(Nothing, EventArgs.Empty)
+                  Dim a = fo.frm_aide_definition
+                  Dim n As Integer = BoitesFermees.Count
+                  a.aff_increment_X.Text = "0.02"
+                  Try
+                      GetType(frm_aide_definition).GetMethod("button23_Click", bf).Invoke(a, New Object() {a.button23, EventArgs.Empty})
+                  Finally
+                      a.aff_increment_X.Text = "0.05"
+                  End Try
+                  Assert.Equal(n + 1, BoitesFermees.Count)
+                  Assert.EndsWith(texte_objets(6500), BoitesFermees(n))
+              End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Shift optimisation chart on the single point x1 = 0.2, x2 = -0.2 of the start project, no
+    ''' centre-distance clearance typed: the
+    ''' specific sliding gs2 the chart finds there, (Vr1 - Vr2) / Vr2, is that of calcul_engrenage
+    ''' with those shifts and the tip diameters m (z + 2 (x + 1)) = 22.4 and 51.6 typed in the
+    ''' pinion and wheel (aw stays 35).
+    ''' </summary>
+    <Fact>
+    Public Sub OptimisationDeports_PointDuGraphiqueCommeLeNoyau()
+        Demarrer()
+        SurUI(Sub()
+                  Dim fo = Formes()
+                  fo.MDIdenture.mnuOutilDeports(Nothing, EventArgs.Empty)
+                  Dim a = fo.frm_aide_definition
+                  Dim jeu As String = a.aff_jeu_entraxe.Text
+                  a.aff_X1_min.Text = "0.2" : a.aff_X1_max.Text = "0.2" : a.aff_X2_min.Text = "-0.2" : a.aff_X2_max.Text = "-0.2"
+                  ' The chart takes the addendum coefficients the pinion and wheel boxes set (1 here).
+                  Dim ha As Double() = {ha1, ha2}
+                  ha1 = 1 : ha2 = 1
+                  Try
+                      a.aff_jeu_entraxe.Text = "0"
+                      Dim gs2Graphique As Double = (Vr1 - Vr2) / Vr2
+                      fo.frm1_pignon.aff_x1.Text = "0.2" : fo.frm1_pignon.aff_da1.Text = "22.4"
+                      fo.frm2_roue.aff_x2.Text = "-0.2" : fo.frm2_roue.aff_da2.Text = "51.6"
+                      calcul_engrenage()
+                      Assert.Equal(0.2, deport1, 9)
+                      Assert.Equal(35.0, entraxe_w, 9)
+                      Assert.Equal(gs2, gs2Graphique, 3) ' the chart inverts the involute numerically (F_involute)
+                  Finally
+                      a.aff_X1_min.Text = "-1" : a.aff_X1_max.Text = "1" : a.aff_X2_min.Text = "-1" : a.aff_X2_max.Text = "1"
+                      ha1 = ha(0) : ha2 = ha(1) : a.aff_jeu_entraxe.Text = jeu
                   End Try
               End Sub)
     End Sub

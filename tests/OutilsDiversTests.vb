@@ -57,6 +57,7 @@ Public Class OutilsDiversTests
                   GetType(MDIdenture).GetMethod("AffichageOptimisation_gs", bf).Invoke(fo.MDIdenture, New Object() {Nothing, EventArgs.Empty})
                   Dim o = fo.frm_outils_divers
                   Dim x1 As String = o.aff1_x1.Text
+                  gs1 = 0 : gs2 = 0
                   GetType(frm_outils_divers).GetMethod("Command7_Click", bf).Invoke(o, New Object() {o.Button11, EventArgs.Empty})
                   Assert.Equal(x1, fo.frm1_pignon.aff_x1.Text)
                   Assert.Equal(0.288, deport1, 6)
