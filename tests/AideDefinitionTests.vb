@@ -101,13 +101,14 @@ Public Class AideDefinitionTests
                   ha1 = 1 : ha2 = 1
                   Try
                       a.aff_jeu_entraxe.Text = "0"
+                      a.calcul_x1_x2(Nothing, EventArgs.Empty)
                       Dim gs2Graphique As Double = (Vr1 - Vr2) / Vr2
                       fo.frm1_pignon.aff_x1.Text = "0.2" : fo.frm1_pignon.aff_da1.Text = "22.4"
                       fo.frm2_roue.aff_x2.Text = "-0.2" : fo.frm2_roue.aff_da2.Text = "51.6"
                       calcul_engrenage()
                       Assert.Equal(0.2, deport1, 9)
                       Assert.Equal(35.0, entraxe_w, 9)
-                      Assert.Equal(gs2, gs2Graphique, 3) ' the chart inverts the involute numerically (F_involute)
+                      Assert.True(Math.Abs(gs2 - gs2Graphique) < 0.001, gs2 & " / " & gs2Graphique) ' the chart inverts the involute numerically (F_involute)
                   Finally
                       a.aff_X1_min.Text = "-1" : a.aff_X1_max.Text = "1" : a.aff_X2_min.Text = "-1" : a.aff_X2_max.Text = "1"
                       ha1 = ha(0) : ha2 = ha(1) : a.aff_jeu_entraxe.Text = jeu
