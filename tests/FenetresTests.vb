@@ -295,4 +295,101 @@ Public Class FenetresTests
               End Sub)
     End Sub
 
+    <Fact>
+    Public Sub RoueEtCouronneDeportDiametres()
+        Demarrage.Demarrer()
+        SurUI(Sub()
+                  Dim r = Global.SelleLia.My.MyProject.Forms.frm2_roue
+                  Dim k = Global.SelleLia.My.MyProject.Forms.frm3_roue
+                  Try
+                      ' Wheel z 50, m 1, ha 1, hf 1.25; x2 = 0.3 keeping the heights:
+                      ' da2 = 50 + 2 (0.3 + 1) = 52.6, df2 = 50 + 2 (0.3 - 1.25) = 48.1.
+                      Appel(r, "AfficherBoiteDeport", r.aff_x2)
+                      r.aff_x.Text = "0.3"
+                      r.Option5.Checked = True
+                      Appel(r, "CalculerBoiteDeport", r.Command9)
+                      Assert.Equal(0.3, deport2, 6)
+                      Assert.Equal(52.6, dtete2, 6)
+                      Assert.Equal(48.1, dpied2, 6)
+                      ' Tip 53: ha2 = (53 - 50 - 0.6) / 2 = 1.2. Root from hf 1.4: 50 + 2 (0.3 - 1.4) = 47.8.
+                      Appel(r, "AfficherBoiteDtete", r.aff_da2)
+                      r.aff2_da2.Text = "53"
+                      Appel(r, "CalculerBoiteDtete", r.Command11)
+                      Assert.Equal("1.200", r.aff_ha2.Text)
+                      Appel(r, "AfficherBoiteDpied", r.aff_hf2)
+                      r.aff2_hf2.Text = "1.4"
+                      Appel(r, "CalculerBoiteDpied", r.Command10)
+                      Assert.Equal(47.8, dpied2, 6)
+                      ' Ring of the planetary set, z 54: sn 1.4 gives x3 = (pi / 2 - 1.4) / (2 tan 20) = 0.2346;
+                      ' internal tip da3 = 54 - 2 (1 - x3) = 52.469, root 54 + 2 (1.25 + x3) = 56.969.
+                      MDI.SelectionEngrenageParEtage(MDI.ToolStripMenuItem107, EventArgs.Empty)
+                      Appel(k, "AfficherBoiteDeport", k.aff_sn3)
+                      k.aff_sn.Text = "1.4"
+                      k.Option5.Checked = True
+                      Appel(k, "CalculerBoiteDeport", k.Command9)
+                      Assert.Equal("0.2346", k.aff_x3.Text)
+                      Assert.Equal("52.469", k.aff_da3.Text)
+                      Assert.Equal("56.969", k.aff_df3.Text)
+                  Finally
+                      MDI.SelectionEngrenageParEtage(MDI.ToolStripMenuItem101, EventArgs.Empty)
+                      MDI.mnuFileNew(Nothing, EventArgs.Empty)
+                  End Try
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub VisEpaisseurFiletEtRayonPiedMaxi()
+        Demarrage.Demarrer()
+        SurUI(Sub()
+                  Dim p = Global.SelleLia.My.MyProject.Forms.frm1_pignon
+                  Try
+                      MDI.SelectionEngrenageParEtage(MDI.ToolStripMenuItem103, EventArgs.Empty)
+                      ' Thread thickness 1.7 on mn 1: coefficient 1.7 / pi = 0.5411.
+                      Appel(p, "AfficherBoiteEpFilet", p.aff_sn1_vis)
+                      p.aff_sn_vis.Text = "1.7"
+                      Appel(p, "CalculerBoiteEpFilet", p.Command18)
+                      Assert.Equal("0.5411", p.aff_Csx1.Text)
+                      Assert.Equal(0.5411 * pasAxial, st1, 9)
+                      ' Largest root fillet in the thread space: r (1 / cos at - tan at) = p / 2 - s / 2
+                      ' - (d1 - df1) / 2 tan at (about 0.382 here), taken up to the next 0.01 mt step.
+                      Dim at As Double = alpha_t, h As Double = (dprimitif1 - dpied1) / 2
+                      Dim rf As Double = (pasAxial / 2 - st1 / 2 - h * Math.Tan(at)) / (1 / Math.Cos(at) - Math.Tan(at))
+                      Dim pas As Double = 0.01 * module_t
+                      p.AfficherBoiteRfMaxi()
+                      Assert.Equal(Format(Math.Ceiling(rf / pas) * pas, "0.00"), p.aff_rf1_max.Text)
+                      Assert.InRange(rf, 0.37, 0.39)
+                  Finally
+                      MDI.SelectionEngrenageParEtage(MDI.ToolStripMenuItem101, EventArgs.Empty)
+                      MDI.mnuFileNew(Nothing, EventArgs.Empty)
+                  End Try
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ToleranceImageEtExportRefuse()
+        Demarrage.Demarrer()
+        SurUI(Sub()
+                  MDI.mnuAffichTolerance(Nothing, EventArgs.Empty)
+                  Dim f = Global.SelleLia.My.MyProject.Forms.frm_tolerance
+                  Dim nom As String = IO.Path.Combine(Dossier(), "DOCS", "print", "image.bmp")
+                  If IO.File.Exists(nom) Then IO.File.Delete(nom)
+                  Try
+                      ' The graph (480 x 320) is written at screen scale 1920 / 1920 plus an 8 px margin.
+                      Appel(f, "sauvegarde_image", f.Button44)
+                      Using b As New Bitmap(nom)
+                          Assert.Equal(New Size(f.Picture2.Width + 8, f.Picture2.Height + 8), b.Size)
+                      End Using
+                      ' Export: the unlicensed version refuses with 6080 and opens no file dialog.
+                      Dim n As Integer = BoitesFermees.Count
+                      f.TabControl1.SelectedIndex = 0
+                      Appel(f, "Export_Resultats", f.Button_4)
+                      Assert.Equal(1, BoitesFermees.Count - n)
+                      Assert.Contains(texte_objets(6080), BoitesFermees.Last())
+                      Assert.Equal(2, f.TabControl1.SelectedIndex)
+                  Finally
+                      f.TabControl1.SelectedIndex = 0
+                  End Try
+              End Sub)
+    End Sub
+
 End Class
