@@ -86,6 +86,10 @@ Public Module Demarrage
                 For Each c As Control In f.Controls
                     texte &= " | " & c.Text
                 Next
+                ' A MsgBox draws its text itself (Mono keeps it in msgbox_text): recorded as shown,
+                ' since another handler may change the global message while the box is open.
+                Dim champ = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                If champ IsNot Nothing Then texte &= " | " & CStr(champ.GetValue(f))
                 BoitesFermees.Add(texte & " | " & message)
                 f.Close()
             End If

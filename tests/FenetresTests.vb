@@ -392,4 +392,34 @@ Public Class FenetresTests
               End Sub)
     End Sub
 
+    <Fact>
+    Public Sub CarterControle6510()
+        Demarrage.Demarrer()
+        SurUI(Sub()
+                  Dim p = Global.SelleLia.My.MyProject.Forms.frm1_pignon
+                  MDI.mnuAffichGeoCarter(Nothing, EventArgs.Empty)
+                  Dim c = Global.SelleLia.My.MyProject.Forms.frm0_carter
+                  Try
+                      ' The shift pop-up's "no diameters" option blanks da1: dtete1 = 0, so a valid
+                      ' distance of 35.2 is refused with 6510 and aff_aw keeps 35.000.
+                      Appel(p, "AfficherBoiteDeport", p.aff_x1)
+                      p.aff_x.Text = "0"
+                      p.Option6.Checked = True
+                      Appel(p, "CalculerBoiteDeport", p.Command9)
+                      Assert.Equal(0.0, dtete1)
+                      Dim n As Integer = BoitesFermees.Count
+                      Appel(c, "AfficherBoiteEntraxe", c.aff_aw)
+                      c.aff2_aw.Text = "35.2"
+                      Appel(c, "CalculerBoiteEntraxe", c.Command8)
+                      Assert.Contains(texte_objets(6510), String.Join(" ## ", BoitesFermees.Skip(n)))
+                      Assert.Equal(Format(35.0, "0.000"), c.aff_aw.Text)
+                  Finally
+                      Appel(p, "AfficherBoiteDeport", p.aff_x1)
+                      p.aff_x.Text = "0"
+                      p.Option5.Checked = True
+                      Appel(p, "CalculerBoiteDeport", p.Command9)
+                  End Try
+              End Sub)
+    End Sub
+
 End Class
