@@ -459,9 +459,10 @@ L0:
     End Sub
 
     ''' <summary>
-    ''' Root form and stress-concentration factors of an external tooth, with the formulas of
-    ''' calcul_conique: ISO trochoid (load at the outer point of single contact), radius root
-    ''' (DR) and load at the tip (NF: YFa, YSa on the same 30 degree section).
+    ''' Root form and stress-concentration factors of an external tooth, through the ISO 6336-3
+    ''' routines of the strength part (calculs.8.vb): ISO trochoid (load at the outer point of
+    ''' single contact), radius root (DR) and load at the tip (NF: YFa, YSa on the same 30 degree
+    ''' section).
     ''' </summary>
     Private Sub facteurs_pied_externe_epi(ByVal z As Double, ByVal zv As Double, ByVal x As Double, _
                                           ByVal d As Double, ByVal da As Double, ByVal df As Double, _
@@ -470,83 +471,38 @@ L0:
                                           ByRef YF_ISO As Double, ByRef YS_ISO As Double, _
                                           ByRef YF_DR As Double, ByRef YS_DR As Double, _
                                           ByRef YFa_NF As Double, ByRef YSa_NF As Double)
-        Const pi As Double = 3.14159265358979
-        Dim mn, an, inv_an, at, inv_at, dbn, dan, den, alpha_en, gamma_e, alpha_Fen As Double
-        Dim alpha_an, gamma_a, alpha_Fa As Double
-        Dim hfP, Ee, G, H, teta, aa, SFn, hFe, hFa, rhoF, rhoF_troc As Double
-        Dim rbase, rpied, phib, tetad, X4, Y4, SFn_DR, hFe_DR, hFa_DR As Double
-        Dim p1, p2, p3, p4, lb, lp0 As Double
+        Dim hfP, eps_an, db, teta As Double
+        Dim SFn, hFe, alpha_Fen, rhoF_troc, SFa, hFa, alpha_Fa, rhoF_a As Double
+        Dim SFn_DR, hFe_DR, hFa_DR, rhoF As Double
 
-        mn = module_n
-        an = alpha_n
-        inv_an = Tan(an) - an
-        at = Atan(Tan(an) / Cos(beta))
-        inv_at = Tan(at) - at
+        hfP = (d + 2 * x * module_n - df) / 2
+        eps_an = epsA / Cos(bb) ^ 2
+        db = d * Cos(Atan(Tan(alpha_n) / Cos(beta)))
 
-        dbn = mn * zv * Cos(an)
-        dan = mn * zv + da - d
-        den = 2 * Sqrt((Sqrt((dan / 2) ^ 2 - (dbn / 2) ^ 2) - (pi * d * Cos(beta) * Cos(an) / z * (epsA / Cos(bb) ^ 2 - 1))) ^ 2 + (dbn / 2) ^ 2)
-        alpha_en = Acos(dbn / den)
-        gamma_e = ((pi / 2) + 2 * Tan(an) * x) / zv + inv_an - (Tan(alpha_en) - alpha_en)
-        alpha_Fen = alpha_en - gamma_e
-        alpha_an = Acos(dbn / dan)
-        gamma_a = ((pi / 2) + 2 * Tan(an) * x) / zv + inv_an - (Tan(alpha_an) - alpha_an)
-        alpha_Fa = alpha_an - gamma_a
-
-        'profil trochoïde : section à 30 degrés
-        hfP = (d + 2 * x * mn - df) / 2
-        Ee = (pi / 4) * mn - hfP * Tan(an) - (1 - Sin(an)) * (rf / Cos(an))
-        G = rf / mn - hfP / mn + x
-        H = (2 / zv) * ((pi / 2) - (Ee / mn)) - (pi / 3)
-        teta = 0
-        Do
-            aa = 2 * G / zv * Tan(teta) - H
-            teta += 0.0001
-        Loop While Not (aa - teta < 0.00001) And teta < pi / 2
-        SFn = (zv * Sin((pi / 3) - teta) + Sqrt(3) * (G / Cos(teta) - rf / mn)) * mn
-        hFe = 0.5 * ((Cos(gamma_e) - Sin(gamma_e) * Tan(alpha_Fen)) * (den / mn) - zv * Cos((pi / 3) - teta) - (G / Cos(teta) - rf / mn)) * mn
-        hFa = 0.5 * ((Cos(gamma_a) - Sin(gamma_a) * Tan(alpha_Fa)) * (dan / mn) - zv * Cos((pi / 3) - teta) - (G / Cos(teta) - rf / mn)) * mn
-        rhoF_troc = (rf / mn + 2 * G ^ 2 / (Cos(teta) * (zv * Cos(teta) ^ 2 - 2 * G))) * mn
+        'profil trochoïde : section à 30 degrés, charge au point extérieur puis en tête
+        pied_dent_ISO6336(zv, x, da - d, hfP, rf, eps_an, False, SFn, hFe, alpha_Fen, rhoF_troc, teta)
+        pied_dent_ISO6336(zv, x, da - d, hfP, rf, eps_an, True, SFa, hFa, alpha_Fa, rhoF_a, teta)
 
         rhoF = rhoF_troc
         If forme = "rayon" Then rhoF = rf
         If forme = "vif" Then rhoF = 0.01
 
-        YF_ISO = (6 * (hFe / mn) * Cos(alpha_Fen)) / (((SFn / mn) ^ 2) * Cos(an))
-        YS_ISO = facteur_YS_epi(SFn, hFe, rhoF)
+        YF_ISO = F_YF_ISO(hFe, SFn, alpha_Fen)
+        YS_ISO = F_YS_ISO(SFn, hFe, rhoF)
 
         'profil à rayon de pied (DR)
-        phib = (1 / z) * ((pi / 2) + 2 * x * Tan(an)) + inv_at
-        tetad = pi / 2 - phib
-        rbase = d * Cos(at) / 2
-        rpied = df / 2
-        If (rpied + rf) < rbase Then
-            p1 = Asin(rf / (rpied + rf))
-            X4 = (rpied + rf) * Cos(tetad - p1)
-            Y4 = (rpied + rf) * Sin(tetad - p1)
-        Else
-            p2 = Acos(rbase / (rpied + rf))
-            lb = (rpied + rf) * Sin(p2) - rf
-            p1 = Atan(lb / rbase)
-            lp0 = lb / Sin(p1)
-            p3 = Acos(rbase / lp0)
-            p4 = pi / 2 - phib + (Tan(p3) - p3)
-            X4 = (rpied + rf) * Cos(p4 - (p2 - p1))
-            Y4 = (rpied + rf) * Sin(p4 - (p2 - p1))
-        End If
-        SFn_DR = 2 * (X4 - rf * Cos(pi / 6)) * Cos(beta)
-        hFe_DR = rbase / Cos(alpha_Fen) - (Y4 - rf * Sin(pi / 6))
-        hFa_DR = rbase / Cos(alpha_Fa) - (Y4 - rf * Sin(pi / 6))
-        YF_DR = (6 * (hFe_DR / mn) * Cos(alpha_Fen)) / (((SFn_DR / mn) ^ 2) * Cos(an))
-        YS_DR = facteur_YS_epi(SFn_DR, hFe_DR, rhoF)
+        pied_dent_DR(z, x, db, da, df, rf, alpha_Fen, SFn_DR, hFe_DR)
+        pied_dent_DR(z, x, db, da, df, rf, alpha_Fa, SFn_DR, hFa_DR)
+        YF_DR = F_YF_ISO(hFe_DR, SFn_DR, alpha_Fen)
+        YS_DR = F_YS_ISO(SFn_DR, hFe_DR, rhoF)
 
         'charge en tête (NF) sur la section du profil de pied choisi
         If forme = "rayon" Then
-            YFa_NF = (6 * (hFa_DR / mn) * Cos(alpha_Fa)) / (((SFn_DR / mn) ^ 2) * Cos(an))
-            YSa_NF = facteur_YS_epi(SFn_DR, hFa_DR, rhoF)
+            YFa_NF = F_YF_ISO(hFa_DR, SFn_DR, alpha_Fa)
+            YSa_NF = F_YS_ISO(SFn_DR, hFa_DR, rhoF)
         Else
-            YFa_NF = (6 * (hFa / mn) * Cos(alpha_Fa)) / (((SFn / mn) ^ 2) * Cos(an))
-            YSa_NF = facteur_YS_epi(SFn, hFa, rhoF)
+            YFa_NF = F_YF_ISO(hFa, SFa, alpha_Fa)
+            YSa_NF = F_YS_ISO(SFa, hFa, rhoF)
         End If
     End Sub
 
@@ -581,22 +537,10 @@ L0:
         wa = sn3 / 2 + ya * Tan(an)
         hFe = y30 - ye - we * Tan(an)
         hFa = y30 - ya - wa * Tan(an)
-        YF = (6 * (hFe / mn) * Cos(an)) / (((SFn / mn) ^ 2) * Cos(an))
-        YS = facteur_YS_epi(SFn, hFe, rho)
-        YFa_NF = (6 * (hFa / mn) * Cos(an)) / (((SFn / mn) ^ 2) * Cos(an))
-        YSa_NF = facteur_YS_epi(SFn, hFa, rho)
+        YF = F_YF_ISO(hFe, SFn, an)
+        YS = F_YS_ISO(SFn, hFe, rho)
+        YFa_NF = F_YF_ISO(hFa, SFn, an)
+        YSa_NF = F_YS_ISO(SFn, hFa, rho)
     End Sub
-
-    ''' <summary>
-    ''' Stress-concentration factor as calcul_conique computes it:
-    ''' YS = (1.2 + 0.13 L) qs^(1 / (1.21 + 2.3 / L)), L = SFn / h, qs = SFn / (2 rhoF).
-    ''' </summary>
-    Private Function facteur_YS_epi(ByVal SFn As Double, ByVal h As Double, ByVal rhoF As Double) As Double
-        Dim L, qs As Double
-        If h = 0 Or rhoF = 0 Then Return 1
-        L = SFn / h
-        qs = SFn / (2 * rhoF)
-        Return (1.2 + 0.13 * L) * (qs ^ (1 / (1.21 + 2.3 / L)))
-    End Function
 
 End Module
