@@ -322,65 +322,7 @@ lab5:   entraxe_min = (module_t1 * nbdent1 + 2 * deport1 * module_n + module_t2 
         '----------------------
         dbase2_M = dprimitif2_M * Math.Cos(alpha_t2_M)
 
-        'valeurs des dilatations et expansion pour les engrenages
-        '--------------------------------------------------------
-        deltaT_max = temp_max - 20 'difference de temperature maximum
-        deltaT_min = temp_min - 20 'difference de temperature minimum
-        ' At 20 °C the factors carry only the humidity term.
-        deltaT_amb = 0 ' difference de temperature ambiante
-        ' 50 % RH is the reference, so its expansion is 0 and the 0 % and 100 % values are
-        ' measured from it.
-        expansion_0_RH0 = (0 - reprise_humidite_0_RH50) / 4
-        expansion_0_RH50 = 0
-        expansion_0_RH100 = (reprise_humidite_0_RH100 - reprise_humidite_0_RH50) / 4
-        expansion_1_RH0 = (0 - reprise_humidite_1_RH50) / 4
-        expansion_1_RH50 = 0
-        expansion_1_RH100 = (reprise_humidite_1_RH100 - reprise_humidite_1_RH50) / 4
-        expansion_2_RH0 = (0 - reprise_humidite_2_RH50) / 4
-        expansion_2_RH50 = 0
-        expansion_2_RH100 = (reprise_humidite_2_RH100 - reprise_humidite_2_RH50) / 4
-        '=========================================
-        f_evolution0_T20_RH0 = (1 + deltaT_amb * dilatation_0) * (1 + expansion_0_RH0 / 100)
-        f_evolution1_T20_RH0 = (1 + deltaT_amb * dilatation_1) * (1 + expansion_1_RH0 / 100)
-        f_evolution2_T20_RH0 = (1 + deltaT_amb * dilatation_2) * (1 + expansion_2_RH0 / 100)
-        ' Index 4 is the tooth-count weighted mean of gears 1 and 2. Example: z 20/40 with
-        ' 1.002/1.004 gives 1.00333.
-        f_evolution4_T20_RH0 = (nbdent1 * f_evolution1_T20_RH0 + nbdent2 * f_evolution2_T20_RH0) / (nbdent1 + nbdent2)
-        f_evolution0_T20_RH50 = (1 + deltaT_amb * dilatation_0) * (1 + expansion_0_RH50 / 100)
-        f_evolution1_T20_RH50 = (1 + deltaT_amb * dilatation_1) * (1 + expansion_1_RH50 / 100)
-        f_evolution2_T20_RH50 = (1 + deltaT_amb * dilatation_2) * (1 + expansion_2_RH50 / 100)
-        f_evolution4_T20_RH50 = (nbdent1 * f_evolution1_T20_RH50 + nbdent2 * f_evolution2_T20_RH50) / (nbdent1 + nbdent2)
-        f_evolution0_T20_RH100 = (1 + deltaT_amb * dilatation_0) * (1 + expansion_0_RH100 / 100)
-        f_evolution1_T20_RH100 = (1 + deltaT_amb * dilatation_1) * (1 + expansion_1_RH100 / 100)
-        f_evolution2_T20_RH100 = (1 + deltaT_amb * dilatation_2) * (1 + expansion_2_RH100 / 100)
-        f_evolution4_T20_RH100 = (nbdent1 * f_evolution1_T20_RH100 + nbdent2 * f_evolution2_T20_RH100) / (nbdent1 + nbdent2)
-        '=========================================
-        f_evolution0_Tmin_RH0 = (1 + deltaT_min * dilatation_0) * (1 + expansion_0_RH0 / 100)
-        f_evolution1_Tmin_RH0 = (1 + deltaT_min * dilatation_1) * (1 + expansion_1_RH0 / 100)
-        f_evolution2_Tmin_RH0 = (1 + deltaT_min * dilatation_2) * (1 + expansion_2_RH0 / 100)
-        f_evolution4_Tmin_RH0 = (nbdent1 * f_evolution1_Tmin_RH0 + nbdent2 * f_evolution2_Tmin_RH0) / (nbdent1 + nbdent2)
-        f_evolution0_Tmin_RH50 = (1 + deltaT_min * dilatation_0) * (1 + expansion_0_RH50 / 100)
-        f_evolution1_Tmin_RH50 = (1 + deltaT_min * dilatation_1) * (1 + expansion_1_RH50 / 100)
-        f_evolution2_Tmin_RH50 = (1 + deltaT_min * dilatation_2) * (1 + expansion_2_RH50 / 100)
-        f_evolution4_Tmin_RH50 = (nbdent1 * f_evolution1_Tmin_RH50 + nbdent2 * f_evolution2_Tmin_RH50) / (nbdent1 + nbdent2)
-        f_evolution0_Tmin_RH100 = (1 + deltaT_min * dilatation_0) * (1 + expansion_0_RH100 / 100)
-        f_evolution1_Tmin_RH100 = (1 + deltaT_min * dilatation_1) * (1 + expansion_1_RH100 / 100)
-        f_evolution2_Tmin_RH100 = (1 + deltaT_min * dilatation_2) * (1 + expansion_2_RH100 / 100)
-        f_evolution4_Tmin_RH100 = (nbdent1 * f_evolution1_Tmin_RH100 + nbdent2 * f_evolution2_Tmin_RH100) / (nbdent1 + nbdent2)
-        '=========================================
-        f_evolution0_Tmax_RH0 = (1 + deltaT_max * dilatation_0) * (1 + expansion_0_RH0 / 100)
-        f_evolution1_Tmax_RH0 = (1 + deltaT_max * dilatation_1) * (1 + expansion_1_RH0 / 100)
-        f_evolution2_Tmax_RH0 = (1 + deltaT_max * dilatation_2) * (1 + expansion_2_RH0 / 100)
-        f_evolution4_Tmax_RH0 = (nbdent1 * f_evolution1_Tmax_RH0 + nbdent2 * f_evolution2_Tmax_RH0) / (nbdent1 + nbdent2)
-        f_evolution0_Tmax_RH50 = (1 + deltaT_max * dilatation_0) * (1 + expansion_0_RH50 / 100)
-        f_evolution1_Tmax_RH50 = (1 + deltaT_max * dilatation_1) * (1 + expansion_1_RH50 / 100)
-        f_evolution2_Tmax_RH50 = (1 + deltaT_max * dilatation_2) * (1 + expansion_2_RH50 / 100)
-        f_evolution4_Tmax_RH50 = (nbdent1 * f_evolution1_Tmax_RH50 + nbdent2 * f_evolution2_Tmax_RH50) / (nbdent1 + nbdent2)
-        f_evolution0_Tmax_RH100 = (1 + deltaT_max * dilatation_0) * (1 + expansion_0_RH100 / 100)
-        f_evolution1_Tmax_RH100 = (1 + deltaT_max * dilatation_1) * (1 + expansion_1_RH100 / 100)
-        f_evolution2_Tmax_RH100 = (1 + deltaT_max * dilatation_2) * (1 + expansion_2_RH100 / 100)
-        f_evolution4_Tmax_RH100 = (nbdent1 * f_evolution1_Tmax_RH100 + nbdent2 * f_evolution2_Tmax_RH100) / (nbdent1 + nbdent2)
-        '=========================================
+        calcul_evolution_dimensions()
         valeur = 1
         ' valeur=1 selects the sign in the pin formulas. Dpige1_t is the pin diameter touching at
         ' the shifted pitch circle.
@@ -501,6 +443,72 @@ lab5:   entraxe_min = (module_t1 * nbdent1 + 2 * deport1 * module_n + module_t2 
 L0:
         message = texte_objets(6400)
         MsgBox(message & " error 30", MsgBoxStyle.Critical, titre_logiciel)
+    End Sub
+
+    ''' <summary>
+    ''' Dimension factors of the climate cases (temperature and humidity) for elements 0 to 2 and
+    ''' index 4, read by calcul_tolerances. calcul_gauche and calcul_exter_inter_crem_vis use them.
+    ''' </summary>
+    Private Sub calcul_evolution_dimensions()
+        'valeurs des dilatations et expansion pour les engrenages
+        '--------------------------------------------------------
+        deltaT_max = temp_max - 20 'difference de temperature maximum
+        deltaT_min = temp_min - 20 'difference de temperature minimum
+        ' At 20 °C the factors carry only the humidity term.
+        deltaT_amb = 0 ' difference de temperature ambiante
+        ' 50 % RH is the reference, so its expansion is 0 and the 0 % and 100 % values are
+        ' measured from it.
+        expansion_0_RH0 = (0 - reprise_humidite_0_RH50) / 4
+        expansion_0_RH50 = 0
+        expansion_0_RH100 = (reprise_humidite_0_RH100 - reprise_humidite_0_RH50) / 4
+        expansion_1_RH0 = (0 - reprise_humidite_1_RH50) / 4
+        expansion_1_RH50 = 0
+        expansion_1_RH100 = (reprise_humidite_1_RH100 - reprise_humidite_1_RH50) / 4
+        expansion_2_RH0 = (0 - reprise_humidite_2_RH50) / 4
+        expansion_2_RH50 = 0
+        expansion_2_RH100 = (reprise_humidite_2_RH100 - reprise_humidite_2_RH50) / 4
+        '=========================================
+        f_evolution0_T20_RH0 = (1 + deltaT_amb * dilatation_0) * (1 + expansion_0_RH0 / 100)
+        f_evolution1_T20_RH0 = (1 + deltaT_amb * dilatation_1) * (1 + expansion_1_RH0 / 100)
+        f_evolution2_T20_RH0 = (1 + deltaT_amb * dilatation_2) * (1 + expansion_2_RH0 / 100)
+        ' Index 4 is the tooth-count weighted mean of gears 1 and 2. Example: z 20/40 with
+        ' 1.002/1.004 gives 1.00333.
+        f_evolution4_T20_RH0 = (nbdent1 * f_evolution1_T20_RH0 + nbdent2 * f_evolution2_T20_RH0) / (nbdent1 + nbdent2)
+        f_evolution0_T20_RH50 = (1 + deltaT_amb * dilatation_0) * (1 + expansion_0_RH50 / 100)
+        f_evolution1_T20_RH50 = (1 + deltaT_amb * dilatation_1) * (1 + expansion_1_RH50 / 100)
+        f_evolution2_T20_RH50 = (1 + deltaT_amb * dilatation_2) * (1 + expansion_2_RH50 / 100)
+        f_evolution4_T20_RH50 = (nbdent1 * f_evolution1_T20_RH50 + nbdent2 * f_evolution2_T20_RH50) / (nbdent1 + nbdent2)
+        f_evolution0_T20_RH100 = (1 + deltaT_amb * dilatation_0) * (1 + expansion_0_RH100 / 100)
+        f_evolution1_T20_RH100 = (1 + deltaT_amb * dilatation_1) * (1 + expansion_1_RH100 / 100)
+        f_evolution2_T20_RH100 = (1 + deltaT_amb * dilatation_2) * (1 + expansion_2_RH100 / 100)
+        f_evolution4_T20_RH100 = (nbdent1 * f_evolution1_T20_RH100 + nbdent2 * f_evolution2_T20_RH100) / (nbdent1 + nbdent2)
+        '=========================================
+        f_evolution0_Tmin_RH0 = (1 + deltaT_min * dilatation_0) * (1 + expansion_0_RH0 / 100)
+        f_evolution1_Tmin_RH0 = (1 + deltaT_min * dilatation_1) * (1 + expansion_1_RH0 / 100)
+        f_evolution2_Tmin_RH0 = (1 + deltaT_min * dilatation_2) * (1 + expansion_2_RH0 / 100)
+        f_evolution4_Tmin_RH0 = (nbdent1 * f_evolution1_Tmin_RH0 + nbdent2 * f_evolution2_Tmin_RH0) / (nbdent1 + nbdent2)
+        f_evolution0_Tmin_RH50 = (1 + deltaT_min * dilatation_0) * (1 + expansion_0_RH50 / 100)
+        f_evolution1_Tmin_RH50 = (1 + deltaT_min * dilatation_1) * (1 + expansion_1_RH50 / 100)
+        f_evolution2_Tmin_RH50 = (1 + deltaT_min * dilatation_2) * (1 + expansion_2_RH50 / 100)
+        f_evolution4_Tmin_RH50 = (nbdent1 * f_evolution1_Tmin_RH50 + nbdent2 * f_evolution2_Tmin_RH50) / (nbdent1 + nbdent2)
+        f_evolution0_Tmin_RH100 = (1 + deltaT_min * dilatation_0) * (1 + expansion_0_RH100 / 100)
+        f_evolution1_Tmin_RH100 = (1 + deltaT_min * dilatation_1) * (1 + expansion_1_RH100 / 100)
+        f_evolution2_Tmin_RH100 = (1 + deltaT_min * dilatation_2) * (1 + expansion_2_RH100 / 100)
+        f_evolution4_Tmin_RH100 = (nbdent1 * f_evolution1_Tmin_RH100 + nbdent2 * f_evolution2_Tmin_RH100) / (nbdent1 + nbdent2)
+        '=========================================
+        f_evolution0_Tmax_RH0 = (1 + deltaT_max * dilatation_0) * (1 + expansion_0_RH0 / 100)
+        f_evolution1_Tmax_RH0 = (1 + deltaT_max * dilatation_1) * (1 + expansion_1_RH0 / 100)
+        f_evolution2_Tmax_RH0 = (1 + deltaT_max * dilatation_2) * (1 + expansion_2_RH0 / 100)
+        f_evolution4_Tmax_RH0 = (nbdent1 * f_evolution1_Tmax_RH0 + nbdent2 * f_evolution2_Tmax_RH0) / (nbdent1 + nbdent2)
+        f_evolution0_Tmax_RH50 = (1 + deltaT_max * dilatation_0) * (1 + expansion_0_RH50 / 100)
+        f_evolution1_Tmax_RH50 = (1 + deltaT_max * dilatation_1) * (1 + expansion_1_RH50 / 100)
+        f_evolution2_Tmax_RH50 = (1 + deltaT_max * dilatation_2) * (1 + expansion_2_RH50 / 100)
+        f_evolution4_Tmax_RH50 = (nbdent1 * f_evolution1_Tmax_RH50 + nbdent2 * f_evolution2_Tmax_RH50) / (nbdent1 + nbdent2)
+        f_evolution0_Tmax_RH100 = (1 + deltaT_max * dilatation_0) * (1 + expansion_0_RH100 / 100)
+        f_evolution1_Tmax_RH100 = (1 + deltaT_max * dilatation_1) * (1 + expansion_1_RH100 / 100)
+        f_evolution2_Tmax_RH100 = (1 + deltaT_max * dilatation_2) * (1 + expansion_2_RH100 / 100)
+        f_evolution4_Tmax_RH100 = (nbdent1 * f_evolution1_Tmax_RH100 + nbdent2 * f_evolution2_Tmax_RH100) / (nbdent1 + nbdent2)
+        '=========================================
     End Sub
 
 End Module

@@ -636,79 +636,29 @@ Partial Module calculs
 
         'valeurs des dilatations et expansion pour les engrenages
         '--------------------------------------------------------
-        ' As in calcul_gauche, with element 3 and index 5 (weighted mean of elements 2 and 3) for
-        ' the epicyclic train; calcul_tolerances reads them.
-        deltaT_max = temp_max - 20
-        deltaT_min = temp_min - 20
-        deltaT_amb = 0
-        expansion_0_RH0 = (0 - reprise_humidite_0_RH50) / 4
-        expansion_0_RH50 = 0
-        expansion_0_RH100 = (reprise_humidite_0_RH100 - reprise_humidite_0_RH50) / 4
-        expansion_1_RH0 = (0 - reprise_humidite_1_RH50) / 4
-        expansion_1_RH50 = 0
-        expansion_1_RH100 = (reprise_humidite_1_RH100 - reprise_humidite_1_RH50) / 4
-        expansion_2_RH0 = (0 - reprise_humidite_2_RH50) / 4
-        expansion_2_RH50 = 0
-        expansion_2_RH100 = (reprise_humidite_2_RH100 - reprise_humidite_2_RH50) / 4
+        ' As calcul_gauche for elements 0 to 2 and index 4, then element 3 and index 5 (weighted
+        ' mean of elements 2 and 3) for the epicyclic train; calcul_tolerances reads them.
+        calcul_evolution_dimensions()
         expansion_3_RH0 = (0 - reprise_humidite_3_RH50) / 4
         expansion_3_RH50 = 0
         expansion_3_RH100 = (reprise_humidite_3_RH100 - reprise_humidite_3_RH50) / 4
-        '=========================================
-        f_evolution0_T20_RH0 = (1 + deltaT_amb * dilatation_0) * (1 + expansion_0_RH0 / 100)
-        f_evolution1_T20_RH0 = (1 + deltaT_amb * dilatation_1) * (1 + expansion_1_RH0 / 100)
-        f_evolution2_T20_RH0 = (1 + deltaT_amb * dilatation_2) * (1 + expansion_2_RH0 / 100)
         f_evolution3_T20_RH0 = (1 + deltaT_amb * dilatation_3) * (1 + expansion_3_RH0 / 100)
-        f_evolution4_T20_RH0 = (nbdent1 * f_evolution1_T20_RH0 + nbdent2 * f_evolution2_T20_RH0) / (nbdent1 + nbdent2)
         f_evolution5_T20_RH0 = (nbdent2 * f_evolution2_T20_RH0 + nbdent3 * f_evolution3_T20_RH0) / (nbdent2 + nbdent3)
-        f_evolution0_T20_RH50 = (1 + deltaT_amb * dilatation_0) * (1 + expansion_0_RH50 / 100)
-        f_evolution1_T20_RH50 = (1 + deltaT_amb * dilatation_1) * (1 + expansion_1_RH50 / 100)
-        f_evolution2_T20_RH50 = (1 + deltaT_amb * dilatation_2) * (1 + expansion_2_RH50 / 100)
         f_evolution3_T20_RH50 = (1 + deltaT_amb * dilatation_3) * (1 + expansion_3_RH50 / 100)
-        f_evolution4_T20_RH50 = (nbdent1 * f_evolution1_T20_RH50 + nbdent2 * f_evolution2_T20_RH50) / (nbdent1 + nbdent2)
         f_evolution5_T20_RH50 = (nbdent2 * f_evolution2_T20_RH50 + nbdent3 * f_evolution3_T20_RH50) / (nbdent2 + nbdent3)
-        f_evolution0_T20_RH100 = (1 + deltaT_amb * dilatation_0) * (1 + expansion_0_RH100 / 100)
-        f_evolution1_T20_RH100 = (1 + deltaT_amb * dilatation_1) * (1 + expansion_1_RH100 / 100)
-        f_evolution2_T20_RH100 = (1 + deltaT_amb * dilatation_2) * (1 + expansion_2_RH100 / 100)
         f_evolution3_T20_RH100 = (1 + deltaT_amb * dilatation_3) * (1 + expansion_3_RH100 / 100)
-        f_evolution4_T20_RH100 = (nbdent1 * f_evolution1_T20_RH100 + nbdent2 * f_evolution2_T20_RH100) / (nbdent1 + nbdent2)
         f_evolution5_T20_RH100 = (nbdent2 * f_evolution2_T20_RH100 + nbdent3 * f_evolution3_T20_RH100) / (nbdent2 + nbdent3)
-        '=========================================
-        f_evolution0_Tmin_RH0 = (1 + deltaT_min * dilatation_0) * (1 + expansion_0_RH0 / 100)
-        f_evolution1_Tmin_RH0 = (1 + deltaT_min * dilatation_1) * (1 + expansion_1_RH0 / 100)
-        f_evolution2_Tmin_RH0 = (1 + deltaT_min * dilatation_2) * (1 + expansion_2_RH0 / 100)
         f_evolution3_Tmin_RH0 = (1 + deltaT_min * dilatation_3) * (1 + expansion_3_RH0 / 100)
-        f_evolution4_Tmin_RH0 = (nbdent1 * f_evolution1_Tmin_RH0 + nbdent2 * f_evolution2_Tmin_RH0) / (nbdent1 + nbdent2)
         f_evolution5_Tmin_RH0 = (nbdent2 * f_evolution2_Tmin_RH0 + nbdent3 * f_evolution3_Tmin_RH0) / (nbdent2 + nbdent3)
-        f_evolution0_Tmin_RH50 = (1 + deltaT_min * dilatation_0) * (1 + expansion_0_RH50 / 100)
-        f_evolution1_Tmin_RH50 = (1 + deltaT_min * dilatation_1) * (1 + expansion_1_RH50 / 100)
-        f_evolution2_Tmin_RH50 = (1 + deltaT_min * dilatation_2) * (1 + expansion_2_RH50 / 100)
         f_evolution3_Tmin_RH50 = (1 + deltaT_min * dilatation_3) * (1 + expansion_3_RH50 / 100)
-        f_evolution4_Tmin_RH50 = (nbdent1 * f_evolution1_Tmin_RH50 + nbdent2 * f_evolution2_Tmin_RH50) / (nbdent1 + nbdent2)
         f_evolution5_Tmin_RH50 = (nbdent2 * f_evolution2_Tmin_RH50 + nbdent3 * f_evolution3_Tmin_RH50) / (nbdent2 + nbdent3)
-        f_evolution0_Tmin_RH100 = (1 + deltaT_min * dilatation_0) * (1 + expansion_0_RH100 / 100)
-        f_evolution1_Tmin_RH100 = (1 + deltaT_min * dilatation_1) * (1 + expansion_1_RH100 / 100)
-        f_evolution2_Tmin_RH100 = (1 + deltaT_min * dilatation_2) * (1 + expansion_2_RH100 / 100)
         f_evolution3_Tmin_RH100 = (1 + deltaT_min * dilatation_3) * (1 + expansion_3_RH100 / 100)
-        f_evolution4_Tmin_RH100 = (nbdent1 * f_evolution1_Tmin_RH100 + nbdent2 * f_evolution2_Tmin_RH100) / (nbdent1 + nbdent2)
         f_evolution5_Tmin_RH100 = (nbdent2 * f_evolution2_Tmin_RH100 + nbdent3 * f_evolution3_Tmin_RH100) / (nbdent2 + nbdent3)
-        '=========================================
-        f_evolution0_Tmax_RH0 = (1 + deltaT_max * dilatation_0) * (1 + expansion_0_RH0 / 100)
-        f_evolution1_Tmax_RH0 = (1 + deltaT_max * dilatation_1) * (1 + expansion_1_RH0 / 100)
-        f_evolution2_Tmax_RH0 = (1 + deltaT_max * dilatation_2) * (1 + expansion_2_RH0 / 100)
         f_evolution3_Tmax_RH0 = (1 + deltaT_max * dilatation_3) * (1 + expansion_3_RH0 / 100)
-        f_evolution4_Tmax_RH0 = (nbdent1 * f_evolution1_Tmax_RH0 + nbdent2 * f_evolution2_Tmax_RH0) / (nbdent1 + nbdent2)
         f_evolution5_Tmax_RH0 = (nbdent2 * f_evolution2_Tmax_RH0 + nbdent3 * f_evolution3_Tmax_RH0) / (nbdent2 + nbdent3)
-        f_evolution0_Tmax_RH50 = (1 + deltaT_max * dilatation_0) * (1 + expansion_0_RH50 / 100)
-        f_evolution1_Tmax_RH50 = (1 + deltaT_max * dilatation_1) * (1 + expansion_1_RH50 / 100)
-        f_evolution2_Tmax_RH50 = (1 + deltaT_max * dilatation_2) * (1 + expansion_2_RH50 / 100)
         f_evolution3_Tmax_RH50 = (1 + deltaT_max * dilatation_3) * (1 + expansion_3_RH50 / 100)
-        f_evolution4_Tmax_RH50 = (nbdent1 * f_evolution1_Tmax_RH50 + nbdent2 * f_evolution2_Tmax_RH50) / (nbdent1 + nbdent2)
         f_evolution5_Tmax_RH50 = (nbdent2 * f_evolution2_Tmax_RH50 + nbdent3 * f_evolution3_Tmax_RH50) / (nbdent2 + nbdent3)
-        f_evolution0_Tmax_RH100 = (1 + deltaT_max * dilatation_0) * (1 + expansion_0_RH100 / 100)
-        f_evolution1_Tmax_RH100 = (1 + deltaT_max * dilatation_1) * (1 + expansion_1_RH100 / 100)
-        f_evolution2_Tmax_RH100 = (1 + deltaT_max * dilatation_2) * (1 + expansion_2_RH100 / 100)
         f_evolution3_Tmax_RH100 = (1 + deltaT_max * dilatation_3) * (1 + expansion_3_RH100 / 100)
-        f_evolution4_Tmax_RH100 = (nbdent1 * f_evolution1_Tmax_RH100 + nbdent2 * f_evolution2_Tmax_RH100) / (nbdent1 + nbdent2)
         f_evolution5_Tmax_RH100 = (nbdent2 * f_evolution2_Tmax_RH100 + nbdent3 * f_evolution3_Tmax_RH100) / (nbdent2 + nbdent3)
         '=========================================
 
