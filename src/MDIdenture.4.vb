@@ -235,6 +235,13 @@ Partial Public Class MDIdenture
         frm_outils_divers.Show()
         frm_outils_divers.Hide()
 
+        ' Under Mono a child's window is only made when it first paints, after Load, and each one
+        ' made is activated, so the last shown would end in front. Making them here, in the order
+        ' shown, leaves the front to the window that the stage selection below brings forward.
+        For Each enfant As Form In Me.MdiChildren
+            Dim fenetre_enfant As IntPtr = enfant.Handle
+        Next
+
 
         TabControlMenu1.SelectedIndex = 1 ' fenetre par défaut
 

@@ -25,6 +25,7 @@ Public Module Demarrage
     Public IniDuDemarrage As String()
     Public EntraxeDuDemarrage, DteteDuDemarrage As Double
     Public Da1AfficheDuDemarrage As String
+    Public SansFenetreDuDemarrage As List(Of String)
     Private ModeDuDemarrage As Boolean
 
     Public Sub SurUI(ByVal travail As Action)
@@ -118,6 +119,7 @@ Public Module Demarrage
                   EntraxeDuDemarrage = entraxe_w
                   DteteDuDemarrage = dtete1
                   Da1AfficheDuDemarrage = Formes().frm1_pignon.aff_da1.Text
+                  SansFenetreDuDemarrage = Formes().MDIdenture.MdiChildren.Where(Function(f) Not f.IsHandleCreated).Select(Function(f) f.Name).ToList()
               End Sub)
     End Sub
 

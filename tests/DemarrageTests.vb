@@ -11,6 +11,9 @@ Public Class DemarrageTests
         Assert.Equal(35.0, EntraxeDuDemarrage, 6)
         Assert.Equal(22.0, DteteDuDemarrage, 6)
         Assert.Equal(22.0, Val(Da1AfficheDuDemarrage), 6)
+        ' Every child window is made during Load, so none is activated after it and the pinion
+        ' window that the stage selection brings forward stays in front.
+        Assert.Empty(SansFenetreDuDemarrage)
     End Sub
 
     ' Every form that reads its images or texts through a ComponentResourceManager is built.
