@@ -341,8 +341,8 @@ Partial Public Class MDIdenture
 
 
                 frm1_pignon.aff_beta.Text = "5"
-                frm1_pignon.aff_sens1.Text = "à droite"
-                frm2_roue.aff_sens2.Text = "à droite"
+                frm1_pignon.aff_sens1.Text = sensHeliceDroite
+                frm2_roue.aff_sens2.Text = sensHeliceDroite
 
                 frm1_pignon.aff_mn.Text = "1"
                 frm1_pignon.aff_An.Text = "20"
@@ -419,8 +419,8 @@ Partial Public Class MDIdenture
                 frm1_pignon.aff_beta.Text = "30"
                 frm2_roue.aff_beta.Text = "10"
 
-                frm1_pignon.aff_sens1.Text = "à droite"
-                frm2_roue.aff_sens2.Text = "à droite"
+                frm1_pignon.aff_sens1.Text = sensHeliceDroite
+                frm2_roue.aff_sens2.Text = sensHeliceDroite
 
                 frm1_pignon.aff_mn.Text = "1"
                 frm1_pignon.aff_An.Text = "20"

@@ -177,4 +177,17 @@ Public Class NoyauTests
                 End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Gauche_en_anglais_sens_des_helices_et_angle_des_arbres()
+        SurType(Function(m) m.ToolStripMenuItem105,
+                Sub()
+                    ' The type's defaults: both hands right, beta 30° / 10°: sigma = 30 + 10 = 40°.
+                    calcul_engrenage()
+                    Assert.Equal("right hand", Fo.frm1_pignon.aff_sens1.Text)
+                    Assert.Equal("right hand", Fo.frm2_roue.aff_sens2.Text)
+                    Assert.Equal("40.000", Fo.frm0_carter.aff_Sigma.Text)
+                    Assert.Equal(Color.White, Fo.frm1_pignon.aff_sens1.BackColor)
+                End Sub)
+    End Sub
+
 End Class
