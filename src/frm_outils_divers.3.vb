@@ -401,24 +401,24 @@ affichage_texte2_3010.Click, affichage_texte_3630.Click, affichage_texte_3635.Cl
             Case "exter", "gauche"
                 ' Root diameter: df = mn*(z/cos(beta) + 2*(x - hf)). Example: mn=2, z=20, beta=0,
                 ' x=0.2, hf=1.25 gives 2*(20 - 2.1) = 35.8.
-                dpied1 = module_n * (nbdent1 / Cos(beta) + 2 * (deport1 - hf1))
-                dpied2 = module_n * (nbdent2 / Cos(beta) + 2 * (deport2 - hf2))
+                dpied1 = module_n * (nbdent1 / Cos(beta) + 2 * (deport1_option - hf1))
+                dpied2 = module_n * (nbdent2 / Cos(beta) + 2 * (deport2_option - hf2))
 
             Case "inter"
-                dpied1 = module_n * (nbdent1 / Cos(beta) + 2 * (deport1 - hf1))
+                dpied1 = module_n * (nbdent1 / Cos(beta) + 2 * (deport1_option - hf1))
                 ' The internal wheel's root lies outside its reference circle, so hf is added to
                 ' the shift instead of subtracted.
-                dpied2 = module_n * (nbdent2 / Cos(beta) + 2 * (hf2 + deport2))
+                dpied2 = module_n * (nbdent2 / Cos(beta) + 2 * (hf2 + deport2_option))
 
             Case "roue-vis"
                 dpied1 = dprimitif1 - 2 * module_n * hf1
-                dpied2 = module_n * (nbdent2 / Cos(beta) + 2 * (deport2 - hf2))
+                dpied2 = module_n * (nbdent2 / Cos(beta) + 2 * (deport2_option - hf2))
                 ' In the worm-gear case the x1 box holds the angle found above, so it is sent to
                 ' the pinion's beta field.
                 frm1_pignon.aff_beta.Text = aff2_x1.Text
             Case "cremaillere"
                 dpied1 = dprimitif1 - 1 * module_n * hf1
-                dpied2 = module_n * (nbdent2 / Cos(beta) + 2 * (deport2 - hf2))
+                dpied2 = module_n * (nbdent2 / Cos(beta) + 2 * (deport2_option - hf2))
 
 
         End Select

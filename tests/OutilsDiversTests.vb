@@ -99,4 +99,28 @@ Public Class OutilsDiversTests
               End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Special calculations from its toolbar button on z 23 / 57, mn 2, x 0: tip diameters 51.2 and
+    ''' 117.2 with addendum 1 give x1 = (51.2 - 46) / 4 - 1 = 0.3, x2 = (117.2 - 114) / 4 - 1 = -0.2;
+    ''' Confirm (Button22) sends df = mn (z + 2 (x - 1.25)): 2 (23 - 1.9) = 42.2, 2 (57 - 2.9) = 108.2.
+    ''' </summary>
+    <Fact>
+    Public Sub CalculsParticuliers_Valider_DiametresDePiedDesNouveauxDeports()
+        Demarrer()
+        SurUI(Sub()
+                  Dim fo = Formes(), p = fo.frm1_pignon, r = fo.frm2_roue
+                  p.aff_mn.Text = "2" : p.aff_Z1.Text = "23" : r.aff_Z2.Text = "57"
+                  p.aff_da1.Text = "50" : p.aff_df1.Text = "41" : r.aff_da2.Text = "118" : r.aff_df2.Text = "109"
+                  fo.frm0_carter.aff_aw.Text = "80"
+                  calcul_engrenage()
+                  GetType(MDIdenture).GetMethod("AffichageCalculsParticuliers", bf).Invoke(fo.MDIdenture, New Object() {Nothing, EventArgs.Empty})
+                  Dim o = fo.frm_outils_divers
+                  o.aff2_ha1.Text = "1" : o.aff2_ha2.Text = "1" : o.aff2_da1.Text = "51.2" : o.aff2_da2.Text = "117.2"
+                  GetType(frm_outils_divers).GetMethod("Valider_Calculs_Deport", bf).Invoke(o, New Object() {o.Button22, EventArgs.Empty})
+                  Assert.Equal("0.3000", p.aff_x1.Text)
+                  Assert.Equal("42.200", p.aff_df1.Text)
+                  Assert.Equal("108.200", r.aff_df2.Text)
+              End Sub)
+    End Sub
+
 End Class
