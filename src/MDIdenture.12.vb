@@ -11,17 +11,14 @@ Partial Class MDIdenture
 			Case ToolStripMenuExportDxf1.Name
 				Select Case type_engrenage
 					Case "exter", "inter", "gauche"
-						frm_tracage.data_element1()
-						Call fichiers.SaveFile_Fichier_DXF()
+						Call fichiers.SaveFile_Fichier_DXF(AddressOf frm_tracage.data_element1)
 					Case "roue-vis", "cremaillere"
-						frm_tracage.data_element1()
 						' Element 1 of a worm wheel or rack goes through
 						' SaveFile_Fichier_DXF_vis_crem. Element 2 of the same types uses the
 						' general SaveFile_Fichier_DXF.
-						Call fichiers.SaveFile_Fichier_DXF_vis_crem()
+						Call fichiers.SaveFile_Fichier_DXF_vis_crem(AddressOf frm_tracage.data_element1)
 					Case "epicycloidal"
-						frm_tracage.data_element1()
-						Call fichiers.SaveFile_Fichier_DXF()
+						Call fichiers.SaveFile_Fichier_DXF(AddressOf frm_tracage.data_element1)
 					Case "conique"
 						' Text 6130 is the notice shown for a type this command refuses. Exit Sub
 						' also skips the recalculation at the end.
@@ -32,14 +29,11 @@ Partial Class MDIdenture
 			Case ToolStripMenuExportDxf2.Name
 				Select Case type_engrenage
 					Case "exter", "inter", "gauche"
-						frm_tracage.data_element2()
-						Call fichiers.SaveFile_Fichier_DXF()
+						Call fichiers.SaveFile_Fichier_DXF(AddressOf frm_tracage.data_element2)
 					Case "roue-vis", "cremaillere"
-						frm_tracage.data_element2()
-						Call fichiers.SaveFile_Fichier_DXF()
+						Call fichiers.SaveFile_Fichier_DXF(AddressOf frm_tracage.data_element2)
 					Case "epicycloidal"
-						frm_tracage.data_element2()
-						Call fichiers.SaveFile_Fichier_DXF()
+						Call fichiers.SaveFile_Fichier_DXF(AddressOf frm_tracage.data_element2)
 					Case "conique"
 						message = texte_objets(6130)
 						MsgBox(message, MsgBoxStyle.Information, titre_logiciel)
@@ -50,8 +44,7 @@ Partial Class MDIdenture
 			Case ToolStripMenuExportDxf3.Name
 				Select Case type_engrenage
 					Case "epicycloidal"
-						frm_tracage.data_element3()
-						Call fichiers.SaveFile_Fichier_DXF()
+						Call fichiers.SaveFile_Fichier_DXF(AddressOf frm_tracage.data_element3)
 					Case "conique"
 						message = texte_objets(6130)
 						MsgBox(message, MsgBoxStyle.Information, titre_logiciel)
@@ -60,11 +53,9 @@ Partial Class MDIdenture
 			Case ToolStripMenuExportMouleDxf1.Name
 				Select Case type_engrenage
 					Case "exter", "inter", "gauche"
-						frm_tracage.data_element1_moule()
-						Call fichiers.SaveFile_Fichier_DXF()
+						Call fichiers.SaveFile_Fichier_DXF(AddressOf frm_tracage.data_element1_moule)
 					Case "epicycloidal"
-						frm_tracage.data_element1_moule()
-						Call fichiers.SaveFile_Fichier_DXF()
+						Call fichiers.SaveFile_Fichier_DXF(AddressOf frm_tracage.data_element1_moule)
 					' For the mould of element 1, worm wheel and rack are refused, while the mould
 					' of element 2 accepts them.
 					Case "roue-vis", "cremaillere", "conique"
@@ -75,14 +66,11 @@ Partial Class MDIdenture
 			Case ToolStripMenuExportMouleDxf2.Name
 				Select Case type_engrenage
 					Case "exter", "inter", "gauche"
-						frm_tracage.data_element2_moule()
-						Call fichiers.SaveFile_Fichier_DXF()
+						Call fichiers.SaveFile_Fichier_DXF(AddressOf frm_tracage.data_element2_moule)
 					Case "roue-vis", "cremaillere"
-						frm_tracage.data_element2_moule()
-						Call fichiers.SaveFile_Fichier_DXF()
+						Call fichiers.SaveFile_Fichier_DXF(AddressOf frm_tracage.data_element2_moule)
 					Case "epicycloidal"
-						frm_tracage.data_element2_moule()
-						Call fichiers.SaveFile_Fichier_DXF()
+						Call fichiers.SaveFile_Fichier_DXF(AddressOf frm_tracage.data_element2_moule)
 					Case "conique"
 						message = texte_objets(6130)
 						MsgBox(message, MsgBoxStyle.Information, titre_logiciel)
@@ -91,8 +79,7 @@ Partial Class MDIdenture
 			Case ToolStripMenuExportMouleDxf3.Name
 				Select Case type_engrenage
 					Case "epicycloidal"
-						frm_tracage.data_element3_moule()
-						Call fichiers.SaveFile_Fichier_DXF()
+						Call fichiers.SaveFile_Fichier_DXF(AddressOf frm_tracage.data_element3_moule)
 					Case "conique"
 						message = texte_objets(6130)
 						MsgBox(message, MsgBoxStyle.Information, titre_logiciel)

@@ -61,7 +61,7 @@ Module fichiers
 		PrintLine(F, R_DXF) 'valeur 40
 		PrintLine(F, 0) 'valeur 0
 	End Sub
-	Public Sub SaveFile_Fichier_DXF()
+	Public Sub SaveFile_Fichier_DXF(ByVal data_element As Action)
 		On Error GoTo erreur_enregis
 		' Only these two type_version values allow export; any other shows message 6080 and
 		' creates no file.
@@ -80,6 +80,9 @@ Module fichiers
 			MsgBox(message, MsgBoxStyle.Information, titre_logiciel)
 			Exit Sub
 		End If
+		' The chosen element is loaded once the file is named: a repaint behind the dialog
+		' loads the element of the window in front.
+		data_element()
 		
 		' A zero dtete or dpied stops export before the file is touched.
 		If dtete = 0 Or dpied = 0 Then
@@ -127,7 +130,7 @@ Module fichiers
 		message = texte_objets(6200)
 		MsgBox(message & " Error 500", MsgBoxStyle.Exclamation, titre_logiciel)
 	End Sub
-	Public Sub SaveFile_Fichier_DXF_vis_crem()
+	Public Sub SaveFile_Fichier_DXF_vis_crem(ByVal data_element As Action)
 		
 		On Error GoTo erreur_enregis_2
 		If type_version = 160459 Or type_version = 21158 Then
@@ -145,6 +148,7 @@ Module fichiers
 			MsgBox(message, MsgBoxStyle.Information, titre_logiciel)
 			Exit Sub
 		End If
+		data_element()
 		
 		If dtete = 0 Or dpied = 0 Then
 			message = texte_objets(6420)
