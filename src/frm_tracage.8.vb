@@ -109,11 +109,11 @@ Partial Friend Class frm_tracage
         mypenactifpied.DashStyle = Drawing2D.DashStyle.Solid
         mypeninterf.DashStyle = Drawing2D.DashStyle.Solid
         If type_engrenage = "exter" Or type_engrenage = "inter" Or type_engrenage = "gauche" Or type_engrenage = "cremaillere" Or type_engrenage = "roue-vis" Or type_engrenage = "epicycloidal" Then
-            ' Example: 20 teeth give 10 on each side of i = 0 and 21 positions; 21 teeth also give
-            ' 10 each side.
+            ' Example: 20 teeth give 10 on the left of i = 0 and 9 on the right, 20 positions (the
+            ' tenth on the right would lie on the tenth on the left); 21 teeth give 10 each side.
             If nbdent / 2 - Int(nbdent / 2) = 0 Then
                 nb_dent_gauche = CInt(nbdent / 2)
-                nb_dent_droite = CInt(nbdent / 2)
+                nb_dent_droite = CInt(nbdent / 2) - 1
             End If
             If nbdent / 2 - Int(nbdent / 2) <> 0 Then
                 nb_dent_gauche = CInt((nbdent - 1) / 2)

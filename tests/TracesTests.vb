@@ -184,4 +184,16 @@ Public Class TracesTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' The pinion drawing from its menu lays each of its 20 teeth once: i from -10 to 9, the tooth
+    ''' at +10 would lie on the one at -10. The DXF export of all teeth runs the same teeth.
+    ''' </summary>
+    <Fact>
+    Public Sub DentsTraceesUneFoisChacune()
+        AvecFenetre(Sub()
+                        M.mnuTraceElement(M.ToolStripButtonAccueilTraceElement1, EventArgs.Empty)
+                        Assert.Equal(20.0F, nb_dent_gauche + nb_dent_droite + 1)
+                    End Sub)
+    End Sub
+
 End Class
