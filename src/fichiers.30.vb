@@ -90,8 +90,8 @@ Partial Module fichiers
         ' The statistics and debug functions are emitted under the same CheckBox0 test as the
         ' footer checkboxes that call them. Both tests must change together.
         If frm_tracage.CheckBox0.Checked = True Then
-            PrintLine(F, "  var showStatistics = False;")
-            PrintLine(F, "  var showDebugLog = False;")
+            PrintLine(F, "  var showStatistics = false;")
+            PrintLine(F, "  var showDebugLog = false;")
             PrintLine(F, " ")
             PrintLine(F, "function toggleOverlayStatistics()")
             PrintLine(F, "{")
