@@ -557,7 +557,9 @@ Partial Module fichiers
             Case "exter", "inter", "roue-vis", "cremaillere", "epicycloidal", "conique"
                 ' Same order rule: click first, then read the tolerance results.
                 MDIdenture.ToolStripButtonAccueilTolerance.PerformClick() '2100
-                ' The third tab (index 2) is selected before any tolerance field is read.
+                ' The third tab (index 2) is selected, and so recalculated, before any tolerance field
+                ' is read; the tab change alone recalculates only when another tab was selected.
+                If frm_tolerance.TabControl1.SelectedIndex = 2 Then frm_tolerance.TabControl1_SelectedIndexChanged(Nothing, New System.EventArgs())
                 frm_tolerance.TabControl1.SelectedIndex = 2
                 FileSystem.PrintLine(F, MDIdenture.ToolStripButtonAccueilTolerance.Text)
                 ' Only the checked position button's text is written. If neither is checked, the

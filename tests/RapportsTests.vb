@@ -182,4 +182,28 @@ Public Class RapportsTests
                     End Sub)
     End Sub
 
+    ''' <summary>
+    ''' TXT export twice in a session, the centre distance moved from 35 to 35.2 between (MDI window
+    ''' shown, so that the tolerance rows are written): the second file's tolerance block is
+    ''' recalculated, its root clearances at room temperature, a - (da1 + df2) / 2, are the first
+    ''' file's plus 0.2.
+    ''' </summary>
+    <Fact>
+    Public Sub ExportTxtDeuxFoisToleranceRecalculee()
+        Dim fichiers = {"rapports_i29_1.txt", "rapports_i29_2.txt"}.Select(Function(n) System.IO.Path.Combine(System.IO.Path.GetTempPath(), n)).ToArray()
+        Dim ambiante As String = Nothing, jeu As String = Nothing
+        TracesTests.AvecFenetre(Sub()
+                                    SaveFile_Fichier_TXT(fichiers(0))
+                                    Forms.frm0_carter.aff_aw.Text = "35.2"
+                                    calcul_engrenage()
+                                    SaveFile_Fichier_TXT(fichiers(1))
+                                    ambiante = Forms.frm_tolerance.affichage_texte_3956.Text & ","
+                                    jeu = Forms.frm_tolerance.affichage_texte_3080.Text & " " & Forms.frm_tolerance.affichage_texte1_1216.Text & " "
+                                End Sub)
+        Dim valeurs = fichiers.Select(Function(f) System.IO.File.ReadAllLines(f).SkipWhile(Function(l) Not l.StartsWith(ambiante)).First(Function(l) l.StartsWith(jeu)).Split(","c).Skip(1).Select(Function(v) Val(v)).ToArray()).ToArray()
+        For Each c In {0, 2, 4}
+            Assert.Equal(valeurs(0)(c) + 0.2, valeurs(1)(c), 3)
+        Next
+    End Sub
+
 End Class
