@@ -110,7 +110,7 @@ Partial Class frm_tracage
             End If
         End If
 
-        'ligne des centres
+        'cercle de forme de pied : fin du raccordement de pied (P3)
         If CheckBox15.CheckState = CheckState.Checked Then
 
             Select Case type_engrenage

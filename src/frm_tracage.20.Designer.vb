@@ -519,7 +519,7 @@ Partial Class frm_tracage
         Me.CheckBox14.Name = "CheckBox14"
         Me.CheckBox14.Size = New System.Drawing.Size(149, 24)
         Me.CheckBox14.TabIndex = 14
-        Me.CheckBox14.Text = "3077 Cercle de tête"
+        Me.CheckBox14.Text = "3077 Cercle actif de pied"
         Me.CheckBox14.UseVisualStyleBackColor = True
         '
         'CheckBox15
@@ -530,7 +530,7 @@ Partial Class frm_tracage
         Me.CheckBox15.Name = "CheckBox15"
         Me.CheckBox15.Size = New System.Drawing.Size(149, 24)
         Me.CheckBox15.TabIndex = 15
-        Me.CheckBox15.Text = "3079 Cercle de pied"
+        Me.CheckBox15.Text = "3079 Cercle forme pied"
         Me.CheckBox15.UseVisualStyleBackColor = True
         '
         'CheckBox16
