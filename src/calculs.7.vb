@@ -667,8 +667,9 @@ Partial Module calculs
         calcul_resistance_exter_inter_crem_vis()
         calcul_iso1328_controle_exter_inter_crem_vis()
 
-        ' Drawing must stay last, because it runs after every value above has been set.
-        Call frm_tracage.tracage_profil_denture()
+        ' Drawing must stay last, because it runs after every value above has been set. The pinion
+        ' window draws as its Paint handler does: worm and rack have their own profile drawings.
+        If MDIdenture.ActiveMdiChild Is frm1_pignon Then frm1_pignon.image_dent1_Paint(Nothing, Nothing) Else Call frm_tracage.tracage_profil_denture()
 
         Exit Sub
 L0:

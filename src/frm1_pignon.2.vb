@@ -168,7 +168,7 @@ Partial Friend Class frm1_pignon
         MDIdenture.affichage_information(index_information)
     End Sub
 
-    Private Sub image_dent1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles image_dent1.Paint
+    Friend Sub image_dent1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles image_dent1.Paint
         ' Redraws only while this form is the active MDI child. Otherwise the paint event draws
         ' nothing.
         If Not MDIdenture.ActiveMdiChild.Name = Me.Name Then Exit Sub

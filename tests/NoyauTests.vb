@@ -177,4 +177,32 @@ Public Class NoyauTests
                 End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Cremaillere_et_vis_apercu_du_pignon()
+        ' OK with the pinion window in front: its preview shows the rack / worm thread as its Paint
+        ' handler does (pitch line at y 100, 30 px per module: root line at 100 - 1.25 x 30 = 62.5,
+        ' tip line at 100 + 30 = 130), not a standard tooth (a fan of lines, a one-tooth gear).
+        TracesTests.AvecFenetre(Sub()
+                                    Try
+                                        Fo.frm1_pignon.Activate()
+                                        For Each item In {Md().ToolStripMenuItem106, Md().ToolStripMenuItem103}
+                                            Md().SelectionEngrenageParEtage(item, EventArgs.Empty)
+                                            calcul_engrenage()
+                                            Dim bmp As New Bitmap(Fo.frm1_pignon.image_dent1.Width, Fo.frm1_pignon.image_dent1.Height)
+                                            Using g = Graphics.FromImage(bmp)
+                                                g.Clear(Color.White)
+                                                Fo.frm_tracage.dessinBufferred.Render(g)
+                                            End Using
+                                            Dim traces = Function(y0 As Integer, y1 As Integer) Enumerable.Range(y0, y1 - y0 + 1).Sum(
+                                                Function(y) Enumerable.Range(0, bmp.Width).Count(Function(x) bmp.GetPixel(x, y).GetBrightness() < 0.9))
+                                            Assert.Equal(0, traces(0, 58))
+                                            Assert.True(traces(129, 131) > 20)
+                                        Next
+                                    Finally
+                                        Md().SelectionEngrenageParEtage(Md().ToolStripMenuItem101, EventArgs.Empty)
+                                        calcul_engrenage()
+                                    End Try
+                                End Sub)
+    End Sub
+
 End Class
