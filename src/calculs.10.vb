@@ -136,7 +136,9 @@ Partial Module calculs
         ' The carrier sets the same centre distance entraxe_w for both meshes.
         aw = entraxe_w
         a0_23 = (dprimitif3 - d2) / 2
-        entraxe_min_couronne = (mt * nbdent3 + 2 * deport3 * module_n - mt * nbdent2 - 2 * deport2 * module_n) / 2
+        ' Zero-backlash distance as the sun/planet one: inv(alpha_wt) = inv(alpha_t) + 2 tan(alpha_n)
+        ' (x3 - x2) / (z3 - z2) (F_involute would not end on the infinite value of z3 = z2).
+        If nbdent3 = nbdent2 Then entraxe_min_couronne = 0 Else entraxe_min_couronne = a0_23 * Cos(at) / Cos(F_involute(inv_at + 2 * tan_an * (deport3 - deport2) / (nbdent3 - nbdent2)))
         If aw > 0 And Abs(a0_23 * Cos(at) / aw) <= 1 Then
             alpha_wt1_epic = Acos(a0_23 * Cos(at) / aw)
         Else

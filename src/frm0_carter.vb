@@ -698,10 +698,10 @@ Friend Class frm0_carter
         If montage_OK = "OK" Then aff_montage_OK.BackColor = Color.White
         If montage_OK = "Not OK" Then aff_montage_OK.BackColor = Color.LightCoral
 
-        ' These reads overwrite the shared globals that the entry panel also uses.
+        ' These reads overwrite the shared globals that the entry panel also uses. The ring's limit
+        ' is the kernel's own: its box is still the previous one while aff_a and aff_aw are shown.
         entraxe_demande = F_ContValNum(aff_aw.Text, aff_aw)
         entraxe_min = F_ContValNum(aff_a.Text, aff_a)
-        entraxe_min_couronne = F_ContValNum(aff_a_couronne.Text, aff_a_couronne)
 
         Select Case type_engrenage
 

@@ -205,4 +205,22 @@ Public Class NoyauTests
                                 End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Epicycloidal_entraxe_maxi_satellite_couronne()
+        SurType(Function(m) m.ToolStripMenuItem107,
+                Sub()
+                    ' m 1, z 14/20/54, x sun 0.3, planet 0, ring 0.3: inv(alpha_w) = inv 20° + 2 tan 20°
+                    ' x 0.3 / 34 = 0.021327, alpha_w = 22.4373°, a = 17 cos 20° / cos(alpha_w) = 17.2832
+                    ' (not 17 + 0.3): at 17.3 the ring mesh has no backlash left (-0.014), refused.
+                    Fo.frm1_pignon.aff_Z1.Text = "14" : Fo.frm1_pignon.aff_da1.Text = "16" : Fo.frm1_pignon.aff_df1.Text = "11.5"
+                    Fo.frm2_roue.aff_Z2.Text = "20" : Fo.frm2_roue.aff_da2.Text = "22" : Fo.frm2_roue.aff_df2.Text = "17.5"
+                    Fo.frm1_pignon.aff_x1.Text = "0.3" : Fo.frm3_roue.aff_x3.Text = "0.3"
+                    Fo.frm0_carter.aff_aw.Text = "17.3"
+                    calcul_engrenage()
+                    Assert.Equal("17.283", Fo.frm0_carter.aff_a_couronne.Text)
+                    Assert.Equal(-0.014, jeu_battement_epic, 3)
+                    Assert.Equal(Color.LightCoral, Fo.frm0_carter.aff_aw.BackColor)
+                End Sub)
+    End Sub
+
 End Class
