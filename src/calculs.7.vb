@@ -148,9 +148,10 @@ Partial Module calculs
                 sn1 = module_n * pi / 2 + 2 * module_n * deport1 * Math.Tan(alpha_n)
                 st1 = sn1 / Math.Cos(beta)
         End Select
-        ' For the internal ring, sn2 is the space width (the ring drawn as its mirror external
-        ' gear, as frm_tracage does); deport2 > 0 moves its profile away from the axis.
+        ' For the internal ring this is the space width (deport2 > 0 moves its profile away from
+        ' the axis); its tooth, sn2, is the normal pitch minus that space.
         sn2 = module_n * pi / 2 + 2 * module_n * deport2 * Math.Tan(alpha_n)
+        If type_engrenage = "inter" Then sn2 = pi * module_n - sn2
         st2 = sn2 / Math.Cos(beta)
 
         'nombre de dents virtuel
@@ -197,10 +198,10 @@ Partial Module calculs
         If (dtete2 = 0) Or (dbase2 > dtete2) Then
             sta2 = 0
         ElseIf type_engrenage = "inter" Then
-            ' Ring tooth at its tip circle: the pitch there minus the space width.
+            ' Ring tooth at its tip circle, inside the pitch circle: its involutes open outwards.
             alpha_a2 = Math.Acos(dbase2 / dtete2)
             invalpha_a2 = Math.Tan(alpha_a2) - alpha_a2
-            sta2 = pi * dtete2 / nbdent2 - dtete2 * (st2 / dprimitif2 + (invalpha_t - invalpha_a2))
+            sta2 = dtete2 * (st2 / dprimitif2 - (invalpha_t - invalpha_a2))
         Else
             alpha_a2 = Math.Acos(dbase2 / dtete2)
             invalpha_a2 = Math.Tan(alpha_a2) - alpha_a2
@@ -249,15 +250,15 @@ Partial Module calculs
                     dPrimFonct1 = 2 * entraxe_w / (GearRatio_u + 1)
                     dPrimFonct2 = 2 * entraxe_w * (GearRatio_u / (GearRatio_u + 1))
                 End If
-                ' Transverse thicknesses carried to the working pitch circles; backlash is the
-                ' working pitch minus both (for the ring: its space minus the pinion tooth).
+                ' Transverse thicknesses carried to the working pitch circles (the ring's involutes
+                ' open outwards, as for sta2); backlash is the working pitch minus both.
                 sw1 = dPrimFonct1 * (st1 / dprimitif1 + invalpha_t - invalpha_wt)
-                sw2 = dPrimFonct2 * (st2 / dprimitif2 + invalpha_t - invalpha_wt)
                 If type_engrenage = "inter" Then
-                    jeu_battement = sw2 - sw1
+                    sw2 = dPrimFonct2 * (st2 / dprimitif2 - invalpha_t + invalpha_wt)
                 Else
-                    jeu_battement = pi * dPrimFonct1 / nbdent1 - sw1 - sw2
+                    sw2 = dPrimFonct2 * (st2 / dprimitif2 + invalpha_t - invalpha_wt)
                 End If
+                jeu_battement = pi * dPrimFonct1 / nbdent1 - sw1 - sw2
             Case "roue-vis", "cremaillere"
                 ' The rack profile meets the wheel on its pitch circle whatever the distance, so
                 ' alpha_wt = alpha_t and any extra distance opens a backlash 2*(aw - a)*tan(alpha_t).
@@ -629,6 +630,7 @@ Partial Module calculs
             deport2_M = (wkn2_M - ((k2_t - 1 / 2) * pi + nbdent2 * invalpha_t2_M) * module_n2_M * Math.Cos(alpha_n)) / (2 * module_n2_M * Math.Sin(alpha_n))
         End If
         sn2_M = module_n2_M * pi / 2 + 2 * module_n2_M * deport2_M * Math.Tan(alpha_n)
+        If type_engrenage = "inter" Then sn2_M = pi * module_n2_M - sn2_M
         st2_M = sn2_M / Math.Cos(beta2_M)
         dtete2_M = (dtete2 + Cor_dtete2) * fD
         dpied2_M = (dpied2 + Cor_dpied2) * fD

@@ -62,8 +62,8 @@ Partial Module calculs
             ha1 = (dtete1 - dprimitif1) / 2
             hfP1 = (dprimitif1 + 2 * deport1 * module_n - dpied1) / 2
         End If
-        ' Element 2: a gear, or the internal ring (rack form; its tooth is the mirror of the space
-        ' sn2, so its equivalent shift is -deport2).
+        ' Element 2: a gear, or the internal ring (rack form; its tooth sn2 = mn(pi/2 - 2 deport2
+        ' tan(alpha_n)), so its equivalent shift is -deport2).
         If type_engrenage = "inter" Then
             zn2 = zn_cremaillere
             x2 = -deport2

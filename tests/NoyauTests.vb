@@ -223,4 +223,24 @@ Public Class NoyauTests
                 End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Inter_epaisseur_dent_couronne()
+        SurType(Function(m) m.ToolStripMenuItem102,
+                Sub()
+                    ' mn 1.5, alpha_n 25°, z 16/61, x 0.2/0.35: ring space 1.5 (pi/2 + 2 x 0.35 tan 25°)
+                    ' = 2.8458, its tooth 1.5 pi - 2.8458 = 1.8666.
+                    Fo.frm1_pignon.aff_mn.Text = "1.5" : Fo.frm1_pignon.aff_An.Text = "25"
+                    Fo.frm1_pignon.aff_Z1.Text = "16" : Fo.frm2_roue.aff_Z2.Text = "61"
+                    Fo.frm1_pignon.aff_x1.Text = "0.2" : Fo.frm2_roue.aff_x2.Text = "0.35"
+                    calcul_engrenage()
+                    Assert.Equal("1.867", Fo.frm2_roue.aff_sn2.Text)
+                    ' At its tip (da2 88.5, db2 = 91.5 cos 25°): 88.5 (1.8666 / 91.5 - inv 25° + inv 20.447°) = 0.564.
+                    Assert.Equal("0.564", Fo.frm2_roue.aff_sta2.Text)
+                    ' No backlash at the zero-backlash centre distance.
+                    Fo.frm0_carter.aff_aw.Text = Format(entraxe_min, "0.000")
+                    calcul_engrenage()
+                    Assert.Equal(0, jeu_battement, 3)
+                End Sub)
+    End Sub
+
 End Class
