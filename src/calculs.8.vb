@@ -299,11 +299,12 @@ Partial Module calculs
         rho_f = Math.Sqrt(Math.Max(rActifPied2 ^ 2 - rb ^ 2, 0))
         If rb > 0 Then VDI_lFf2 = Math.Abs(rho_a ^ 2 - rho_f ^ 2) / (2 * rb) Else VDI_lFf2 = 0
 
-        ' Mean wear Wm = T*2pi*NL*Hv*kw/(b*z*lFl), T in N.m and kw in mm³/(N.m): the friction
-        ' work T1*NL1 (= T2*NL2) shared out over the z teeth of each gear.
+        ' Mean wear Wm = T*2pi*NL*Hv*kw/(b*z*lFl), T in N.m and kw in mm³/(N.m) (typed in
+        ' 10^-6 mm³/(N.m), as the guideline gives it): the friction work T1*NL1 (= T2*NL2)
+        ' shared out over the z teeth of each gear.
         travail = Math.Abs(couple2) / 1000 * 2 * pi * NbCycles2
-        If VDI_lFf1 > 0 Then usure_Wm1_VDI = travail * VDI_Hv * kw_VDI / (largdent1 * nbdent1 * VDI_lFf1) Else usure_Wm1_VDI = 0
-        If VDI_lFf2 > 0 Then usure_Wm2_VDI = travail * VDI_Hv * kw_VDI / (largdent2 * nbdent2 * VDI_lFf2) Else usure_Wm2_VDI = 0
+        If VDI_lFf1 > 0 Then usure_Wm1_VDI = travail * VDI_Hv * kw_VDI * 0.000001 / (largdent1 * nbdent1 * VDI_lFf1) Else usure_Wm1_VDI = 0
+        If VDI_lFf2 > 0 Then usure_Wm2_VDI = travail * VDI_Hv * kw_VDI * 0.000001 / (largdent2 * nbdent2 * VDI_lFf2) Else usure_Wm2_VDI = 0
 
         ' Tooth deflection lambda = 7.5*Ft/(b*cos(beta)) * (1/E1 + 1/E2), to compare with about
         ' 0.07*m for plastic gears.

@@ -1315,7 +1315,7 @@ Partial Class frm_resistance
         Me.affichage_texte_3479.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.affichage_texte_3479.Size = New System.Drawing.Size(500, 20)
         Me.affichage_texte_3479.TabIndex = 259
-        Me.affichage_texte_3479.Text = "3479 Coefficient d'usure suivant VDI 2736"
+        Me.affichage_texte_3479.Text = "3479 Coefficient d'usure suivant VDI 2736 (10^-6 mm³/(N.m))"
         Me.affichage_texte_3479.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'aff_usure2_VDI

@@ -52,4 +52,21 @@ Public Class ResistanceTests
               End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Usure_VDI2736_coefficient_en_1e_6()
+        Demarrer()
+        SurUI(Sub()
+                  Dim r = Global.SelleLia.My.MyProject.Forms.frm_resistance
+                  ' Start project (m 1, z 20/50, b 10, C1 100 N.mm): T2 = 0.25 N.m, Hv = 0.158314,
+                  ' lFl = 1.58658 / 1.68062 mm. kw 3.4 in 10^-6 mm³/(N.m) and 2.5e7 pinion turns
+                  ' (NL2 = 1e7): Wm1 = 0.25 x 2pi x 1e7 x 0.158314 x 3.4e-6 / (10 x 20 x 1.58658) = 0.0266 mm,
+                  ' Wm2 = ... / (10 x 50 x 1.68062) = 0.0101 mm.
+                  Assert.EndsWith("(10^-6 mm³/(N.m))", r.affichage_texte_3479.Text)
+                  r.aff_kw_VDI.Text = "3.4" : r.aff_NbTours1.Text = "25000000"
+                  calcul_engrenage()
+                  Assert.Equal(0.026646, usure_Wm1_VDI, 6)
+                  Assert.Equal("0.010", r.aff_usure2_VDI.Text)
+              End Sub)
+    End Sub
+
 End Class
