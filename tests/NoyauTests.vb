@@ -190,4 +190,70 @@ Public Class NoyauTests
                 End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Cremaillere_et_vis_apercu_du_pignon()
+        ' OK with the pinion window in front: its preview shows the rack / worm thread as its Paint
+        ' handler does (pitch line at y 100, 30 px per module: root line at 100 - 1.25 x 30 = 62.5,
+        ' tip line at 100 + 30 = 130), not a standard tooth (a fan of lines, a one-tooth gear).
+        TracesTests.AvecFenetre(Sub()
+                                    Try
+                                        Fo.frm1_pignon.Activate()
+                                        For Each item In {Md().ToolStripMenuItem106, Md().ToolStripMenuItem103}
+                                            Md().SelectionEngrenageParEtage(item, EventArgs.Empty)
+                                            calcul_engrenage()
+                                            Dim bmp As New Bitmap(Fo.frm1_pignon.image_dent1.Width, Fo.frm1_pignon.image_dent1.Height)
+                                            Using g = Graphics.FromImage(bmp)
+                                                g.Clear(Color.White)
+                                                Fo.frm_tracage.dessinBufferred.Render(g)
+                                            End Using
+                                            Dim traces = Function(y0 As Integer, y1 As Integer) Enumerable.Range(y0, y1 - y0 + 1).Sum(
+                                                Function(y) Enumerable.Range(0, bmp.Width).Count(Function(x) bmp.GetPixel(x, y).GetBrightness() < 0.9))
+                                            Assert.Equal(0, traces(0, 58))
+                                            Assert.True(traces(129, 131) > 20)
+                                        Next
+                                    Finally
+                                        Md().SelectionEngrenageParEtage(Md().ToolStripMenuItem101, EventArgs.Empty)
+                                        calcul_engrenage()
+                                    End Try
+                                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Epicycloidal_entraxe_maxi_satellite_couronne()
+        SurType(Function(m) m.ToolStripMenuItem107,
+                Sub()
+                    ' m 1, z 14/20/54, x sun 0.3, planet 0, ring 0.3: inv(alpha_w) = inv 20° + 2 tan 20°
+                    ' x 0.3 / 34 = 0.021327, alpha_w = 22.4373°, a = 17 cos 20° / cos(alpha_w) = 17.2832
+                    ' (not 17 + 0.3): at 17.3 the ring mesh has no backlash left (-0.014), refused.
+                    Fo.frm1_pignon.aff_Z1.Text = "14" : Fo.frm1_pignon.aff_da1.Text = "16" : Fo.frm1_pignon.aff_df1.Text = "11.5"
+                    Fo.frm2_roue.aff_Z2.Text = "20" : Fo.frm2_roue.aff_da2.Text = "22" : Fo.frm2_roue.aff_df2.Text = "17.5"
+                    Fo.frm1_pignon.aff_x1.Text = "0.3" : Fo.frm3_roue.aff_x3.Text = "0.3"
+                    Fo.frm0_carter.aff_aw.Text = "17.3"
+                    calcul_engrenage()
+                    Assert.Equal("17.283", Fo.frm0_carter.aff_a_couronne.Text)
+                    Assert.Equal(-0.014, jeu_battement_epic, 3)
+                    Assert.Equal(Color.LightCoral, Fo.frm0_carter.aff_aw.BackColor)
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Inter_epaisseur_dent_couronne()
+        SurType(Function(m) m.ToolStripMenuItem102,
+                Sub()
+                    ' mn 1.5, alpha_n 25°, z 16/61, x 0.2/0.35: ring space 1.5 (pi/2 + 2 x 0.35 tan 25°)
+                    ' = 2.8458, its tooth 1.5 pi - 2.8458 = 1.8666.
+                    Fo.frm1_pignon.aff_mn.Text = "1.5" : Fo.frm1_pignon.aff_An.Text = "25"
+                    Fo.frm1_pignon.aff_Z1.Text = "16" : Fo.frm2_roue.aff_Z2.Text = "61"
+                    Fo.frm1_pignon.aff_x1.Text = "0.2" : Fo.frm2_roue.aff_x2.Text = "0.35"
+                    calcul_engrenage()
+                    Assert.Equal("1.867", Fo.frm2_roue.aff_sn2.Text)
+                    ' At its tip (da2 88.5, db2 = 91.5 cos 25°): 88.5 (1.8666 / 91.5 - inv 25° + inv 20.447°) = 0.564.
+                    Assert.Equal("0.564", Fo.frm2_roue.aff_sta2.Text)
+                    ' No backlash at the zero-backlash centre distance.
+                    Fo.frm0_carter.aff_aw.Text = Format(entraxe_min, "0.000")
+                    calcul_engrenage()
+                    Assert.Equal(0, jeu_battement, 3)
+                End Sub)
+    End Sub
+
 End Class
