@@ -65,6 +65,10 @@ Partial Module calculs
         db1 = d1 * Cos(at)
         db2 = d2 * Cos(at)
 
+        ' Addendum and dedendum factors of the ring, as the boxes of frm3_roue hold them.
+        ha3 = (dprimitif3 - dtete3) / (2 * module_n) + deport3
+        hf3 = (dpied3 - dprimitif3) / (2 * module_n) - deport3
+
         Zvirtuel3 = nbdent3 / (Cos(bb) ^ 2 * Cos(beta))
         zv2 = nbdent2 / (Cos(bb) ^ 2 * Cos(beta))
 

@@ -113,6 +113,28 @@ Partial Module calculs
         rt1 = dtete1 / 2
         rt2 = dtete2 / 2
 
+        ' Addendum and dedendum factors the boxes hold, as calcul_conique sets them after its
+        ' computation: da = mn(z/cos(beta) + 2(x + ha)), df = mn(z/cos(beta) + 2(x - hf)); the ring
+        ' da = d - 2mn(ha - x), df = d + 2mn(hf + x); the worm d +/- 2mn*ha, the rack d +/- mn*ha.
+        Select Case type_engrenage
+            Case "roue-vis"
+                ha1 = (dtete1 - dprimitif1) / (2 * module_n)
+                hf1 = (dprimitif1 - dpied1) / (2 * module_n)
+            Case "cremaillere"
+                ha1 = (dtete1 - dprimitif1) / module_n
+                hf1 = (dprimitif1 - dpied1) / module_n
+            Case Else
+                ha1 = (dtete1 - dprimitif1) / (2 * module_n) - deport1
+                hf1 = (dprimitif1 - dpied1) / (2 * module_n) + deport1
+        End Select
+        If type_engrenage = "inter" Then
+            ha2 = (dprimitif2 - dtete2) / (2 * module_n) + deport2
+            hf2 = (dpied2 - dprimitif2) / (2 * module_n) - deport2
+        Else
+            ha2 = (dtete2 - dprimitif2) / (2 * module_n) - deport2
+            hf2 = (dprimitif2 - dpied2) / (2 * module_n) + deport2
+        End If
+
         'pas d'hélice
         '------------
         Select Case type_engrenage

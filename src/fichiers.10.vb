@@ -67,7 +67,7 @@ On Error GoTo 3532
                 Write(F1, Format(st1, "0.000"))
 
 3883:
-                Write(F1, Format(k1, "0.00"))
+                Write(F1, Format(k1_t, "0.00"))
 
                 Write(F1, Format(wkn1, "0.000"))
                 Write(F1, Format(wkt1, "0.000"))
@@ -225,7 +225,7 @@ On Error GoTo 3532
                 Write(F1, Format(sn2, "0.000"))
                 Write(F1, Format(st2, "0.000"))
 
-                Write(F1, Format(k2, "0.00"))
+                Write(F1, Format(k2_t, "0.00"))
 
                 Write(F1, Format(wkn2, "0.000"))
                 Write(F1, Format(wkt2, "0.000"))

@@ -177,4 +177,50 @@ Public Class NoyauTests
                 End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Deport_en_gardant_les_hauteurs_du_calcul()
+        ' The shift pop-ups' "keep addendum/dedendum" (Option5) take ha, hf as the calculation
+        ' left them from the typed diameters (m 1, x 0 before, 0.2 or 0.3 after).
+        Dim appel = Sub(f As Object, nom As String, s As Object) f.GetType().GetMethod(nom, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, New Object() {s, EventArgs.Empty})
+        SurType(Function(m) m.ToolStripMenuItem101,
+                Sub()
+                    ' z1 20, da1 23, df1 17: ha1 = (23 - 20) / 2 = 1.5, hf1 = 1.5; x1 0.3:
+                    ' da1 = 20 + 2 (0.3 + 1.5) = 23.6, df1 = 20 + 2 (0.3 - 1.5) = 17.6.
+                    Dim p = Fo.frm1_pignon
+                    p.aff_da1.Text = "23" : p.aff_df1.Text = "17"
+                    calcul_engrenage()
+                    appel(p, "AfficherBoiteDeport", p.aff_x1)
+                    p.aff_x.Text = "0.3" : p.Option5.Checked = True
+                    appel(p, "CalculerBoiteDeport", p.Command9)
+                    Assert.Equal("23.600", p.aff_da1.Text)
+                    Assert.Equal("17.600", p.aff_df1.Text)
+                End Sub)
+        SurType(Function(m) m.ToolStripMenuItem102,
+                Sub()
+                    ' Ring z2 50, da2 47.6, df2 52.5: ha2 = (50 - 47.6) / 2 = 1.2, hf2 = 1.25; x2 0.2:
+                    ' da2 = 50 - 2 (1.2 - 0.2) = 48, df2 = 50 + 2 (1.25 + 0.2) = 52.9.
+                    Dim r = Fo.frm2_roue
+                    r.aff_da2.Text = "47.6" : r.aff_df2.Text = "52.5"
+                    calcul_engrenage()
+                    appel(r, "AfficherBoiteDeport", r.aff_x2)
+                    r.aff_x.Text = "0.2" : r.Option5.Checked = True
+                    appel(r, "CalculerBoiteDeport", r.Command9)
+                    Assert.Equal("48.000", r.aff_da2.Text)
+                    Assert.Equal("52.900", r.aff_df2.Text)
+                End Sub)
+        SurType(Function(m) m.ToolStripMenuItem107,
+                Sub()
+                    ' Epicyclic ring z3 54, da3 51.6, df3 56.5: ha3 = 1.2, hf3 = 1.25; x3 0.2:
+                    ' da3 = 54 - 2 (1.2 - 0.2) = 52, df3 = 54 + 2 (1.25 + 0.2) = 56.9.
+                    Dim k = Fo.frm3_roue
+                    k.aff_da3.Text = "51.6" : k.aff_df3.Text = "56.5"
+                    calcul_engrenage()
+                    appel(k, "AfficherBoiteDeport", k.aff_x3)
+                    k.aff_x.Text = "0.2" : k.Option5.Checked = True
+                    appel(k, "CalculerBoiteDeport", k.Command9)
+                    Assert.Equal("52.000", k.aff_da3.Text)
+                    Assert.Equal("56.900", k.aff_df3.Text)
+                End Sub)
+    End Sub
+
 End Class
