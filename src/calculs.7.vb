@@ -465,6 +465,32 @@ Partial Module calculs
         largdent1_min = 2 * AI * Math.Sin(beta_b)
         largdent2_min = 2 * IB * Math.Sin(beta_b)
 
+        ' The same with the tips ending where their radii ra1, ra2 meet the involute (rActifTete1/2):
+        ' contact ratio and interference "with the tip radii" of the complementary report.
+        interference_exact = interference
+        epsilonG_exact = epsilonG
+        If Not cremaillere_vis And epsilonA > 0 Then
+            IB_exact = Math.Sqrt(rActifTete1 ^ 2 - rb1 ^ 2) - IT1
+            AI_exact = Math.Sqrt(rActifTete2 ^ 2 - rb2 ^ 2) - IT2
+            If type_engrenage = "inter" Then AI_exact = -AI_exact
+            epsilonG_exact = (AI_exact + IB_exact) / (pi * module_t * Math.Cos(alpha_t)) + epsilonB
+            If AI_exact < IT1 And IB_exact < IT2 Then interference_exact = "NON" Else interference_exact = "OUI"
+        End If
+
+        ' Highest points of single contact: one transverse base pitch pbt beyond the start of the
+        ' path, A + pbt on element 1 (a height on the rack line), B - pbt on element 2.
+        Dim pbt As Double = pi * module_t * Math.Cos(alpha_t)
+        If cremaillere_vis Then
+            Rcontact_unique1 = rActifPied1 + pbt * Math.Sin(alpha_t)
+        Else
+            Rcontact_unique1 = Math.Sqrt(rb1 ^ 2 + (IT1 - AI + pbt) ^ 2)
+        End If
+        If type_engrenage = "inter" Then
+            Rcontact_unique2 = Math.Sqrt(rb2 ^ 2 + (IT2 + IB - pbt) ^ 2)
+        Else
+            Rcontact_unique2 = Math.Sqrt(rb2 ^ 2 + (IT2 - IB + pbt) ^ 2)
+        End If
+
         'vitesses, nombres de tours et de cycles, couples
         '-----------------------------------------------
         ' The rack takes its drive data from element 2 (calcul_engrenage); its z1 teeth passing
@@ -507,6 +533,14 @@ Partial Module calculs
             tan_rho = phi_dyn / Math.Cos(alpha_n)
             rendement1 = Math.Tan(beta) * (1 - tan_rho * Math.Tan(beta)) / (Math.Tan(beta) + tan_rho)
             rendement2 = (Math.Cos(alpha_n) * Math.Tan(beta) - phi_dyn) / (Math.Tan(beta) * (Math.Cos(alpha_n) + phi_dyn * Math.Tan(beta)))
+            ' The same where the contact is on the worm tip and on its active root diameter: the
+            ' lead is constant, so the lead angle there is tan(gamma_d) = tan(gamma) * d1 / d.
+            Dim tan_g As Double = Math.Tan(beta) * dprimitif1 / dtete1
+            rendement1_DteteVis = tan_g * (1 - tan_rho * tan_g) / (tan_g + tan_rho)
+            rendement2_DteteVis = (tan_g - tan_rho) / (tan_g * (1 + tan_rho * tan_g))
+            tan_g = Math.Tan(beta) * dprimitif1 / (2 * rActifPied1)
+            rendement1_DactifpiedVis = tan_g * (1 - tan_rho * tan_g) / (tan_g + tan_rho)
+            rendement2_DactifpiedVis = (tan_g - tan_rho) / (tan_g * (1 + tan_rho * tan_g))
         Else
             If (AI + IB) > 0 Then
                 X = (AI ^ 2 + IB ^ 2) / (2 * (AI + IB) * Math.Cos(alpha_t))

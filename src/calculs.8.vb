@@ -327,6 +327,9 @@ Partial Module calculs
                     valeur = Math.Abs(VitRotation1) + Math.Abs(VitRotation2)
             End Select
             Vgs_VDI = valeur * 2 * pi / 60 * Math.Max(AI, IB) / 1000
+            ' The same at each tip: tip 1 ends the path at B (IB), tip 2 at A (AI).
+            Vga1 = valeur * 2 * pi / 60 * IB / 1000
+            Vga2 = valeur * 2 * pi / 60 * AI / 1000
         End If
 
         '******* roue de vis sans fin : cisaillement et pression (VDI 2736) *******
@@ -353,6 +356,11 @@ Partial Module calculs
             ' Load value C = Ft2/(b2*px), px the axial pitch of the worm.
             pas_x = pi * module_t
             contrainteC_VDI = forceTang_1_2 / (largdent2 * pas_x)
+            ' Wheel width and worm thread length over which the other's tip circle reaches inside
+            ' this one's tip cylinder (chords of the tip circles at the centre distance): beyond
+            ' them the two no longer mesh.
+            b_max_VDI = 2 * Math.Sqrt((dtete1 / 2) ^ 2 - (entraxe_w - dtete2 / 2) ^ 2)
+            LgTailleeMinVis = 2 * Math.Sqrt((dtete2 / 2) ^ 2 - (entraxe_w - dtete1 / 2) ^ 2)
         Else
             nb_dents_t_cisaille_roue = 0
             contrainte_tho_F_VDI = 0

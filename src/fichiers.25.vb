@@ -370,9 +370,9 @@ Partial Module fichiers
             PrintLine(F, "<tr>")
             PrintLine(F, debut_cel1 & "rayon approximatif en sommet de dent crémaillère avec un pied dent engrenage = rayon" & fin_cel1)
             PrintLine(F, debut_cel2 & "rhoF1=" & fin_cel2)
-            ' The value shown as rhoF1 comes from rf1_DR, the radius used by the radius-root
-            ' calculation, and not from rhoF_1_ISO.
-            PrintLine(F, debut_cel3 & Format(rf1_DR, "0.000") & fin_cel3)
+            ' The value shown as rhoF1 is rhoF_1, the radius the radius-root calculation uses (rf1,
+            ' taken as the tip radius of the generating rack), and not rhoF_1_ISO.
+            PrintLine(F, debut_cel3 & Format(rhoF_1, "0.000") & fin_cel3)
             PrintLine(F, debut_cel4 & "" & fin_cel4)
             PrintLine(F, debut_cel5 & "" & fin_cel5)
             PrintLine(F, debut_cel6 & "" & fin_cel6)
@@ -587,7 +587,7 @@ Partial Module fichiers
             PrintLine(F, "<tr>")
         End If
 
-        ' This mirrors the pinion radius block. YF_2_DR, YSa_2_DR, SFn_2_DR, hFe_2_DR and rf2_DR
+        ' This mirrors the pinion radius block. YF_2_DR, YSa_2_DR, SFn_2_DR, hFe_2_DR and rhoF_2
         ' must hold the wheel results, and the ISO values noted above are reused.
         If FormePied2 = "rayon" Then
 
@@ -680,8 +680,8 @@ Partial Module fichiers
             PrintLine(F, "<tr>")
             PrintLine(F, debut_cel1 & "rayon approximatif en sommet de dent crémaillère avec un pied dent engrenage = rayon" & fin_cel1)
             PrintLine(F, debut_cel2 & "rhoF2=" & fin_cel2)
-            ' rhoF2 is read from rf2_DR, just as rhoF1 is read from rf1_DR for the pinion.
-            PrintLine(F, debut_cel3 & Format(rf2_DR, "0.000") & fin_cel3)
+            ' rhoF2 is read from rhoF_2, just as rhoF1 is read from rhoF_1 for the pinion.
+            PrintLine(F, debut_cel3 & Format(rhoF_2, "0.000") & fin_cel3)
             PrintLine(F, debut_cel4 & "" & fin_cel4)
             PrintLine(F, debut_cel5 & "" & fin_cel5)
             PrintLine(F, debut_cel6 & "" & fin_cel6)

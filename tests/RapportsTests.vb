@@ -182,4 +182,83 @@ Public Class RapportsTests
                     End Sub)
     End Sub
 
+    ''' <summary>Values of the report's cells that follow the cell holding etiquette (empty cells skipped).</summary>
+    Private Shared Function Valeurs(ByVal r As String, ByVal etiquette As String) As String()
+        Return System.Text.RegularExpressions.Regex.Matches(r, System.Text.RegularExpressions.Regex.Escape(etiquette) & "</font></td>(?:\s*<td[^>]*><font[^>]*></font></td>)*\s*<td[^>]*><font[^>]*>([^<]+)</font>").Cast(Of System.Text.RegularExpressions.Match)().Select(Function(m) m.Groups(1).Value).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub InformationsComplementairesCalculees()
+        EnModeTexte(Sub()
+                        Dim M = Forms.MDIdenture
+                        Try
+                            ' Start project: m 1, z 20/50, da 22/52, a 35, tip radii 0.2, 250/100 rpm.
+                            ' AI = 2.59001, IB = 2.29800, IT1 = 3.42020, IT2 = 8.55050, pbt = pi cos 20 = 2.95213.
+                            Bouton("AffichageInfoComplementaires", M.ToolStripMenuAccueilOutilsGeometrie)
+                            Dim r As String = Rapport()
+                            ' Sliding at the tips (350 rpm = 36.652 rad/s) x IB, x AI: 0.084, 0.095 m/s.
+                            Assert.Equal({"0.084"}, Valeurs(r, "Vga1="))
+                            Assert.Equal({"0.095"}, Valeurs(r, "Vga2="))
+                            ' Tips ending where the 0.2 radii meet the involute: roll lengths
+                            ' sqrt(10.8^2 - 9.39693^2) + 0.2 = 5.52333 and sqrt(25.8^2 - 23.49232^2) + 0.2
+                            ' = 10.86530, so (5.52333 - 3.42020 + 10.86530 - 8.55050) / 2.95213 = 1.497, no interference.
+                            Assert.Equal({"NON"}, Valeurs(r, "interférence théorique d'engrènement en tenant compte des rayons en tete des dents"))
+                            Assert.Equal({"1.497"}, Valeurs(r, "rapport de conduite total en tenant compte des rayons en tete des dents"))
+                            ' Highest single contact: sqrt(9.39693^2 + (3.42020 - 2.59001 + 2.95213)^2) = 10.130,
+                            ' sqrt(23.49232^2 + (8.55050 - 2.29800 + 2.95213)^2) = 25.231.
+                            Assert.Equal({"10.130"}, Valeurs(r, "r1="))
+                            Assert.Equal({"25.231"}, Valeurs(r, "r2="))
+
+                            ' Worm z1 1, lead angle 5 deg, d1 = 11.47371, da1 13.474; wheel z2 50, da2 52; a 31.
+                            M.SelectionEngrenageParEtage(M.ToolStripMenuItem103, EventArgs.Empty)
+                            calcul_engrenage()
+                            Bouton("AffichageInfoComplementaires", M.ToolStripMenuAccueilOutilsGeometrie)
+                            r = Rapport()
+                            ' Chords of the tip circles: 2 sqrt(26^2 - (31 - 6.737)^2) = 18.688,
+                            ' 2 sqrt(6.737^2 - (31 - 26)^2) = 9.030.
+                            Assert.Equal({"18.688"}, Valeurs(r, "longueur de filet taillé mini"))
+                            Assert.Equal({"9.030"}, Valeurs(r, "(roue hélicoidale cylindrique)"))
+                            ' tan(rho') = 0.15 / cos 20 = 0.159627; at the tip tan(g) = tan 5 x 11.47371 / 13.474
+                            ' = 0.074500, at the active root (r 4.92701) 0.101869. Worm driving tan g (1 - tan rho'
+                            ' tan g) / (tan g + tan rho') = 0.314, 0.383; wheel driving (tan g - tan rho') / (tan g
+                            ' (1 + tan rho' tan g)) = -1.129, -0.558 (self-locking).
+                            Assert.Equal({"0.314", "-1.129"}, Valeurs(r, "rendement avec contact au diamètre de tete vis"))
+                            Assert.Equal({"0.383", "-0.558"}, Valeurs(r, "rendement avec contact au diamètre actif de pied vis"))
+                            Assert.Empty(BoitesFermees)
+
+                            ' Crossed helical gears, beta 30 and 10 deg: 2 AI sin(beta_b1) = 2 x 2.60152 x sin 28.02
+                            ' = 2.445 and 2 IB sin(beta_b2) = 2 x 2.45553 x sin 9.392 = 0.801.
+                            M.SelectionEngrenageParEtage(M.ToolStripMenuItem105, EventArgs.Empty)
+                            calcul_engrenage()
+                            Bouton("AffichageInfoComplementaires", M.ToolStripMenuAccueilOutilsGeometrie)
+                            r = Rapport()
+                            Assert.Equal({"2.445"}, Valeurs(r, "b1 min="))
+                            Assert.Equal({"0.801"}, Valeurs(r, "b2 min="))
+                        Finally
+                            M.SelectionEngrenageParEtage(M.ToolStripMenuItem101, EventArgs.Empty)
+                            M.mnuFileNew(Nothing, EventArgs.Empty)
+                        End Try
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RayonsDePiedDuRapportDeResistance()
+        EnModeTexte(Sub()
+                        Dim p = Forms.frm1_pignon, w = Forms.frm2_roue
+                        Try
+                            ' Radius roots (the start project's): the rhoF rows give the root radius the
+                            ' radius-root calculation takes as the generating rack's tip radius.
+                            p.aff_rf1.Text = "0.38" : w.aff_rf2.Text = "0.33"
+                            calcul_engrenage()
+                            Assert.Equal("rayon", FormePied1)
+                            Bouton("AffichageInfoComplementaires", Forms.MDIdenture.ToolStripMenuAccueilOutilsResistance)
+                            Dim r As String = Rapport()
+                            Assert.Equal({"0.380"}, Valeurs(r, "rhoF1="))
+                            Assert.Equal({"0.330"}, Valeurs(r, "rhoF2="))
+                        Finally
+                            Forms.MDIdenture.mnuFileNew(Nothing, EventArgs.Empty)
+                        End Try
+                    End Sub)
+    End Sub
+
 End Class
