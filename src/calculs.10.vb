@@ -133,6 +133,7 @@ Partial Module calculs
         st3_M = sn3_M / Cos(beta3_M)
         dtete3_M = (dtete3 + Cor_dtete3) * fD3
         dpied3_M = (dpied3 + Cor_dpied3) * fD3
+        dbase3_M = dprimitif3_M * Cos(alpha_t3_M)
 
         '*************************************
         'engrènement satellite / couronne
@@ -153,6 +154,8 @@ Partial Module calculs
         ' pitch point to the base-circle tangency points of planet and ring.
         IT1_epic = db2 / 2 * Tan(alpha_wt1_epic)
         IT2_epic = dbase3 / 2 * Tan(alpha_wt1_epic)
+        ' Ring centre to the planet's tangency point T1, which the ring's tip radius must exceed.
+        valeurO3T1 = Sqrt((dbase3 / 2) ^ 2 + (IT2_epic - IT1_epic) ^ 2)
         If dtete2 > db2 And dtete3 > dbase3 Then
             alpha_a2e = Acos(db2 / dtete2)
             alpha_a3e = Acos(dbase3 / dtete3)
@@ -227,6 +230,7 @@ Partial Module calculs
             sw2 = dw2 * ((module_n * pi / 2 + 2 * module_n * deport2 * tan_an) / Cos(beta) / d2 + inv_at - (Tan(alpha_wt1_epic) - alpha_wt1_epic))
             sw3 = dw3 * (st3 / dprimitif3 - inv_at + (Tan(alpha_wt1_epic) - alpha_wt1_epic))
             jeu_battement_epic = pi * dw2 / nbdent2 - sw2 - sw3
+            angle_battement3 = jeu_battement_epic / (dw3 / 2)
         End If
 
         '*************************************

@@ -1641,7 +1641,7 @@ Partial Module calculs
 
             frm_resistance.aff_Rm1.Text = Format(Rm1, "0.00")
             frm_resistance.aff_Rm2.Text = Format(Rm2, "0.00")
-            frm_resistance.aff_Mmoyen.Text = Format(Mmoyen, "0.000")
+            frm_resistance.aff_Mmoyen.Text = Format(module_n_Vmoy, "0.000")
             frm_resistance.aff_Fl1.Text = Format(Fl1, "0.00")
             frm_resistance.aff_Fl2.Text = Format(Fl2, "0.00")
             frm_resistance.aff_Fa1.Text = Format(Fa1, "0.00")

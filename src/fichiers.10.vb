@@ -450,9 +450,9 @@ On Error GoTo 3532
 4409:
                 Write(F1, Format(contrainte_tho_F_VDI, "0.00"))
 
-                Write(F1, Format(nb_dents_t_cisaille_vis, "0.00"))
+                Write(F1, Format(nb_dents_t_cisaille_roue, "0.00"))
 
-                Write(F1, Format(sigma_H_vis, "0.00"))
+                Write(F1, Format(sigmaHm_VDI, "0.00"))
 
                 Write(F1, Format(vitTangentielle, "0.00"))
 
@@ -468,7 +468,7 @@ On Error GoTo 3532
 
                 Write(F1, Format(Rm1, "0.00"))
                 Write(F1, Format(Rm2, "0.00"))
-                Write(F1, Format(Mmoyen, "0.00"))
+                Write(F1, Format(module_n_Vmoy, "0.00"))
         End Select
 
 

@@ -493,7 +493,7 @@ Partial Friend Class frm_simulation
                                                     If type_engrenage = "roue-vis" Then
                                                         Write(F, "")
                                                         Write(F, Format(contrainte_tho_F_VDI, "0.00"))
-                                                        Write(F, Format(sigma_H_vis, "0.00"))
+                                                        Write(F, Format(sigmaHm_VDI, "0.00"))
                                                     Else
                                                         Write(F, Format(sigmaF0_1_DR, "0.00"))
                                                         Write(F, Format(sigmaF0_2_DR, "0.00"))

@@ -82,4 +82,76 @@ Public Class SimulationTests
               End Sub)
     End Sub
 
+    ''' <summary>
+    ''' One line of the simulation results file for the current design: column title -> value, and
+    ''' its last field under "(fin)" (the bevel row does not follow its titles' columns).
+    ''' </summary>
+    Private Shared Function LigneResultats() As Dictionary(Of String, String)
+        Dim fichier As String = IO.Path.Combine(IO.Path.GetTempPath(), "simulation_i26.txt")
+        SaveFile_Simulation_TXT1(fichier)
+        SaveFile_Simulation_TXT2(fichier)
+        Dim lignes = IO.File.ReadAllLines(fichier)
+        Dim titres = lignes.First(Function(l) l.StartsWith("""Z1/Z2""")).Split(","c)
+        Dim valeurs = lignes.Last().Split(","c)
+        Dim d As New Dictionary(Of String, String) From {{"(fin)", valeurs.Last(Function(v) v <> "").Trim(""""c)}}
+        For i = 0 To Math.Min(titres.Length, valeurs.Length) - 1
+            If Not d.ContainsKey(titres(i).Trim(""""c)) Then d.Add(titres(i).Trim(""""c), valeurs(i).Trim(""""c))
+        Next
+        Return d
+    End Function
+
+    <Fact>
+    Public Sub ResultatsVisConiqueEtTrain()
+        Demarrer()
+        SurUI(Sub()
+                  Dim Fo = Global.SelleLia.My.MyProject.Forms
+                  Dim M = Fo.MDIdenture
+                  Try
+                      ' Tip 23, root 17 on z1 20, m 1: ha1 = hf1 = 1.5; 3 teeth spanned (as the box).
+                      Fo.frm1_pignon.aff_da1.Text = "23" : Fo.frm1_pignon.aff_df1.Text = "17"
+                      calcul_engrenage()
+                      Dim l = LigneResultats()
+                      Assert.Equal("1.50", l("ha1"))
+                      Assert.Equal("1.500", l("hf1"))
+                      Assert.Equal("3.00", l("k1"))
+                      Assert.Equal(Fo.frm2_roue.aff_k2.Text & ".00", l("k2"))
+
+                      ' Worm pair of the start project (z1 1, lead 5 deg, z2 50, b2 10, E 2500, Ft2 19.924):
+                      ' the wheel teeth sheared, ceil(epsilon_alpha 1.616) = 2, and the VDI 2736 mean
+                      ' pressure pi/4 sqrt(Fn E* / (pi L rho)) with Fn = 19.924 / (cos 20 cos 4.698) = 21.274,
+                      ' E* = 2500 / (2 x 0.91) = 1373.63, L = 10 / cos 4.698 = 10.034, rho = 25.0955 sin 20.0695
+                      ' / cos 4.698 = 8.641: 0.7854 sqrt(29222.6 / 272.37) = 8.14.
+                      M.SelectionEngrenageParEtage(M.ToolStripMenuItem103, EventArgs.Empty)
+                      calcul_engrenage()
+                      l = LigneResultats()
+                      Assert.Equal("2.00", l("Nb dents cisaillées"))
+                      Assert.Equal("8.14", l("sigma H"))
+
+                      ' Bevel pair z 20/50, m 1, b 10, shafts at 90 deg: mean module 2 Rm1 / z1 with
+                      ' Rm1 = 10 - 5 sin(atan 0.4) = 8.14305, i.e. 0.814 (= m (Re - b/2) / Re, Re = 26.926).
+                      M.SelectionEngrenageParEtage(M.ToolStripMenuItem104, EventArgs.Empty)
+                      calcul_engrenage()
+                      Assert.Equal("0.814", Fo.frm_resistance.aff_Mmoyen.Text)
+                      Assert.Equal("0.81", LigneResultats()("(fin)"))
+
+                      ' Epicyclic train z 18/18/54, m 1, a 18, ring da3 52: O3T1 = sqrt(25.37170^2 + (18 sin 20)^2)
+                      ' = 26.108 > 26, the ring tip passes the planet's tangency point: red light.
+                      M.SelectionEngrenageParEtage(M.ToolStripMenuItem107, EventArgs.Empty)
+                      M.mnuAffichEngrenement(Nothing, EventArgs.Empty)
+                      Fo.frm_analyse.RadioButton2.Checked = True
+                      Assert.Equal(Color.Red, Fo.frm_analyse.index_3055.BackColor)
+                      ' Ring shift 0.1: its space gains 2 x 0.1 tan 20 = 0.072794 of backlash, i.e. 0.072794 / 27
+                      ' = 0.0026961 rad on the ring; mould base diameter 54 x 1.01 x cos 20 = 51.2508.
+                      Fo.frm3_roue.aff_x3.Text = "0.1"
+                      calcul_engrenage()
+                      Assert.Equal(0.0026961, angle_battement3, 7)
+                      Assert.Equal(51.2508, dbase3_M, 4)
+                  Finally
+                      Fo.frm_analyse.RadioButton1.Checked = True
+                      M.SelectionEngrenageParEtage(M.ToolStripMenuItem101, EventArgs.Empty)
+                      M.mnuFileNew(Nothing, EventArgs.Empty)
+                  End Try
+              End Sub)
+    End Sub
+
 End Class
