@@ -15,6 +15,8 @@ Partial Module calculs
         Dim cp2 As Integer
         Dim t1 As Double
         Dim t2 As Double
+        ' Root stresses 1 sigmaF1, 2 sigmaF2, 3 sigmaF2_epic, 4 sigmaF3_epic: sums of (K.IT)² and K_a1.
+        Dim vF(4) As Double, kF(4) As Double
 '---------------------------------------------------------------------------------------------------------------
 'On initialise les résultats des tolérances !
 '---------------------------------------------------------------------------------------------------------------
@@ -942,6 +944,7 @@ Partial Module calculs
             ' Everything down to the matching End If is the statistical analysis. When the box is
             ' unchecked, the stat_* slots are not written for this case.
             If frm_tolerance.CheckBox4.Checked = True Then 'si on ne calcule pas la largeur élementaire pour multipaires
+                ReDim vF(4)
                 ' The mean set is restored and recomputed first, because each sensitivity is
                 ' measured against the mean outputs stored in the *_moy arrays.
                 Select Case type_engrenage    'choix du type de la roue
@@ -1032,6 +1035,7 @@ Partial Module calculs
                 ' This is computed for every gear type. Only the worm and rack branch of ITJ_jb
                 ' uses it.
                 K_sn1_jb = (nbX - jb_moy(cp)) / (IT_sn1 / 2)
+                cumul_sigmaF(vF, cp, 1)
 
                 'calcul avec la valeur moyenne du deport1 (la tolérance est la derniere à varier par rapport au jeu de fond de dent)
                 deport1 = deport1_moyen
@@ -1060,6 +1064,7 @@ Partial Module calculs
 
                 nbX = jeu_battement
                 K_deport2_jb = (nbX - jb_moy(cp)) / (IT_deport2 / 2)
+                cumul_sigmaF(vF, cp, 1)
                 deport2 = deport2_moyen
 
                 ' The tip of gear 1 is measured against gear 2's root clearance, active-root
@@ -1080,6 +1085,7 @@ Partial Module calculs
                 ' K is positive when the output rises with the input. Its sign is lost when
                 ' squared below.
                 K_dtete1_epsA = (nbX - epsA_moy(cp)) / (IT_dtete1 / 2)
+                cumul_sigmaF(vF, cp, 1)
                 nbX = epsilonG
                 K_dtete1_epsG = (nbX - epsG_moy(cp)) / (IT_dtete1 / 2)
                 nbX = jeu_fondDent2
@@ -1113,6 +1119,7 @@ Partial Module calculs
 
                 nbX = epsilonA
                 K_dtete2_epsA = (nbX - epsA_moy(cp)) / (IT_dtete2 / 2)
+                cumul_sigmaF(vF, cp, 1)
                 nbX = epsilonG
                 K_dtete2_epsG = (nbX - epsG_moy(cp)) / (IT_dtete2 / 2)
                 nbX = jeu_fondDent1
@@ -1147,6 +1154,7 @@ Partial Module calculs
 
                 nbX = jeu_fondDent1
                 K_dpied1_jfd1 = (nbX - jfd1_moy(cp)) / (IT_dpied1 / 2)
+                cumul_sigmaF(vF, cp, 1)
                 nbX = jeu_rActifPied1
                 K_dpied1_jrap1 = (nbX - jrap1_moy(cp)) / (IT_dpied1 / 2)
 
@@ -1165,6 +1173,7 @@ Partial Module calculs
 
                 nbX = jeu_fondDent2
                 K_dpied2_jfd2 = (nbX - jfd2_moy(cp)) / (IT_dpied2 / 2)
+                cumul_sigmaF(vF, cp, 1)
                 nbX = jeu_rActifPied2
                 K_dpied2_jrap2 = (nbX - jrap2_moy(cp)) / (IT_dpied2 / 2)
 
@@ -1186,6 +1195,8 @@ Partial Module calculs
 
                 nbX = epsilonA
                 K_a1_epsA = (nbX - epsA_moy(cp)) / (IT_a1 / 2)
+                kF(1) = F_ecart_sigmaF(1, cp) / (IT_a1 / 2)
+                kF(2) = F_ecart_sigmaF(2, cp) / (IT_a1 / 2)
                 ' These copies tie runout, shaft, bore and play sensitivities to the
                 ' centre-distance value for each output.
                 K_Fi1_epsA = K_a1_epsA
@@ -1595,6 +1606,7 @@ Partial Module calculs
                     IT2_stat_max(cp) = IT2_moy(cp) - ITJ_IT2 / 2
 
                 End If
+                limites_stat_sigmaF(vF, kF, cp, 1, IT_a1 ^ 2 + IT_Fi1 ^ 2 + IT_Fi2 ^ 2 + (IT_axe1 ^ 2 + IT_ales1 ^ 2 + IT_axe2 ^ 2 + IT_ales2 ^ 2) / 4, jeu_palier1 + jeu_palier2)
                 ' For external, crossed and train meshes, "NON" needs both AI < IT1 and IB < IT2,
                 ' while "OUI" needs either one to be greater. When a value equals its limit,
                 ' neither test matches and the slot keeps its empty start value. Internal pairs
@@ -1709,6 +1721,7 @@ Partial Module calculs
 
                 nbX = jeu_battement_epic
                 K_deport2_jb = (nbX - jb_epic_moy(cp)) / (IT_deport2 / 2)
+                cumul_sigmaF(vF, cp, 3)
                 deport2 = deport2_moyen
 
 
@@ -1732,6 +1745,7 @@ Partial Module calculs
 
                 nbX = jeu_battement_epic
                 K_deport3_jb = (nbX - jb_epic_moy(cp)) / (IT_deport3 / 2)
+                cumul_sigmaF(vF, cp, 3)
                 deport3 = deport3_moyen
 
 
@@ -1751,6 +1765,7 @@ Partial Module calculs
 
                 nbX = epsilonA_epic
                 K_dtete2_epsA = (nbX - epsA_epic_moy(cp)) / (IT_dtete2 / 2)
+                cumul_sigmaF(vF, cp, 3)
                 nbX = epsilonG_epic
                 K_dtete2_epsG = (nbX - epsG_epic_moy(cp)) / (IT_dtete2 / 2)
                 nbX = jeu_fondDent3_2
@@ -1786,6 +1801,7 @@ Partial Module calculs
 
                 nbX = epsilonA_epic
                 K_dtete3_epsA = (nbX - epsA_epic_moy(cp)) / (IT_dtete3 / 2)
+                cumul_sigmaF(vF, cp, 3)
                 nbX = epsilonG_epic
                 K_dtete3_epsG = (nbX - epsG_epic_moy(cp)) / (IT_dtete3 / 2)
                 nbX = jeu_fondDent3_1
@@ -1821,6 +1837,7 @@ Partial Module calculs
 
                 nbX = jeu_fondDent3_1
                 K_dpied2_jfd1 = (nbX - jfd1_epic_moy(cp)) / (IT_dpied2 / 2)
+                cumul_sigmaF(vF, cp, 3)
                 nbX = jeu_rActifPied3_1
                 K_dpied2_jrap1 = (nbX - jrap1_epic_moy(cp)) / (IT_dpied2 / 2)
 
@@ -1839,6 +1856,7 @@ Partial Module calculs
 
                 nbX = jeu_fondDent3_2
                 K_dpied3_jfd2 = (nbX - jfd2_epic_moy(cp)) / (IT_dpied3 / 2)
+                cumul_sigmaF(vF, cp, 3)
                 nbX = jeu_rActifPied3_2
                 K_dpied3_jrap2 = (nbX - jrap2_epic_moy(cp)) / (IT_dpied3 / 2)
 
@@ -1861,6 +1879,8 @@ Partial Module calculs
                 ' 3.
                 nbX = epsilonA_epic
                 K_a1_epsA = (nbX - epsA_epic_moy(cp)) / (IT_a1 / 2)
+                kF(3) = F_ecart_sigmaF(3, cp) / (IT_a1 / 2)
+                kF(4) = F_ecart_sigmaF(4, cp) / (IT_a1 / 2)
                 K_Fi2_epsA = K_a1_epsA
                 K_Fi3_epsA = K_a1_epsA
                 K_axe2_epsA = K_a1_epsA
@@ -2245,6 +2265,7 @@ Partial Module calculs
                     IT2_epic_stat_min(cp) = IT2_epic_moy(cp) + ITJ_IT2 / 2
                     IT2_epic_stat_max(cp) = IT2_epic_moy(cp) - ITJ_IT2 / 2
                 End If
+                limites_stat_sigmaF(vF, kF, cp, 3, IT_a1 ^ 2 + IT_Fi2 ^ 2 + IT_Fi3 ^ 2 + (IT_axe2 ^ 2 + IT_ales2 ^ 2 + IT_axe3 ^ 2 + IT_ales3 ^ 2) / 4, jeu_palier2 + jeu_palier3)
                 ' Same interference rules as the first mesh, applied to the *_epic values.
                 Select Case type_engrenage  'choix du type de la roue
 
@@ -2344,5 +2365,49 @@ affiche_erreur20:
         MsgBox(message & " error 70", MsgBoxStyle.Exclamation + MsgBoxStyle.OKOnly, titre_logiciel)
 
 	End Sub
+
+    ''' <summary>
+    ''' Root stress n of the last run less its mean of case cp (1 sigmaF1, 2 sigmaF2, 3 sigmaF2_epic,
+    ''' 4 sigmaF3_epic), from the model of its root form as calcul_tolerances stores the means.
+    ''' </summary>
+    Private Function F_ecart_sigmaF(ByVal n As Integer, ByVal cp As Integer) As Double
+        Dim forme As String = Choose(n, FormePied1, FormePied2, FormePied2, FormePied3)
+        Dim moy As Double = Choose(n, sigmaF1_moy(cp), sigmaF2_moy(cp), sigmaF2_epic_moy(cp), sigmaF3_epic_moy(cp))
+        If forme = "trocoide" Then Return Choose(n, sigmaF0_1_ISO, sigmaF0_2_ISO, sigmaF0_2epi_ISO, sigmaF0_3epi_ISO) - moy
+        If forme = "rayon" Then Return Choose(n, sigmaF0_1_DR, sigmaF0_2_DR, sigmaF0_2epi_DR, sigmaF0_3epi_DR) - moy
+        Return 0
+    End Function
+
+    ''' <summary>
+    ''' After a run with one input moved by half its band IT: adds (K*IT)² = (2 * move)² of the
+    ''' root stresses n and n + 1 of the mesh to v(n), v(n + 1).
+    ''' </summary>
+    Private Sub cumul_sigmaF(ByVal v() As Double, ByVal cp As Integer, ByVal n As Integer)
+        For i As Integer = n To n + 1
+            v(i) = v(i) + (2 * F_ecart_sigmaF(i, cp)) ^ 2
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Statistical limits of the root stresses n and n + 1 by the rule of epsA_stat_* and jb_stat_*:
+    ''' ITJ = 1.2 sqrt(sum of (K*IT)²), where the centre distance sensitivity k stands for the runouts,
+    ''' shafts and bores (S: sum of their squared bands); limits at the mean +/- ITJ/2, plus
+    ''' |k| * play / 2 per support in the extreme position, _min on the side of the arithmetic _min.
+    ''' </summary>
+    Private Sub limites_stat_sigmaF(ByVal v() As Double, ByVal k() As Double, ByVal cp As Integer, ByVal n As Integer, _
+        ByVal S As Double, ByVal jeux As Double)
+        Dim moy(), arith_min(), stat_min(), stat_max() As Double
+        Dim demi As Double
+        For i As Integer = n To n + 1
+            moy = Choose(i, sigmaF1_moy, sigmaF2_moy, sigmaF2_epic_moy, sigmaF3_epic_moy)
+            arith_min = Choose(i, sigmaF1_arith_min, sigmaF2_arith_min, sigmaF2_epic_arith_min, sigmaF3_epic_arith_min)
+            stat_min = Choose(i, sigmaF1_stat_min, sigmaF2_stat_min, sigmaF2_epic_stat_min, sigmaF3_epic_stat_min)
+            stat_max = Choose(i, sigmaF1_stat_max, sigmaF2_stat_max, sigmaF2_epic_stat_max, sigmaF3_epic_stat_max)
+            demi = 1.2 * (v(i) + k(i) ^ 2 * S) ^ 0.5 / 2
+            If frm_tolerance.Rbt_position_extreme1.Checked = True Then demi = demi + Math.Abs(k(i)) * jeux / 2
+            stat_min(cp) = moy(cp) + Math.Sign(arith_min(cp) - moy(cp)) * demi
+            stat_max(cp) = moy(cp) - Math.Sign(arith_min(cp) - moy(cp)) * demi
+        Next
+    End Sub
 
 End Module

@@ -49,4 +49,38 @@ Public Class NoyauResistanceToleranceTests
         Assert.InRange(G("TR1_min"), 50.7867, 50.7877)
     End Sub
 
+    <Fact>
+    Public Sub LimitesStatistiquesDesContraintesEnPied()
+        Demarrer()
+        SurUI(Sub()
+                  Dim f = Global.SelleLia.My.MyProject.Forms.frm_tolerance
+                  Dim stat As Boolean = f.CheckBox4.Checked
+                  Global.SelleLia.My.MyProject.Forms.MDIdenture.mnuAffichTolerance(Nothing, EventArgs.Empty)
+                  Try
+                      f.CheckBox4.Checked = True
+                      f.TabControl1.SelectedIndex = 2
+                      ' Start project, case T 20 / RH 50, polarised position. sigmaF1 (radius root, mean
+                      ' 4.49097) moves by -0.06410 (x1 + 0.0292), -0.04399 (da2 + 0.05) and -0.07926
+                      ' (df1 + 0.05), and by +0.11159 for a + 0.05 (K_a1 = 2.23171), which also stands for
+                      ' the runouts 0.1, 0.1 and the shafts and bores 0.04: ITJ = 1.2 sqrt(4 x 0.0123262
+                      ' + 2.23171^2 x 0.0316) = 0.54556. Limits 4.49097 +/- 0.27278, the lower one on the
+                      ' tight side (arithmetic minimum 3.926, lower stress there).
+                      Assert.Equal(4.764, sigmaF1_stat_max(5), 3)
+                      Assert.Equal(4.218, sigmaF1_stat_min(5), 3)
+                      ' sigmaF2 (mean 3.63670): moves -0.04475 (x2), -0.03058 (da1), -0.02907 (df2) and
+                      ' K_a1 = 1.84457: ITJ / 2 = 0.6 sqrt(4 x 0.0037827 + 1.84457^2 x 0.0316) = 0.21013.
+                      Assert.Equal(3.847, sigmaF2_stat_max(5), 3)
+                      Assert.Equal(3.427, sigmaF2_stat_min(5), 3)
+                      ' The graph of sigmaF1 takes them as its statistical curves.
+                      f.RbtGraph_SigmaF1.Checked = True
+                      Dim champ = Function(nom As String) CSng(GetType(frm_tolerance).GetField(nom, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
+                      Assert.Equal(CSng(sigmaF1_stat_max(5)), champ("i2_S"))
+                      Assert.Equal(CSng(sigmaF1_stat_min(5)), champ("i8_S"))
+                  Finally
+                      f.TabControl1.SelectedIndex = 0
+                      f.CheckBox4.Checked = stat
+                  End Try
+              End Sub)
+    End Sub
+
 End Class
