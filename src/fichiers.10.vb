@@ -67,7 +67,7 @@ On Error GoTo 3532
                 Write(F1, Format(st1, "0.000"))
 
 3883:
-                Write(F1, Format(k1, "0.00"))
+                Write(F1, Format(k1_t, "0.00"))
 
                 Write(F1, Format(wkn1, "0.000"))
                 Write(F1, Format(wkt1, "0.000"))
@@ -225,7 +225,7 @@ On Error GoTo 3532
                 Write(F1, Format(sn2, "0.000"))
                 Write(F1, Format(st2, "0.000"))
 
-                Write(F1, Format(k2, "0.00"))
+                Write(F1, Format(k2_t, "0.00"))
 
                 Write(F1, Format(wkn2, "0.000"))
                 Write(F1, Format(wkt2, "0.000"))
@@ -450,9 +450,9 @@ On Error GoTo 3532
 4409:
                 Write(F1, Format(contrainte_tho_F_VDI, "0.00"))
 
-                Write(F1, Format(nb_dents_t_cisaille_vis, "0.00"))
+                Write(F1, Format(nb_dents_t_cisaille_roue, "0.00"))
 
-                Write(F1, Format(sigma_H_vis, "0.00"))
+                Write(F1, Format(sigmaHm_VDI, "0.00"))
 
                 Write(F1, Format(vitTangentielle, "0.00"))
 
@@ -468,7 +468,7 @@ On Error GoTo 3532
 
                 Write(F1, Format(Rm1, "0.00"))
                 Write(F1, Format(Rm2, "0.00"))
-                Write(F1, Format(Mmoyen, "0.00"))
+                Write(F1, Format(module_n_Vmoy, "0.00"))
         End Select
 
 
