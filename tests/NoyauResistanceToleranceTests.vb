@@ -58,6 +58,7 @@ Public Class NoyauResistanceToleranceTests
                   Global.SelleLia.My.MyProject.Forms.MDIdenture.mnuAffichTolerance(Nothing, EventArgs.Empty)
                   Try
                       f.CheckBox4.Checked = True
+                      f.TabControl1.SelectedIndex = 0
                       f.TabControl1.SelectedIndex = 2
                       ' Start project, case T 20 / RH 50, polarised position. sigmaF1 (radius root, mean
                       ' 4.49097) moves by -0.06410 (x1 + 0.0292), -0.04399 (da2 + 0.05) and -0.07926
