@@ -201,6 +201,18 @@ Partial Public Class MDIdenture
         affichage_boutons()
         affichage_tout_textes()
 
+        ' Mono lays out only the visible children of a panel, and takes each child's distance to the
+        ' right edge again from where it stands whenever the panel's window is shown: a box anchored
+        ' to the right and hidden while its window was resized stayed there (the helix angle beyond
+        ' the window's edge). Each such box of the element windows is put back, when shown, at the
+        ' designer's distance from the right edge, measured here before the windows are resized.
+        For Each fenetre As Form In {frm1_pignon, frm2_roue, frm3_roue}
+            For Each c As Control In fenetre.Controls("Panel1").Controls
+                Dim marge As Integer = c.Parent.ClientSize.Width - c.Right
+                If c.Anchor = (AnchorStyles.Top Or AnchorStyles.Right) Then AddHandler c.VisibleChanged, Sub() c.Left = c.Parent.ClientSize.Width - marge - c.Width
+            Next
+        Next
+
         ' afichage des formulaires, apres remplissage des données
         frm_reducteur.Show()
         frm_reducteur.Dock = DockStyle.Fill

@@ -422,4 +422,32 @@ Public Class FenetresTests
               End Sub)
     End Sub
 
+    <Fact>
+    Public Sub PignonAngleHeliceDansLaFenetre()
+        Demarrage.Demarrer()
+        SurUI(Sub()
+                  Dim p = Global.SelleLia.My.MyProject.Forms.frm1_pignon
+                  Dim choix = Sub(r As RadioButton)
+                                  r.Checked = True
+                                  Appel(p, "affichage_droit_helical", r)
+                              End Sub
+                  Try
+                      ' Helix boxes shown while the train menu is closed, hidden (spur) before it opens
+                      ' again: the page is 250 narrower while they are hidden. Then the page is shown
+                      ' again, as its window is under Mono (the MDI window is never shown here): Mono
+                      ' takes the anchors again from where the hidden boxes stand.
+                      choix(p.RbtDentureHelical)
+                      MDI.Afficher_Cacher_MenuTrain(MDI.Button000, EventArgs.Empty)
+                      choix(p.RbtDentureDroit)
+                      MDI.Afficher_Cacher_MenuTrain(MDI.Button000, EventArgs.Empty)
+                      p.Panel1.Hide()
+                      p.Panel1.Show()
+                      choix(p.RbtDentureHelical)
+                      Assert.True(p.Panel1.ClientRectangle.Contains(p.aff_beta.Bounds), p.aff_beta.Bounds.ToString() & " in " & p.Panel1.ClientRectangle.ToString())
+                  Finally
+                      choix(p.RbtDentureDroit)
+                  End Try
+              End Sub)
+    End Sub
+
 End Class
