@@ -347,11 +347,11 @@ Partial Public Class MDIdenture
             Call OpenFile_Fichier_complet_V6(texte_file)
 
 
-            ' Keeps the text after the last backslash, for example "C:\a\b.gxp" gives "b.gxp": the
-            ' backslash is at 5, so Mid(texte_file, 6, 5).
+            ' Keeps the text after the last backslash (or the platform's separator, "/" under Mono),
+            ' for example "C:\a\b.gxp" gives "b.gxp": the backslash is at 5, so Mid(texte_file, 6, 5).
             For i = Len(texte_file) To 1 Step -1
                 FileOuvert = Mid(texte_file, i, 1)
-                If FileOuvert = "\" Then
+                If FileOuvert = "\" Or FileOuvert = System.IO.Path.DirectorySeparatorChar Then
                     FileOuvert = Mid(texte_file, i + 1, Len(texte_file) - i)
                     Exit For
                 End If
@@ -471,7 +471,7 @@ Partial Public Class MDIdenture
                 FileCopy(My.Application.Info.DirectoryPath & "\DOCS\etage_all_" & NoLogicielOuvert & ".tmp", texte_file)
                 For i = Len(texte_file) To 1 Step -1
                     FileOuvert = Mid(texte_file, i, 1)
-                    If FileOuvert = "\" Then
+                    If FileOuvert = "\" Or FileOuvert = System.IO.Path.DirectorySeparatorChar Then
                         FileOuvert = Mid(texte_file, i + 1, Len(texte_file) - i)
                         Exit For
                     End If

@@ -19,6 +19,9 @@ Public Module Demarrage
     Private demarre As Boolean
     ''' <summary>Texts of the modal windows closed by the watchdog, in order.</summary>
     Public ReadOnly BoitesFermees As New List(Of String)
+    ''' <summary>True: the next modal window is answered with its default button (Open, OK)
+    ''' instead of being closed.</summary>
+    Public Valider As Boolean
     ''' <summary>What the start-up left (other tests change the project afterwards): the boxes closed,
     ''' DENTURE.INI as saved, the centre distance and the pinion's tip diameter (value and box).</summary>
     Public BoitesDuDemarrage As List(Of String)
@@ -92,7 +95,8 @@ Public Module Demarrage
                 Dim champ = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                 If champ IsNot Nothing Then texte &= " | " & CStr(champ.GetValue(f))
                 BoitesFermees.Add(texte & " | " & message)
-                f.Close()
+                If Valider Then f.AcceptButton.PerformClick() Else f.Close()
+                Valider = False
             End If
         Next
     End Sub

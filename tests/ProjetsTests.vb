@@ -167,4 +167,21 @@ Public Class ProjetsTests
               End Sub)
     End Sub
 
+    <Fact>
+    Public Sub OuvrirMetLeNomDuFichierDansLeTitre()
+        Demarrage.Demarrer()
+        Directory.CreateDirectory(Dossier_tmp)
+        Dim f As String = Path.Combine(Dossier_tmp, "titre.gxp")
+        SurUI(Sub()
+                  Dim m = Global.SelleLia.My.MyProject.Forms.MDIdenture
+                  Enregistrer(f)
+                  ' The user picks the file in the Open dialog and answers Open.
+                  m.OpenFileDialog0.FileName = f
+                  Demarrage.Valider = True
+                  m.mnuFileOpen(Nothing, EventArgs.Empty)
+                  Assert.Equal("titre.gxp - " & titre_logiciel, m.Text)
+                  m.mnuFileNew(Nothing, EventArgs.Empty)
+              End Sub)
+    End Sub
+
 End Class
