@@ -66,8 +66,9 @@ Partial Module fichiers
                 Call MDIdenture.mnuAffichGeoElement1(Nothing, New EventArgs())
                 MDIdenture.ActiveMdiChild.BackColor = Color.White
                 ' Refresh paints the white background and the new contents before CopyFromScreen
-                ' copies the screen pixels. Without it, the previous screen may be captured.
-                MDIdenture.ActiveMdiChild.Refresh()
+                ' copies the screen pixels. Without it, the previous screen may be captured. Under
+                ' Mono Refresh paints only the form itself: DoEvents lets its controls paint too.
+                MDIdenture.ActiveMdiChild.Refresh() : Application.DoEvents()
                 g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
                 ' The file name is page_<stage>_<code>.bmp, and the code starts with the checkbox
                 ' number. Running again for the same stage overwrites the image, while rapport.htm
@@ -92,7 +93,7 @@ Partial Module fichiers
                 Call MDIdenture.mnuAffichGeoElement2(Nothing, New EventArgs())
                 MDIdenture.ActiveMdiChild.BackColor = Color.White
 
-                MDIdenture.ActiveMdiChild.Refresh()
+                MDIdenture.ActiveMdiChild.Refresh() : Application.DoEvents()
                 g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
                 bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_12.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
 
@@ -112,7 +113,7 @@ Partial Module fichiers
                     Call MDIdenture.mnuAffichGeoElement3(Nothing, New EventArgs())
                     MDIdenture.ActiveMdiChild.BackColor = Color.White
 
-                    MDIdenture.ActiveMdiChild.Refresh()
+                    MDIdenture.ActiveMdiChild.Refresh() : Application.DoEvents()
                     g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
                     bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_13.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
 
@@ -131,7 +132,7 @@ Partial Module fichiers
                 Call MDIdenture.mnuAffichGeoCarter(Nothing, New EventArgs())
                 MDIdenture.ActiveMdiChild.BackColor = Color.White
 
-                MDIdenture.ActiveMdiChild.Refresh()
+                MDIdenture.ActiveMdiChild.Refresh() : Application.DoEvents()
                 g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
                 bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_10.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
 
@@ -152,7 +153,7 @@ Partial Module fichiers
 
                 frm_analyse.RadioButton1.PerformClick()
 
-                MDIdenture.ActiveMdiChild.Refresh()
+                MDIdenture.ActiveMdiChild.Refresh() : Application.DoEvents()
                 g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
                 bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_141.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
 
@@ -167,7 +168,7 @@ Partial Module fichiers
 
                     frm_analyse.RadioButton2.PerformClick()
 
-                    MDIdenture.ActiveMdiChild.Refresh()
+                    MDIdenture.ActiveMdiChild.Refresh() : Application.DoEvents()
                     g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
                     bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_142.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
 
@@ -189,7 +190,7 @@ Partial Module fichiers
                 Call MDIdenture.mnuAffichResistance(Nothing, New EventArgs())
                 MDIdenture.ActiveMdiChild.BackColor = Color.White
 
-                MDIdenture.ActiveMdiChild.Refresh()
+                MDIdenture.ActiveMdiChild.Refresh() : Application.DoEvents()
                 g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
                 bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_15.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
 
@@ -219,7 +220,7 @@ Partial Module fichiers
                     frm_controle.TabControl1.SelectedIndex = 0
                     frm_controle.TabControl1.TabPages(0).BackColor = Color.White
 
-                    MDIdenture.ActiveMdiChild.Refresh()
+                    MDIdenture.ActiveMdiChild.Refresh() : Application.DoEvents()
                     g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
                     bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_31.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
                     PrintLine(F, "<p align=""center""><IMG SRC=""page_" & No_etage_train & "_31.bmp"" width=""820""></p>")
@@ -231,7 +232,7 @@ Partial Module fichiers
                     frm_controle.TabControl1.SelectedIndex = 1
                     frm_controle.TabControl1.TabPages(1).BackColor = Color.White
 
-                    MDIdenture.ActiveMdiChild.Refresh()
+                    MDIdenture.ActiveMdiChild.Refresh() : Application.DoEvents()
                     g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
                     bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_32.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
                     PrintLine(F, "<p align=""center""><IMG SRC=""page_" & No_etage_train & "_32.bmp"" width=""820""></p>")
@@ -243,7 +244,7 @@ Partial Module fichiers
                     frm_controle.TabControl1.SelectedIndex = 2
                     frm_controle.TabControl1.TabPages(2).BackColor = Color.White
 
-                    MDIdenture.ActiveMdiChild.Refresh()
+                    MDIdenture.ActiveMdiChild.Refresh() : Application.DoEvents()
                     g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
                     bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_33.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
                     PrintLine(F, "<p align=""center""><IMG SRC=""page_" & No_etage_train & "_33.bmp"" width=""820""></p>")
@@ -256,7 +257,7 @@ Partial Module fichiers
                         frm_controle.TabControl1.SelectedIndex = 3
                         frm_controle.TabControl1.TabPages(3).BackColor = Color.White
 
-                        MDIdenture.ActiveMdiChild.Refresh()
+                        MDIdenture.ActiveMdiChild.Refresh() : Application.DoEvents()
                         g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
                         bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_34.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
                         PrintLine(F, "<p align=""center""><IMG SRC=""page_" & No_etage_train & "_34.bmp"" width=""820""></p>")
@@ -278,7 +279,7 @@ Partial Module fichiers
                             frm_controle.TabControl1.TabPages(4).BackColor = Color.White
                     End Select
 
-                    MDIdenture.ActiveMdiChild.Refresh()
+                    MDIdenture.ActiveMdiChild.Refresh() : Application.DoEvents()
                     g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
                     bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_35.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
                     PrintLine(F, "<p align=""center""><IMG SRC=""page_" & No_etage_train & "_35.bmp"" width=""820""></p>")
@@ -307,7 +308,7 @@ Partial Module fichiers
                 frm_moule.TabControl1.SelectedIndex = 0
                 frm_moule.TabControl1.TabPages(0).BackColor = Color.White
 
-                MDIdenture.ActiveMdiChild.Refresh()
+                MDIdenture.ActiveMdiChild.Refresh() : Application.DoEvents()
                 g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
                 bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_51.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
 
@@ -332,7 +333,7 @@ Partial Module fichiers
                 frm_moule.TabControl1.SelectedIndex = 1
                 frm_moule.TabControl1.TabPages(1).BackColor = Color.White
 
-                MDIdenture.ActiveMdiChild.Refresh()
+                MDIdenture.ActiveMdiChild.Refresh() : Application.DoEvents()
                 g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
                 bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_52.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
 
@@ -357,7 +358,7 @@ Partial Module fichiers
                     frm_moule.TabControl1.SelectedIndex = 2
                     frm_moule.TabControl1.TabPages(2).BackColor = Color.White
 
-                    MDIdenture.ActiveMdiChild.Refresh()
+                    MDIdenture.ActiveMdiChild.Refresh() : Application.DoEvents()
                     g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
                     bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_53.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
 
@@ -392,7 +393,7 @@ Partial Module fichiers
                     frm_tolerance.TabControl1.SelectedIndex = 0
                     frm_tolerance.TabControl1.TabPages(0).BackColor = Color.White
 
-                    MDIdenture.ActiveMdiChild.Refresh()
+                    MDIdenture.ActiveMdiChild.Refresh() : Application.DoEvents()
                     g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
                     bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_21.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
                     PrintLine(F, "<p align=""left""><font face=""Arial,Helvetica,sans-serif"" size=""2""><b>" & frm_tolerance.TabControl1.TabPages(0).Text & "</b></font></p>")
@@ -404,7 +405,7 @@ Partial Module fichiers
                     frm_tolerance.TabControl1.SelectedIndex = 1
                     frm_tolerance.TabControl1.TabPages(1).BackColor = Color.White
 
-                    MDIdenture.ActiveMdiChild.Refresh()
+                    MDIdenture.ActiveMdiChild.Refresh() : Application.DoEvents()
                     g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
                     bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_22.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
                     PrintLine(F, "<p align=""left""><font face=""Arial,Helvetica,sans-serif"" size=""2""><b>" & frm_tolerance.TabControl1.TabPages(1).Text & "</b></font></p>")
@@ -428,7 +429,7 @@ Partial Module fichiers
                     ' capture copies the screen as displayed.
                     MDIdenture.zone_information.Visible = False
 
-                    MDIdenture.ActiveMdiChild.Refresh()
+                    MDIdenture.ActiveMdiChild.Refresh() : Application.DoEvents()
                     g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
                     bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_2311.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
 
@@ -437,7 +438,7 @@ Partial Module fichiers
                     frm_tolerance.Rbt_Tmin_RH50.Checked = True
                     MDIdenture.zone_information.Visible = False
 
-                    MDIdenture.ActiveMdiChild.Refresh()
+                    MDIdenture.ActiveMdiChild.Refresh() : Application.DoEvents()
                     g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
                     bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_2321.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
 
@@ -446,7 +447,7 @@ Partial Module fichiers
                     frm_tolerance.Rbt_Tmax_RH50.Checked = True
                     MDIdenture.zone_information.Visible = False
 
-                    MDIdenture.ActiveMdiChild.Refresh()
+                    MDIdenture.ActiveMdiChild.Refresh() : Application.DoEvents()
                     g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
                     bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_2331.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
 
@@ -469,7 +470,7 @@ Partial Module fichiers
                         frm_tolerance.Rbt_Tamb_RH50.Checked = True
                         MDIdenture.zone_information.Visible = False
 
-                        MDIdenture.ActiveMdiChild.Refresh()
+                        MDIdenture.ActiveMdiChild.Refresh() : Application.DoEvents()
                         g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
                         bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_2312.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
 
@@ -478,7 +479,7 @@ Partial Module fichiers
                         frm_tolerance.Rbt_Tmin_RH50.Checked = True
                         MDIdenture.zone_information.Visible = False
 
-                        MDIdenture.ActiveMdiChild.Refresh()
+                        MDIdenture.ActiveMdiChild.Refresh() : Application.DoEvents()
                         g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
                         bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_2322.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
 
@@ -487,7 +488,7 @@ Partial Module fichiers
                         frm_tolerance.Rbt_Tmax_RH50.Checked = True
                         MDIdenture.zone_information.Visible = False
 
-                        MDIdenture.ActiveMdiChild.Refresh()
+                        MDIdenture.ActiveMdiChild.Refresh() : Application.DoEvents()
                         g.CopyFromScreen(point1, point2, 0, 0, ClientSize)
                         bm.Save(Replace(My.Application.Info.DirectoryPath & "\DOCS\print\page_" & No_etage_train & "_2332.bmp", "\", System.IO.Path.DirectorySeparatorChar), ImageFormat.Bmp)
 
