@@ -56,6 +56,11 @@ Partial Module calculs
         '---------------------
         dprimitif1 = module_n * nbdent1 / Math.Cos(beta1)
         dprimitif2 = module_n * nbdent2 / Math.Cos(beta2)
+        ' Addendum and dedendum factors the boxes hold, as the kernel sets them.
+        ha1 = (dtete1 - dprimitif1) / (2 * module_n) - deport1
+        hf1 = (dprimitif1 - dpied1) / (2 * module_n) + deport1
+        ha2 = (dtete2 - dprimitif2) / (2 * module_n) - deport2
+        hf2 = (dprimitif2 - dpied2) / (2 * module_n) + deport2
 
         'diamètre base
         '-------------

@@ -300,6 +300,22 @@ Public Class NoyauTests
                     Assert.Equal("52.000", k.aff_da3.Text)
                     Assert.Equal("56.900", k.aff_df3.Text)
                 End Sub)
+        SurType(Function(m) m.ToolStripMenuItem105,
+                Sub()
+                    ' Crossed gears, x1 0, da1 = d1 + 3, df1 = d1 - 3 (d1 = mn z1 / cos(beta1)): x1 0.3
+                    ' with the same heights gives da1 = d1 + 0.6 mn + 3, df1 = d1 + 0.6 mn - 3.
+                    Dim p = Fo.frm1_pignon
+                    p.aff_x1.Text = "0"
+                    calcul_engrenage()
+                    Dim d1 As Double = Math.Round(dprimitif1, 3)
+                    p.aff_da1.Text = Format(d1 + 3, "0.000") : p.aff_df1.Text = Format(d1 - 3, "0.000")
+                    calcul_engrenage()
+                    appel(p, "AfficherBoiteDeport", p.aff_x1)
+                    p.aff_x.Text = "0.3" : p.Option5.Checked = True
+                    appel(p, "CalculerBoiteDeport", p.Command9)
+                    Assert.Equal(Format(d1 + 0.6 * module_n + 3, "0.000"), p.aff_da1.Text)
+                    Assert.Equal(Format(d1 + 0.6 * module_n - 3, "0.000"), p.aff_df1.Text)
+                End Sub)
     End Sub
 
 End Class
