@@ -31,16 +31,17 @@ Partial Friend Class frm_simulation
         ' The end value is raised by a tenth of the step so the last value still runs when
         ' repeated addition of a fractional step lands slightly above it. For example, 1 to 2 by
         ' 0.1 gets an end of 2.01, which takes 2.0 but not 2.1.
-        If Check1_1.CheckState = CheckState.Checked Then
+        If Check1_1.CheckState = CheckState.Checked And increment10 > 0 Then
             valeur12 = valeur12 + increment10 / 10
         Else
-            ' With the box unchecked the loop gets equal bounds and a step of 1, so it makes
+            ' With the box unchecked, or a step of zero or less (counted as no step by
+            ' calcul_nb_combinaisons), the loop gets equal bounds and a step of 1, so it makes
             ' exactly one pass at the current design value.
             increment10 = 1
             valeur11 = module_n
             valeur12 = valeur11
         End If
-        If Check1_2.CheckState = CheckState.Checked Then
+        If Check1_2.CheckState = CheckState.Checked And increment20 > 0 Then
             increment20 = increment20 * Math.PI / 180
             valeur21 = valeur21 * Math.PI / 180
             ' The step was turned into radians first, so this padding is also in radians. Entered
@@ -52,7 +53,7 @@ Partial Friend Class frm_simulation
             valeur21 = alpha_n
             valeur22 = valeur21
         End If
-        If Check1_3.CheckState = CheckState.Checked Then
+        If Check1_3.CheckState = CheckState.Checked And increment30 > 0 Then
             increment30 = increment30 * Math.PI / 180
             valeur31 = valeur31 * Math.PI / 180
             valeur32 = valeur32 * Math.PI / 180 + increment30 / 10
@@ -62,7 +63,7 @@ Partial Friend Class frm_simulation
             valeur32 = valeur31
         End If
 
-        If Check1_4.CheckState = CheckState.Checked Then
+        If Check1_4.CheckState = CheckState.Checked And increment40 > 0 Then
             valeur42 = valeur42 + increment40 / 10
         Else
             increment40 = 1
@@ -78,42 +79,42 @@ Partial Friend Class frm_simulation
             End If
 
         End If
-        If Check1_5.CheckState = CheckState.Checked Then
+        If Check1_5.CheckState = CheckState.Checked And increment50 > 0 Then
             valeur52 = valeur52 + increment50 / 10
         Else
             increment50 = 1
             valeur51 = deport2
             valeur52 = valeur51
         End If
-        If Check1_6.CheckState = CheckState.Checked Then
+        If Check1_6.CheckState = CheckState.Checked And increment60 > 0 Then
             valeur62 = valeur62 + increment60 / 10
         Else
             increment60 = 1
             valeur61 = ha
             valeur62 = valeur61
         End If
-        If Check1_7.CheckState = CheckState.Checked Then
+        If Check1_7.CheckState = CheckState.Checked And increment70 > 0 Then
             valeur72 = valeur72 + increment70 / 10
         Else
             increment70 = 1
             valeur71 = coef_rf
             valeur72 = valeur71
         End If
-        If Check1_8.CheckState = CheckState.Checked Then
+        If Check1_8.CheckState = CheckState.Checked And increment80 > 0 Then
             valeur82 = valeur82 + increment80 / 10
         Else
             increment80 = 1
             valeur81 = largdent1
             valeur82 = valeur81
         End If
-        If Check1_9.CheckState = CheckState.Checked Then
+        If Check1_9.CheckState = CheckState.Checked And increment90 > 0 Then
             valeur92 = valeur92 + increment90 / 10
         Else
             increment90 = 1
             valeur91 = largdent2
             valeur92 = valeur91
         End If
-        If Check1_10.CheckState = CheckState.Checked Then
+        If Check1_10.CheckState = CheckState.Checked And increment100 > 0 Then
             valeur102 = valeur102 + increment100 / 10
         Else
             increment100 = 1

@@ -82,4 +82,41 @@ Public Class SimulationTests
               End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Module 1 to 1.1 (step 0.1) and x1 0 to 0.2 with its step left empty (flagged 6030): the empty step
+    ''' counts as no step, 2 combinations, and the sweep (ticking Check3_0 or entering the results tab
+    ''' runs it) takes x1 once at the design value: 2 rows, no error box. A guard on the record counter
+    ''' stops a sweep that runs past its count (For ... Step 0 never ends) with error 200.
+    ''' </summary>
+    <Fact>
+    Public Sub BalayagePasVide_UnSeulPassage()
+        Demarrer()
+        SurUI(Sub()
+                  Dim f = Global.SelleLia.My.MyProject.Forms.frm_simulation
+                  Dim boites As Integer = BoitesFermees.Count
+                  Dim garde As EventHandler = Sub() If CInt(f.nb_simul_realise.Text) > 2 Then Throw New InvalidOperationException("sweep past its count")
+                  AddHandler f.nb_simul_realise.TextChanged, garde
+                  Try
+                      Appeler(f, "InitValeursFeuilles")
+                      f.mini_1.Text = "1" : f.maxi_1.Text = "1.1" : f.increment_1.Text = "0.1"
+                      f.mini_4.Text = "0" : f.maxi_4.Text = "0.2" : f.increment_4.Text = ""
+                      f.Check1_1.CheckState = CheckState.Checked
+                      f.Check1_2.CheckState = CheckState.Unchecked
+                      f.Check1_4.CheckState = CheckState.Checked
+                      For Each cb As CheckBox In {f.Check2_1, f.Check2_2, f.Check2_3, f.Check2_4, f.Check2_5, f.Check2_6, f.Check2_7, f.Check2_8, f.Check2_9, f.Check2_10}
+                          cb.CheckState = CheckState.Unchecked
+                      Next
+                      Assert.Equal("2", f.nb_total_simulations.Text)
+                      f.Check3_0.CheckState = CheckState.Checked
+                      Appeler(f, "TabPage_3_4")
+                  Finally
+                      RemoveHandler f.nb_simul_realise.TextChanged, garde
+                  End Try
+                  Assert.Equal(boites, BoitesFermees.Count)
+                  Assert.Equal(3, f.grille1.RowCount)
+                  Assert.Equal("1.100", f.grille1.Rows(2).Cells(3).Value)
+                  Assert.Equal("0.000", f.grille1.Rows(2).Cells(6).Value)
+              End Sub)
+    End Sub
+
 End Class
