@@ -40,6 +40,9 @@ Partial Friend Class frm_aide_definition
         X2_min = F_ContValNum(aff_X2_min.Text, aff_X2_min)
         X2_max = F_ContValNum(aff_X2_max.Text, aff_X2_max)
         increment_X = F_ContValNum(aff_increment_X.Text, aff_increment_X)
+        ' A step that button23 refuses with 6500 (below 0.04; an empty box reads 0) is not drawn:
+        ' with 0 the loops below never end.
+        If increment_X < 0.04 Then Me.Cursor = Cursors.Default : Exit Sub
         ' Zero inputs are replaced by small non-zero values so that terms such as nbdent1 +
         ' nbdent2 and 0.05 * module_n are never zero.
         If module_n = 0 Then module_n = 0.1

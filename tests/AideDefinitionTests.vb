@@ -115,4 +115,36 @@ Public Class AideDefinitionTests
                   End Try
               End Sub)
     End Sub
+
+    ''' <summary>
+    ''' Shift optimisation with the step left empty: OK (button23) refuses it with 6500, once, and the
+    ''' chart's repaint (calcul_x1_x2) then draws nothing rather than loop For ... Step 0 for ever
+    ''' (a 20 s guard aborts such a loop, which then ends in error 110 and fails the test).
+    ''' </summary>
+    <Fact>
+    Public Sub OptimisationDeports_PasVide_6500UneFois()
+        Demarrer()
+        SurUI(Sub()
+                  Dim fo = Formes()
+                  fo.MDIdenture.mnuOutilDeports(Nothing, EventArgs.Empty)
+                  Dim a = fo.frm_aide_definition
+                  Dim n As Integer = BoitesFermees.Count
+                  Dim ui = Threading.Thread.CurrentThread
+                  a.aff_increment_X.Text = ""
+                  Dim garde As New Threading.Timer(Sub() ui.Abort(), Nothing, 20000, Threading.Timeout.Infinite)
+                  Try
+                      GetType(frm_aide_definition).GetMethod("button23_Click", bf).Invoke(a, New Object() {a.button23, EventArgs.Empty})
+                      a.calcul_x1_x2(Nothing, EventArgs.Empty)
+                      garde.Dispose()
+                  Catch ex As Threading.ThreadAbortException
+                      Threading.Thread.ResetAbort()
+                      Assert.Fail("calcul_x1_x2 still running after 20 s")
+                  Finally
+                      garde.Dispose()
+                      a.aff_increment_X.Text = "0.05"
+                  End Try
+                  Assert.EndsWith(texte_objets(6500), BoitesFermees.Last())
+                  Assert.Equal(n + 1, BoitesFermees.Count)
+              End Sub)
+    End Sub
 End Class
