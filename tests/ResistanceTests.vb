@@ -52,4 +52,26 @@ Public Class ResistanceTests
               End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Flank temperature (Button_2640) with the help zone open (the light's "?"): the tool window is the
+    ''' one already made, shown again with its temperature frame, never a closed one. Under Mono a closed
+    ''' frm_outils_divers keeps its window, which hiding the help zone then paints: ObjectDisposedException.
+    ''' </summary>
+    <Fact>
+    Public Sub TemperatureFlancs_ZoneAideOuverte_MemeFenetre()
+        Demarrer()
+        SurUI(Sub()
+                  Dim fo = Formes()
+                  Dim r = fo.frm_resistance
+                  Dim outils = fo.frm_outils_divers
+                  Dim bf = BindingFlags.NonPublic Or BindingFlags.Instance
+                  GetType(frm_resistance).GetMethod("information1_Click", bf).Invoke(r, New Object() {r.information1, EventArgs.Empty})
+                  GetType(frm_resistance).GetMethod("AffichageCalculsParticuliers1", bf).Invoke(r, New Object() {r.Button_2640, EventArgs.Empty})
+                  Assert.False(outils.IsDisposed)
+                  Assert.Same(outils, fo.frm_outils_divers)
+                  Assert.True(Affiche(outils.frame_calculs_temperature_flancs))
+                  Assert.False(fo.MDIdenture.IsDisposed)
+              End Sub)
+    End Sub
+
 End Class
