@@ -47,9 +47,6 @@ Partial Public Class frm_outils_divers
 #Region "Evènements"
 
     Private Sub frm_outils_divers_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Makes this window a child of the main MDI window so it opens inside it.
-        MdiParent = MDIdenture
-
         'on place les panneaux dans le coin supérieur gauche de la forme
         Me.frame_calculs_particuliers.Top = 0
         Me.frame_calculs_particuliers.Left = 0

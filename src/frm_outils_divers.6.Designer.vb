@@ -14,6 +14,10 @@ Partial Public Class frm_outils_divers
         IsInitializing = True
         InitializeComponent()
         IsInitializing = False
+        ' Makes this window a child of the main MDI window so it opens inside it. Set before its
+        ' window is made: set in Load, Mono made the window again and left the first one registered
+        ' to the form, which was painted after a Close (ObjectDisposedException).
+        MdiParent = MDIdenture
     End Sub
 
     'La méthode substituée Dispose du formulaire pour nettoyer la liste des composants.

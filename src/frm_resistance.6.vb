@@ -148,23 +148,19 @@ Sub AffichageCoupleVitesseNbcycles(ByVal sender As Object, ByVal e As System.Eve
 End Sub
 
 Private Sub AffichageCalculsParticuliers1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_2640.Click
-' The tool window is hidden, not closed, before the gear type is checked, even for the types that then
-' only get a message. Under Mono a closed frm_outils_divers keeps its window registered, and hiding the
-' help zone (its Activated) sends that window a paint: ObjectDisposedException on the disposed form.
-frm_outils_divers.Hide()
+' The tool window is closed before the gear type is checked. It is closed even for the types that
+' then only get a message.
+frm_outils_divers.Close()
         ' Only "exter" and "inter" load the flank temperature tool. "conique", "roue-vis",
         ' "cremaillere", "gauche" and "epicycloidal" get message 6130 instead.
         Select Case type_engrenage
             Case "exter"
                 Call frm_outils_divers.load_temperature_flancs()
                 frm_outils_divers.Show()
-                ' Mono raises a window shown again only when its place among the others changes.
-                frm_outils_divers.SendToBack()
                 frm_outils_divers.BringToFront()
             Case "inter"
                 Call frm_outils_divers.load_temperature_flancs()
                 frm_outils_divers.Show()
-                frm_outils_divers.SendToBack()
                 frm_outils_divers.BringToFront()
             Case "conique"
                 message = texte_objets(6130)

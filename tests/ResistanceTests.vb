@@ -70,23 +70,27 @@ Public Class ResistanceTests
     End Sub
 
     ''' <summary>
-    ''' Flank temperature (Button_2640) with the help zone open (the light's "?"): the tool window is the
-    ''' one already made, shown again with its temperature frame, never a closed one. Under Mono a closed
-    ''' frm_outils_divers keeps its window, which hiding the help zone then paints: ObjectDisposedException.
+    ''' Flank temperature (Button_2640) with the help zone open (the light's "?"): the tool window is
+    ''' closed and made again with its temperature frame, and the messages that follow reach no closed
+    ''' window. Under Mono a frm_outils_divers that took its MDI parent in Load kept its first window,
+    ''' painted after the form was closed: ObjectDisposedException.
     ''' </summary>
     <Fact>
-    Public Sub TemperatureFlancs_ZoneAideOuverte_MemeFenetre()
+    Public Sub TemperatureFlancs_ZoneAideOuverte_SansFenetreFermee()
         Demarrer()
         SurUI(Sub()
                   Dim fo = Formes()
                   Dim r = fo.frm_resistance
-                  Dim outils = fo.frm_outils_divers
                   Dim bf = BindingFlags.NonPublic Or BindingFlags.Instance
                   GetType(frm_resistance).GetMethod("information1_Click", bf).Invoke(r, New Object() {r.information1, EventArgs.Empty})
                   GetType(frm_resistance).GetMethod("AffichageCalculsParticuliers1", bf).Invoke(r, New Object() {r.Button_2640, EventArgs.Empty})
-                  Assert.False(outils.IsDisposed)
-                  Assert.Same(outils, fo.frm_outils_divers)
-                  Assert.True(Affiche(outils.frame_calculs_temperature_flancs))
+                  Dim erreurs As New List(Of Exception)
+                  Dim h As Threading.ThreadExceptionEventHandler = Sub(o, ev) erreurs.Add(ev.Exception)
+                  AddHandler Application.ThreadException, h
+                  Application.DoEvents()
+                  RemoveHandler Application.ThreadException, h
+                  Assert.Empty(erreurs.OfType(Of ObjectDisposedException)())
+                  Assert.True(Affiche(fo.frm_outils_divers.frame_calculs_temperature_flancs))
                   Assert.False(fo.MDIdenture.IsDisposed)
               End Sub)
     End Sub
