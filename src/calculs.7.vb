@@ -532,16 +532,14 @@ Partial Module calculs
             ' tan(rho') = mu / cos(alpha_n). Worm driving: tan(gamma) / tan(gamma + rho'); wheel
             ' driving: tan(gamma - rho') / tan(gamma), not positive when the pair is self-locking.
             tan_rho = phi_dyn / Math.Cos(alpha_n)
-            rendement1 = Math.Tan(beta) * (1 - tan_rho * Math.Tan(beta)) / (Math.Tan(beta) + tan_rho)
-            rendement2 = (Math.Cos(alpha_n) * Math.Tan(beta) - phi_dyn) / (Math.Tan(beta) * (Math.Cos(alpha_n) + phi_dyn * Math.Tan(beta)))
+            rendement1 = F_rendement_vis_menante(tan_rho, Math.Tan(beta))
+            rendement2 = F_rendement_vis_menee(tan_rho, Math.Tan(beta))
             ' The same where the contact is on the worm tip and on its active root diameter: the
             ' lead is constant, so the lead angle there is tan(gamma_d) = tan(gamma) * d1 / d.
-            Dim tan_g As Double = Math.Tan(beta) * dprimitif1 / dtete1
-            rendement1_DteteVis = tan_g * (1 - tan_rho * tan_g) / (tan_g + tan_rho)
-            rendement2_DteteVis = (tan_g - tan_rho) / (tan_g * (1 + tan_rho * tan_g))
-            tan_g = Math.Tan(beta) * dprimitif1 / (2 * rActifPied1)
-            rendement1_DactifpiedVis = tan_g * (1 - tan_rho * tan_g) / (tan_g + tan_rho)
-            rendement2_DactifpiedVis = (tan_g - tan_rho) / (tan_g * (1 + tan_rho * tan_g))
+            rendement1_DteteVis = F_rendement_vis_menante(tan_rho, Math.Tan(beta) * dprimitif1 / dtete1)
+            rendement2_DteteVis = F_rendement_vis_menee(tan_rho, Math.Tan(beta) * dprimitif1 / dtete1)
+            rendement1_DactifpiedVis = F_rendement_vis_menante(tan_rho, Math.Tan(beta) * dprimitif1 / (2 * rActifPied1))
+            rendement2_DactifpiedVis = F_rendement_vis_menee(tan_rho, Math.Tan(beta) * dprimitif1 / (2 * rActifPied1))
         Else
             If (AI + IB) > 0 Then
                 X = (AI ^ 2 + IB ^ 2) / (2 * (AI + IB) * Math.Cos(alpha_t))
@@ -734,5 +732,16 @@ L0:
         message = texte_objets(6400)
         MsgBox(message & " error 10", MsgBoxStyle.Critical, titre_logiciel)
     End Sub
+
+    ''' <summary>Worm efficiency at a lead angle gamma (tan_g), tan(rho') the friction angle's tangent:
+    ''' worm driving tan(gamma) / tan(gamma + rho').</summary>
+    Private Function F_rendement_vis_menante(ByVal tan_rho As Double, ByVal tan_g As Double) As Double
+        Return tan_g * (1 - tan_rho * tan_g) / (tan_g + tan_rho)
+    End Function
+
+    ''' <summary>Wheel driving: tan(gamma - rho') / tan(gamma), not positive when self-locking.</summary>
+    Private Function F_rendement_vis_menee(ByVal tan_rho As Double, ByVal tan_g As Double) As Double
+        Return (tan_g - tan_rho) / (tan_g * (1 + tan_rho * tan_g))
+    End Function
 
 End Module
