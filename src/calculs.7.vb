@@ -364,6 +364,8 @@ Partial Module calculs
                     ' from the pitch point towards the tangency points.
                     If rt2 > rb2 Then AI = IT2 - Math.Sqrt(rt2 ^ 2 - rb2 ^ 2) Else AI = IT2
                     If AI < IT1 Then interference = "NON" Else interference = "OUI"
+                    ' Ring centre to the pinion's tangency point T1, which the ring's tip radius must exceed.
+                    valeurO2T1 = Math.Sqrt(rb2 ^ 2 + (IT2 - IT1) ^ 2)
                     rho1 = IT1 - AI
                     rho2 = IT2 - AI
                     gs1 = (rapport_z * rho2 - rho1) / rho1

@@ -219,11 +219,14 @@ affichage_texte2_3010.Click, affichage_texte_3630.Click, affichage_texte_3635.Cl
         saillie2_option = F_ContValNum(aff2_ha2.Text, aff2_ha2)
 
         Select Case type_engrenage
-            Case "exter", "gauche"
+            Case "exter"
                 ' Profile shift from tip diameter: x = (da - mn*z/cos(beta)) / (2*mn) - ha.
                 ' Example: mn=2, z=20, beta=0, da=44.8, ha=1 gives (44.8-40)/4 - 1 = 0.2.
                 deport1_option = (dtete1_option - module_n * nbdent1 / Cos(beta)) * (1 / (2 * module_n)) - saillie1_option
                 deport2_option = (dtete2_option - module_n * nbdent2 / Cos(beta)) * (1 / (2 * module_n)) - saillie2_option
+            Case "gauche"
+                deport1_option = (dtete1_option - module_n * nbdent1 / Cos(beta1)) * (1 / (2 * module_n)) - saillie1_option
+                deport2_option = (dtete2_option - module_n * nbdent2 / Cos(beta2)) * (1 / (2 * module_n)) - saillie2_option
 
             Case "inter"
                 deport1_option = (dtete1_option - module_n * nbdent1 / Cos(beta)) * (1 / (2 * module_n)) - saillie1_option
@@ -398,11 +401,14 @@ affichage_texte2_3010.Click, affichage_texte_3630.Click, affichage_texte_3635.Cl
     Private Sub Valider_Calculs_Deport(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Button22.Click
 
         Select Case type_engrenage
-            Case "exter", "gauche"
+            Case "exter"
                 ' Root diameter: df = mn*(z/cos(beta) + 2*(x - hf)). Example: mn=2, z=20, beta=0,
                 ' x=0.2, hf=1.25 gives 2*(20 - 2.1) = 35.8.
                 dpied1 = module_n * (nbdent1 / Cos(beta) + 2 * (deport1_option - hf1))
                 dpied2 = module_n * (nbdent2 / Cos(beta) + 2 * (deport2_option - hf2))
+            Case "gauche"
+                dpied1 = module_n * (nbdent1 / Cos(beta1) + 2 * (deport1_option - hf1))
+                dpied2 = module_n * (nbdent2 / Cos(beta2) + 2 * (deport2_option - hf2))
 
             Case "inter"
                 dpied1 = module_n * (nbdent1 / Cos(beta) + 2 * (deport1_option - hf1))

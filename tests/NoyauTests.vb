@@ -318,4 +318,17 @@ Public Class NoyauTests
                 End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Inter_interference_O2T1_voyant_de_l_analyse()
+        SurType(Function(m) m.ToolStripMenuItem102,
+                Sub()
+                    ' Internal defaults z 20/50, m 1, a 15, da2 48: O2T1 = sqrt(rb2² + (IT2 - IT1)²)
+                    ' = sqrt((25 cos20°)² + (15 sin20°)²) = 24.046 >= da2 / 2 = 24: interference, red light.
+                    Md().mnuAffichEngrenement(Nothing, EventArgs.Empty)
+                    Assert.Equal(24.046, valeurO2T1, 3)
+                    Assert.Equal("OUI", interference)
+                    Assert.Equal(Color.Red, Fo.frm_analyse.index_3055.BackColor)
+                End Sub)
+    End Sub
+
 End Class

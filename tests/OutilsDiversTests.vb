@@ -123,4 +123,30 @@ Public Class OutilsDiversTests
               End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Special calculations on the crossed helical defaults (z 20 at 30 deg, z 50 at 10 deg, mn 1): each
+    ''' gear's own helix angle, x1 = (25.494 - 20 / cos 30) / 2 - 1 = 0.200, x2 = (52.571 - 50 / cos 10) / 2
+    ''' - 1 = -0.100; Confirm (Button22) writes x1 into the pinion window.
+    ''' </summary>
+    <Fact>
+    Public Sub CalculsParticuliers_Gauche_AngleDHeliceDeChaqueRoue()
+        Demarrer()
+        SurUI(Sub()
+                  Dim fo = Formes()
+                  Try
+                      fo.MDIdenture.SelectionEngrenageParEtage(fo.MDIdenture.ToolStripMenuItem105, EventArgs.Empty)
+                      calcul_engrenage()
+                      GetType(MDIdenture).GetMethod("AffichageCalculsParticuliers", bf).Invoke(fo.MDIdenture, New Object() {Nothing, EventArgs.Empty})
+                      Dim o = fo.frm_outils_divers
+                      o.aff2_ha1.Text = "1" : o.aff2_ha2.Text = "1" : o.aff2_da1.Text = "25.494" : o.aff2_da2.Text = "52.571"
+                      Assert.Equal(-0.1, Double.Parse(o.aff2_x2.Text, CultureInfo.InvariantCulture), 3)
+                      GetType(frm_outils_divers).GetMethod("Valider_Calculs_Deport", bf).Invoke(o, New Object() {o.Button22, EventArgs.Empty})
+                      Assert.Equal("0.2000", fo.frm1_pignon.aff_x1.Text)
+                  Finally
+                      fo.MDIdenture.SelectionEngrenageParEtage(fo.MDIdenture.ToolStripMenuItem101, EventArgs.Empty)
+                      calcul_engrenage()
+                  End Try
+              End Sub)
+    End Sub
+
 End Class
