@@ -573,13 +573,13 @@ Friend Class frm0_carter
                     MsgBox(message, MsgBoxStyle.Information, titre_logiciel)
                 End If
 
-                If entraxe_demande > entraxe_min_couronne Then
+                If entraxe_demande > Math.Round(entraxe_min_couronne, 3, MidpointRounding.AwayFromZero) Then
                     message = texte_objets(6530)
                     MsgBox(message, MsgBoxStyle.Information, titre_logiciel)
                 End If
 
                 If dtete2 > 0 And dtete3 > 0 And _
-                entraxe_demande <= entraxe_min_couronne And _
+                entraxe_demande <= Math.Round(entraxe_min_couronne, 3, MidpointRounding.AwayFromZero) And _
                 entraxe_demande > (dbase3 - dbase2) / 2 And _
                 entraxe_demande >= (dtete3 - dtete2) / 2 Then
                     aff_aw.Text = Format(entraxe_demande, "0.000")
@@ -741,7 +741,7 @@ Friend Class frm0_carter
                 If dtete1 > 0 And dtete2 > 0 And dtete3 > 0 _
                 And entraxe_demande >= entraxe_min _
                 And entraxe_demande <= (dtete2 + dtete1) / 2 _
-                And entraxe_demande <= entraxe_min_couronne _
+                And entraxe_demande <= Math.Round(entraxe_min_couronne, 3, MidpointRounding.AwayFromZero) _
                 And entraxe_demande > (dbase3 - dbase2) / 2 _
                 And entraxe_demande >= (dtete3 - dtete2) / 2 Then
                     aff_aw.BackColor = Color.White

@@ -1520,7 +1520,7 @@ Partial Class frm_tracage
         Me.Panel20.Controls.Add(Me.Button_1)
         Me.Panel20.Location = New System.Drawing.Point(3, 75)
         Me.Panel20.Name = "Panel20"
-        Me.Panel20.Size = New System.Drawing.Size(380, 120)
+        Me.Panel20.Size = New System.Drawing.Size(380, 146)
         Me.Panel20.TabIndex = 115
         Me.Panel20.Visible = False
         '
@@ -1549,7 +1549,7 @@ Partial Class frm_tracage
         Me.RadioButton01.Checked = True
         Me.RadioButton01.Location = New System.Drawing.Point(34, 88)
         Me.RadioButton01.Name = "RadioButton01"
-        Me.RadioButton01.Size = New System.Drawing.Size(110, 24)
+        Me.RadioButton01.Size = New System.Drawing.Size(110, 54)
         Me.RadioButton01.TabIndex = 118
         Me.RadioButton01.TabStop = True
         Me.RadioButton01.Text = "1940 Pignon"
@@ -1570,7 +1570,7 @@ Partial Class frm_tracage
         '
         Me.RadioButton02.Location = New System.Drawing.Point(148, 88)
         Me.RadioButton02.Name = "RadioButton02"
-        Me.RadioButton02.Size = New System.Drawing.Size(110, 24)
+        Me.RadioButton02.Size = New System.Drawing.Size(110, 54)
         Me.RadioButton02.TabIndex = 120
         Me.RadioButton02.Text = "1941 Couronne"
         Me.RadioButton02.UseVisualStyleBackColor = True
@@ -1590,9 +1590,9 @@ Partial Class frm_tracage
         '
         Me.RadioButton03.Location = New System.Drawing.Point(262, 88)
         Me.RadioButton03.Name = "RadioButton03"
-        Me.RadioButton03.Size = New System.Drawing.Size(110, 24)
+        Me.RadioButton03.Size = New System.Drawing.Size(110, 54)
         Me.RadioButton03.TabIndex = 122
-        Me.RadioButton03.Text = "1942 Crémaillère"
+        Me.RadioButton03.Text = "1942 train épicycloïdal complet"
         Me.RadioButton03.UseVisualStyleBackColor = True
         '
         'Panel50

@@ -243,6 +243,37 @@ Public Class FenetresTests
     End Sub
 
     <Fact>
+    Public Sub CarterEpicycloidalAccepteSonEntraxe()
+        Demarrage.Demarrer()
+        SurUI(Sub()
+                  MDI.mnuAffichGeoCarter(Nothing, EventArgs.Empty)
+                  Dim c = Global.SelleLia.My.MyProject.Forms.frm0_carter
+                  Dim p = Global.SelleLia.My.MyProject.Forms.frm1_pignon
+                  Dim r = Global.SelleLia.My.MyProject.Forms.frm2_roue
+                  Dim k = Global.SelleLia.My.MyProject.Forms.frm3_roue
+                  Try
+                      ' Helical beta 10, mn 1.5, z 15/18/51, x 0: both limits are 1.5 (15 + 18) / (2 cos 10)
+                      ' = 25.13181, shown 25.132; the proposal 25.132 is taken without message 6530.
+                      MDI.SelectionEngrenageParEtage(MDI.ToolStripMenuItem107, EventArgs.Empty)
+                      p.aff_mn.Text = "1.5" : p.aff_beta.Text = "10" : p.aff_Z1.Text = "15" : r.aff_Z2.Text = "18" : k.aff_Z3.Text = "51"
+                      calcul_engrenage()
+                      Assert.Equal("25.132", c.aff_a_couronne.Text)
+                      Dim n As Integer = BoitesFermees.Count
+                      Appel(c, "AfficherBoiteEntraxe", c.aff_aw)
+                      c.Option2.Checked = True
+                      Assert.Equal("25.132", c.aff2_aw.Text)
+                      Appel(c, "CalculerBoiteEntraxe", c.Command8)
+                      Assert.DoesNotContain(texte_objets(6530), String.Join(" ## ", BoitesFermees.Skip(n)))
+                      Assert.Equal(25.132, entraxe_w, 6)
+                      Assert.Equal(Color.White, c.aff_aw.BackColor)
+                  Finally
+                      MDI.SelectionEngrenageParEtage(MDI.ToolStripMenuItem101, EventArgs.Empty)
+                      MDI.mnuFileNew(Nothing, EventArgs.Empty)
+                  End Try
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ResistanceToursParDefaut()
         Demarrage.Demarrer()
         SurUI(Sub()
