@@ -16,8 +16,6 @@ Partial Friend Class frm_resistance
 
     Private Sub frm_resistance_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
-        Me.MdiParent = MDIdenture
-
         Me.BackColor = MDIdenture.BackColor
 
 

@@ -18,6 +18,9 @@ Partial Friend Class frm_resistance
         IsInitializing = True
         InitializeComponent()
         IsInitializing = False
+        ' Set before its window is made: set in Load, Mono made the window again, and the results panels
+        ' that Activated showed meanwhile stayed in the first one, never painted (worm and bevel gears).
+        MdiParent = MDIdenture
     End Sub
 
 End Class

@@ -95,4 +95,30 @@ Public Class ResistanceTests
               End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Worm and bevel gears from the toolbar: the results panel's window lies in the window of its
+    ''' container Panel1 (Mono's parent of a handle). With the MDI parent taken in Load, Mono made the
+    ''' form's window again and Activated made Panel40 and Panel50 meanwhile in Panel1's first window,
+    ''' which is not shown: the panels were never painted.
+    ''' </summary>
+    <Fact>
+    Public Sub PanneauxVisEtConique_DansLaFenetreDePanel1()
+        Demarrer()
+        SurUI(Sub()
+                  Dim m = Formes().MDIdenture, r = Formes().frm_resistance
+                  Dim parent = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethod("GetParent", BindingFlags.NonPublic Or BindingFlags.Static)
+                  Try
+                      For Each t In {Tuple.Create(m.ToolStripMenuItem103, "Panel40"), Tuple.Create(m.ToolStripMenuItem104, "Panel50")}
+                          m.SelectionEngrenageParEtage(t.Item1, EventArgs.Empty)
+                          m.mnuAffichResistance(Nothing, EventArgs.Empty)
+                          Dim p = r.Panel1.Controls(t.Item2)
+                          Assert.True(Affiche(p))
+                          Assert.Equal(r.Panel1.Handle, CType(parent.Invoke(Nothing, New Object() {p.Handle, False}), IntPtr))
+                      Next
+                  Finally
+                      m.SelectionEngrenageParEtage(m.ToolStripMenuItem101, EventArgs.Empty)
+                  End Try
+              End Sub)
+    End Sub
+
 End Class
