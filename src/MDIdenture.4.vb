@@ -366,6 +366,8 @@ Partial Public Class MDIdenture
     End Sub
     ''' <summary>
     ''' Ends the program unless the model and version allow use. Each refusal shows a message first.
+    ''' Under Mono the message's box stays undisposed and owned by this window, so it is disposed before
+    ''' End; finalized after End it lays this window out past the X connection (ObjectDisposedException).
     ''' </summary>
     Private Sub ControleValiditeLogiciel()
         '-----------------------------------------------------------------------
@@ -386,6 +388,7 @@ Partial Public Class MDIdenture
                     ' stay expired.
                     date_limite_exploitation = #1/1/2000#
                     SaveFile_parametrage()
+                    For Each fenetre As Form In OwnedForms : fenetre.Dispose() : Next
                     End
                 End If
 
@@ -421,6 +424,7 @@ Partial Public Class MDIdenture
                             ' initialisation du compte a une date échue
                             date_limite_exploitation = #1/1/2000#
                             SaveFile_parametrage()
+                            For Each fenetre As Form In OwnedForms : fenetre.Dispose() : Next
                             End
                         End If
 
@@ -445,6 +449,7 @@ Partial Public Class MDIdenture
                         If nb_utilisation_demo <= 0 Then
                             message = texte_objets(6100)
                             MsgBox(message, MsgBoxStyle.Critical, titre_logiciel)
+                            For Each fenetre As Form In OwnedForms : fenetre.Dispose() : Next
                             End
                         End If
 
@@ -457,21 +462,25 @@ Partial Public Class MDIdenture
             Case "12345"
                 message = texte_objets(6060)
                 MsgBox(message & " error 94", MsgBoxStyle.Critical, titre_logiciel)
+                For Each fenetre As Form In OwnedForms : fenetre.Dispose() : Next
                 End
 
             Case "GE5"
                 message = texte_objets(6060)
                 MsgBox(message & " error 95", MsgBoxStyle.Critical, titre_logiciel)
+                For Each fenetre As Form In OwnedForms : fenetre.Dispose() : Next
                 End
 
             Case "SM5"
                 message = texte_objets(6060)
                 MsgBox(message & " error 96", MsgBoxStyle.Critical, titre_logiciel)
+                For Each fenetre As Form In OwnedForms : fenetre.Dispose() : Next
                 End
 
             Case Else
                 message = texte_objets(6070)
                 MsgBox(message & " error 97", MsgBoxStyle.Critical, titre_logiciel)
+                For Each fenetre As Form In OwnedForms : fenetre.Dispose() : Next
                 End
 
         End Select
