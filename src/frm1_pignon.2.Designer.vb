@@ -36,6 +36,9 @@ Partial Class frm1_pignon
         IsInitializing = True
         InitializeComponent()
         IsInitializing = False
+        ' Ties the form to the MDI parent before its window is made: set in Load, Mono made the window
+        ' again, and the chamfer box that Activated showed meanwhile stayed in the first one, never painted.
+        MdiParent = MDIdenture
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()> _

@@ -8,8 +8,7 @@ Partial Friend Class frm1_pignon
 
     Private Sub frm1_pignon_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
-        ' Ties the form to the MDI parent and copies its background colour.
-        MdiParent = MDIdenture
+        ' Copies the MDI parent's background colour.
         BackColor = MDIdenture.BackColor
 
         '--- remplissage des listes déroulantes ------------------------------

@@ -7,6 +7,9 @@ Partial Friend Class frm2_roue
 		'This call is required by the Windows Form Designer.
 		InitializeComponent()
 		IsInitializing = False
+		' Set before its window is made: set in Load, Mono made the window again, and the chamfer box
+		' that Activated showed meanwhile stayed in the first one, never painted.
+		MdiParent = MDIdenture
 	End Sub
 	'Form overrides dispose to clean up the component list.
 	<System.Diagnostics.DebuggerNonUserCode()> Protected Overloads Overrides Sub Dispose(ByVal Disposing As Boolean)

@@ -5,7 +5,6 @@ Partial Friend Class frm2_roue
     Inherits System.Windows.Forms.Form
 
     Private Sub frm2_roue_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
-        Me.MdiParent = MDIdenture
         Me.BackColor = MDIdenture.BackColor
 
         For i = 1 To 150 'remplissage de la combo Z variable

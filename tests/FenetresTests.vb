@@ -481,4 +481,31 @@ Public Class FenetresTests
               End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Chamfered tip chosen in the pinion and wheel windows: the chamfer box's window lies in the
+    ''' window of its container Panel1 (Mono's parent of a handle). With the MDI parent taken in Load,
+    ''' Mono made the form's window again and Activated made the box meanwhile in Panel1's first
+    ''' window, which is not shown: the box was never painted.
+    ''' </summary>
+    <Fact>
+    Public Sub ChanfreinPignonEtRoue_DansLaFenetreDePanel1()
+        Demarrage.Demarrer()
+        SurUI(Sub()
+                  Dim f = Global.SelleLia.My.MyProject.Forms
+                  Dim parent = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethod("GetParent", BindingFlags.NonPublic Or BindingFlags.Static)
+                  MDI.mnuAffichGeoElement1(Nothing, EventArgs.Empty)
+                  MDI.mnuAffichGeoElement2(Nothing, EventArgs.Empty)
+                  For Each t In {Tuple.Create(f.frm1_pignon.aff_formeTete1, CType(f.frm1_pignon.aff_chTete1, Control)), Tuple.Create(f.frm2_roue.aff_formeTete2, CType(f.frm2_roue.aff_chTete2, Control))}
+                      Dim avant = t.Item1.Text
+                      Try
+                          t.Item1.Text = texte_objets(2274)
+                          Assert.True(Vu(t.Item2))
+                          Assert.Equal(t.Item2.Parent.Handle, CType(parent.Invoke(Nothing, New Object() {t.Item2.Handle, False}), IntPtr))
+                      Finally
+                          t.Item1.Text = avant
+                      End Try
+                  Next
+              End Sub)
+    End Sub
+
 End Class
