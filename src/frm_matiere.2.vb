@@ -41,9 +41,10 @@ Partial Friend Class frm_matiere
 		
 	End Sub
 	
-	Private Sub frm_matiere_Paint(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
-		' Tabs 0 and 2 redraw the steel charts on every form repaint. Tab 1 needs nothing because
-		' the plastic images stay in their PictureBoxes.
+	Private Sub frm_matiere_Paint(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.PaintEventArgs) Handles Me.Paint, graphique_SigmaF.Paint, graphique_SigmaH.Paint
+		' Tabs 0 and 2 redraw the steel charts on every repaint of the form or of a chart panel (under
+		' Mono the form, covered by Panel1, is not repainted, or before the panels paint over). Tab 1
+		' needs nothing because the plastic images stay in their PictureBoxes.
 		Select Case TabControl1.SelectedIndex
 			Case 0
 				affichage_courbes_aciers(Nothing, New System.EventArgs())

@@ -25,6 +25,26 @@ Public Class DonneesTests
               End Sub)
     End Sub
 
+    ' Material curves button as it opens (class A1, grade ML, no button changed): the bending chart
+    ' is drawn when its own panel paints (under Mono the form under Panel1 gets no paint). ISO 6336-5
+    ' gives sigma_Flim = 0.455 HBW + 69 from 110 to 210 HBW: the red segment passes through (160, 142).
+    <Fact>
+    Public Sub Matiere_CourbesAciers_DesLOuverture()
+        Demarrer()
+        SurUI(Sub()
+                  Dim F = Global.SelleLia.My.MyProject.Forms
+                  F.MDIdenture.mnuInfosMatiere(F.MDIdenture.ToolStripButtonOutilsCourbesMatiere, EventArgs.Empty)
+                  Dim m = F.frm_matiere
+                  Try
+                      m.graphique_SigmaF.DrawToBitmap(New Bitmap(m.graphique_SigmaF.Width, m.graphique_SigmaF.Height), m.graphique_SigmaF.ClientRectangle)
+                      Assert.NotNull(GetType(frm_matiere).GetField("dessinBufferred1", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(m))
+                      Assert.True(EstRouge(m, 160, 142))
+                  Finally
+                      m.Close()
+                  End Try
+              End Sub)
+    End Sub
+
     ' The chart point (hardness, stress) placed with the reader's scales, read in the chart buffer.
     Private Shared Function EstRouge(m As frm_matiere, durete As Single, sigma As Single) As Boolean
         Const prive As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
