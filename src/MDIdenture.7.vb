@@ -520,6 +520,9 @@ Partial Public Class MDIdenture
     Public Sub mnuFileOptions(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ToolStripButtonFichierOptions.Click
 
 
+        ' Set before its window is made: set in its Load, Mono made the window again and pages 2 to 4
+        ' (Panel2 to Panel4) stayed in an earlier one, so they showed blank.
+        frm_option.MdiParent = Me
         frm_option.Show()
         frm_option.BringToFront()
 

@@ -6,7 +6,6 @@ Partial Friend Class frm_option
 
     Private Sub frm_config_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
-        Me.MdiParent = MDIdenture
         Me.Icon = MDIdenture.Icon
 
         Me.StartPosition = FormStartPosition.CenterScreen

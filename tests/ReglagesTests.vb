@@ -108,4 +108,27 @@ Public Class ReglagesTests
               End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Options from its button, then each page from its button: the page's panel lies in the window of
+    ''' the options form (Mono's parent of a handle). With the MDI parent taken in Load, Mono made the
+    ''' form's window again and panels stayed in an earlier one: pages 2 to 4 showed blank.
+    ''' </summary>
+    <Fact>
+    Public Sub OptionsPages_DansLaFenetreDuFormulaire()
+        TracesTests.AvecFenetre(Sub()
+                                    Dim F = Global.SelleLia.My.MyProject.Forms
+                                    Dim parent = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethod("GetParent", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+                                    F.MDIdenture.mnuFileOptions(Nothing, EventArgs.Empty)
+                                    Dim o = F.frm_option
+                                    Try
+                                        For Each t In {Tuple.Create(o.ToolStripButton2, o.Panel2), Tuple.Create(o.ToolStripButton3, o.Panel3), Tuple.Create(o.ToolStripButton4, o.Panel4), Tuple.Create(o.ToolStripButton1, o.Panel1)}
+                                            t.Item1.PerformClick()
+                                            Assert.Equal(o.Handle, CType(parent.Invoke(Nothing, New Object() {t.Item2.Handle, False}), IntPtr))
+                                        Next
+                                    Finally
+                                        o.Button2.PerformClick()
+                                    End Try
+                                End Sub)
+    End Sub
+
 End Class
