@@ -80,6 +80,29 @@ Partial Public Class MDIdenture
         IsInitializing = True
         InitializeComponent()
         IsInitializing = False
+        AddHandler Controls.OfType(Of MdiClient)().First().ControlAdded, AddressOf MDIdenture_EnfantAjoute
+    End Sub
+
+    ''' <summary>
+    ''' The child window last activated. Under Mono the window that comes back to front when another
+    ''' closes takes the focus before it is activated, and then counts as active already: its
+    ''' Activated, where the pinion, wheel and strength windows recalculate, was not raised.
+    ''' </summary>
+    Private fenetre_activee As Form
+
+    ''' <summary>
+    ''' Each child window records its activation; when the active one is closed by the user or the
+    ''' program, the window left in front is activated if it was not.
+    ''' </summary>
+    Private Sub MDIdenture_EnfantAjoute(ByVal sender As Object, ByVal e As ControlEventArgs)
+        Dim enfant As Form = TryCast(e.Control, Form)
+        If enfant Is Nothing Then Exit Sub
+        AddHandler enfant.Activated, Sub() fenetre_activee = enfant
+        AddHandler enfant.FormClosed, Sub(s As Object, a As FormClosedEventArgs)
+                                          If a.CloseReason = CloseReason.UserClosing AndAlso enfant Is fenetre_activee AndAlso ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot enfant Then
+                                              GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ActiveMdiChild, New Object() {EventArgs.Empty})
+                                          End If
+                                      End Sub
     End Sub
     ''' <summary>
     ''' Typed as Object, so calls through frm_actif are late-bound. They compile only with Option

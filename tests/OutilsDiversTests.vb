@@ -124,6 +124,36 @@ Public Class OutilsDiversTests
     End Sub
 
     ''' <summary>
+    ''' Both element windows activated once (each calls its own Activated, as the stage change does),
+    ''' the wheel window brought to front by its button, special calculations, Confirm with da1 22.6
+    ''' and da2 51.4 (x1 0.3, x2 -0.3): the wheel window comes back to front when the tool window
+    ''' closes and its Activated recalculates. Under Mono its focus (Panel1) was set before it was
+    ''' activated, so Activated was not raised and the wheel kept x2 = 0 until clicked.
+    ''' </summary>
+    <Fact>
+    Public Sub CalculsParticuliers_Valider_RecalculDeLaFenetreRevenueDevant()
+        TracesTests.AvecFenetre(Sub()
+                                    Dim fo = Formes(), m = fo.MDIdenture
+                                    Try
+                                        m.ToolStripButtonAccueilRoue.PerformClick()
+                                        fo.frm2_roue.frm2_roue_Activated(Nothing, EventArgs.Empty)
+                                        m.ToolStripButtonAccueilPignon.PerformClick()
+                                        fo.frm1_pignon.frm1_pignon_Activated(Nothing, EventArgs.Empty)
+                                        m.ToolStripButtonAccueilRoue.PerformClick()
+                                        m.ToolStripButtonAccueilCalculsPartic.PerformClick()
+                                        Dim o = fo.frm_outils_divers
+                                        o.aff2_da1.Text = "22.6" : o.aff2_da2.Text = "51.4"
+                                        o.Button22.PerformClick()
+                                        Assert.Same(fo.frm2_roue, m.ActiveMdiChild)
+                                        Assert.Equal(-0.3, deport2, 6)
+                                        Assert.Equal("1.352", fo.frm2_roue.aff_sn2.Text)
+                                    Finally
+                                        m.mnuFileNew(Nothing, EventArgs.Empty)
+                                    End Try
+                                End Sub)
+    End Sub
+
+    ''' <summary>
     ''' Special calculations on the crossed helical defaults (z 20 at 30 deg, z 50 at 10 deg, mn 1): each
     ''' gear's own helix angle, x1 = (25.494 - 20 / cos 30) / 2 - 1 = 0.200, x2 = (52.571 - 50 / cos 10) / 2
     ''' - 1 = -0.100; Confirm (Button22) writes x1 into the pinion window.
