@@ -213,6 +213,13 @@ Partial Public Class MDIdenture
             Next
         Next
 
+        ' Each window takes its MDI parent before its window is made: set in its Load, Mono made the
+        ' window again and left the first one registered to the form and standing under the others;
+        ' after a close it received the mouse and raised ObjectDisposedException.
+        For Each fenetre As Form In {frm_reducteur, frm0_carter, frm3_roue, frm_tolerance, frm_tracage, frm_information, frm_controle, frm_analyse, frm_reference}
+            fenetre.MdiParent = Me
+        Next
+
         ' afichage des formulaires, apres remplissage des données
         frm_reducteur.Show()
         frm_reducteur.Dock = DockStyle.Fill
@@ -252,6 +259,11 @@ Partial Public Class MDIdenture
         ' shown, leaves the front to the window that the stage selection below brings forward.
         For Each enfant As Form In Me.MdiChildren
             Dim fenetre_enfant As IntPtr = enfant.Handle
+        Next
+        ' The windows shown later take their MDI parent here, after that loop, so that their window is
+        ' not made now, hidden, and is not made twice when they are shown (see above).
+        For Each fenetre As Form In {frm_aide_definition, frm_matiere, frm_moule, frm_simulation}
+            fenetre.MdiParent = Me
         Next
 
 

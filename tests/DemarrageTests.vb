@@ -11,7 +11,7 @@ Public Class DemarrageTests
         Assert.Equal(35.0, EntraxeDuDemarrage, 6)
         Assert.Equal(22.0, DteteDuDemarrage, 6)
         Assert.Equal(22.0, Val(Da1AfficheDuDemarrage), 6)
-        ' Every child window is made during Load, so none is activated after it and the pinion
+        ' Every child window shown during Load is made during Load, so none is activated after it and the pinion
         ' window that the stage selection brings forward stays in front.
         Assert.Empty(SansFenetreDuDemarrage)
     End Sub

@@ -508,4 +508,28 @@ Public Class FenetresTests
               End Sub)
     End Sub
 
+    ''' <summary>
+    ''' After the start and the windows opened later (materials, simulation, trains, mould), no window
+    ''' of the program is registered under a handle that is not its own: with the MDI parent taken in
+    ''' Load, Mono made the window again and left the first one registered and standing under the
+    ''' others, where it took the mouse after a close (ObjectDisposedException at exit).
+    ''' </summary>
+    <Fact>
+    Public Sub FenetresEnfantsFaitesUneSeuleFois()
+        TracesTests.AvecFenetre(Sub()
+                                    Dim m = MDI()
+                                    For Each b As ToolStripItem In {m.ToolStripButtonOutilsMatiere, m.ToolStripButtonOutilsSimulations, m.ToolStripButtonOutilsTrains, m.ToolStripMenuOutilsMoule1}
+                                        b.PerformClick()
+                                    Next
+                                    Dim fenetres = CType(GetType(NativeWindow).GetField("window_collection", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), Hashtable)
+                                    Dim doubles As New List(Of String)
+                                    For Each e As DictionaryEntry In fenetres
+                                        Dim proprietaire = TryCast(e.Value.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(e.Value), Form)
+                                        If proprietaire IsNot Nothing AndAlso proprietaire.IsHandleCreated AndAlso proprietaire.Handle <> CType(e.Key, IntPtr) Then doubles.Add(proprietaire.Name)
+                                    Next
+                                    m.mnuAffichGeoElement1(Nothing, EventArgs.Empty)
+                                    Assert.Empty(doubles)
+                                End Sub)
+    End Sub
+
 End Class
