@@ -81,6 +81,7 @@ Partial Public Class MDIdenture
         InitializeComponent()
         IsInitializing = False
         AddHandler Controls.OfType(Of MdiClient)().First().ControlAdded, AddressOf MDIdenture_EnfantAjoute
+        AddHandler FormClosing, Sub() fermeture_MDI = True
     End Sub
 
     ''' <summary>
@@ -89,17 +90,19 @@ Partial Public Class MDIdenture
     ''' Activated, where the pinion, wheel and strength windows recalculate, was not raised.
     ''' </summary>
     Private fenetre_activee As Form
+    ''' <summary>True once the main window closes: Mono then closes the children as the user would.</summary>
+    Private fermeture_MDI As Boolean
 
     ''' <summary>
     ''' Each child window records its activation; when the active one is closed by the user or the
-    ''' program, the window left in front is activated if it was not.
+    ''' program, not with the main window, the window left in front is activated if it was not.
     ''' </summary>
     Private Sub MDIdenture_EnfantAjoute(ByVal sender As Object, ByVal e As ControlEventArgs)
         Dim enfant As Form = TryCast(e.Control, Form)
         If enfant Is Nothing Then Exit Sub
         AddHandler enfant.Activated, Sub() fenetre_activee = enfant
         AddHandler enfant.FormClosed, Sub(s As Object, a As FormClosedEventArgs)
-                                          If a.CloseReason = CloseReason.UserClosing AndAlso enfant Is fenetre_activee AndAlso ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot enfant Then
+                                          If a.CloseReason = CloseReason.UserClosing AndAlso Not fermeture_MDI AndAlso enfant Is fenetre_activee AndAlso ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot enfant Then
                                               GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ActiveMdiChild, New Object() {EventArgs.Empty})
                                           End If
                                       End Sub
