@@ -94,13 +94,15 @@ Partial Public Class MDIdenture
     Private fermeture_MDI As Boolean
 
     ''' <summary>
-    ''' Each child window records its activation; when the active one is closed by the user or the
-    ''' program, not with the main window, the window left in front is activated if it was not.
+    ''' Each child window records its activation; when the active one is closed while shown, by the
+    ''' user or the program and not with the main window, the window left in front is activated if it
+    ''' was not.
     ''' </summary>
     Private Sub MDIdenture_EnfantAjoute(ByVal sender As Object, ByVal e As ControlEventArgs)
         Dim enfant As Form = TryCast(e.Control, Form)
         If enfant Is Nothing Then Exit Sub
         AddHandler enfant.Activated, Sub() fenetre_activee = enfant
+        AddHandler enfant.FormClosing, Sub() If Not enfant.Visible AndAlso enfant Is fenetre_activee Then fenetre_activee = Nothing
         AddHandler enfant.FormClosed, Sub(s As Object, a As FormClosedEventArgs)
                                           If a.CloseReason = CloseReason.UserClosing AndAlso Not fermeture_MDI AndAlso enfant Is fenetre_activee AndAlso ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot enfant Then
                                               GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ActiveMdiChild, New Object() {EventArgs.Empty})
