@@ -123,9 +123,8 @@ Public Module Demarrage
                   EntraxeDuDemarrage = entraxe_w
                   DteteDuDemarrage = dtete1
                   Da1AfficheDuDemarrage = Formes().frm1_pignon.aff_da1.Text
-                  ' The windows shown during Load (own visibility flag; the ones shown later have none yet).
-                  Dim montre = GetType(Control).GetProperty("VisibleInternal", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                  SansFenetreDuDemarrage = Formes().MDIdenture.MdiChildren.Where(Function(f) CBool(montre.GetValue(f, Nothing)) AndAlso Not f.IsHandleCreated).Select(Function(f) f.Name).ToList()
+                  ' The windows shown during Load (the ones shown later have no window yet).
+                  SansFenetreDuDemarrage = Formes().MDIdenture.MdiChildren.Where(Function(f) FenetresTests.Vu(f) AndAlso Not f.IsHandleCreated).Select(Function(f) f.Name).ToList()
               End Sub)
     End Sub
 

@@ -16,7 +16,7 @@ Public Class FenetresTests
     End Function
 
     ''' <summary>Own visibility flag of a control (Visible reads False while the MDI parent is not shown).</summary>
-    Private Shared Function Vu(ByVal c As Control) As Boolean
+    Friend Shared Function Vu(ByVal c As Control) As Boolean
         Dim mono As PropertyInfo = GetType(Control).GetProperty("VisibleInternal", BindingFlags.NonPublic Or BindingFlags.Instance)
         If mono IsNot Nothing Then Return CBool(mono.GetValue(c, Nothing))
         Return CBool(GetType(Control).GetMethod("GetState", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {2}))
