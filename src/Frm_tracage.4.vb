@@ -114,7 +114,7 @@ Partial Friend Class frm_tracage
                 End If
                 ' Centre in Y, less 270, times 3.4. A centre at y 370 gives 340, so VScroll1 goes
                 ' to -340 if that is in range.
-                hauteur1 = ((PtEcranY1 + lgH / 2) - 270) * 3.4F
+                hauteur1 = (((PtEcranY1 + PtEcranY2) / 2) - 270) * 3.4F
                 valeur = -(hauteur1 * 1)
                 If valeur < VScroll1.Maximum And valeur > VScroll1.Minimum Then
                     VScroll1.Value = valeur
