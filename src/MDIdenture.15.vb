@@ -260,7 +260,7 @@ Partial Public Class MDIdenture
                 index_calcul_tolerance_effectue = False
 
                 ' Affichage de la fenêtre en cours
-                Select Case ActiveMdiChild.Name
+                Select Case If(ActiveMdiChild IsNot Nothing, ActiveMdiChild.Name, String.Empty)
                     ' Changing stage does not change the active MDI child, so its Activated event
                     ' does not fire. The handler is therefore called by hand before the toolbar
                     ' button is clicked.
