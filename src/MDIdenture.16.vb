@@ -70,6 +70,7 @@ Partial Public Class MDIdenture
 
         ' Only the drawing window is redrawn, and only when it is the active MDI child. Other
         ' child windows are left as they are.
+        If ActiveMdiChild Is Nothing Then Exit Sub
         Select Case ActiveMdiChild.Name
             Case frm_tracage.Name
                 frm_tracage.retracage_dessin(Nothing, New EventArgs())
