@@ -124,7 +124,7 @@ Partial Class MDIdenture
         Me.TableLayoutPanel33.AutoSize = True
         Me.TableLayoutPanel33.ColumnCount = 1
         Me.TableLayoutPanel33.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
-        Me.TableLayoutPanel33.Controls.Add(Me.ToolStripMenuRapport6, 4, 0)
+        Me.TableLayoutPanel33.Controls.Add(Me.ToolStripMenuRapport6, 0, 0)
         Me.TableLayoutPanel33.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TableLayoutPanel33.Location = New System.Drawing.Point(471, 2)
         Me.TableLayoutPanel33.Margin = New System.Windows.Forms.Padding(2)
