@@ -50,6 +50,7 @@ Partial Public Class MDIdenture
         ToolStripMenuExportDxf1.Visible = True
         ToolStripMenuExportDxf2.Visible = True
         ToolStripMenuExportDxf3.Visible = True
+        ToolStripMenuExportMouleDxf1.Visible = True
         ToolStripMenuExportDev_point1.Visible = True
         ToolStripMenuExportDev_point2.Visible = True
         ToolStripMenuExportDev_point3.Visible = True
