@@ -232,7 +232,7 @@ Partial Public Class MDIdenture
 
         ToolStripButtonRapportCarter.Text = texte_objets(1223)
 
-        ToolStripButtonRapportEngrenement.Text = texte_objets(1236)
+        ToolStripButtonRapportEngrenement.Text = texte_objets(1231)
 
         ToolStripButtonRapportResistance.Text = texte_objets(1270)
 
