@@ -63,11 +63,19 @@ Partial Public Class MDIdenture
 
             Case ToolStripButtonAccueilTraceElement3.Name
 
-                ' Only the epicycloidal type has a third element. Any other type shows no warning
-                ' and falls through with the previous title.
+                ' Only the epicycloidal type has a third element. Any other type shows a warning
+                ' and exits.
                 Select Case type_engrenage
+                    Case "exter", "inter", "roue-vis", "cremaillere", "gauche"
+                        message = texte_objets(6130)
+                        MsgBox(message, MsgBoxStyle.Information, titre_logiciel)
+                        Exit Sub
                     Case "epicycloidal"
                         frm_tracage.nom_epure.Text = texte_objets(5030)
+                    Case "conique"
+                        message = texte_objets(6140)
+                        MsgBox(message, MsgBoxStyle.Information, titre_logiciel)
+                        Exit Sub
                 End Select
 
             Case ToolStripButtonAccueilTraceEngrenement.Name, ToolStripMenuItemAltF3.Name
