@@ -117,7 +117,7 @@ Partial Module calculs
             invalpha_a1 = Math.Tan(alpha_a1) - alpha_a1
             sta1 = dtete1 * (st1 / dprimitif1 + (invalpha_t1 - invalpha_a1))
         End If
-        If (dtete2 = 0) Or (dprimitif2 = 0) Then
+        If (dtete2 = 0) Or (dprimitif2 = 0) Or (dbase2 > dtete2) Then
             sta2 = 0
         Else
             alpha_a2 = Math.Acos(dbase2 / dtete2)
@@ -127,6 +127,8 @@ Partial Module calculs
 
         ' A spur gear has tan(beta)=0, so there is no finite lead; the jump avoids dividing by
         ' zero.
+        pasHelice1 = 0
+        pasHelice2 = 0
         If beta1 = 0 Then GoTo lab4
 98:     pasHelice1 = pi * dprimitif1 / Math.Tan(beta1)
 lab4:   If beta2 = 0 Then GoTo lab5
