@@ -28,6 +28,14 @@ Partial Module calculs
         'longueur generatrice
         Lg = dprimitif1 / (2 * Math.Sin(delta_1))
 
+        ' Addendum and dedendum as multiples of the module, measured radially on the cone.
+        ' Example: m = 2, delta = 26.57 deg, dtete - dprimitif = 3.578 gives ha = 3.578 / (4 *
+        ' 0.8944) = 1.0.
+        ha1 = ((dtete1 - dprimitif1) / (2 * module_n * Math.Cos(delta_1)))
+        ha2 = ((dtete2 - dprimitif2) / (2 * module_n * Math.Cos(delta_2)))
+        hf1 = ((dprimitif1 - dpied1) / (2 * module_n * Math.Cos(delta_1)))
+        hf2 = ((dprimitif2 - dpied2) / (2 * module_n * Math.Cos(delta_2)))
+
         teta_a1 = Math.Atan((2 * Math.Sin(delta_1) * ha1) / nbdent1)
         teta_a2 = Math.Atan((2 * Math.Sin(delta_2) * ha2) / nbdent2)
         teta_f1 = Math.Atan((2 * Math.Sin(delta_1) * hf1) / nbdent1)
@@ -42,14 +50,6 @@ Partial Module calculs
         ' With x = 0 and m = 2 this is 3.1416.
         st1 = ((module_n * Math.PI / 2) + 2 * module_n * deport1 * Math.Tan(alpha_n))
         st2 = ((module_n * Math.PI / 2) + 2 * module_n * deport2 * Math.Tan(alpha_n))
-
-        ' Addendum and dedendum as multiples of the module, measured radially on the cone.
-        ' Example: m = 2, delta = 26.57 deg, dtete - dprimitif = 3.578 gives ha = 3.578 / (4 *
-        ' 0.8944) = 1.0.
-        ha1 = ((dtete1 - dprimitif1) / (2 * module_n * Math.Cos(delta_1)))
-        ha2 = ((dtete2 - dprimitif2) / (2 * module_n * Math.Cos(delta_2)))
-        hf1 = ((dprimitif1 - dpied1) / (2 * module_n * Math.Cos(delta_1)))
-        hf2 = ((dprimitif2 - dpied2) / (2 * module_n * Math.Cos(delta_2)))
 
         jeu_fondDent1 = (hf1 - ha2) * module_n
         jeu_fondDent2 = (hf2 - ha1) * module_n
@@ -145,7 +145,6 @@ Partial Module calculs
         couple1 = C_entree
         ' Torque is multiplied by u. Efficiency is applied only when the checkbox is ticked.
         couple2 = C_entree * (nbdent2 / nbdent1)
-        If frm_reducteur.chk_calcul_avec_rendement.CheckState = CheckState.Checked Then couple2 = couple2 * rendement1
 
         'nombre de tours des pignons(arbres)
         NbTours1 = Nb_Tours_entree
@@ -168,6 +167,7 @@ Partial Module calculs
         ' Zero or below is shown as non-reversible.
         rendement1 = 1 - phi_dyn * X * (1 / (dprimitif1_V / 2) + 1 / (dprimitif2_V / 2))
         rendement2 = rendement1
+        If frm_reducteur.chk_calcul_avec_rendement.CheckState = CheckState.Checked Then couple2 = couple2 * rendement1
         ' Together these two tests cover every real value. A NaN efficiency matches neither, so
         ' the label keeps its previous text.
         If rendement2 > 0 Then frm0_carter.aff_reversible.Text = "OUI - YES"
@@ -175,6 +175,16 @@ Partial Module calculs
         'pressions de contact 
         'zone externe
         'forces tangentielles au primitif
+
+        'detrmination du rayon moyen
+
+        If (largdent1 >= largdent2) Then largdent_min = largdent2
+        ' Keeps the smaller face width. Equal widths give the same value from both lines.
+        If (largdent2 >= largdent1) Then largdent_min = largdent1
+        ' Mean radius at mid face width. Example: dprimitif1 = 40, width 10, delta = 26.57 deg
+        ' gives 20 - 5 * 0.4472 = 17.76.
+        Rm1 = (dprimitif1 / 2) - (largdent_min / 2) * Math.Sin(delta_1)
+        Rm2 = (dprimitif2 / 2) - (largdent_min / 2) * Math.Sin(delta_2)
 
         forceTang_1_2 = couple2 / Rm2
 
@@ -205,16 +215,6 @@ Partial Module calculs
         beta = 0
         deport1_Vmoy = deport1
         deport2_Vmoy = deport2
-
-        'detrmination du rayon moyen
-
-        If (largdent1 >= largdent2) Then largdent_min = largdent2
-        ' Keeps the smaller face width. Equal widths give the same value from both lines.
-        If (largdent2 >= largdent1) Then largdent_min = largdent1
-        ' Mean radius at mid face width. Example: dprimitif1 = 40, width 10, delta = 26.57 deg
-        ' gives 20 - 5 * 0.4472 = 17.76.
-        Rm1 = (dprimitif1 / 2) - (largdent_min / 2) * Math.Sin(delta_1)
-        Rm2 = (dprimitif2 / 2) - (largdent_min / 2) * Math.Sin(delta_2)
 
         'module tangentiel au point moyen
         module_t_Vmoy = (2 * Rm1 / nbdent1)
