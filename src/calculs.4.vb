@@ -251,7 +251,7 @@ Partial Module calculs
         decalage_axes1_2 = (IT_axe1 / 2 + IT_ales1 / 2 + IT_axe2 / 2 + IT_ales2 / 2) / 2
         decalage_axes2_3 = (IT_axe2 / 2 + IT_ales2 / 2 + IT_axe3 / 2 + IT_ales3 / 2) / 2
 
-        IT_sn1 = (-tol_wk1_mini + tol_wk1_maxi)
+        IT_sn1 = (-tol_sn1_mini + tol_sn1_maxi)
         IT_deport1 = (-tol_wk1_mini + tol_wk1_maxi)
         IT_deport2 = (-tol_wk2_mini + tol_wk2_maxi)
         IT_deport3 = (-tol_wk3_mini + tol_wk3_maxi)
@@ -1182,7 +1182,7 @@ Partial Module calculs
                 ' A single run with a shifted centre distance gives one sensitivity per output.
                 ' Runout, shaft, bore and bearing play sensitivities are set equal to it, because
                 ' each of them is treated only as a change of centre distance.
-                entraxe_w_max = entraxe_w_moyen + IT_a1 / 2
+                entraxe_w_max = If(type_engrenage = "epicycloidal" And calcul_tolerance_train_epi = 2, entraxe_w_couronne_moyen, entraxe_w_moyen) + IT_a1 / 2
                 entraxe_w = entraxe_w_max
 
                 Select Case type_engrenage    'choix du type de la roue
@@ -1707,7 +1707,7 @@ Partial Module calculs
                     Case "exter", "inter", "cremaillere", "epicycloidal"
                         deport2_max = (wkn2_max - ((kt2_org - 1 / 2) * 3.14159265358979 + nbdent2 * invalpha_t) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
                     Case "gauche"
-                        deport2_max = (wkn2_max - ((kt2_org - 1 / 2) * 3.14159265358979 + nbdent2 * invalpha_t1) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
+                        deport2_max = (wkn2_max - ((kt2_org - 1 / 2) * 3.14159265358979 + nbdent2 * invalpha_t2) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
                 End Select
                 deport2 = deport2_max
 
@@ -2333,12 +2333,13 @@ Partial Module calculs
             ' The bar reaches 90 after case 9, or 80 after case 8 in the three-case run.
             Dialog5.ProgressBar1.Value = cp * 10
             Dialog5.Refresh()
-            ' VB.Timer counts seconds since midnight. The loop spins for 0.1 s on the UI thread,
+            ' VB.Timer counts seconds since midnight. The loop waits for 0.1 s on the UI thread,
             ' so nine cases add about 0.9 s.
             t1 = VB.Timer
 
             t2 = t1 + 0.1
-            Do While VB.Timer < t2
+            Do While VB.Timer < t2 And VB.Timer >= t1
+                System.Threading.Thread.Sleep(10)
             Loop
         Next cp
 
@@ -2361,6 +2362,7 @@ Partial Module calculs
 ' Any run-time error here, or one raised by a called routine without its own handler, jumps to
 ' this point. The message always carries the same " error 70" suffix, whatever the actual error.
 affiche_erreur20:
+        Dialog5.Close()
         message = texte_objets(6450)
         MsgBox(message & " error 70", MsgBoxStyle.Exclamation + MsgBoxStyle.OKOnly, titre_logiciel)
 
