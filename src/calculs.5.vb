@@ -305,7 +305,7 @@ Partial Module calculs
                                     ' at 100 with z3/z1 = 4 gives element 1 a speed of 400.
                                     VitRotation_1(i) = vitesse_entree(i) / (1 / (nb_dent3(i) / nb_dent1(i)))
                                     VitRotation_4(i) = 0
-                                    VitRotation_2(i) = nb_dent2(i) / nb_dent1(i) * (VitRotation_3(i) - VitRotation_4(i))
+                                    VitRotation_2(i) = nb_dent3(i) / nb_dent2(i) * (VitRotation_3(i) - VitRotation_4(i))
 
                                     couple_3(i) = couple_entree(i)
                                     couple_1(i) = couple_sortie(i)
@@ -315,7 +315,7 @@ Partial Module calculs
                                     NbTours_3(i) = NbTours_entree(i)
                                     NbTours_1(i) = NbTours_entree(i) / (1 / (nb_dent3(i) / nb_dent1(i)))
                                     NbTours_4(i) = 0
-                                    NbTours_2(i) = nb_dent2(i) / nb_dent1(i) * (VitRotation_3(i) - VitRotation_4(i))
+                                    NbTours_2(i) = nb_dent3(i) / nb_dent2(i) * (VitRotation_3(i) - VitRotation_4(i))
 
                                     'NbCycle » planettte
                                     NbCycles_3(i) = NbTours_entree(i) * Nb_Satellites(i)
@@ -356,7 +356,7 @@ Partial Module calculs
                                     'NbCycle » planettte
                                     NbCycles_1(i) = NbTours_entree(i) * Nb_Satellites(i)
                                     NbCycles_4(i) = NbTours_entree(i) / (1 + nb_dent3(i) / nb_dent1(i))
-                                    NbCycles_3(i) = NbTours_entree(i) * (1 + nb_dent3(i) / nb_dent1(i)) * Nb_Satellites(i)
+                                    NbCycles_3(i) = NbTours_entree(i) / (1 + nb_dent3(i) / nb_dent1(i)) * Nb_Satellites(i)
                                     NbCycles_2(i) = NbTours_entree(i) * (nb_dent2(i) / nb_dent1(i)) * 2
 
                                 Case 2
