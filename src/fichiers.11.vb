@@ -75,7 +75,7 @@ Partial Module fichiers
             ' exactly as typed.
             PrintLine(F, debut_cel1 & frm_reference.affichage_texte_3300.Text & ": " & fin_cel1)
             PrintLine(F, debut_cel2 & "" & fin_cel2)
-            PrintLine(F, debut_cel3 & frm_reference.aff_ref_calcul.Text & fin_cel3)
+            PrintLine(F, debut_cel3 & System.Net.WebUtility.HtmlEncode(frm_reference.aff_ref_calcul.Text) & fin_cel3)
             PrintLine(F, debut_cel4 & "" & fin_cel4)
             PrintLine(F, "</tr>")
         End If
@@ -83,7 +83,7 @@ Partial Module fichiers
             PrintLine(F, "<tr>")
             PrintLine(F, debut_cel1 & frm_reference.affichage_texte_3302.Text & ": " & fin_cel1)
             PrintLine(F, debut_cel2 & "" & fin_cel2)
-            PrintLine(F, debut_cel3 & frm_reference.aff_projet.Text & fin_cel3)
+            PrintLine(F, debut_cel3 & System.Net.WebUtility.HtmlEncode(frm_reference.aff_projet.Text) & fin_cel3)
             PrintLine(F, debut_cel4 & "" & fin_cel4)
             PrintLine(F, "</tr>")
         End If
@@ -91,7 +91,7 @@ Partial Module fichiers
             PrintLine(F, "<tr>")
             PrintLine(F, debut_cel1 & frm_reference.affichage_texte_3304.Text & ": " & fin_cel1)
             PrintLine(F, debut_cel2 & "" & fin_cel2)
-            PrintLine(F, debut_cel3 & frm_reference.aff_indice.Text & fin_cel3)
+            PrintLine(F, debut_cel3 & System.Net.WebUtility.HtmlEncode(frm_reference.aff_indice.Text) & fin_cel3)
             PrintLine(F, debut_cel4 & "" & fin_cel4)
             PrintLine(F, "</tr>")
         End If
@@ -99,7 +99,7 @@ Partial Module fichiers
             PrintLine(F, "<tr>")
             PrintLine(F, debut_cel1 & frm_reference.affichage_texte_3306.Text & ": " & fin_cel1)
             PrintLine(F, debut_cel2 & "" & fin_cel2)
-            PrintLine(F, debut_cel3 & frm_reference.aff_client.Text & fin_cel3)
+            PrintLine(F, debut_cel3 & System.Net.WebUtility.HtmlEncode(frm_reference.aff_client.Text) & fin_cel3)
             PrintLine(F, debut_cel4 & "" & fin_cel4)
             PrintLine(F, "</tr>")
         End If
@@ -107,7 +107,7 @@ Partial Module fichiers
             PrintLine(F, "<tr>")
             PrintLine(F, debut_cel1 & frm_reference.affichage_texte_3310.Text & ": " & fin_cel1)
             PrintLine(F, debut_cel2 & "" & fin_cel2)
-            PrintLine(F, debut_cel3 & frm_reference.aff_auteur.Text & fin_cel3)
+            PrintLine(F, debut_cel3 & System.Net.WebUtility.HtmlEncode(frm_reference.aff_auteur.Text) & fin_cel3)
             PrintLine(F, debut_cel4 & "" & fin_cel4)
             PrintLine(F, "</tr>")
         End If
@@ -124,7 +124,7 @@ Partial Module fichiers
             PrintLine(F, "<tr>")
             PrintLine(F, debut_cel1 & frm_reference.affichage_texte_3314.Text & ": " & fin_cel1)
             PrintLine(F, debut_cel2 & "" & fin_cel2)
-            PrintLine(F, debut_cel3 & frm_reference.aff_fichier.Text & fin_cel3)
+            PrintLine(F, debut_cel3 & System.Net.WebUtility.HtmlEncode(frm_reference.aff_fichier.Text) & fin_cel3)
             PrintLine(F, debut_cel4 & "" & fin_cel4)
             PrintLine(F, "</tr>")
         End If
@@ -132,24 +132,24 @@ Partial Module fichiers
             PrintLine(F, "<tr>")
             PrintLine(F, debut_cel1 & frm_reference.affichage_texte_3316.Text & ": " & fin_cel1)
             PrintLine(F, debut_cel2 & "" & fin_cel2)
-            PrintLine(F, debut_cel3 & frm_reference.aff_remarque.Text & fin_cel3)
+            PrintLine(F, debut_cel3 & System.Net.WebUtility.HtmlEncode(frm_reference.aff_remarque.Text) & fin_cel3)
             PrintLine(F, debut_cel4 & "" & fin_cel4)
             PrintLine(F, "</tr>")
         End If
         ' Both cells of a custom row come from user text boxes.
         If frm_reference.Check9.CheckState = System.Windows.Forms.CheckState.Checked Then
             PrintLine(F, "<tr>")
-            PrintLine(F, debut_cel1 & frm_reference.aff_custom11.Text & fin_cel1)
+            PrintLine(F, debut_cel1 & System.Net.WebUtility.HtmlEncode(frm_reference.aff_custom11.Text) & fin_cel1)
             PrintLine(F, debut_cel2 & "" & fin_cel2)
-            PrintLine(F, debut_cel3 & frm_reference.aff_custom12.Text & fin_cel3)
+            PrintLine(F, debut_cel3 & System.Net.WebUtility.HtmlEncode(frm_reference.aff_custom12.Text) & fin_cel3)
             PrintLine(F, debut_cel4 & "" & fin_cel4)
             PrintLine(F, "</tr>")
         End If
         If frm_reference.Check10.CheckState = System.Windows.Forms.CheckState.Checked Then
             PrintLine(F, "<tr>")
-            PrintLine(F, debut_cel1 & frm_reference.aff_custom21.Text & fin_cel1)
+            PrintLine(F, debut_cel1 & System.Net.WebUtility.HtmlEncode(frm_reference.aff_custom21.Text) & fin_cel1)
             PrintLine(F, debut_cel2 & "" & fin_cel2)
-            PrintLine(F, debut_cel3 & frm_reference.aff_custom22.Text & fin_cel3)
+            PrintLine(F, debut_cel3 & System.Net.WebUtility.HtmlEncode(frm_reference.aff_custom22.Text) & fin_cel3)
             PrintLine(F, debut_cel4 & "" & fin_cel4)
             PrintLine(F, "</tr>")
         End If
