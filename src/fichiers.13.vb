@@ -273,9 +273,11 @@ Partial Module fichiers
                 ' The face width b is not written for the worm.
                 Select Case type_engrenage
                     Case "exter", "inter", "gauche", "cremaillere", "epicycloidal"
+                        PrintLine(F, "<tr>")
                         PrintLine(F, debut_cel1 & frm1_pignon.affichage_texte_3048.Text & fin_cel1)
                         PrintLine(F, debut_cel2 & "b" & fin_cel2)
                         PrintLine(F, debut_cel3 & frm1_pignon.aff_b1.Text & fin_cel3)
+                        PrintLine(F, "</tr>")
                     Case "roue-vis"
 
                 End Select
