@@ -204,9 +204,11 @@ Partial Module fichiers
                         PrintLine(F, "</tr>")
                 End Select
 
+                PrintLine(F, "<tr>")
                 PrintLine(F, debut_cel1 & My.Forms.frm2_roue.affichage_texte_3048.Text & fin_cel1)
                 PrintLine(F, debut_cel2 & "b" & fin_cel2)
                 PrintLine(F, debut_cel3 & My.Forms.frm2_roue.aff_b2.Text & fin_cel3)
+                PrintLine(F, "</tr>")
                 ' The table is closed inside each case rather than after End Select, so each
                 ' branch must end its own table.
                 PrintLine(F, "</table>")
