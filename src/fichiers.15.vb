@@ -198,15 +198,17 @@ Partial Module fichiers
                 End Select
 
                 ' Face width is always the last row of the table.
+                PrintLine(F, "<tr>")
                 PrintLine(F, debut_cel1 & frm3_roue.affichage_texte_3048.Text & fin_cel1)
                 PrintLine(F, debut_cel2 & "b" & fin_cel2)
                 PrintLine(F, debut_cel3 & frm3_roue.aff_b3.Text & fin_cel3)
-                PrintLine(F, "</table>")
+                PrintLine(F, "</tr>")
 
 
             Case "conique"
 
         End Select
+        PrintLine(F, "</table>")
 
         ' The rule and blank paragraph are written for every gear type, so consecutive stages stay
         ' visually separated in the report.
