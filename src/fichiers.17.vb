@@ -42,7 +42,7 @@ Partial Module fichiers
         ' beside the copied bitmap.
         PrintLine(F, "<p align=""center""><IMG SRC=""engren_" & No_etage_train & ".bmp"" height=""200""></p>")
 
-        ' The table is opened here but closed inside each Case branch that writes rows.
+        ' The table is opened here but closed inside each Case branch.
         PrintLine(F, "<table width=""100%"" border=""0"" cellspacing=""0"" cellpadding=""0"" align=""center"" bordercolor=""#000000"">") ' On affiche tous les engrenages !
 
         Select Case type_engrenage
@@ -188,6 +188,7 @@ Partial Module fichiers
             ' Visual Basic has no fall-through, so "epicycloidal" writes no rows here and does not
             ' run the "conique" rows below.
             Case "epicycloidal"
+                PrintLine(F, "</table>")
             Case "conique"
 
                 ' Bevel gears get shaft angle and length rows in place of the epsilon B, epsilon G
@@ -208,7 +209,7 @@ Partial Module fichiers
                 PrintLine(F, "</tr>")
 
                 PrintLine(F, "<tr>")
-                PrintLine(F, debut_cel1 & frm_analyse.affichage_texte_3060.Text & fin_cel1)
+                PrintLine(F, debut_cel1 & frm_analyse.affichage_texte_3056.Text & fin_cel1)
                 PrintLine(F, debut_cel2 & "epsilon A" & fin_cel2)
                 PrintLine(F, debut_cel3 & "" & fin_cel3)
                 PrintLine(F, debut_cel4 & frm_analyse.aff_epsilonA.Text & fin_cel4)
@@ -269,6 +270,9 @@ Partial Module fichiers
                 PrintLine(F, debut_cel5 & frm2_roue.aff_Rav2.Text & fin_cel5)
                 PrintLine(F, "</tr>")
                 ' Closes the table opened before the Select for the bevel case.
+                PrintLine(F, "</table>")
+
+            Case Else
                 PrintLine(F, "</table>")
 
         End Select
