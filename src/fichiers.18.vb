@@ -39,6 +39,7 @@ Partial Module fichiers
         PrintLine(F, debut_cel2 & " " & fin_cel2)
         PrintLine(F, debut_cel3 & "-" & fin_cel3)
         PrintLine(F, "</tr>")
+        PrintLine(F, "</table>")
 
         ' Type strings other than those listed match no case and fall through to the closing rule,
         ' with no rows and no notice.
