@@ -47,6 +47,7 @@ Partial Module fichiers
         PrintLine(F, debut_cel2 & " " & fin_cel2)
         PrintLine(F, debut_cel3 & "-" & fin_cel3)
         PrintLine(F, "</tr>")
+        PrintLine(F, "</table>")
 
         ' Every supported gear type prints the same rows. Any value not listed here writes no
         ' rows, but the closing rule below is still written.
