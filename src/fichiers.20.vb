@@ -45,6 +45,7 @@ Partial Module fichiers
         PrintLine(F, debut_cel2 & " " & fin_cel2)
         PrintLine(F, debut_cel3 & "-" & fin_cel3)
         PrintLine(F, "</tr>")
+        PrintLine(F, "</table>")
 
 
         ' Only the listed types get the dimension table. A value not listed matches no Case, so
