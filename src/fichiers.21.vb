@@ -33,7 +33,7 @@ Partial Module fichiers
 
         PrintLine(F, "<p align=" & Chr(34) & "left" & Chr(34) & "><font face=" & Chr(34) & "Arial,Helvetica,sans-serif" & Chr(34) & " " & "size=" & Chr(34) & "2" & Chr(34) & "><b><u>" & texte_objets(2800) & "</u></b></font></p>")
 
-        ' Outer table. This opening row and the placeholder row below are written for every gear
+        ' First table. This opening row and the placeholder row below are written for every gear
         ' type.
         PrintLine(F, "<table width=" & Chr(34) & "100%" & Chr(34) & " border=" & Chr(34) & "0" & Chr(34) & " cellspacing=" & Chr(34) & "0" & Chr(34) & " cellpadding=" & Chr(34) & "0" & Chr(34) & " align=" & Chr(34) & "center" & Chr(34) & " bordercolor=" & Chr(34) & "#000000" & Chr(34) & ">")
         PrintLine(F, "<tr>")
@@ -46,6 +46,7 @@ Partial Module fichiers
         PrintLine(F, debut_cel2 & " " & fin_cel2)
         PrintLine(F, debut_cel3 & "-" & fin_cel3)
         PrintLine(F, "</tr>")
+        PrintLine(F, "</table>")
 
 
         ' Only the listed types get value rows. For "conique", and for any value not listed,
@@ -54,7 +55,7 @@ Partial Module fichiers
 
             Case "exter", "inter", "roue-vis", "cremaillere", "gauche", "epicycloidal"
 
-                ' Inner table with four columns: label, symbol, nominal value, then the limits as
+                ' Value table with four columns: label, symbol, nominal value, then the limits as
                 ' "max / min".
                 PrintLine(F, "<table width=" & Chr(34) & "100%" & Chr(34) & " border=" & Chr(34) & "0" & Chr(34) & " cellspacing=" & Chr(34) & "0" & Chr(34) & " cellpadding=" & Chr(34) & "0" & Chr(34) & " align=" & Chr(34) & "center" & Chr(34) & " bordercolor=" & Chr(34) & "#000000" & Chr(34) & ">")
 
