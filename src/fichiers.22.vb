@@ -22,7 +22,7 @@ Partial Module fichiers
         PrintLine(F, "<p align=""left""><font face=""Arial,Helvetica,sans-serif"" size=""2""><b><u>" & texte_objets(2800) & "</u></b></font></p>")
         PrintLine(F, "<table width=""100%"" border=""0"" cellspacing=""0"" cellpadding=""0"" align=""center"" bordercolor=""#000000"">")
         ' The bevel case writes no table body. A type matching neither case writes only the
-        ' closing rule at the end.
+        ' table end and the closing rule at the end.
         Select Case type_engrenage
             Case "exter", "inter", "roue-vis", "cremaillere", "gauche", "epicycloidal"
 
@@ -347,6 +347,10 @@ Partial Module fichiers
             Case "conique"
                 message = texte_objets(6130)
                 MsgBox(message, MsgBoxStyle.Information, titre_logiciel)
+                PrintLine(F, "</table>")
+
+            Case Else
+                PrintLine(F, "</table>")
 
         End Select
 
