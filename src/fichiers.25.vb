@@ -503,6 +503,7 @@ Partial Module fichiers
             PrintLine(F, "</tr>")
 
             PrintLine(F, "<tr>")
+            PrintLine(F, "</tr>")
             PrintLine(F, "<tr>")
             PrintLine(F, debut_cel1 & "-" & fin_cel1)
             PrintLine(F, "</tr>")
@@ -585,6 +586,7 @@ Partial Module fichiers
             PrintLine(F, "</tr>")
 
             PrintLine(F, "<tr>")
+            PrintLine(F, "</tr>")
         End If
 
         ' This mirrors the pinion radius block. YF_2_DR, YSa_2_DR, SFn_2_DR, hFe_2_DR and rhoF_2
