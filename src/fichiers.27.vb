@@ -265,6 +265,8 @@ Partial Module fichiers
 
                 Next NoItem
             End If
+            g.Dispose()
+            Bmp.Dispose()
         End With
 
     End Sub
