@@ -640,6 +640,8 @@ Partial Module fichiers
 
             End If
 
+            g.Dispose()
+            bm.Dispose()
         End With
 
         ' Outside the With block and the CheckBox20 section, so it runs independently of the
