@@ -448,7 +448,7 @@ Partial Module fichiers
 
                     ' The .gxp name is built by swapping the old extension, for example
                     ' C:\p\boite.ext becomes C:\p\boite.gxp. The match is case-sensitive, and any
-                    ' other extension leaves FileTMP with its previous value.
+                    ' other extension leaves FileTMP empty, so the copy below fails into err_open.
                     Case ("ext")
                         ' Replace changes every ".ext" in the path, not only the last one.
                         FileTMP = Replace(FileName, ".ext", ".gxp")
@@ -462,6 +462,8 @@ Partial Module fichiers
                         FileTMP = Replace(FileName, ".cre", ".gxp")
                     Case ("con")
                         FileTMP = Replace(FileName, ".con", ".gxp")
+                    Case Else
+                        FileTMP = ""
 
                 End Select
 
