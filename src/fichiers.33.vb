@@ -245,6 +245,7 @@ Partial Module fichiers
         ' between P3 and the centre. Example: rbase_V = 40, rpied_V + rf = 42 and rf = 2 give
         ' anglePhi2 ≈ 0.310 rad, longa ≈ 12.81 and long_P0_P3 ≈ 41.44.
         If rpied_V + rf >= rbase_V Then
+            anglephib = 1 / nbdent_V * (pi / 2 + 2 * deport * Math.Tan(alpha_n)) + invalpha_t
             anglePhi2 = Math.Acos(rbase_V / (rpied_V + rf))
             longa = (rpied_V + rf) * Math.Sin(anglePhi2)
             longb = longa - rf
