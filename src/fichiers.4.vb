@@ -451,8 +451,9 @@ Partial Module fichiers
             Input(F, frm3_roue.aff_An.Text)
             Input(F, frm3_roue.aff_beta.Text)
 
-            ' The third wheel's tooth count is only displayed. It is not converted into nbdent3.
+            ' The third wheel's tooth count is displayed and converted into nbdent3.
             Input(F, frm3_roue.aff_Z3.Text)
+            nbdent3 = CDbl(frm3_roue.aff_Z3.Text)
 
 
             Input(F, frm3_roue.aff_x3.Text)
@@ -606,8 +607,8 @@ Partial Module fichiers
             Case "etage_1"
                 nb_dent1(1) = nbdent1
                 nb_dent2(1) = nbdent2
-                ' nbdent3 is not assigned in this routine, including when a third wheel is read.
-                ' The value stored here is whatever nbdent3 already held.
+                ' nbdent3 is assigned in this routine only when a third wheel is read. Otherwise
+                ' the value stored here is whatever nbdent3 already held.
                 nb_dent3(1) = nbdent3
                 Select Case type_engrenage
                     Case "exter", "inter", "roue-vis", "gauche", "conique"
