@@ -171,7 +171,7 @@ Partial Friend Class frm1_pignon
     Friend Sub image_dent1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles image_dent1.Paint
         ' Redraws only while this form is the active MDI child. Otherwise the paint event draws
         ' nothing.
-        If Not MDIdenture.ActiveMdiChild.Name = Me.Name Then Exit Sub
+        If MDIdenture.ActiveMdiChild Is Nothing OrElse Not MDIdenture.ActiveMdiChild.Name = Me.Name Then Exit Sub
         ' The drawing routine depends on the gear type: worm and rack have their own profile
         ' drawings, and every other listed type shares the standard tooth profile. A type not
         ' listed here draws nothing.
