@@ -131,7 +131,7 @@ Partial Friend Class frm1_pignon
             aff_hf1.Text = Format(hf1, "0.000")
 
             'on calcule tous les paramètres future de la roue
-            If sender.name = aff_mn.Name Or sender.name = aff_beta.Name Then
+            If sender.name = aff_mn.Name Or sender.name = aff_beta.Name Or (sender.name = aff_Z1.Name And type_engrenage = "conique") Then
                 'calcul du diamètre extérieur de la roue 2
                 'selon le type d'engrenage
                 Select Case type_engrenage
