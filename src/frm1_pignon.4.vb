@@ -14,6 +14,7 @@ Partial Friend Class frm1_pignon
 		choix_dpied.Visible = False
 		choix_hauteur_dent.Visible = False
 		choix_rf_max.Visible = False
+		choix_csx.Visible = False
 		' Each panel is re-centred on MDIdenture's current width every time it opens, 150 px from
 		' the top. The Double from "/" is converted to Integer under Option Strict Off, so a 1000
 		' px frame and a 400 px panel give x = 300.
@@ -46,8 +47,10 @@ Partial Friend Class frm1_pignon
 		ElseIf (CStr(sender.Name) = aff_wkn1.Name) Or (CStr(sender.Name) = aff_wkn.Name) Or (CStr(sender.Name) = aff_nbkp1.Name) Then 
 			aff_wkn.Focus()
 			Option3.Checked = True
-			' Prefills the span tooth count with the current aff_k1 value.
+			' Prefills the span tooth count with the current aff_k1 value, and the control count when
+			' the panel opens from Wkn1, so a count typed in the panel stays.
 			aff_nbkt.Text = aff_k1.Text
+			If CStr(sender.Name) = aff_wkn1.Name Then aff_nbkp1.Text = aff_k1.Text
 			aff_x.Text = ""
 			aff_sn.Text = ""
 			MDIdenture.ErrorProvider.SetError(aff_x, "")
@@ -121,14 +124,14 @@ Partial Friend Class frm1_pignon
                 ' Option5 keeps the heights and shows the diameters they give with the new shift.
                 If Option5.Checked = True Then
                     If type_engrenage = "gauche" Then
-                        dtete = module_n * ((nbdent1 / Math.Cos(beta1) + 2 * (deport1 + ha1)))
-                        dpied = module_n * ((nbdent1 / Math.Cos(beta1) + 2 * (deport1 - hf1)))
+                        dtete1 = module_n * ((nbdent1 / Math.Cos(beta1) + 2 * (deport1 + ha1)))
+                        dpied1 = module_n * ((nbdent1 / Math.Cos(beta1) + 2 * (deport1 - hf1)))
                     Else
-                        dtete = module_n * ((nbdent1 / Math.Cos(beta) + 2 * (deport1 + ha1)))
-                        dpied = module_n * ((nbdent1 / Math.Cos(beta) + 2 * (deport1 - hf1)))
+                        dtete1 = module_n * ((nbdent1 / Math.Cos(beta) + 2 * (deport1 + ha1)))
+                        dpied1 = module_n * ((nbdent1 / Math.Cos(beta) + 2 * (deport1 - hf1)))
                     End If
-                    aff_da1.Text = Format(dtete, "0.000")
-                    aff_df1.Text = Format(dpied, "0.000")
+                    aff_da1.Text = Format(dtete1, "0.000")
+                    aff_df1.Text = Format(dpied1, "0.000")
                 End If
         End Select
 
