@@ -245,8 +245,8 @@ Partial Friend Class frm1_pignon
 						angleteta = PI / 2 - anglephib + invPhi
 						deltaPhi = anglePhi2 - anglePhi1
 						
-						X_df_rf = longpied * Cos(angleteta - deltaPhi)
-						Y_df_rf = longpied * Sin(angleteta - deltaPhi)
+						X_df_rf = rpied * Cos(angleteta - deltaPhi)
+						Y_df_rf = rpied * Sin(angleteta - deltaPhi)
 					End If
 					
 					If X_df_rf >= X_df Then
@@ -408,6 +408,9 @@ err_conversion:
 			Case "conique"
 				
 			Case "epicycloidal"
+				If sensHelice1 = sensHeliceZero Then
+					sensHelice3 = sensHeliceZero
+				End If
 				If sensHelice1 = sensHeliceGauche Then
 					sensHelice2 = sensHeliceDroite
 					sensHelice3 = sensHeliceDroite
