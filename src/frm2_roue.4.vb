@@ -138,10 +138,11 @@ Partial Friend Class frm2_roue
         aff_hf2.Text = Format(hf2, "0.000")
 
 
-        ' Only module and helix angle enter the pinion formulas, so the pinion is recomputed only
-        ' when one of these two fields raised the event. The name is read late-bound, which relies
+        ' Module and helix angle enter the pinion formulas, and for bevel gears the wheel tooth
+        ' count also sets the pinion cone angle, so the pinion is recomputed only when one of
+        ' these fields raised the event. The name is read late-bound, which relies
         ' on Option Strict Off.
-        If (sender.name = aff_mn.Name) OrElse (sender.name = aff_beta.Name) Then
+        If (sender.name = aff_mn.Name) OrElse (sender.name = aff_beta.Name) OrElse (type_engrenage = "conique" AndAlso sender.name = aff_Z2.Name) Then
             Select Case type_engrenage
                 Case "exter"
                     dtete1 = module_n * (nbdent1 / Math.Cos(beta) + 2 * (deport1 + ha1))
