@@ -57,8 +57,10 @@ Partial Friend Class frm2_roue
             Case aff_wkn2.Name, aff_wkn.Name, aff_nbkp2.Name
                 aff_wkn.Focus()
                 Option3.Checked = True
-                ' Starts the span entry from the tooth count currently shown in aff_k2.
+                ' Starts the span entry from the tooth count currently shown in aff_k2, and the control
+                ' count when the panel opens from Wkn2, so a count typed in the panel stays.
                 aff_nbkt.Text = aff_k2.Text
+                If sender.Name = aff_wkn2.Name Then aff_nbkp2.Text = aff_k2.Text
                 aff_x.Text = ""
                 aff_sn.Text = ""
                 MDIdenture.ErrorProvider.SetError(aff_x, "")
@@ -135,13 +137,13 @@ Partial Friend Class frm2_roue
                 'Saisie  de la hauteur de saillie
                 If Option5.Checked Then
                     'calcul du diametre de tete
-                    dtete = module_n * ((nbdent2 / Cos(beta)) + 2 * (deport2 + ha2))
+                    dtete2 = module_n * ((nbdent2 / Cos(beta)) + 2 * (deport2 + ha2))
 
                     'calcul du diametre de pied
-                    dpied = module_n * ((nbdent2 / Cos(beta)) + 2 * (deport2 - hf2))
+                    dpied2 = module_n * ((nbdent2 / Cos(beta)) + 2 * (deport2 - hf2))
 
-                    aff_da2.Text = Format(dtete, "0.000")
-                    aff_df2.Text = Format(dpied, "0.000")
+                    aff_da2.Text = Format(dtete2, "0.000")
+                    aff_df2.Text = Format(dpied2, "0.000")
                 End If
 
             Case "inter"
@@ -194,13 +196,13 @@ Partial Friend Class frm2_roue
                 'Saisie  de la hauteur de saillie
                 If Option5.Checked Then
                     'calcul du diametre de tete
-                    dtete = module_n * (nbdent2 / Cos(beta2) + 2 * (deport2 + ha2))
+                    dtete2 = module_n * (nbdent2 / Cos(beta2) + 2 * (deport2 + ha2))
 
                     ' calcul du diametre de pied
-                    dpied = module_n * (nbdent2 / Cos(beta2) + 2 * (deport2 - hf2))
+                    dpied2 = module_n * (nbdent2 / Cos(beta2) + 2 * (deport2 - hf2))
 
-                    aff_da2.Text = Format(dtete, "0.000")
-                    aff_df2.Text = Format(dpied, "0.000")
+                    aff_da2.Text = Format(dtete2, "0.000")
+                    aff_df2.Text = Format(dpied2, "0.000")
                 End If
         End Select
 
