@@ -264,8 +264,8 @@ Partial Friend Class frm2_roue
 						invPhi = System.Math.Tan(anglePhi) - anglePhi
 						angleteta = pi / 2 - anglephib + invPhi
 						deltaPhi = anglePhi2 - anglePhi1
-						X_df_rf = longpied * System.Math.Cos(angleteta - deltaPhi)
-						Y_df_rf = longpied * System.Math.Sin(angleteta - deltaPhi)
+						X_df_rf = rpied * System.Math.Cos(angleteta - deltaPhi)
+						Y_df_rf = rpied * System.Math.Sin(angleteta - deltaPhi)
 					End If
 					If (X_df_rf >= X_df) Then
 						Exit For
@@ -353,6 +353,9 @@ err_affichercadrerfmaxi:
 			Case "epicycloidal" 
 				' Planetary: the pinion takes the opposite hand and the third wheel takes the same
 				' hand as wheel 2.
+				If sensHelice2 = sensHeliceZero Then
+					sensHelice3 = sensHeliceZero
+				End If
 				If sensHelice2 = sensHeliceGauche Then
 					sensHelice1 = sensHeliceDroite
 					sensHelice3 = sensHeliceGauche
