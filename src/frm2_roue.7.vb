@@ -163,7 +163,7 @@ aff_Z2.KeyDown, aff_chTete2.KeyDown, aff_rf2.KeyDown, aff_ra2.KeyDown, aff_rf2_m
 						CalculerBoiteDpied(Nothing, New System.EventArgs())
 					Case aff_rf2_max.Name
 						ValiderBoiteRfMaxi(Nothing, New System.EventArgs())
-					Case aff_Z2.Name, aff_mn.Name, aff_An.Name, aff_beta.Name, aff_ra2.Name, aff_rf2.Name, aff_b2.Name, aff_chTete2.Name
+					Case aff_Z2.Name, aff_mn.Name, aff_An.Name, aff_beta.Name, aff_ra2.Name, aff_rf2.Name, aff_b2.Name, aff_chTete2.Name, aff_nbkp2.Name, aff_nbkt.Name
 						System.Windows.Forms.SendKeys.Send("{tab}")
 				End Select
 			Case System.Windows.Forms.Keys.Escape
@@ -371,14 +371,20 @@ frm3_roue.aff_ISO53.Checked = False Then
 		' rf2 is written unformatted, unlike the other fields.
 		aff_rf2.Text = CStr(rf2)
 		
-		' Every ISO 53 type forces a sharp tip and a trochoid root. Setting the text also selects
+		' Every ISO 53 type forces a sharp tip and a trochoid root, or a radius root for internal
+		' and bevel gears, which do not list trochoid. Setting the text also selects
 		' the matching list item, which runs the shape handlers while index_calcul_boucle is still
 		' 1.
 		FormeTete2 = "vif"
 		aff_formeTete2.Text = texte_objets(2276)
 		
-		FormePied2 = "trocoide"
-		aff_formePied2.Text = texte_objets(2284)
+		If type_engrenage = "inter" Or type_engrenage = "conique" Then
+			FormePied2 = "rayon"
+			aff_formePied2.Text = texte_objets(2282)
+		Else
+			FormePied2 = "trocoide"
+			aff_formePied2.Text = texte_objets(2284)
+		End If
 		
 		' Dividing by pi/180 turns radians into degrees, e.g. 0.349066 / 0.0174533 = 20. The
 		' pinion and third wheel forms get the same text so all three share one pressure angle.
