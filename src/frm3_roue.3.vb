@@ -34,7 +34,7 @@ Partial Friend Class frm3_roue
                         End If
                         If beta = 0 Then affichage_elements()
                     Case "gauche"
-                        If beta2 <> 0 Then
+                        If beta3 <> 0 Then
                             reponse = MsgBox(message, MsgBoxStyle.YesNo, titre_logiciel)
                             If reponse = vbNo Then
                                 RbtDentureHelical.Checked = True
@@ -45,7 +45,7 @@ Partial Friend Class frm3_roue
                                 affichage_elements()
                             End If
                         End If
-                        If beta2 = 0 Then affichage_elements()
+                        If beta3 = 0 Then affichage_elements()
                 End Select
 
             Case RbtDentureHelical.Name : affichage_elements() 'type denture helicoidale
@@ -135,8 +135,8 @@ Partial Friend Class frm3_roue
                 Case "conique"
                     dprimitif3 = module_n * nbdent3
                     ' The cone angle comes from the tooth ratio and the shaft angle epsilon. With
-                    ' epsilon = pi/2, z2=20 and z3=40, delta_3 = atan(0.5), about 26.57 degrees.
-                    delta_3 = Math.Atan(nbdent2 / nbdent3 * Math.Sin(epsilon) / (1 + nbdent2 / nbdent3 * Math.Cos(epsilon)))
+                    ' epsilon = pi/2, z2=20 and z3=40, delta_3 = atan(2), about 63.43 degrees.
+                    delta_3 = Math.Atan(nbdent3 / nbdent2 * Math.Sin(epsilon) / (1 + nbdent3 / nbdent2 * Math.Cos(epsilon)))
                     dtete3 = dprimitif3 + 2 * module_n * Math.Cos(delta_3) * ha3
                     dpied3 = dprimitif3 - 2 * module_n * Math.Cos(delta_3) * hf3
                 Case "epicycloidal"
