@@ -60,8 +60,10 @@ Partial Friend Class frm3_roue
         ElseIf sender.Name = aff_wkn3.Name OrElse sender.Name = aff_wkn.Name OrElse sender.Name = aff_nbkp3.Name Then
             aff_wkn.Focus()
             Option3.Checked = True
-            ' Pre-fills the tooth count from the current k value.
+            ' Pre-fills the tooth count from the current k value, and the control count when the
+            ' panel opens from Wkn3, so a count typed in the panel stays.
             aff_nbkt.Text = aff_k3.Text
+            If sender.Name = aff_wkn3.Name Then aff_nbkp3.Text = aff_k3.Text
             aff_x.Text = ""
             aff_sn.Text = ""
             MDIdenture.ErrorProvider.SetError(aff_x, "")
@@ -110,10 +112,10 @@ Partial Friend Class frm3_roue
                     aff_hf3.Text = Format(hf3, "0.000")
                 End If
                 If Option5.Checked Then
-                    dtete = module_n * ((nbdent3 / Cos(beta)) + (2 * (deport3 + ha3)))
-                    dpied = module_n * ((nbdent3 / Cos(beta)) + (2 * (deport3 - hf3)))
-                    aff_da3.Text = Format(dtete, "0.000")
-                    aff_df3.Text = Format(dpied, "0.000")
+                    dtete3 = module_n * ((nbdent3 / Cos(beta)) + (2 * (deport3 + ha3)))
+                    dpied3 = module_n * ((nbdent3 / Cos(beta)) + (2 * (deport3 - hf3)))
+                    aff_da3.Text = Format(dtete3, "0.000")
+                    aff_df3.Text = Format(dpied3, "0.000")
                 End If
             Case "inter", "epicycloidal"
                 If Option4.Checked Then
@@ -141,10 +143,10 @@ Partial Friend Class frm3_roue
                     aff_hf3.Text = Format(hf3, "0.000")
                 End If
                 If Option5.Checked Then
-                    dtete = module_n * ((nbdent3 / Cos(beta3)) + (2 * (deport3 + ha3)))
-                    dpied = module_n * ((nbdent3 / Cos(beta3)) + (2 * (deport3 - hf3)))
-                    aff_da3.Text = Format(dtete, "0.000")
-                    aff_df3.Text = Format(dpied, "0.000")
+                    dtete3 = module_n * ((nbdent3 / Cos(beta3)) + (2 * (deport3 + ha3)))
+                    dpied3 = module_n * ((nbdent3 / Cos(beta3)) + (2 * (deport3 - hf3)))
+                    aff_da3.Text = Format(dtete3, "0.000")
+                    aff_df3.Text = Format(dpied3, "0.000")
                 End If
         End Select
         ' This option only blanks the diameter and addendum fields; nothing is recomputed for
