@@ -279,8 +279,8 @@ Partial Friend Class frm3_roue
                         invPhi = Math.Tan(anglePhi) - anglePhi
                         angleteta = (Math.PI / 2) - (anglephib) + invPhi
                         deltaPhi = anglePhi2 - anglePhi1
-                        X_df_rf = longpied * Math.Cos(angleteta - deltaPhi)
-                        Y_df_rf = longpied * Math.Sin(angleteta - deltaPhi)
+                        X_df_rf = rpied * Math.Cos(angleteta - deltaPhi)
+                        Y_df_rf = rpied * Math.Sin(angleteta - deltaPhi)
                     End If
                     ' Stops at the first i whose tangency point reaches the gap centreline in X,
                     ' so i is then the largest fillet that fits.
@@ -355,6 +355,7 @@ GestionErreur:
             ' In an epicyclic set, gear 1 takes the opposite hand and gear 2 the same hand as gear
             ' 3.
             Case "epicycloidal"
+                If sensHelice3 = sensHeliceZero Then sensHelice2 = sensHeliceZero
                 If sensHelice3 = sensHeliceGauche Then
                     sensHelice1 = sensHeliceDroite
                     sensHelice2 = sensHeliceGauche
