@@ -122,7 +122,7 @@ Partial Friend Class frm3_roue
                         CalculerBoiteDpied(Nothing, New System.EventArgs())
                     Case aff_rf3_max.Name
                         ValiderBoiteRfMaxi(Nothing, New System.EventArgs())
-                    Case aff_Z3.Name, aff_mn.Name, aff_An.Name, aff_beta.Name, aff_ra3.Name, aff_rf3.Name, aff_b3.Name, aff_chTete3.Name
+                    Case aff_Z3.Name, aff_mn.Name, aff_An.Name, aff_beta.Name, aff_ra3.Name, aff_rf3.Name, aff_b3.Name, aff_chTete3.Name, aff_nbkp3.Name, aff_nbkt.Name
                         SendKeys.Send("{tab}")
                 End Select
             ' Escape closes only the offset, tip and root boxes. The rf max box and the other
@@ -252,10 +252,10 @@ Partial Friend Class frm3_roue
                     dpied3 = module_n * (nbdent3 / Cos(beta3) + 2 * (deport3 - hf3))
                 Case "conique"
                     dprimitif3 = module_n * nbdent3
-                    ' The cone angle comes from the tooth ratio nbdent2/nbdent3 and the shaft
+                    ' The cone angle comes from the tooth ratio nbdent3/nbdent2 and the shaft
                     ' angle epsilon. The tip and root heights are then projected with
                     ' Cos(delta_3), and no profile shift is applied.
-                    delta_3 = Atan(nbdent2 / nbdent3 * Sin(epsilon) / (1 + nbdent2 / nbdent3 * Cos(epsilon)))
+                    delta_3 = Atan(nbdent3 / nbdent2 * Sin(epsilon) / (1 + nbdent3 / nbdent2 * Cos(epsilon)))
                     dtete3 = dprimitif3 + 2 * module_n * Cos(delta_3) * ha3
                     dpied3 = dprimitif3 - 2 * module_n * Cos(delta_3) * hf3
                 Case "epicycloidal"
@@ -277,8 +277,13 @@ Partial Friend Class frm3_roue
             ' selected before.
             FormeTete3 = "vif"
             aff_formeTete3.Text = texte_objets(2276)
-            FormePied3 = "trocoide"
-            aff_formePied3.Text = texte_objets(2284)
+            If type_engrenage = "inter" Or type_engrenage = "conique" Or type_engrenage = "epicycloidal" Then
+                FormePied3 = "rayon"
+                aff_formePied3.Text = texte_objets(2282)
+            Else
+                FormePied3 = "trocoide"
+                aff_formePied3.Text = texte_objets(2284)
+            End If
             ' Dividing by one degree in radians converts alpha_n to degrees, so this shows 20. The
             ' pressure angle is shared, so all three forms are updated.
             aff_An.Text = CStr(alpha_n / 0.017453292519943278)
