@@ -35,12 +35,12 @@ Partial Friend Class frm3_roue
             Me.aff_beta.Items.Add(i)
         Next
         ' The same 0.1 to 3.1 list fills all three of these combo boxes.
-        For i = 0.1 To 3.1 Step 0.1
+        For i = 0.1 To 3.15 Step 0.1
             Me.aff_ra3.Items.Add(i)
             Me.aff_rf3.Items.Add(i)
             Me.aff_chTete3.Items.Add(i)
         Next
-        For i = 0.5 To 2 Step 0.05
+        For i = 0.5 To 2.025 Step 0.05
             Me.aff2_ha3.Items.Add(i)
             Me.aff2_hf3.Items.Add(i)
         Next
