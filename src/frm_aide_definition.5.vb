@@ -149,9 +149,9 @@ Partial Friend Class frm_aide_definition
             .aff_d_tete2_5.Text = Format(d_tete2_5, "0.00")
             .aff_d_tete1_6.Text = Format(d_tete1_6, "0.00")
             .aff_d_tete2_6.Text = Format(d_tete2_6, "0.00")
-            ' Per-stage torques and speeds show one decimal, e.g. 1450 shows as "1450.0". The
-            ' overall input and output boxes below use two.
-            .aff_C1_1.Text = Format(C1_1, "0.0")
+            ' Per-stage torques and speeds show one decimal, e.g. 1450 shows as "1450.0", except
+            ' aff_C1_1, which ratio mode reads back. It and the overall input and output boxes use two.
+            .aff_C1_1.Text = Format(C1_1, "0.00")
             .aff_C2_1.Text = Format(C2_1, "0.0")
             .aff_C1_2.Text = Format(C1_2, "0.0")
             .aff_C2_2.Text = Format(C2_2, "0.0")
