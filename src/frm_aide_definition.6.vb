@@ -24,7 +24,6 @@ Partial Friend Class frm_aide_definition
                 r4o = 1
                 r5o = 1
                 r6o = 1
-                rendement1s = 1
             Case "2"
                 r1o = (Z2_1 / Z1_1)
                 r2o = (Z2_2 / Z1_2)
@@ -229,11 +228,11 @@ Partial Friend Class frm_aide_definition
         ' so rp is close to ln(r1o) / ln(rto). For rto = 12 and r1o = 3 this gives about 0.442,
         ' stored as 44.2.
         While r1o >= rto ^ rp
-            ' Past 100 the sub returns at once, so the remaining shares, the diameters and the
-            ' efficiency keep their earlier values. With rto = 1 and a stage ratio of 1 or more,
+            ' Past 100 the search stops and the calculation goes on with the remaining shares, the
+            ' diameters and the efficiency. With rto = 1 and a stage ratio of 1 or more,
             ' the condition never fails and this exit is reached.
             If rp > 100 Then
-                Exit Sub
+                Exit While
             End If
             rp = rp + 0.0001
         End While
@@ -244,7 +243,7 @@ Partial Friend Class frm_aide_definition
         ' share is about 0.01, not 0.
         While r2o >= rto ^ rp
             If rp > 100 Then
-                Exit Sub
+                Exit While
             End If
             rp = rp + 0.0001
         End While
@@ -254,7 +253,7 @@ Partial Friend Class frm_aide_definition
         While r3o >= rto ^ rp
 
             If rp > 100 Then
-                Exit Sub
+                Exit While
             End If
             rp = rp + 0.0001
         End While
@@ -264,7 +263,7 @@ Partial Friend Class frm_aide_definition
         While r4o >= rto ^ rp
 
             If rp > 100 Then
-                Exit Sub
+                Exit While
             End If
             rp = rp + 0.0001
         End While
@@ -273,7 +272,7 @@ Partial Friend Class frm_aide_definition
         rp = 0
         While r5o >= rto ^ rp
             If rp > 100 Then
-                Exit Sub
+                Exit While
             End If
             rp = rp + 0.0001
         End While
@@ -282,7 +281,7 @@ Partial Friend Class frm_aide_definition
         rp = 0
         While r6o >= rto ^ rp
             If rp > 100 Then
-                Exit Sub
+                Exit While
             End If
             rp = rp + 0.0001
         End While
