@@ -41,7 +41,7 @@ Partial Friend Class frm_analyse
 				
 				' If one side's gap is positive but below 0.1 * module_n, the indicator turns
 				' orange. With module_n = 2, a gap of 0.15 is orange and 0.25 is lime.
-				If ((((valeur3 - valeur1) > 0) And ((valeur3 - valeur1) < (0.1 * module_n))) Or (((valeur4 - valeur2) > 0) And ((valeur4 - valeur2) < (0.1 * module_n)))) Then
+				If ((((valeur3 - valeur1) > 0) And ((valeur3 - valeur1) < (0.1 * module_n))) Or (((valeur4 - valeur2) > 0) And ((valeur4 - valeur2) < (0.1 * module_n)))) And ((valeur3 - valeur1) > 0) And ((valeur4 - valeur2) > 0) Then
 					index_3055.BackColor = Color.Orange
 				End If
 				
@@ -98,7 +98,7 @@ Partial Friend Class frm_analyse
 						index_3055.BackColor = Color.Red
 					End If
 					
-					If ((((valeur3 - valeur1) > 0) And ((valeur3 - valeur1) < (0.1 * module_n))) Or (((valeur4 - valeur2) > 0) And ((valeur4 - valeur2) < (0.1 * module_n)))) Then
+					If ((((valeur3 - valeur1) > 0) And ((valeur3 - valeur1) < (0.1 * module_n))) Or (((valeur4 - valeur2) > 0) And ((valeur4 - valeur2) < (0.1 * module_n)))) And ((valeur3 - valeur1) > 0) And ((valeur4 - valeur2) > 0) Then
 						index_3055.BackColor = Color.Orange
 					End If
 					
@@ -382,7 +382,7 @@ Partial Friend Class frm_analyse
 					index_3046.BackColor = Color.Red
 				End If
 				
-				If (((rf1 > 0.05 * module_n) And (rf1 <= 0.3 * module_n))) Or (((rf2 > 0.05 * module_n) And (rf2 <= 0.3 * module_n))) Then
+				If ((((rf1 > 0.05 * module_n) And (rf1 <= 0.3 * module_n))) Or (((rf2 > 0.05 * module_n) And (rf2 <= 0.3 * module_n)))) And (rf1 > 0.05 * module_n) And (rf2 > 0.05 * module_n) Then
 					index_3046.BackColor = Color.Orange
 				End If
 				
@@ -397,7 +397,7 @@ Partial Friend Class frm_analyse
 						index_3046.BackColor = Color.Red
 					End If
 					
-					If (((rf1 > 0.05 * module_n) And (rf1 <= 0.3 * module_n))) Or (((rf2 > 0.05 * module_n) And (rf2 <= 0.3 * module_n))) Then
+					If ((((rf1 > 0.05 * module_n) And (rf1 <= 0.3 * module_n))) Or (((rf2 > 0.05 * module_n) And (rf2 <= 0.3 * module_n)))) And (rf1 > 0.05 * module_n) And (rf2 > 0.05 * module_n) Then
 						index_3046.BackColor = Color.Orange
 					End If
 					
@@ -413,7 +413,7 @@ Partial Friend Class frm_analyse
 						index_3046.BackColor = Color.Red
 					End If
 					
-					If (((rf2 > 0.05 * module_n) And (rf2 <= 0.3 * module_n))) Or (((rf3 > 0.05 * module_n) And (rf3 <= 0.3 * module_n))) Then
+					If ((((rf2 > 0.05 * module_n) And (rf2 <= 0.3 * module_n))) Or (((rf3 > 0.05 * module_n) And (rf3 <= 0.3 * module_n)))) And (rf2 > 0.05 * module_n) And (rf3 > 0.05 * module_n) Then
 						index_3046.BackColor = Color.Orange
 					End If
 					
@@ -432,7 +432,7 @@ Partial Friend Class frm_analyse
 					index_3038.BackColor = Color.Red
 				End If
 				
-				If (((sta1 > 0.1 * module_n) And (sta1 <= 0.4 * module_n))) Or (((sta2 > 0.1 * module_n) And (sta2 <= 0.4 * module_n))) Then
+				If ((((sta1 > 0.1 * module_n) And (sta1 <= 0.4 * module_n))) Or (((sta2 > 0.1 * module_n) And (sta2 <= 0.4 * module_n)))) And (sta1 > 0.1 * module_n) And (sta2 > 0.1 * module_n) Then
 					index_3038.BackColor = Color.Orange
 				End If
 				
@@ -447,7 +447,7 @@ Partial Friend Class frm_analyse
 						index_3038.BackColor = Color.Red
 					End If
 					
-					If (((sta1 > 0.1 * module_n) And (sta1 <= 0.4 * module_n))) Or (((sta2 > 0.1 * module_n) And (sta2 <= 0.4 * module_n))) Then
+					If ((((sta1 > 0.1 * module_n) And (sta1 <= 0.4 * module_n))) Or (((sta2 > 0.1 * module_n) And (sta2 <= 0.4 * module_n)))) And (sta1 > 0.1 * module_n) And (sta2 > 0.1 * module_n) Then
 						index_3038.BackColor = Color.Orange
 					End If
 					
@@ -461,7 +461,7 @@ Partial Friend Class frm_analyse
 						index_3038.BackColor = Color.Red
 					End If
 					
-					If (((sta2 > 0.1 * module_n) And (sta2 <= 0.4 * module_n))) Or (((sta3 > 0.1 * module_n) And (sta3 <= 0.4 * module_n))) Then
+					If ((((sta2 > 0.1 * module_n) And (sta2 <= 0.4 * module_n))) Or (((sta3 > 0.1 * module_n) And (sta3 <= 0.4 * module_n)))) And (sta2 > 0.1 * module_n) And (sta3 > 0.1 * module_n) Then
 						index_3038.BackColor = Color.Orange
 					End If
 					
@@ -480,7 +480,7 @@ Partial Friend Class frm_analyse
 					index_3080.BackColor = Color.Red
 				End If
 				
-				If (((jeu_fondDent1 > 0.05 * module_n) And (jeu_fondDent1 <= 0.2 * module_n))) Or (((jeu_fondDent2 > 0.05 * module_n) And (jeu_fondDent2 <= 0.2 * module_n))) Then
+				If ((((jeu_fondDent1 > 0.05 * module_n) And (jeu_fondDent1 <= 0.2 * module_n))) Or (((jeu_fondDent2 > 0.05 * module_n) And (jeu_fondDent2 <= 0.2 * module_n)))) And (jeu_fondDent1 > 0.05 * module_n) And (jeu_fondDent2 > 0.05 * module_n) Then
 					index_3080.BackColor = Color.Orange
 				End If
 				
@@ -511,7 +511,7 @@ Partial Friend Class frm_analyse
 						index_3080.BackColor = Color.Red
 					End If
 					
-					If (((jeu_fondDent1 > 0.05 * module_n) And (jeu_fondDent1 <= 0.2 * module_n))) Or (((jeu_fondDent2 > 0.05 * module_n) And (jeu_fondDent2 <= 0.2 * module_n))) Then
+					If ((((jeu_fondDent1 > 0.05 * module_n) And (jeu_fondDent1 <= 0.2 * module_n))) Or (((jeu_fondDent2 > 0.05 * module_n) And (jeu_fondDent2 <= 0.2 * module_n)))) And (jeu_fondDent1 > 0.05 * module_n) And (jeu_fondDent2 > 0.05 * module_n) Then
 						index_3080.BackColor = Color.Orange
 					End If
 					
@@ -542,7 +542,7 @@ Partial Friend Class frm_analyse
 						index_3080.BackColor = Color.Red
 					End If
 					
-					If (((jeu_fondDent2 > 0.05 * module_n) And (jeu_fondDent2 <= 0.2 * module_n))) Or (((jeu_fondDent3_1 > 0.05 * module_n) And (jeu_fondDent3_1 <= 0.2 * module_n))) Then
+					If ((((jeu_fondDent2 > 0.05 * module_n) And (jeu_fondDent2 <= 0.2 * module_n))) Or (((jeu_fondDent3_1 > 0.05 * module_n) And (jeu_fondDent3_1 <= 0.2 * module_n)))) And (jeu_fondDent2 > 0.05 * module_n) And (jeu_fondDent3_1 > 0.05 * module_n) Then
 						index_3080.BackColor = Color.Orange
 					End If
 					
@@ -579,7 +579,7 @@ Partial Friend Class frm_analyse
 					index_3078.BackColor = Color.Red
 				End If
 				
-				If (((jeu_rActifPied1 > 0) And (jeu_rActifPied1 <= 0.1 * module_n))) Or (((jeu_rActifPied2 > 0) And (jeu_rActifPied2 <= 0.1 * module_n))) Then
+				If ((((jeu_rActifPied1 > 0) And (jeu_rActifPied1 <= 0.1 * module_n))) Or (((jeu_rActifPied2 > 0) And (jeu_rActifPied2 <= 0.1 * module_n)))) And (jeu_rActifPied1 > 0) And (jeu_rActifPied2 > 0) Then
 					index_3078.BackColor = Color.Orange
 				End If
 				
@@ -611,7 +611,7 @@ Partial Friend Class frm_analyse
 						index_3078.BackColor = Color.Red
 					End If
 					
-					If (((jeu_rActifPied1 > 0) And (jeu_rActifPied1 <= 0.1 * module_n))) Or (((jeu_rActifPied2 > 0) And (jeu_rActifPied2 <= 0.1 * module_n))) Then
+					If ((((jeu_rActifPied1 > 0) And (jeu_rActifPied1 <= 0.1 * module_n))) Or (((jeu_rActifPied2 > 0) And (jeu_rActifPied2 <= 0.1 * module_n)))) And (jeu_rActifPied1 > 0) And (jeu_rActifPied2 > 0) Then
 						index_3078.BackColor = Color.Orange
 					End If
 					
@@ -642,7 +642,7 @@ Partial Friend Class frm_analyse
 						index_3078.BackColor = Color.Red
 					End If
 					
-					If (((jeu_rActifPied2 > 0) And (jeu_rActifPied2 <= 0.1 * module_n))) Or (((jeu_rActifPied3_1 > 0) And (jeu_rActifPied3_1 <= 0.1 * module_n))) Then
+					If ((((jeu_rActifPied2 > 0) And (jeu_rActifPied2 <= 0.1 * module_n))) Or (((jeu_rActifPied3_1 > 0) And (jeu_rActifPied3_1 <= 0.1 * module_n)))) And (jeu_rActifPied2 > 0) And (jeu_rActifPied3_1 > 0) Then
 						index_3078.BackColor = Color.Orange
 					End If
 					
