@@ -137,12 +137,14 @@ Friend Class frm_calculatrice
 
     Private Sub Operateur_egal_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Operateur_egal.Click
         ' Drops the first character, which by this point is the operator sign left in the display.
-        ' On an empty display the length is -1 and Right throws an ArgumentException.
-        Me.Affichage.Text = Microsoft.VisualBasic.Right(Me.Affichage.Text, Len(Me.Affichage.Text) - 1)
+        ' Nothing is dropped from an empty display or when no operation is pending.
+        If Me.operateur <> "" AndAlso Len(Me.Affichage.Text) > 0 Then
+            Me.Affichage.Text = Microsoft.VisualBasic.Right(Me.Affichage.Text, Len(Me.Affichage.Text) - 1)
+        End If
         nombre2 = F_ContValNum(Affichage.Text, Affichage)
 
         ' If no operator was picked, operateur is Nothing, no branch matches and the display keeps
-        ' the stripped text.
+        ' its text.
         If Me.operateur = "plus" Then
             Me.Affichage.Text = nombre1 + nombre2
         End If
@@ -155,5 +157,6 @@ Friend Class frm_calculatrice
         If Me.operateur = "divi" Then
             Me.Affichage.Text = nombre1 / nombre2
         End If
+        Me.operateur = Nothing
     End Sub
 End Class
