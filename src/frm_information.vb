@@ -177,23 +177,23 @@ Friend Class frm_information
                 MDIdenture.AffichageEtage(MDIdenture.Button100, New System.EventArgs())
                 HTML_affichage_PrintTXT()
             End If
-            If CheckBox_2.CheckState = System.Windows.Forms.CheckState.Checked Then
+            If nb_etage >= 2 And CheckBox_2.CheckState = System.Windows.Forms.CheckState.Checked Then
                 MDIdenture.AffichageEtage(MDIdenture.Button200, New System.EventArgs())
                 HTML_affichage_PrintTXT()
             End If
-            If CheckBox_3.CheckState = System.Windows.Forms.CheckState.Checked Then
+            If nb_etage >= 3 And CheckBox_3.CheckState = System.Windows.Forms.CheckState.Checked Then
                 MDIdenture.AffichageEtage(MDIdenture.Button300, New System.EventArgs())
                 HTML_affichage_PrintTXT()
             End If
-            If CheckBox_4.CheckState = System.Windows.Forms.CheckState.Checked Then
+            If nb_etage >= 4 And CheckBox_4.CheckState = System.Windows.Forms.CheckState.Checked Then
                 MDIdenture.AffichageEtage(MDIdenture.Button400, New System.EventArgs())
                 HTML_affichage_PrintTXT()
             End If
-            If CheckBox_5.CheckState = System.Windows.Forms.CheckState.Checked Then
+            If nb_etage >= 5 And CheckBox_5.CheckState = System.Windows.Forms.CheckState.Checked Then
                 MDIdenture.AffichageEtage(MDIdenture.Button500, New System.EventArgs())
                 HTML_affichage_PrintTXT()
             End If
-            If CheckBox_6.CheckState = System.Windows.Forms.CheckState.Checked Then
+            If nb_etage >= 6 And CheckBox_6.CheckState = System.Windows.Forms.CheckState.Checked Then
                 MDIdenture.AffichageEtage(MDIdenture.Button600, New System.EventArgs())
                 HTML_affichage_PrintTXT()
             End If
@@ -203,23 +203,23 @@ Friend Class frm_information
                 MDIdenture.AffichageEtage(MDIdenture.Button100, New System.EventArgs())
                 HTML_affichage_PrintForm()
             End If
-            If CheckBox_2.CheckState = System.Windows.Forms.CheckState.Checked Then
+            If nb_etage >= 2 And CheckBox_2.CheckState = System.Windows.Forms.CheckState.Checked Then
                 MDIdenture.AffichageEtage(MDIdenture.Button200, New System.EventArgs())
                 HTML_affichage_PrintForm()
             End If
-            If CheckBox_3.CheckState = System.Windows.Forms.CheckState.Checked Then
+            If nb_etage >= 3 And CheckBox_3.CheckState = System.Windows.Forms.CheckState.Checked Then
                 MDIdenture.AffichageEtage(MDIdenture.Button300, New System.EventArgs())
                 HTML_affichage_PrintForm()
             End If
-            If CheckBox_4.CheckState = System.Windows.Forms.CheckState.Checked Then
+            If nb_etage >= 4 And CheckBox_4.CheckState = System.Windows.Forms.CheckState.Checked Then
                 MDIdenture.AffichageEtage(MDIdenture.Button400, New System.EventArgs())
                 HTML_affichage_PrintForm()
             End If
-            If CheckBox_5.CheckState = System.Windows.Forms.CheckState.Checked Then
+            If nb_etage >= 5 And CheckBox_5.CheckState = System.Windows.Forms.CheckState.Checked Then
                 MDIdenture.AffichageEtage(MDIdenture.Button500, New System.EventArgs())
                 HTML_affichage_PrintForm()
             End If
-            If CheckBox_6.CheckState = System.Windows.Forms.CheckState.Checked Then
+            If nb_etage >= 6 And CheckBox_6.CheckState = System.Windows.Forms.CheckState.Checked Then
                 MDIdenture.AffichageEtage(MDIdenture.Button600, New System.EventArgs())
                 HTML_affichage_PrintForm()
             End If
