@@ -154,10 +154,10 @@ Partial Friend Class frm_moule
 
 	Private Sub affichage_info(ByVal sender As Object, ByVal e As EventArgs) _
     Handles affichage_texte0_3630.Click, affichage_texte0_3635.Click, affichage_texte0_3640.Click, affichage_texte0_3645.Click, affichage_texte0_3650.Click, affichage_texte0_3655.Click, _
-affichage_texte1_3308.Click, affichage_texte1_3600.Click, affichage_texte1_3605.Click, affichage_texte1_3610.Click, affichage_texte1_3615.Click, affichage_texte1_3620.Click, _
+affichage_texte1_3308.Click, affichage_texte1_3600.Click, affichage_texte1_3605.Click, affichage_texte1_3607.Click, affichage_texte1_3610.Click, affichage_texte1_3615.Click, affichage_texte1_3620.Click, _
 affichage_texte1_3000.Click, affichage_texte1_3002.Click, affichage_texte1_3004.Click, affichage_texte1_3006.Click, affichage_texte1_3008.Click, affichage_texte1_3010.Click, affichage_texte1_3012.Click, affichage_texte1_3014.Click, affichage_texte1_3016.Click, affichage_texte1_3018.Click, affichage_texte1_3020.Click, affichage_texte1_3022.Click, affichage_texte1_3026.Click, affichage_texte1_3028.Click, affichage_texte1_3034.Click, _
 affichage_texte1_3040.Click, affichage_texte1_3042.Click, affichage_texte1_3044.Click, affichage_texte1_3046.Click, _
-affichage_texte2_3309.Click, affichage_texte2_3600.Click, affichage_texte2_3605.Click, affichage_texte2_3610.Click, affichage_texte2_3615.Click, affichage_texte2_3620.Click, _
+affichage_texte2_3309.Click, affichage_texte2_3600.Click, affichage_texte2_3605.Click, affichage_texte2_3607.Click, affichage_texte2_3610.Click, affichage_texte2_3615.Click, affichage_texte2_3620.Click, _
 affichage_texte2_3000.Click, affichage_texte2_3002.Click, affichage_texte2_3004.Click, affichage_texte2_3006.Click, affichage_texte2_3008.Click, affichage_texte2_3010.Click, affichage_texte2_3012.Click, affichage_texte2_3014.Click, affichage_texte2_3016.Click, affichage_texte2_3018.Click, affichage_texte2_3020.Click, affichage_texte2_3022.Click, affichage_texte2_3026.Click, affichage_texte2_3028.Click, affichage_texte2_3034.Click, _
 affichage_texte2_3040.Click, affichage_texte2_3042.Click, affichage_texte2_3044.Click, affichage_texte2_3046.Click, _
 affichage_texte3_3309.Click, affichage_texte3_3600.Click, affichage_texte3_3605.Click, affichage_texte3_3607.Click, affichage_texte3_3610.Click, affichage_texte3_3615.Click, affichage_texte3_3620.Click, _
