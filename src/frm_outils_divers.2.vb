@@ -83,10 +83,10 @@ Partial Public Class frm_outils_divers
         End Select
 
         'remplissage des menus déroulants
-        For i = 0 To 1 Step 0.05
+        For i = 0 To 1.025 Step 0.05
             aff1_jeu_entraxe.Items.Add(i)
         Next i
-        For i = 0.8 To 1.5 Step 0.05
+        For i = 0.8 To 1.525 Step 0.05
             aff1_ha1.Items.Add(i)
             aff1_ha2.Items.Add(i)
             aff1_hf1.Items.Add(i)
@@ -101,7 +101,7 @@ Partial Public Class frm_outils_divers
             If i < 0.0001 And i > -0.0001 Then i = 0
             aff1_somme_X.Items.Add(i)
         Next i
-        For i = 0.5 To 2 Step 0.05
+        For i = 0.5 To 2.025 Step 0.05
             aff2_ha1.Items.Add(i)
             aff2_ha2.Items.Add(i)
         Next
