@@ -184,9 +184,9 @@ suite:
             Case affichage_texte0_3420.Text ''Couple global
                 If valeur_en_entree.Checked = True Then
                     couple_global_entree = F_ContValNum(aff_valeur_entree.Text, aff_valeur_entree)
-                    ' This torque ignores efficiency; efficiency is applied only through
-                    ' entree_valeurs.
+                    ' Efficiency is applied here when that box is ticked, as in entree_valeurs.
                     couple_global_sortie = couple_global_entree * rapport_global
+                    If chk_calcul_avec_rendement.Checked = True Then couple_global_sortie = couple_global_sortie * rendement1_global
                     ' Checking this button raises CheckedChanged only if it was not already
                     ' checked. entree_valeurs then recomputes the opposite torque, with efficiency
                     ' when that box is ticked, before the lines below display it.
@@ -195,6 +195,7 @@ suite:
                 If valeur_en_sortie.Checked = True Then
                     couple_global_sortie = F_ContValNum(aff_valeur_sortie.Text, aff_valeur_sortie)
                     couple_global_entree = couple_global_sortie / rapport_global
+                    If chk_calcul_avec_rendement.Checked = True Then couple_global_entree = couple_global_entree / rendement1_global
                     rbt_couple_global_sortie.Checked = True
                 End If
 
