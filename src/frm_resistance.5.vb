@@ -306,7 +306,7 @@ Partial Friend Class frm_resistance
             If (ep_jante1) / ((dtete1 - dpied1) / 2) <= 0.5 Then aff_ep_jante1.BackColor = Drawing.Color.LightCoral
             ' The ratio here is rim over tooth height: 0.5 or less is red, up to 1.2 is orange,
             ' and 1.2 or more is white.
-            If (ep_jante1) / ((dtete1 - dpied1) / 2) > 0.5 And (ep_jante1) / ((dtete1 - dpied1) / 2) < 1.199 Then aff_ep_jante1.BackColor = Drawing.Color.Orange
+            If (ep_jante1) / ((dtete1 - dpied1) / 2) > 0.5 And (ep_jante1) / ((dtete1 - dpied1) / 2) < 1.2 Then aff_ep_jante1.BackColor = Drawing.Color.Orange
             If (ep_jante1) / ((dtete1 - dpied1) / 2) >= 1.2 Then aff_ep_jante1.BackColor = Drawing.Color.White
             Select Case type_engrenage
                 Case "exter", "cremaillere", "epicycloidal"
@@ -317,7 +317,7 @@ Partial Friend Class frm_resistance
                     ' For the internal ring the thresholds apply to rim over module: 1.75 or less
                     ' is red, up to 3.5 is orange, and 3.5 or more is white.
                     If (ep_jante2) / (module_n) <= 1.75 Then aff_ep_jante2.BackColor = Drawing.Color.LightCoral
-                    If (ep_jante2) / (module_n) > 1.75 And (ep_jante2) / (module_n) < 3.499 Then aff_ep_jante2.BackColor = Drawing.Color.Orange
+                    If (ep_jante2) / (module_n) > 1.75 And (ep_jante2) / (module_n) < 3.5 Then aff_ep_jante2.BackColor = Drawing.Color.Orange
                     If (ep_jante2) / (module_n) >= 3.5 Then aff_ep_jante2.BackColor = Drawing.Color.White
 
             End Select
@@ -328,7 +328,7 @@ Partial Friend Class frm_resistance
                     aff_ep_jante3.BackColor = Drawing.Color.White
                 Case "epicycloidal"
                     If (ep_jante3) / (module_n) <= 1.75 Then aff_ep_jante3.BackColor = Drawing.Color.LightCoral
-                    If (ep_jante3) / (module_n) > 1.75 And (ep_jante3) / (module_n) < 3.499 Then aff_ep_jante3.BackColor = Drawing.Color.Orange
+                    If (ep_jante3) / (module_n) > 1.75 And (ep_jante3) / (module_n) < 3.5 Then aff_ep_jante3.BackColor = Drawing.Color.Orange
                     If (ep_jante3) / (module_n) >= 3.5 Then aff_ep_jante3.BackColor = Drawing.Color.White
             End Select
             ' The three checks run in the order white, orange, red, so each later one overrides
