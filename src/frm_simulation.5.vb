@@ -2,6 +2,8 @@ Imports VB = Microsoft.VisualBasic
 Partial Friend Class frm_simulation
     Inherits System.Windows.Forms.Form
 
+    Private depuis_paint As Boolean
+
     Public Sub affichage_graphique()
         On Error GoTo erreur
         If Not index_calcul_simulation_effectue Then calcul_simulations()
@@ -10,7 +12,7 @@ Partial Friend Class frm_simulation
         ' was.
         If Dir(FileFichier) = "" Then
             message = texte_objets(6230)
-            MsgBox(message, MsgBoxStyle.Exclamation, titre_logiciel)
+            If Not depuis_paint Then MsgBox(message, MsgBoxStyle.Exclamation, titre_logiciel)
             Exit Sub
         End If
 
@@ -169,19 +171,25 @@ Partial Friend Class frm_simulation
         ' is.
         dessin.DrawLine(Pens.Black, scrx - 1 * scaX, scry - 0, scrx + 2000 * scaX, scry - 0)
         dessin.DrawLine(Pens.Black, scrx + 0, scry - 1 * scaY, scrx + 0, scry + 2000 * scaY)
+        ft.Dispose()
+        dessin.Dispose()
 
         Exit Sub
 ' Any error while reading or drawing ends here. File number 1 is closed so the next call can open
 ' it again.
 erreur:
         message = texte_objets(6440)
-        MsgBox(message & " error 221", MsgBoxStyle.Exclamation, titre_logiciel)
+        If Not depuis_paint Then MsgBox(message & " error 221", MsgBoxStyle.Exclamation, titre_logiciel)
         FileClose(1)
+        If ft IsNot Nothing Then ft.Dispose()
+        If dessin IsNot Nothing Then dessin.Dispose()
     End Sub
 
     Private Sub Picture_graph_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Picture_graph.Paint
         ' The file is read again on every repaint.
+        depuis_paint = True
         affichage_graphique()
+        depuis_paint = False
     End Sub
 
     Private Sub ModifCheck_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check4_1.CheckStateChanged, Check4_2.CheckStateChanged, Check4_3.CheckStateChanged, Check4_4.CheckStateChanged, Check4_5.CheckStateChanged, Check4_6.CheckStateChanged, Check4_7.CheckStateChanged, Check4_0.CheckStateChanged, Check4_8.CheckStateChanged, Check4_9.CheckStateChanged, Check4_10.CheckStateChanged, Check4_11.CheckStateChanged, Check4_12.CheckStateChanged, Check3_11.CheckStateChanged, Check3_10.CheckStateChanged, Check3_9.CheckStateChanged, Check3_8.CheckStateChanged, Check3_7.CheckStateChanged, Check3_6.CheckStateChanged, Check3_5.CheckStateChanged, Check3_4.CheckStateChanged, Check3_3.CheckStateChanged, Check3_2.CheckStateChanged, Check3_1.CheckStateChanged, Check3_0.CheckStateChanged, Check3_12.CheckStateChanged
