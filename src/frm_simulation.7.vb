@@ -33,61 +33,62 @@ Partial Friend Class frm_simulation
             valeur12 = valeur12 + increment10
             ' The guard skips the division by zero. A zero or negative step leaves the count at 1.
             If increment10 > 0 Then
-                nb_combinaison1 = (valeur12 - valeur11) / increment10
+                ' Fix drops a part step; + 0.1 keeps an end that the sweep reaches within a tenth of a step.
+                nb_combinaison1 = Fix((valeur12 - valeur11) / increment10 + 0.1)
             End If
         End If
         If Check1_2.CheckState = System.Windows.Forms.CheckState.Checked Then
             valeur22 = valeur22 + increment20
             If increment20 > 0 Then
-                nb_combinaison2 = (valeur22 - valeur21) / increment20
+                nb_combinaison2 = Fix((valeur22 - valeur21) / increment20 + 0.1)
             End If
         End If
         If Check1_3.CheckState = System.Windows.Forms.CheckState.Checked Then
             valeur32 = valeur32 + increment30
             If increment30 > 0 Then
-                nb_combinaison3 = (valeur32 - valeur31) / increment30
+                nb_combinaison3 = Fix((valeur32 - valeur31) / increment30 + 0.1)
             End If
         End If
         If Check1_4.CheckState = System.Windows.Forms.CheckState.Checked Then
             valeur42 = valeur42 + increment40
             If increment40 > 0 Then
-                nb_combinaison4 = (valeur42 - valeur41) / increment40
+                nb_combinaison4 = Fix((valeur42 - valeur41) / increment40 + 0.1)
             End If
         End If
         If Check1_5.CheckState = System.Windows.Forms.CheckState.Checked Then
             valeur52 = valeur52 + increment50
             If increment50 > 0 Then
-                nb_combinaison5 = (valeur52 - valeur51) / increment50
+                nb_combinaison5 = Fix((valeur52 - valeur51) / increment50 + 0.1)
             End If
         End If
         If Check1_6.CheckState = System.Windows.Forms.CheckState.Checked Then
             valeur62 = valeur62 + increment60
             If increment60 > 0 Then
-                nb_combinaison6 = (valeur62 - valeur61) / increment60
+                nb_combinaison6 = Fix((valeur62 - valeur61) / increment60 + 0.1)
             End If
         End If
         If Check1_7.CheckState = System.Windows.Forms.CheckState.Checked Then
             valeur72 = valeur72 + increment70
             If increment70 > 0 Then
-                nb_combinaison7 = (valeur72 - valeur71) / increment70
+                nb_combinaison7 = Fix((valeur72 - valeur71) / increment70 + 0.1)
             End If
         End If
         If Check1_8.CheckState = System.Windows.Forms.CheckState.Checked Then
             valeur82 = valeur82 + increment80
             If increment80 > 0 Then
-                nb_combinaison8 = (valeur82 - valeur81) / increment80
+                nb_combinaison8 = Fix((valeur82 - valeur81) / increment80 + 0.1)
             End If
         End If
         If Check1_9.CheckState = System.Windows.Forms.CheckState.Checked Then
             valeur92 = valeur92 + increment90
             If increment90 > 0 Then
-                nb_combinaison9 = (valeur92 - valeur91) / increment90
+                nb_combinaison9 = Fix((valeur92 - valeur91) / increment90 + 0.1)
             End If
         End If
         If Check1_10.CheckState = System.Windows.Forms.CheckState.Checked Then
             valeur102 = valeur102 + increment100
             If increment100 > 0 Then
-                nb_combinaison10 = (valeur102 - valeur101) / increment100
+                nb_combinaison10 = Fix((valeur102 - valeur101) / increment100 + 0.1)
             End If
         End If
         ' Each unused parameter contributes 1, so the total is the product of the ticked counts
