@@ -7,8 +7,9 @@ Partial Friend Class frm_simulation
     ''' overwritten during the sweep, and the design saved at the start is reopened at the end.
     ''' </summary>
     Public Sub calcul_simulations()
-        ' Any error jumps to erreur, skipping the file close, the reopen of the saved design and
-        ' the completion flag.
+        ' Any error jumps to erreur, which closes the file and reopens the saved design; the
+        ' completion flag stays unset.
+        Dim design_sauvegarde As Boolean = False
         On Error GoTo erreur
         no_simulation = 0
         no_simulation_retenue = 0
@@ -23,6 +24,7 @@ Partial Friend Class frm_simulation
 
         FileFichier = My.Application.Info.DirectoryPath & "\DOCS\simulation1.tmp"
         Call SaveFile_Fichier(FileFichier)
+        design_sauvegarde = True
 
 
         Call initialisation_entete()
@@ -548,6 +550,11 @@ Partial Friend Class frm_simulation
         Exit Sub
 
 erreur:
+        FileClose(F)
+        If design_sauvegarde Then
+            FileFichier = My.Application.Info.DirectoryPath & "\DOCS\simulation1.tmp"
+            Call OpenFile_Fichier(FileFichier)
+        End If
         message = texte_objets(6440)
         MsgBox(message & " error 200", MsgBoxStyle.Exclamation, titre_logiciel)
     End Sub
