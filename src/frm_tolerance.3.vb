@@ -68,8 +68,7 @@ Partial Friend Class frm_tolerance
 
 
         ' CheckBox4 drives the statistical min/max columns. The gear-type branch below can still
-        ' hide some of these cells, or show them again in epicycloidal mode 1, whatever this box
-        ' says.
+        ' hide some of these cells, whatever this box says.
         If CheckBox4.Checked = False Then affiche_element1 = False
         If CheckBox4.Checked = True Then affiche_element1 = True
         affichage_texte1_3999.Visible = affiche_element1
@@ -476,9 +475,33 @@ Partial Friend Class frm_tolerance
 
 
             ' Visual Basic Select Case does not fall through, so "conique" takes none of the
-            ' epicycloidal settings below. Diagrams, the ring-gear column, the third-column rows
-            ' and the group box positions keep whatever an earlier call or the designer left.
+            ' epicycloidal settings below. Like the other two-gear types, it hides the ring-gear
+            ' column and the third-column rows and places the group boxes itself.
             Case "conique"
+                PictureBox1.Image = My.Resources.POSITION_EXTREME_EXTER
+                PictureBox2.Image = My.Resources.POSITION_POLARISE_EXTER
+                RbtGraph_Conduite.Text = texte_objets(3060)
+                affichage_texte1_3020.Text = texte_objets(3020)
+
+                affichage_texte3_3755.Visible = False
+                affichage_texte3_1_3755.Visible = False
+                aff_dilatation_3.Visible = False
+
+                affichage_texte3_3760.Visible = False
+                affichage_texte3_1_3760.Visible = False
+                aff_reprise_humidite_3_RH50.Visible = False
+
+                affichage_texte3_3790.Visible = False
+                affichage_texte3_1_3790.Visible = False
+                aff_reprise_humidite_3_RH100.Visible = False
+
+                GroupBox1_0.Top = 10
+                GroupBox1_0.Left = (TabControl1.Width / 2) - (GroupBox1_0.Width / 2)
+                GroupBox1_2.Left = TabControl1.Width - (GroupBox1_2.Width + 10)
+
+                GroupBox1_3.Visible = False
+                Panel3_2.Visible = False
+                Panel4_2.Visible = False
             Case "epicycloidal"
                 PictureBox1.Image = My.Resources.POSITION_EXTREME_EXTER
                 PictureBox2.Image = My.Resources.POSITION_POLARISE_EXTER
@@ -513,26 +536,26 @@ Partial Friend Class frm_tolerance
                 Panel3_2.Visible = True
                 Panel4_2.Visible = True
 
-                ' Mode 1 shows the third-block rows, including the statistical min/max cells, even
-                ' when CheckBox4 is cleared. Mode 2 hides them all. Any other value leaves them as
+                ' Mode 1 shows the third-block rows, with the statistical min/max cells following
+                ' CheckBox4. Mode 2 hides them all. Any other value leaves them as
                 ' the earlier steps set them.
                 If calcul_tolerance_train_epi = 1 Then
-                    aff_inter_stat_min.Visible = True
-                    aff_inter_stat_max.Visible = True
+                    aff_inter_stat_min.Visible = CheckBox4.Checked
+                    aff_inter_stat_max.Visible = CheckBox4.Checked
                     affichage_texte_3074.Visible = True
                     affichage_texte3_1216.Visible = True
                     affichage_texte3_1221.Visible = True
 
                     aff_gs1_arith_min.Visible = True
                     aff_gs2_arith_min.Visible = True
-                    aff_gs1_stat_min.Visible = True
-                    aff_gs2_stat_min.Visible = True
+                    aff_gs1_stat_min.Visible = CheckBox4.Checked
+                    aff_gs2_stat_min.Visible = CheckBox4.Checked
                     aff_gs1_moy.Visible = True
                     aff_gs2_moy.Visible = True
                     aff_gs1_arith_max.Visible = True
                     aff_gs2_arith_max.Visible = True
-                    aff_gs1_stat_max.Visible = True
-                    aff_gs2_stat_max.Visible = True
+                    aff_gs1_stat_max.Visible = CheckBox4.Checked
+                    aff_gs2_stat_max.Visible = CheckBox4.Checked
                 End If
 
                 If calcul_tolerance_train_epi = 2 Then
