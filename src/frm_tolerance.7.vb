@@ -447,6 +447,10 @@ Partial Friend Class frm_tolerance
             traceur.Clear(Color.White)
             traceur.DrawString(texte1, grosse_police, Brushes.Black, 100, 150)
         End If
+
+        pen1.Dispose() : pen2.Dispose()
+        police.Dispose() : grosse_police.Dispose()
+        traceur.Dispose()
     End Sub
 
 End Class
