@@ -3,6 +3,8 @@ Option Explicit On
 Partial Friend Class frm_tracage
     Inherits System.Windows.Forms.Form
 
+    Private grapheDent1 As Graphics
+
 #Region "tracé du profil de denture de la crémallière"
     Sub tracage_profil_cremaillere()
 
@@ -18,6 +20,7 @@ Partial Friend Class frm_tracage
                 font1 = New Font("courier new", 10, FontStyle.Bold)
                 dessinBufferred.Graphics.DrawString("  Attention le tracé n'est pas réalisé car il manque une", font1, Brushes.Black, 70, 20)
                 dessinBufferred.Graphics.DrawString("valeur de diametre de tete ou pied.", font1, Brushes.Black, 70, 40)
+                font1.Dispose()
                 Exit Sub
             End If
             If nom_epure.Text <> texte_objets(5650) Then
@@ -50,7 +53,10 @@ Partial Friend Class frm_tracage
             currentContext = BufferedGraphicsManager.Current
             ' The buffer is drawn on image_dent1 of frm1_pignon and cleared to white before any
             ' tooth is traced.
-            dessinBufferred = currentContext.Allocate(frm1_pignon.image_dent1.CreateGraphics(), frm1_pignon.image_dent1.DisplayRectangle)
+            If dessinBufferred IsNot Nothing Then dessinBufferred.Dispose()
+            If grapheDent1 IsNot Nothing Then grapheDent1.Dispose()
+            grapheDent1 = frm1_pignon.image_dent1.CreateGraphics()
+            dessinBufferred = currentContext.Allocate(grapheDent1, frm1_pignon.image_dent1.DisplayRectangle)
             dessinBufferred.Graphics.Clear(Color.White)
             dessinBufferred.Render()
         End If
@@ -137,6 +143,16 @@ Partial Friend Class frm_tracage
                 ang_rayon41 = (3.14159265358979 - alpha_t) - angdepart41
                 angdepart42 = alpha_t
                 ang_rayon42 = (3.14159265358979 / 2) - angdepart42
+                If nom_epure.Text = texte_objets(5650) Then
+                    X2 = rtete
+                    Y2 = pasAxial / 2 - (st / 2 - a - b)
+                    X3 = rtete - ra + ra * Math.Sin(alpha_t)
+                    Y3 = Y2 - ra * Math.Cos(alpha_t)
+                    X4 = rtete - ra
+                    Y4 = Y2
+                    angdepart41 = alpha_t - 3.14159265358979 / 2
+                    angdepart42 = 0
+                End If
             Case "vif"
                 a = Math.Abs((rtete - rprimitif) * Math.Tan(alpha_t))
                 b = 0
@@ -169,6 +185,16 @@ Partial Friend Class frm_tracage
                 ang_rayon81 = (2 * 3.14159265358979) - alpha_t - angdepart81
                 angdepart82 = 3.14159265358979 + alpha_t
                 ang_rayon82 = (3 * 3.14159265358979 / 2) - angdepart82
+                If nom_epure.Text = texte_objets(5650) Then
+                    X7 = rpied
+                    Y7 = pasAxial / 2 - (st / 2 + c + d)
+                    X6 = rpied + rf - rf * Math.Sin(alpha_t)
+                    Y6 = Y7 + rf * Math.Cos(alpha_t)
+                    X8 = rpied + rf
+                    Y8 = Y7
+                    angdepart81 = 3.14159265358979 / 2 + alpha_t
+                    angdepart82 = 3.14159265358979
+                End If
             Case "vif"
                 c = Math.Abs((rprimitif - rpied) * Math.Tan(alpha_t))
                 d = 0
@@ -364,6 +390,16 @@ Partial Friend Class frm_tracage
         End If
         ' The buffer reaches the screen only here, so all lines appear at once.
         dessinBufferred.Render()
+        crayonD1.Dispose()
+        crayonTete1.Dispose()
+        crayonPied1.Dispose()
+        crayonRaccord.Dispose()
+        crayonRaccordPied1.Dispose()
+        crayon1.Dispose()
+        crayonDmobile.Dispose()
+        crayonDactifPied.Dispose()
+        StyleCercle1.Dispose()
+        styleCercle2.Dispose()
     End Sub
 #End Region
 End Class
