@@ -184,7 +184,7 @@ Partial Friend Class frm_tracage
 					
 					decal_rot = (-decal_rot + Math.PI) * (nbdent1_V / nbdent2_V) + (Math.PI / nbdent2_V) - delta_jeu_angle
                 End If
-                If nom_epure.Text = texte_objets(5640) Then Exit Sub
+                If nom_epure.Text = texte_objets(5640) Then decal_rot = decal_rot_base : Exit Sub
                 hauteur_base = scr_base_Y + dprimitif2_V / 2 * echelle
 				
 			Case "epicycloidal"
