@@ -281,6 +281,7 @@ Partial Class frm_tracage
                     dessinBufferred.Graphics.DrawArc(plume, CSng(((X80_2 - rf) * sca) + scrx), CSng(((Y80_2 - rf) * sca) + scry), CSng((rf * 2) * sca), CSng((rf * 2) * sca), CSng(angdepart8_2), CSng(ang_rayon8_2))
                 End If
                 dessinBufferred.Graphics.DrawLine(plume, CSng(X70_2 * sca + scrx), CSng(Y70_2 * sca + scry), CSng(X90_2 * sca + scrx), CSng(Y90_2 * sca + scry))
+                plume.Dispose()
 
             Next
         Next
