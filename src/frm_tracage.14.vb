@@ -368,6 +368,7 @@ Partial Class frm_tracage
                 Y5B = raypolaire * Math.Sin(angleteta + i * pasangul + decal_rot)
 
                 dessinBufferred.Graphics.DrawLine(pn, X5B * sca + scrx, scry - Y5B * sca, X_cercle1 * sca + scrx, scry - Y_cercle1 * sca)
+                pn.Dispose()
 
             Loop Until raypolaire >= long_P0_P6
             FileClose(F)
