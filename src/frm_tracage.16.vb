@@ -357,12 +357,12 @@ Partial Friend Class frm_tracage
                                 ' rotation du sun et du  porte satellite et couronne tourne
                                 If (nb_dent2(i) / 2 - Int(nb_dent2(i) / 2)) = 0 Then
                                     'pour une satellite  pair
-                                    decal_rot = (-decal_rot * (nb_dent1(i) / nb_dent2(i)) - (6.28318530717958 * (j - 1)) * (1 - nb_dent3(i) / nb_dent2(i)) / NbSatellites + 3.14159265358979 / nb_dent2(i))
+                                    decal_rot = (-decal_rot_sav * (nb_dent1(i) / nb_dent2(i)) - (6.28318530717958 * (j - 1)) * (1 - nb_dent3(i) / nb_dent2(i)) / NbSatellites + 3.14159265358979 / nb_dent2(i))
                                 End If
                                 If (nb_dent2(i) / 2 - Int(nb_dent2(i) / 2)) <> 0 Then
                                     'pour une satellite  impair
 
-                                    decal_rot = (-decal_rot * (nb_dent1(i) / nb_dent2(i)) - (6.28318530717958 * (j - 1)) * (1 - nb_dent3(i) / nb_dent2(i)) / NbSatellites)
+                                    decal_rot = (-decal_rot_sav * (nb_dent1(i) / nb_dent2(i)) - (6.28318530717958 * (j - 1)) * (1 - nb_dent3(i) / nb_dent2(i)) / NbSatellites)
                                 End If
                                 s1 = scrx
                                 s2 = scry
@@ -418,7 +418,7 @@ Partial Friend Class frm_tracage
                     Select Case element_fixe_epicycloidal
                         Case 1
                             If element_moteur_epi(i) = 2 Then
-                                decal_rot_porte_sat = -decal_rot
+                                decal_rot_porte_sat = -decal_rot_sav
                                 ' The planet tooth parity decides whether this gear gets a
                                 ' half-pitch offset of pi/z3.
                                 If (nb_dent2(i) / 2 - Int(nb_dent2(i) / 2)) = 0 Then decal_rot = -decal_rot_porte_sat / (1 + nb_dent1(i) / nb_dent3(i)) + 3.14159265358979 / nb_dent3(i)
@@ -427,12 +427,10 @@ Partial Friend Class frm_tracage
                             If element_moteur_epi(i) = 3 Then decal_rot = -decal_rot
                         Case 2
                             decal_rot_porte_sat = 0
-                            If element_moteur_epi(i) = 1 Then
-                                If (nb_dent2(i) / 2 - Int(nb_dent2(i) / 2)) = 0 Then decal_rot = -decal_rot * (nb_dent1(i) / nb_dent3(i)) + 3.14159265358979 / nb_dent3(i)
-                                If (nb_dent2(i) / 2 - Int(nb_dent2(i) / 2)) <> 0 Then decal_rot = -decal_rot * (nb_dent1(i) / nb_dent3(i))
+                            If element_moteur_epi(i) = 1 Or element_moteur_epi(i) = 3 Then
+                                If (nb_dent2(i) / 2 - Int(nb_dent2(i) / 2)) = 0 Then decal_rot = -decal_rot_sav * (nb_dent1(i) / nb_dent3(i)) + 3.14159265358979 / nb_dent3(i)
+                                If (nb_dent2(i) / 2 - Int(nb_dent2(i) / 2)) <> 0 Then decal_rot = -decal_rot_sav * (nb_dent1(i) / nb_dent3(i))
                             End If
-
-                            If element_moteur_epi(i) = 3 Then decal_rot = -decal_rot
 
                         Case 3
                             decal_rot_porte_sat = (-decal_rot_base / (1 + nb_dent3(i) / nb_dent1(i)))
@@ -456,6 +454,9 @@ Partial Friend Class frm_tracage
         ' decal_rot goes back to the caller's unscaled value, because the body has overwritten it
         ' stage by stage.
         decal_rot = decal_rot_base
+
+        Fontl.Dispose()
+        format.Dispose()
 
     End Sub
 End Class
