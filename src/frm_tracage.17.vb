@@ -245,6 +245,9 @@ Partial Class frm_tracage
                     dessinBufferred.Graphics.DrawString("B", Ecriture, Brosse, -X_B * sca + scrx, scry + (-Y_B * sca + 5), Format)
                     dessinBufferred.Graphics.DrawString("V", Ecriture, Brosse, -X_V * sca + scrx, scry + (-Y_V * sca + 10), Format)
                     dessinBufferred.Graphics.DrawString("W", Ecriture, Brosse, X_W * sca + scrx, scry + (-Y_W * sca + 10), Format)
+                    Ecriture.Dispose()
+                    Brosse.Dispose()
+                    Format.Dispose()
                 End If
 
                 If (Me.CheckBox19.CheckState = CheckState.Checked) Then
