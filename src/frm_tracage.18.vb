@@ -542,10 +542,29 @@ Partial Class frm_tracage
                         Case "inter"
                             If nbdent <> nbdent_outil Then
 
-                                ' entraxe_min_outil, mu, X8 and Y8 are set only in the involute
-                                ' block above, which runs only when CheckBox28 is checked;
-                                ' otherwise this loop uses whatever values they held from an
-                                ' earlier call.
+                                ' entraxe_min_outil, mu, X8 and Y8 are computed here from the
+                                ' current gear and cutter data, as in the involute block above.
+                                deport_outil = 0
+                                dprimitif_outil = (module_n * nbdent_outil / Math.Cos(beta))
+                                dbase_outil = dprimitif_outil * Math.Cos(alpha_t)
+                                invalpha_w_outil = invalpha_t + 2 * Math.Sin(alpha_n) * (deport2 - deport_outil) / ((nbdent2 - nbdent_outil) * Math.Cos(alpha_n))
+                                alpha_w_outil = F_involute(invalpha_w_outil)
+                                entraxe_min_outil = (module_t * (nbdent2 - nbdent_outil) / (2) * (Math.Cos(alpha_t) / Math.Cos(alpha_w_outil)))
+                                dtete_outil = (dpied2 / 2 - entraxe_min_outil) * 2
+                                mu = (-((dprimitif_outil / 2) / (dprimitif2 / 2) - 1)) / ((dprimitif_outil / 2) / (dprimitif2 / 2))
+                                anglephib_outil = (1 / nbdent_outil) * ((3.14159265358979 / 2) + 2 * deport_outil * Math.Tan(alpha_n)) + invalpha_t
+                                long_P0_P8 = dtete_outil / 2 - ra_w
+                                anglePhi1 = Math.Acos(dbase_outil / 2 / long_P0_P8)
+                                longb = long_P0_P8 * Math.Sin(anglePhi1)
+                                longa = longb + ra_w
+                                anglePhi2 = Math.Atan(longa / (dbase_outil / 2))
+                                anglePhi = Math.Acos(dbase_outil / 2 / (dbase_outil / 2 / Math.Cos(anglePhi2)))
+                                invPhi = Math.Tan(anglePhi) - anglePhi
+                                angleteta = (3.14159265358979 / 2) - anglephib_outil + invPhi
+                                deltaPhi = anglePhi2 - anglePhi1
+                                X8 = ((dtete_outil / 2) - ra_w) * Math.Cos(angleteta + deltaPhi)
+                                Y8 = ((dtete_outil / 2) - ra_w) * Math.Sin(angleteta + deltaPhi)
+
                                 X11B3 = (rtete - ra_w) * Math.Sin(decal_rot)
                                 Y11B3 = (rtete - ra_w) * Math.Cos(decal_rot)
 
@@ -801,6 +820,8 @@ Partial Class frm_tracage
                     dessinBufferred.Graphics.DrawString("           ( plus haut contact unique )", Arial8, Brushes.DarkRed, 700, 125, FormatString)
                     dessinBufferred.Graphics.DrawLine(Pens.DarkRed, scrx + X61_sfn * sca, scry + -Y61_sfn * sca, scrx + X6_SFn * sca, scry + -Y6_SFn * sca)
                 End If
+                Arial8.Dispose()
+                FormatString.Dispose()
 
             End If
 
@@ -817,8 +838,15 @@ Partial Class frm_tracage
 
             Dim vertDeveloppante As New SolidBrush(CouleurDeveloppante)
             dessinBufferred.Graphics.FillEllipse(vertDeveloppante, ((b_1 - (a)) * (sca)) + scrx, (-(c_1 + (a)) * (sca)) + scry, ((a) * (sca)) * 2, ((a) * (sca)) * 2)
+            vertDeveloppante.Dispose()
 
         End If
+
+        crayon_0.Dispose()
+        crayon_1.Dispose()
+        crayon_5.Dispose()
+        crayon_6.Dispose()
+        crayon_7.Dispose()
 
     End Sub
 
