@@ -210,11 +210,11 @@ Partial Friend Class frm_tracage
             Select Case type_engrenage
                 Case "exter", "inter", "cremaillere", "roue-vis", "gauche", "conique"
                     ' --------------------> échelle = échelle initiale divisée par module
-                    echelle = CType(echelle_initiale.Text / module_t, Single)
+                    echelle = CType(F_ContValNum(echelle_initiale.Text, echelle_initiale) / module_t, Single)
                     '------------------------------------------------------- b) détermination du point central ------------------------------------------------
                 Case "epicycloidal" 'engrenage epicycloidal
-                    If RadioButton01.Checked = True Then echelle = CType(echelle_initiale.Text / module_t, Single) 'on garde l'échelle du dessin initiale
-                    If RadioButton02.Checked Then echelle = CType(echelle_initiale.Text / module_t, Single) 'on garde l'échelle du dessin initiale
+                    If RadioButton01.Checked = True Then echelle = CType(F_ContValNum(echelle_initiale.Text, echelle_initiale) / module_t, Single) 'on garde l'échelle du dessin initiale
+                    If RadioButton02.Checked Then echelle = CType(F_ContValNum(echelle_initiale.Text, echelle_initiale) / module_t, Single) 'on garde l'échelle du dessin initiale
                     ' This fits the rack to the sheet. With a height of 680 and dpied3 = 196: 680
                     ' / 3.4 / (196 + 4) = 1.
                     If RadioButton03.Checked Then echelle = CType(image_dent.Height / 3.4F / (dpied3 + 4), Single)  'on ajuste à la feuille
@@ -283,6 +283,7 @@ Partial Friend Class frm_tracage
         If echelle < TrackBar1.Maximum And echelle > TrackBar1.Minimum Then TrackBar1.Value = CInt(echelle)
         ' A programmatic change does not raise Scroll, so no rotation step is triggered here.
         TrackBar2.Value = 0 'trackbar de rotation utilisée comme decal_rot
+        delta_rot = 0
 
         retracage_dessin(Nothing, New System.EventArgs)
 
@@ -452,7 +453,7 @@ Partial Friend Class frm_tracage
         incr_base_angle = CType(F_ContValNum(increment_base_angle.Text, increment_base_angle), Single)
         incr_base_angle = CType(incr_base_angle * PI / 180, Single)
 
-        ' The loop runs while Button8 keeps focus. Each pass adds half an increment, busy-waits
+        ' The loop runs while Button8 keeps focus. Each pass adds half an increment, waits
         ' about 0.1 s on Timer (seconds since midnight), then redraws. j has no initializer, so in
         ' VB it keeps its value across passes, and the routine stops on the 101st pass without
         ' redrawing.
@@ -461,8 +462,9 @@ Partial Friend Class frm_tracage
             Dim maxTimer As Double = DateAndTime.Timer + 0.1
             Dim j As Integer
             j = j + 1
-            Do Until DateAndTime.Timer >= maxTimer
+            Do Until DateAndTime.Timer >= maxTimer Or DateAndTime.Timer < maxTimer - 0.2
                 If j > 100 Then Exit Sub
+                System.Threading.Thread.Sleep(10)
             Loop
             retracage_dessin(Nothing, New System.EventArgs)
         End While
