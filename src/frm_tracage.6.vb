@@ -102,6 +102,7 @@ Partial Class frm_tracage
 
             Select Case type_engrenage
                 Case "exter", "inter", "gauche", "epicycloidal"
+                    dprimitif = dprimitif1
                 Case "roue-vis"
                     dprimitif = module_n / Cos(beta) * nbdent1 * Tan(PI / 2 - beta)
                     st = module_n * PI * coef_rep_st_arith_min(i) / Cos(beta)
@@ -129,6 +130,7 @@ Partial Class frm_tracage
             ra_w = rf1
             Select Case type_engrenage
                 Case "exter", "inter", "gauche", "epicycloidal"
+                    dprimitif = dprimitif1
                 Case "roue-vis"
                     dprimitif = module_n / Cos(beta) * nbdent1 * Tan(PI / 2 - beta)
                     st = module_n * PI * coef_rep_st_arith_max(i) / Cos(beta)
@@ -418,6 +420,7 @@ Partial Class frm_tracage
         FormePied = FormePied3
         chanfreinA = chanfreinA3
         chanfreinB = chanfreinB3
+        rActifPied = rActifPied3_2
         sensHelice = sensHelice3
         pasHelice = pasHelice3
         largdent = largdent3
