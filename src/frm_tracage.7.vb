@@ -1,6 +1,8 @@
 Partial Friend Class frm_tracage
 	Inherits System.Windows.Forms.Form
 
+    Private graphique_panneau As System.Drawing.Graphics
+
     Public Sub data_element2_generation()
 
         If type_engrenage = "inter" Then
@@ -64,7 +66,10 @@ Partial Friend Class frm_tracage
         currentContext = BufferedGraphicsManager.Current
         ' A new buffer is allocated on every redraw, sized to the panel's current display area, so
         ' a resized panel gets a matching canvas.
-        dessinBufferred = currentContext.Allocate(image_dent.CreateGraphics(), image_dent.DisplayRectangle)
+        If dessinBufferred IsNot Nothing Then dessinBufferred.Dispose()
+        If graphique_panneau IsNot Nothing Then graphique_panneau.Dispose()
+        graphique_panneau = image_dent.CreateGraphics()
+        dessinBufferred = currentContext.Allocate(graphique_panneau, image_dent.DisplayRectangle)
         dessinBufferred.Graphics.Clear(System.Drawing.Color.White)
         dessinBufferred.Render()
         ' This first pass only loads element data, so the origin and scale below use the chosen
@@ -142,7 +147,7 @@ Partial Friend Class frm_tracage
 
                 Select Case type_engrenage
 
-                    Case "exter", "inter", "gauche"
+                    Case "exter", "inter", "gauche", "epicycloidal"
                         data_element1()
 
                     Case "cremaillere"
@@ -158,7 +163,7 @@ Partial Friend Class frm_tracage
 
                 Select Case type_engrenage
 
-                    Case "exter", "inter", "gauche"
+                    Case "exter", "inter", "gauche", "epicycloidal"
                 
                         data_element2()
 
