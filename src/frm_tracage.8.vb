@@ -360,7 +360,7 @@ Partial Friend Class frm_tracage
                     XT_tmp1 = entraxe_min_outil * Math.Sin(deltaphi1 - increment) - Y8 * Math.Sin(mu * (deltaphi1 - increment)) - X8 * Math.Cos(mu * (deltaphi1 - increment))
                     YT_tmp1 = entraxe_min_outil * Math.Cos(deltaphi1 - increment) + Y8 * Math.Cos(mu * (deltaphi1 - increment)) - X8 * Math.Sin(mu * (deltaphi1 - increment))
                     XT_tmp2 = entraxe_min_outil * Math.Sin(deltaphi1 + increment) - Y8 * Math.Sin(mu * (deltaphi1 + increment)) - X8 * Math.Cos(mu * (deltaphi1 + increment))
-                    YT_tmp2 = entraxe_min_outil * Math.Cos(deltaphi1 + increment) + Y8 * Math.Cos(mu * (deltaphi1 + 2 * Pi / 1000)) - X8 * Math.Sin(mu * (deltaphi1 + increment))
+                    YT_tmp2 = entraxe_min_outil * Math.Cos(deltaphi1 + increment) + Y8 * Math.Cos(mu * (deltaphi1 + increment)) - X8 * Math.Sin(mu * (deltaphi1 + increment))
                     ' Direction of the centre path, taken from the points one step before and one
                     ' step after. It sets the normal along which ra_w is applied.
                     angle_e = Math.Atan(Math.Abs(XT_tmp1 - XT_tmp2) / Math.Abs(YT_tmp2 - YT_tmp1))
@@ -1045,7 +1045,7 @@ Partial Friend Class frm_tracage
                             XT_tmp1 = entraxe_min_outil * Math.Sin(deltaphi1 - increment) - Y8 * Math.Sin(mu * (deltaphi1 - increment)) - X8 * Math.Cos(mu * (deltaphi1 - increment))
                             YT_tmp1 = entraxe_min_outil * Math.Cos(deltaphi1 - increment) + Y8 * Math.Cos(mu * (deltaphi1 - increment)) - X8 * Math.Sin(mu * (deltaphi1 - increment))
                             XT_tmp2 = entraxe_min_outil * Math.Sin(deltaphi1 + increment) - Y8 * Math.Sin(mu * (deltaphi1 + increment)) - X8 * Math.Cos(mu * (deltaphi1 + increment))
-                            YT_tmp2 = entraxe_min_outil * Math.Cos(deltaphi1 + increment) + Y8 * Math.Cos(mu * (deltaphi1 + 2 * Pi / 1000)) - X8 * Math.Sin(mu * (deltaphi1 + increment))
+                            YT_tmp2 = entraxe_min_outil * Math.Cos(deltaphi1 + increment) + Y8 * Math.Cos(mu * (deltaphi1 + increment)) - X8 * Math.Sin(mu * (deltaphi1 + increment))
                             angle_e = Math.Atan(Math.Abs(XT_tmp1 - XT_tmp2) / Math.Abs(YT_tmp2 - YT_tmp1))
                             XTe = XT - ra_w * Math.Cos(angle_e)
                             YTe = YT + ra_w * Math.Sin(angle_e)
@@ -1146,5 +1146,14 @@ Partial Friend Class frm_tracage
         If Dessin_3D = False Then
             dessinBufferred.Render()
         End If
+        mypen.Dispose()
+        mypendtete.Dispose()
+        mypendpied.Dispose()
+        mypenraccordtete.Dispose()
+        mypenraccordpied.Dispose()
+        mypendprimitif.Dispose()
+        mypendbase.Dispose()
+        mypenactifpied.Dispose()
+        mypeninterf.Dispose()
     End Sub
 End Class
