@@ -2,6 +2,8 @@ Imports System
 Partial Class frm_tracage
     Inherits System.Windows.Forms.Form
 
+    Private grapheCible As Graphics
+
     ''' <summary>
     ''' This draws the axial profile of the worm or rack, tooth by tooth, into the shared buffer.
     ''' When trace_DXF is set it also writes the same outline to FileDXF.
@@ -23,6 +25,7 @@ Partial Class frm_tracage
 
                 dessinBufferred.Graphics.DrawString("  Attention le tracé n'est pas réalisé car il manque une", MessageDecriture, Brushes.Black, 70, 20)
                 dessinBufferred.Graphics.DrawString("valeur de diametre de tete ou pied.", MessageDecriture, Brushes.Black, 70, 40)
+                MessageDecriture.Dispose()
 
                 Exit Sub
 
@@ -70,7 +73,10 @@ Partial Class frm_tracage
             currentContext = BufferedGraphicsManager.Current
             ' A new buffer is allocated on image_dent1 every call, sized to its display rectangle.
             ' The Render below shows it blank before the profile is drawn.
-            dessinBufferred = currentContext.Allocate(frm1_pignon.image_dent1.CreateGraphics(), frm1_pignon.image_dent1.DisplayRectangle)
+            If dessinBufferred IsNot Nothing Then dessinBufferred.Dispose()
+            If grapheCible IsNot Nothing Then grapheCible.Dispose()
+            grapheCible = frm1_pignon.image_dent1.CreateGraphics()
+            dessinBufferred = currentContext.Allocate(grapheCible, frm1_pignon.image_dent1.DisplayRectangle)
             dessinBufferred.Graphics.Clear(Color.White)
 
             dessinBufferred.Render()
@@ -176,12 +182,24 @@ Partial Class frm_tracage
                 Y4 = rtete - ra
 
                 ' The sweep must equal 90° minus alpha_t, the angle between the tip line and the
-                ' flank. Arc 41 starts at 90° and arc 42 starts at alpha_t.
+                ' flank. In the normal view, arc 41 starts at 90° and arc 42 starts at alpha_t.
                 angdepart41 = Math.PI / 2  'choix arbitraire
                 ang_rayon41 = Math.PI - alpha_t - angdepart41
 
                 angdepart42 = alpha_t
                 ang_rayon42 = Math.PI / 2 - angdepart42
+
+                If nom_epure.Text = texte_objets(5650) Then
+                    X2 = rtete
+                    Y2 = pasAxial / 2 - (st / 2 - a - b)
+                    X3 = rtete - ra + ra * Math.Sin(alpha_t)
+                    Y3 = Y2 - ra * Math.Cos(alpha_t)
+                    long_P0_P6 = X3
+                    X4 = rtete - ra
+                    Y4 = Y2
+                    angdepart41 = Math.PI / 2 - angdepart41 - ang_rayon41
+                    angdepart42 = Math.PI / 2 - angdepart42 - ang_rayon42
+                End If
 
             ' For a sharp tip, P3 coincides with the corner P2, so the flank starts right at the
             ' tip line and no fillet arc is drawn.
@@ -223,13 +241,24 @@ Partial Class frm_tracage
                 X8 = X7
                 Y8 = rpied + rf
 
-                ' As at the tip, both root arcs sweep 90° minus alpha_t. Arc 81 starts at 270° and
-                ' arc 82 starts at 180° plus alpha_t.
+                ' As at the tip, both root arcs sweep 90° minus alpha_t. In the normal view, arc 81
+                ' starts at 270° and arc 82 starts at 180° plus alpha_t.
                 angdepart81 = 3 * Math.PI / 2    'choix arbitraire
                 ang_rayon81 = 2 * Math.PI - alpha_t - angdepart81
 
                 angdepart82 = Math.PI + alpha_t
                 ang_rayon82 = 3 * Math.PI / 2 - angdepart82
+
+                If nom_epure.Text = texte_objets(5650) Then
+                    X7 = rpied
+                    Y7 = pasAxial / 2 - (st / 2 + c + d)
+                    X6 = rpied + rf - rf * Math.Sin(alpha_t)
+                    Y6 = Y7 + rf * Math.Cos(alpha_t)
+                    X8 = rpied + rf
+                    Y8 = Y7
+                    angdepart81 = Math.PI / 2 - angdepart81 - ang_rayon81
+                    angdepart82 = Math.PI / 2 - angdepart82 - ang_rayon82
+                End If
 
             ' For a sharp root, P6 coincides with P7, so the flank ends right at the root line.
             Case "vif"
@@ -473,6 +502,17 @@ Partial Class frm_tracage
         ' This copies the finished buffer onto the screen in one step. The early exit above
         ' returns before reaching it.
         dessinBufferred.Render()      ' affichage image memoire 
+
+        CrayonDente1.Dispose()
+        CrayonDtete.Dispose()
+        CrayonDpied.Dispose()
+        CrayonRactete.Dispose()
+        CrayonRacpied.Dispose()
+        Crayondprim.Dispose()
+        Crayondprim2.Dispose()
+        CrayonDactifPied.Dispose()
+        CrayonCercle1.Dispose()
+        Crayondprim4.Dispose()
 
     End Sub
 
