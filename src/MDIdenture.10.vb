@@ -39,9 +39,14 @@ Partial Public Class MDIdenture
                 Select Case type_engrenage
                     Case "epicycloidal"
                         frm_tracage.nom_epure.Text = texte_objets(5330)
-                    ' Other gear types get no message here. nom_epure keeps its previous text and
-                    ' the drawing is still opened.
+                    Case "conique"
+                        message = texte_objets(6140)
+                        MsgBox(message, vbInformation, titre_logiciel)
+                        Exit Sub
                     Case Else
+                        message = texte_objets(6130)
+                        MsgBox(message, vbInformation, titre_logiciel)
+                        Exit Sub
                 End Select
         End Select
         ' Removing all three pages and re-adding only TabPage3 leaves the generation page as the
