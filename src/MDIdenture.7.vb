@@ -425,13 +425,14 @@ Partial Public Class MDIdenture
             Dialog5.Refresh()
             TimeOuVert = VB.Timer
             ' Eleven steps (0, 10 … 100) of about 0.1 s each, so the progress window stays for
-            ' roughly 1.1 s. This is a busy wait on the UI thread, so Refresh is needed for each
+            ' roughly 1.1 s. This wait is on the UI thread, so Refresh is needed for each
             ' step to paint.
             For i = 0 To 100 Step 10
                 TimeOuVert = VB.Timer
                 timefinVert = TimeOuVert + 0.1
 
-                Do While VB.Timer < timefinVert
+                Do While VB.Timer < timefinVert And VB.Timer >= TimeOuVert
+                    System.Threading.Thread.Sleep(10)
                     '---attente----
 
                 Loop
