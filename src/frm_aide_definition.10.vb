@@ -116,7 +116,7 @@ Partial Friend Class frm_aide_definition
                     sta1 = dtete1 * (st1 / dprimitif1 + (invalpha_t - invalpha_a1))
                 End If
 
-                If dtete2 = 0 Or dprimitif2 = 0 Then
+                If dtete2 = 0 Or dprimitif2 = 0 Or dbase2 > dtete2 Then
                     sta2 = 0
                 Else
                     alpha_a2 = Acos(dbase2 / dtete2)
