@@ -699,10 +699,9 @@ Partial Module fichiers
                     End Select
                 End If
             Case "gauche"
-                ' Both offsets are forced to 0 for "gauche", so this term adds nothing.
+                ' Both offsets are forced to 0 for "gauche": no turn to add.
                 X3D_decalageZ1 = 0
                 X3D_decalageZ2 = 0
-                decal_rot_3D = decal_rot_3D + (2 * PI) * X3D_decalageZ1 / pasHelice1 + (2 * PI) * X3D_decalageZ2 / pasHelice2
         End Select
 
         ' Element 2 is drawn only when both its checkbox and affiche_element2 allow it.
