@@ -118,7 +118,7 @@ Partial Friend Class frm1_pignon
 		End If
 	End Sub
 	Private Sub KeyReturn(ByVal sender As Object, ByVal eventArgs As KeyEventArgs) Handles aff_wkn.KeyDown, aff_sn_vis.KeyDown, aff_sn.KeyDown, aff_rf1_max.KeyDown, aff_rf1.KeyDown, aff_ra1.KeyDown, aff_nbkt.KeyDown, aff_nbkp1.KeyDown, aff_mn.KeyDown, aff_An.KeyDown, aff_Z1.KeyDown, aff_x.KeyDown, aff_b1.KeyDown, aff_beta.KeyDown, aff_Csx.KeyDown, aff2_hf1.KeyDown, aff2_ha1.KeyDown, aff2_df1.KeyDown, aff2_da1.KeyDown
-		' Boxes that have no case here, such as aff_nbkt and aff_nbkp1, ignore both keys.
+		' Boxes that have no case here ignore both keys.
 		Select Case eventArgs.KeyCode
 			Case System.Windows.Forms.Keys.Enter
 				'Valide la boite si les données sont correctes
@@ -135,7 +135,7 @@ Partial Friend Class frm1_pignon
 						ValiderBoiteRfMaxi(Nothing, New System.EventArgs())
 					' For plain input fields, Enter acts like Tab and moves focus to the next
 					' field in tab order.
-					Case aff_Z1.Name, aff_mn.Name, aff_An.Name, aff_beta.Name, aff_ra1.Name, aff_rf1.Name, aff_b1.Name, aff_chTete1.Name
+					Case aff_Z1.Name, aff_mn.Name, aff_An.Name, aff_beta.Name, aff_ra1.Name, aff_rf1.Name, aff_b1.Name, aff_chTete1.Name, aff_nbkp1.Name, aff_nbkt.Name
 						SendKeys.Send("{tab}")
 				End Select
 			' Escape applies only to the four pop-up boxes. The rf max box and the plain fields
