@@ -74,8 +74,13 @@ Partial Class frm1_pignon
         aff_rf1.Text = CStr(rf1)
         FormeTete1 = "vif"
         aff_formeTete1.Text = texte_objets(2276)
-        FormePied1 = "trocoide"
-        aff_formePied1.Text = texte_objets(2284)
+        If type_engrenage = "roue-vis" Or type_engrenage = "cremaillere" Or type_engrenage = "conique" Then
+            FormePied1 = "rayon"
+            aff_formePied1.Text = texte_objets(2282)
+        Else
+            FormePied1 = "trocoide"
+            aff_formePied1.Text = texte_objets(2284)
+        End If
         ' Dividing by pi/180 shows degrees: 0.3490658 / 0.0174533 = 20.
         aff_An.Text = CStr(alpha_n / 0.017453292519943278)
         My.Forms.frm2_roue.aff_An.Text = aff_An.Text
