@@ -36,12 +36,12 @@ Partial Friend Class frm1_pignon
         Next i
 
         ' The three lists get the same range, 0.1 to about 3.1.
-        For i = 0.1 To 3.1 Step 0.1
+        For i = 0.1 To 3.15 Step 0.1
             aff_ra1.Items.Add((i))
             aff_rf1.Items.Add((i))
             aff_chTete1.Items.Add((i))
         Next i
-        For i = 0.5 To 2 Step 0.05
+        For i = 0.5 To 2.025 Step 0.05
             aff2_ha1.Items.Add((i))
             aff2_hf1.Items.Add((i))
 
