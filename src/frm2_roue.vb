@@ -29,13 +29,13 @@ Partial Friend Class frm2_roue
             aff_beta.Items.Add((i))
         Next i
 
-        For i = 0.1 To 3.1 Step 0.1
+        For i = 0.1 To 3.15 Step 0.1
             aff_ra2.Items.Add((i))
             aff_rf2.Items.Add((i))
             aff_chTete2.Items.Add((i))
         Next i
 
-        For i = 0.5 To 2 Step 0.05
+        For i = 0.5 To 2.025 Step 0.05
             aff2_ha2.Items.Add((i))
             aff2_hf2.Items.Add((i))
         Next i
