@@ -120,7 +120,7 @@ Partial Friend Class frm2_roue
 
         ' The profile is drawn only while this window is the active MDI child; a repaint while
         ' another child is active draws nothing.
-        If (MDIdenture.ActiveMdiChild.Name = Me.Name) Then
+        If MDIdenture.ActiveMdiChild IsNot Nothing AndAlso MDIdenture.ActiveMdiChild.Name = Me.Name Then
             frm_tracage.tracage_profil_denture()
         End If
 
