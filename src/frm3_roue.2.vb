@@ -542,7 +542,7 @@ Partial Friend Class frm3_roue
     ''' names, not instances.
     ''' </summary>
     Private Sub image_dent3_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles image_dent3.Paint
-        If MDIdenture.ActiveMdiChild.Name = Me.Name Then frm_tracage.tracage_profil_denture()
+        If MDIdenture.ActiveMdiChild IsNot Nothing AndAlso MDIdenture.ActiveMdiChild.Name = Me.Name Then frm_tracage.tracage_profil_denture()
 
 
     End Sub
