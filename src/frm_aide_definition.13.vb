@@ -309,7 +309,7 @@ suite:
                 aff_couple_entree.Text = Format(couple_entree, "0.00")
                 aff_couple_sortie.Text = Format(couple_sortie, "0.00")
                 ' In ratio mode Calculs_reduction takes the input torque from the stage-1 box.
-                aff_C1_1.Text = Format(couple_entree, "0.0")
+                aff_C1_1.Text = Format(couple_entree, "0.00")
         End Select
         choix_valeurs.Visible = False
         Calculs_reduction(Nothing, New System.EventArgs())
