@@ -31,7 +31,7 @@ Friend Class frm0_carter
 
         ' Choices are 0 to 1 in steps of 0.05. The combos stay editable, so other values can still
         ' be typed.
-        For i = 0 To 1 Step 0.05
+        For i = 0 To 1.025 Step 0.05
             aff_jeu_entraxe.Items.Add(i)
         Next
         For i = 0 To 0.5 Step 0.05
