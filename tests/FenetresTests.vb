@@ -90,6 +90,22 @@ Public Class FenetresTests
               End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Root radii typed 0.03 (pinion, red band: at most 0.05 m) and 0.2 (wheel, orange band) on the
+    ''' start project (m 1): the weaker gear decides, so the light is red, not orange.
+    ''' </summary>
+    <Fact>
+    Public Sub AnalyseRayonPiedRougeLEmporteSurOrange()
+        Demarrage.Demarrer()
+        SurUI(Sub()
+                  Dim fo = Global.SelleLia.My.MyProject.Forms
+                  fo.frm1_pignon.aff_rf1.Text = "0.03"
+                  fo.frm2_roue.aff_rf2.Text = "0.2"
+                  MDI.mnuAffichEngrenement(Nothing, EventArgs.Empty)
+                  Assert.Equal(Color.Red, fo.frm_analyse.index_3046.BackColor)
+              End Sub)
+    End Sub
+
     <Fact>
     Public Sub ToleranceNeufCasEtQualite()
         Demarrage.Demarrer()
@@ -150,6 +166,9 @@ Public Class FenetresTests
                       f.CheckBox2.CheckState = CheckState.Unchecked
                       f.aff_ep_jante1.Text = "1"
                       Assert.Equal(Drawing.Color.LightCoral, f.aff_ep_jante1.BackColor)
+                      ' 2.699 is 1.1996 tooth heights, under 1.2: orange.
+                      f.aff_ep_jante1.Text = "2.699"
+                      Assert.Equal(Drawing.Color.Orange, f.aff_ep_jante1.BackColor)
                   Finally
                       f.CheckBox2.CheckState = CheckState.Checked
                       f.CheckBox2.CheckState = coche

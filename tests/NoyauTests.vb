@@ -51,6 +51,58 @@ Public Class NoyauTests
     End Sub
 
     <Fact>
+    Public Sub Conique_nombre_de_dents_refait_l_autre_roue()
+        SurType(Function(m) m.ToolStripMenuItem104,
+                Sub()
+                    ' Bevel defaults z 20/50, m 1, shafts at 90°, ha 1. z1 25: delta2 = atan(50/25),
+                    ' da2 = 50 + 2 cos delta2; then z2 40: delta1 = atan(25/40), da1 = 25 + 2 cos delta1.
+                    Fo.frm1_pignon.aff_Z1.Text = "25"
+                    Assert.Equal(Format(50 + 2 * Cos(Atan(2)), "0.000"), Fo.frm2_roue.aff_da2.Text)
+                    Fo.frm2_roue.aff_Z2.Text = "40"
+                    Assert.Equal(Format(25 + 2 * Cos(Atan(25 / 40)), "0.000"), Fo.frm1_pignon.aff_da1.Text)
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Conique_effort_au_rayon_moyen_et_angle_de_tete()
+        SurType(Function(m) m.ToolStripMenuItem104,
+                Sub()
+                    ' Defaults m 1, z 20/50, shaft angle 90°: delta1 = atan(0.4), delta2 = atan(2.5). The
+                    ' widths typed 20 and 20 (each box runs the calculation): Rm2 = 25 - 10 sin(delta2) =
+                    ' 15.715 and Ft = C2 / Rm2, not from the mean radius of the 10 mm face.
+                    Fo.frm1_pignon.aff_b1.Text = "20" : Fo.frm2_roue.aff_b2.Text = "20"
+                    Dim d1 = Atan(0.4), d2 = Atan(2.5)
+                    Assert.Equal(couple2 / (25 - 10 * Sin(d2)), forceTang_1_2, 6)
+                    ' da1 22.5: ha1 = 2.5 / (2 cos(delta1)) = 1.3463, delta_a1 = delta1 + atan(2 sin(delta1) ha1 / 20).
+                    Fo.frm1_pignon.aff_da1.Text = "22.5"
+                    calcul_engrenage()
+                    Assert.Equal(d1 + Atan(2 * Sin(d1) * 2.5 / (2 * Cos(d1)) / 20), delta_a1, 6)
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Epicycloidal_porte_satellites_fixe_vitesse_du_satellite()
+        SurType(Function(m) m.ToolStripMenuItem107,
+                Sub()
+                    ' Carrier fixed, ring driving, z 18/18/54 (defaults): the planet turns z3/z2 = 3
+                    ' times per ring turn (Willis, carrier speed 0).
+                    Dim vitesse As Double = vitesse_global_entree
+                    Try
+                        vitesse_global_entree = 1000
+                        Fo.frm0_carter.Rbt_1_porte_sat.Checked = True
+                        Fo.frm0_carter.Rbt_2_couronne.Checked = True
+                        calcul_engrenage()
+                        Assert.Equal(1000.0, vitesse_entree(1))
+                        Assert.Equal(3000.0, VitRotation_2(1), 6)
+                    Finally
+                        vitesse_global_entree = vitesse
+                        Fo.frm0_carter.Rbt_1_couronne.Checked = True
+                        Fo.frm0_carter.Rbt_2_pignon.Checked = True
+                    End Try
+                End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Inter_rapport_de_conduite()
         SurType(Function(m) m.ToolStripMenuItem102,
                 Sub()

@@ -87,6 +87,29 @@ Public Class ProjetsTests
     End Sub
 
     ''' <summary>
+    ''' A file without the multi-stage marker and with no legacy extension: the open ends on 6220,
+    ''' and neither that file nor the file FileTMP named last (a profile export) is written over.
+    ''' </summary>
+    <Fact>
+    Public Sub FichierSansMarqueurNEcraseRien()
+        Demarrage.Demarrer()
+        Directory.CreateDirectory(Dossier_tmp)
+        Dim f As String = Path.Combine(Dossier_tmp, "sans_marqueur.gxp")
+        Dim autre As String = Path.Combine(Dossier_tmp, "profil.txt")
+        File.WriteAllText(f, "x" & vbCrLf)
+        File.WriteAllText(autre, "profil" & vbCrLf)
+        SurUI(Sub()
+                  BoitesFermees.Clear()
+                  FileTMP = autre
+                  OpenFile_Fichier_complet_V6(f)
+                  Assert.EndsWith(texte_objets(6220), BoitesFermees.Last())
+                  Global.SelleLia.My.MyProject.Forms.MDIdenture.mnuFileNew(Nothing, EventArgs.Empty)
+              End Sub)
+        Assert.Equal("x" & vbCrLf, File.ReadAllText(f))
+        Assert.Equal("profil" & vbCrLf, File.ReadAllText(autre))
+    End Sub
+
+    ''' <summary>
     ''' Writes a V4 file of n fields ("0" unless given; field 1 empty, which marks the V4 layout),
     ''' imports it through OpenFile_Fichier_complet_V6 and computes it, as the Open handler does.
     ''' The wheel's pitch diameter is then Z2 x mn / cos(beta).

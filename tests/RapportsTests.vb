@@ -22,6 +22,23 @@ Public Class RapportsTests
         GetType(MDIdenture).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(Forms.MDIdenture, New Object() {sender, EventArgs.Empty})
     End Sub
 
+    ''' <summary>True when each td of r sits in a tr, each tr in a table, each table at the top or in a cell, and all are closed.</summary>
+    Private Shared Function TablesBienFormees(ByVal r As String) As Boolean
+        Dim pile As New Stack(Of String)
+        For Each m As System.Text.RegularExpressions.Match In System.Text.RegularExpressions.Regex.Matches(r, "<(/?)(table|tr|td)\b", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
+            Dim balise As String = m.Groups(2).Value.ToLower()
+            Dim parent As String = If(pile.Count = 0, "", pile.Peek())
+            If m.Groups(1).Value = "/" Then
+                If parent <> balise Then Return False
+                pile.Pop()
+            Else
+                If Not If(balise = "td", {"tr"}, If(balise = "tr", {"table"}, {"", "td"})).Contains(parent) Then Return False
+                pile.Push(balise)
+            End If
+        Next
+        Return pile.Count = 0
+    End Function
+
     ''' <summary>Text report, screen size of this display; runs travail, then puts both back.</summary>
     Private Shared Sub EnModeTexte(ByVal travail As Action)
         Demarrer()
@@ -60,6 +77,7 @@ Public Class RapportsTests
                                 Assert.Contains(">" & essai.Item2 & "<", r)
                                 Assert.Contains(essai.Item3, r)
                                 Assert.Contains("</html>", r)
+                                Assert.True(TablesBienFormees(r), essai.Item1.Name)
                             Next
                             Assert.Empty(BoitesFermees)
                         End With

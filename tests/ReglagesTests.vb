@@ -18,6 +18,29 @@ Public Class ReglagesTests
               End Sub)
     End Sub
 
+    ' Calculator: 3 + 4 = gives 7 and a second = keeps it; = on the display Cancel emptied does nothing.
+    <Fact>
+    Public Sub Calculatrice_EgalRepeteEtAfficheurVide()
+        Demarrer()
+        SurUI(Sub()
+                  Dim F = Global.SelleLia.My.MyProject.Forms
+                  F.MDIdenture.mnuOutilCalculatrice(Nothing, EventArgs.Empty)
+                  Dim c = F.frm_calculatrice
+                  Try
+                      For Each n In {"Number_3", "Operateur_plus", "Number_4", "Operateur_egal", "Operateur_egal"}
+                          CType(c.Controls.Find(n, True)(0), Button).PerformClick()
+                      Next
+                      Assert.Equal("7", c.Affichage.Text)
+                      For Each n In {"Cancel", "Operateur_egal"}
+                          CType(c.Controls.Find(n, True)(0), Button).PerformClick()
+                      Next
+                      Assert.Equal("", c.Affichage.Text)
+                  Finally
+                      c.Close()
+                  End Try
+              End Sub)
+    End Sub
+
     ' Materials button: the plastics comparison opens on P1 (flexural modulus) of
     ' DOCS\matiere\comparatif_plastiques.txt: step 2000 MPa, POM-C 2600 MPa, bar = 2600 / 2000 steps.
     <Fact>

@@ -191,4 +191,24 @@ Public Class SimulationTests
               End Sub)
     End Sub
 
+    ''' <summary>
+    ''' x1 from 0 by 0.1 to 0.25 runs 0, 0.1 and 0.2: 3 combinations, not 3.5 shown as 4; 0 by 0.05 to 1
+    ''' runs 21 (the sweep takes its end within a tenth of a step).
+    ''' </summary>
+    <Fact>
+    Public Sub BalayageNombreDeCombinaisons()
+        Demarrer()
+        SurUI(Sub()
+                  Dim f = Global.SelleLia.My.MyProject.Forms.frm_simulation
+                  For Each cas In {({"0.25", "0.1", "3"}), ({"1", "0.05", "21"})}
+                      Appeler(f, "InitValeursFeuilles")
+                      f.Check1_1.CheckState = CheckState.Unchecked
+                      f.Check1_2.CheckState = CheckState.Unchecked
+                      f.Check1_4.CheckState = CheckState.Checked
+                      f.mini_4.Text = "0" : f.maxi_4.Text = cas(0) : f.increment_4.Text = cas(1)
+                      Assert.Equal(cas(2), f.nb_total_simulations.Text)
+                  Next
+              End Sub)
+    End Sub
+
 End Class

@@ -196,4 +196,22 @@ Public Class TracesTests
                     End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Meshing drawing at tolerances, minimum side: each redraw loads the wheel, then the pinion;
+    ''' the pinion takes its own pitch diameter (m z = 20 mm), not the wheel's 50 mm.
+    ''' </summary>
+    <Fact>
+    Public Sub EngrenementToleranceMiniPrimitifDuPignon()
+        AvecFenetre(Sub()
+                        T.RadioButton32.Checked = True
+                        Try
+                            T.data_element2_tolerance()
+                            T.data_element1_tolerance()
+                            Assert.Equal(20.0, dprimitif, 6)
+                        Finally
+                            T.RadioButton31.Checked = True
+                        End Try
+                    End Sub)
+    End Sub
+
 End Class

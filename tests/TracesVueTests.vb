@@ -60,4 +60,24 @@ Public Class TracesVueTests
         Assert.False(IO.File.Exists(nom))
     End Sub
 
+    ''' <summary>
+    ''' Reset (Button1) after the initial scale box was emptied: no exception; the box gets the
+    ''' input-error mark, as every numeric box does.
+    ''' </summary>
+    <Fact>
+    Public Sub ReinitialisationEchelleInitialeVide()
+        TracesTests.AvecFenetre(Sub()
+                                    M.mnuTraceElement(M.ToolStripButtonAccueilTraceElement1, EventArgs.Empty)
+                                    Dim avant = T.echelle_initiale.Text
+                                    Try
+                                        T.echelle_initiale.Text = ""
+                                        T.Tracage_Reinitialisation(Nothing, EventArgs.Empty)
+                                        Assert.NotEqual("", M.ErrorProvider.GetError(T.echelle_initiale))
+                                    Finally
+                                        T.echelle_initiale.Text = avant
+                                        T.Tracage_Reinitialisation(Nothing, EventArgs.Empty)
+                                    End Try
+                                End Sub)
+    End Sub
+
 End Class
