@@ -3,7 +3,7 @@ Option Explicit On
 
 Imports VB = Microsoft.VisualBasic
 
-' Geometry kernel, part 1 (issue 7): exter, inter (ring = element 2), cremaillere (rack =
+' Geometry kernel, part 1: exter, inter (ring = element 2), cremaillere (rack =
 ' element 1, its pitch-line height dprimitif1 and thickness factor coef_rep_st are inputs;
 ' element 2 is the pinion) and roue-vis (worm = element 1, thickness factor coef_rep_st; beta is
 ' the lead angle). For epicycloidal, sun/planet (elements 1 and 2) as an external pair.

@@ -3,7 +3,7 @@ Option Explicit On
 
 Imports VB = Microsoft.VisualBasic
 
-' Geometry kernel, part 2 (issue 8): strength values of the mesh 1-2 for exter, inter,
+' Geometry kernel, part 2: strength values of the mesh 1-2 for exter, inter,
 ' cremaillere, roue-vis and epicycloidal (sun/planet), called by calcul_exter_inter_crem_vis
 ' after the geometry (part 1) and, for epicycloidal, after the epicyclic part (part 4).
 ' Globals filled here:

@@ -3,7 +3,7 @@ Option Explicit On
 
 Imports VB = Microsoft.VisualBasic
 
-' Geometry kernel, part 3 (issue 9): ISO 1328 tolerances, inspection dimensions and their limits
+' Geometry kernel, part 3: ISO 1328 tolerances, inspection dimensions and their limits
 ' for exter, inter, cremaillere, roue-vis and epicycloidal, called by calcul_exter_inter_crem_vis
 ' after the geometry (part 1), the epicyclic part (part 4) and the strength part (part 2).
 ' Globals filled here (element 3 only for epicycloidal, where it is the ring):
