@@ -61,10 +61,10 @@ Partial Module fichiers
 		Input(F, Valeur)
 		' The angle is stored in radians and shown in degrees with four decimals. For example,
 		' 0.349066 × 180 / 3.14159265358979 gives 20.0000.
-		frm1_pignon.aff_An.Text = Format(CDbl(Valeur) * 180 / 3.14159265358979, "0.0000")
+		frm1_pignon.aff_An.Text = Format(CDbl(Valeur) * 180 / pi, "0.0000")
 		Input(F, Valeur)
-		frm1_pignon.aff_beta.Text = Format(CDbl(Valeur) * 180 / 3.14159265358979, "0.0000")
-		frm2_roue.aff_beta.Text = Format(CDbl(Valeur) * 180 / 3.14159265358979, "0.0000")
+		frm1_pignon.aff_beta.Text = Format(CDbl(Valeur) * 180 / pi, "0.0000")
+		frm2_roue.aff_beta.Text = Format(CDbl(Valeur) * 180 / pi, "0.0000")
 		Input(F, Valeur)
 		frm2_roue.aff_sens2.Text = CStr(Valeur)
 		Input(F, Valeur)

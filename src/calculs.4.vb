@@ -414,17 +414,17 @@ Partial Module calculs
                     ' + z·inv αt)·m·cos αn) / (2·m·sin αn). In VB, 1 / 2 is floating division and
                     ' gives 0.5. Example: m = 2, αn = 20°, z = 20, k = 3, inv αt = 0.014904 and W
                     ' = 16.0049 give x ≈ 0.50.
-                    deport1_moyen = (wkn1_moy - ((kt1_org - 1 / 2) * 3.14159265358979 + nbdent1 * invalpha_t) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
-                    deport2_moyen = (wkn2_moy - ((kt2_org - 1 / 2) * 3.14159265358979 + nbdent2 * invalpha_t) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
-                    deport3_moyen = (wkn3_moy - ((kt3_org - 1 / 2) * 3.14159265358979 + nbdent3 * invalpha_t) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
+                    deport1_moyen = (wkn1_moy - ((kt1_org - 1 / 2) * pi + nbdent1 * invalpha_t) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
+                    deport2_moyen = (wkn2_moy - ((kt2_org - 1 / 2) * pi + nbdent2 * invalpha_t) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
+                    deport3_moyen = (wkn3_moy - ((kt3_org - 1 / 2) * pi + nbdent3 * invalpha_t) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
 
-                    deport1_min = (wkn1_min - ((kt1_org - 1 / 2) * 3.14159265358979 + nbdent1 * invalpha_t) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
-                    deport2_min = (wkn2_min - ((kt2_org - 1 / 2) * 3.14159265358979 + nbdent2 * invalpha_t) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
-                    deport3_min = (wkn3_min - ((kt3_org - 1 / 2) * 3.14159265358979 + nbdent3 * invalpha_t) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
+                    deport1_min = (wkn1_min - ((kt1_org - 1 / 2) * pi + nbdent1 * invalpha_t) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
+                    deport2_min = (wkn2_min - ((kt2_org - 1 / 2) * pi + nbdent2 * invalpha_t) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
+                    deport3_min = (wkn3_min - ((kt3_org - 1 / 2) * pi + nbdent3 * invalpha_t) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
 
-                    deport1_max = (wkn1_max - ((kt1_org - 1 / 2) * 3.14159265358979 + nbdent1 * invalpha_t) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
-                    deport2_max = (wkn2_max - ((kt2_org - 1 / 2) * 3.14159265358979 + nbdent2 * invalpha_t) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
-                    deport3_max = (wkn3_max - ((kt3_org - 1 / 2) * 3.14159265358979 + nbdent3 * invalpha_t) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
+                    deport1_max = (wkn1_max - ((kt1_org - 1 / 2) * pi + nbdent1 * invalpha_t) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
+                    deport2_max = (wkn2_max - ((kt2_org - 1 / 2) * pi + nbdent2 * invalpha_t) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
+                    deport3_max = (wkn3_max - ((kt3_org - 1 / 2) * pi + nbdent3 * invalpha_t) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
 
                 ' For worm and rack, member 1 is described by its tooth thickness, not by a span.
                 ' The thickness factor is sn / (m·π); for example 3.1416 / (2π) = 0.5. Member 2 is
@@ -436,27 +436,27 @@ Partial Module calculs
 
                     sn1_max = (sn1_org + tol_sn1_maxi) * f_evolution1
 
-                    coef_rep_st_moyen = sn1_moy / (module_n * 3.14159265358979)
+                    coef_rep_st_moyen = sn1_moy / (module_n * pi)
 
-                    coef_rep_st_min = sn1_min / (module_n * 3.14159265358979)
+                    coef_rep_st_min = sn1_min / (module_n * pi)
 
-                    coef_rep_st_max = sn1_max / (module_n * 3.14159265358979)
+                    coef_rep_st_max = sn1_max / (module_n * pi)
 
-                    deport2_moyen = (wkn2_moy - ((kt2_org - 1 / 2) * 3.14159265358979 + nbdent2 * invalpha_t) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
-                    deport2_min = (wkn2_min - ((kt2_org - 1 / 2) * 3.14159265358979 + nbdent2 * invalpha_t) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
-                    deport2_max = (wkn2_max - ((kt2_org - 1 / 2) * 3.14159265358979 + nbdent2 * invalpha_t) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
+                    deport2_moyen = (wkn2_moy - ((kt2_org - 1 / 2) * pi + nbdent2 * invalpha_t) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
+                    deport2_min = (wkn2_min - ((kt2_org - 1 / 2) * pi + nbdent2 * invalpha_t) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
+                    deport2_max = (wkn2_max - ((kt2_org - 1 / 2) * pi + nbdent2 * invalpha_t) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
 
                 ' A crossed pair uses each gear's own transverse involute value, invalpha_t1 and
                 ' invalpha_t2, in place of the shared invalpha_t.
                 Case "gauche"
-                    deport1_moyen = (wkn1_moy - ((kt1_org - 1 / 2) * 3.14159265358979 + nbdent1 * invalpha_t1) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
-                    deport2_moyen = (wkn2_moy - ((kt2_org - 1 / 2) * 3.14159265358979 + nbdent2 * invalpha_t2) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
+                    deport1_moyen = (wkn1_moy - ((kt1_org - 1 / 2) * pi + nbdent1 * invalpha_t1) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
+                    deport2_moyen = (wkn2_moy - ((kt2_org - 1 / 2) * pi + nbdent2 * invalpha_t2) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
 
-                    deport1_min = (wkn1_min - ((kt1_org - 1 / 2) * 3.14159265358979 + nbdent1 * invalpha_t1) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
-                    deport2_min = (wkn2_min - ((kt2_org - 1 / 2) * 3.14159265358979 + nbdent2 * invalpha_t2) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
+                    deport1_min = (wkn1_min - ((kt1_org - 1 / 2) * pi + nbdent1 * invalpha_t1) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
+                    deport2_min = (wkn2_min - ((kt2_org - 1 / 2) * pi + nbdent2 * invalpha_t2) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
 
-                    deport1_max = (wkn1_max - ((kt1_org - 1 / 2) * 3.14159265358979 + nbdent1 * invalpha_t1) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
-                    deport2_max = (wkn2_max - ((kt2_org - 1 / 2) * 3.14159265358979 + nbdent2 * invalpha_t2) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
+                    deport1_max = (wkn1_max - ((kt1_org - 1 / 2) * pi + nbdent1 * invalpha_t1) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
+                    deport2_max = (wkn2_max - ((kt2_org - 1 / 2) * pi + nbdent2 * invalpha_t2) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
 
             End Select
 
@@ -1002,9 +1002,9 @@ Partial Module calculs
                 Select Case type_engrenage    'choix du type de la roue
 
                     Case "exter", "inter", "cremaillere", "epicycloidal"
-                        deport1_max = (wkn1_max - ((kt1_org - 1 / 2) * 3.14159265358979 + nbdent1 * invalpha_t) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
+                        deport1_max = (wkn1_max - ((kt1_org - 1 / 2) * pi + nbdent1 * invalpha_t) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
                     Case "gauche"
-                        deport1_max = (wkn1_max - ((kt1_org - 1 / 2) * 3.14159265358979 + nbdent1 * invalpha_t1) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
+                        deport1_max = (wkn1_max - ((kt1_org - 1 / 2) * pi + nbdent1 * invalpha_t1) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
                 End Select
                 deport1 = deport1_max
 
@@ -1013,7 +1013,7 @@ Partial Module calculs
                 ' K_deport1_jb and K_sn1_jb come from one recomputation.
                 If type_engrenage = "roue-vis" Then
                     sn1_max = sn1_moy + IT_sn1 / 2
-                    coef_rep_st_max = sn1_max / (module_n * 3.14159265358979)
+                    coef_rep_st_max = sn1_max / (module_n * pi)
                     coef_rep_st = coef_rep_st_max
                 End If
 
@@ -1047,9 +1047,9 @@ Partial Module calculs
                 Select Case type_engrenage    'choix du type de la roue
 
                     Case "exter", "inter", "roue-vis", "cremaillere", "epicycloidal"
-                        deport2_max = (wkn2_max - ((kt2_org - 1 / 2) * 3.14159265358979 + nbdent2 * invalpha_t) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
+                        deport2_max = (wkn2_max - ((kt2_org - 1 / 2) * pi + nbdent2 * invalpha_t) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
                     Case "gauche"
-                        deport2_max = (wkn2_max - ((kt2_org - 1 / 2) * 3.14159265358979 + nbdent2 * invalpha_t2) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
+                        deport2_max = (wkn2_max - ((kt2_org - 1 / 2) * pi + nbdent2 * invalpha_t2) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
                 End Select
 
                 deport2 = deport2_max
@@ -1705,9 +1705,9 @@ Partial Module calculs
                 Select Case type_engrenage    'choix du type de la roue
 
                     Case "exter", "inter", "cremaillere", "epicycloidal"
-                        deport2_max = (wkn2_max - ((kt2_org - 1 / 2) * 3.14159265358979 + nbdent2 * invalpha_t) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
+                        deport2_max = (wkn2_max - ((kt2_org - 1 / 2) * pi + nbdent2 * invalpha_t) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
                     Case "gauche"
-                        deport2_max = (wkn2_max - ((kt2_org - 1 / 2) * 3.14159265358979 + nbdent2 * invalpha_t2) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
+                        deport2_max = (wkn2_max - ((kt2_org - 1 / 2) * pi + nbdent2 * invalpha_t2) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
                 End Select
                 deport2 = deport2_max
 
@@ -1729,9 +1729,9 @@ Partial Module calculs
                 Select Case type_engrenage    'choix du type de la roue
 
                     Case "exter", "inter", "roue-vis", "cremaillere", "epicycloidal"
-                        deport3_max = (wkn3_max - ((kt3_org - 1 / 2) * 3.14159265358979 + nbdent3 * invalpha_t) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
+                        deport3_max = (wkn3_max - ((kt3_org - 1 / 2) * pi + nbdent3 * invalpha_t) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
                     Case "gauche"
-                        deport3_max = (wkn3_max - ((kt3_org - 1 / 2) * 3.14159265358979 + nbdent3 * invalpha_t2) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
+                        deport3_max = (wkn3_max - ((kt3_org - 1 / 2) * pi + nbdent3 * invalpha_t2) * module_n * Math.Cos(alpha_n)) / (2 * module_n * Math.Sin(alpha_n))
                 End Select
                 deport3 = deport3_max
 

@@ -126,10 +126,10 @@ Partial Module fichiers
          PrintLine(F, debut_cel2 & "j1=" & fin_cel2)
             ' The angle is converted from radians to degrees (angle / π × 180); for example, 0.01
             ' rad is written as 0.573.
-            PrintLine(F, debut_cel3 & Format(angle_battement1 / 3.14159265358979 * 180, "0.000") & fin_cel3)
+            PrintLine(F, debut_cel3 & Format(angle_battement1 / pi * 180, "0.000") & fin_cel3)
             PrintLine(F, debut_cel4 & "" & fin_cel4)
             PrintLine(F, debut_cel5 & "j2=" & fin_cel5)
-            PrintLine(F, debut_cel6 & Format(angle_battement2 / 3.14159265358979 * 180, "0.000") & fin_cel6)
+            PrintLine(F, debut_cel6 & Format(angle_battement2 / pi * 180, "0.000") & fin_cel6)
             PrintLine(F, "</tr>")
 
       End If
@@ -176,10 +176,10 @@ Partial Module fichiers
          PrintLine(F, "<tr>")
          PrintLine(F, debut_cel1 & "jeu angulaire (°)" & fin_cel1)
          PrintLine(F, debut_cel2 & "j1=" & fin_cel2)
-            PrintLine(F, debut_cel3 & Format(angle_battement1 / 3.14159265358979 * 180, "0.000") & fin_cel3)
+            PrintLine(F, debut_cel3 & Format(angle_battement1 / pi * 180, "0.000") & fin_cel3)
             PrintLine(F, debut_cel4 & "" & fin_cel4)
             PrintLine(F, debut_cel5 & "j2=" & fin_cel5)
-            PrintLine(F, debut_cel6 & Format(angle_battement2 / 3.14159265358979 * 180, "0.000") & fin_cel6)
+            PrintLine(F, debut_cel6 & Format(angle_battement2 / pi * 180, "0.000") & fin_cel6)
             PrintLine(F, "</tr>")
 
 
@@ -314,7 +314,7 @@ Partial Module fichiers
             PrintLine(F, debut_cel4 & "" & fin_cel4)
             ' For this type only j2 is written, so the j1 cells stay blank.
             PrintLine(F, debut_cel5 & "j2=" & fin_cel5)
-            PrintLine(F, debut_cel6 & Format(angle_battement2 / 3.14159265358979 * 180, "0.000") & fin_cel6)
+            PrintLine(F, debut_cel6 & Format(angle_battement2 / pi * 180, "0.000") & fin_cel6)
             PrintLine(F, "</tr>")
       End If
 
@@ -362,10 +362,10 @@ Partial Module fichiers
          PrintLine(F, "<tr>")
          PrintLine(F, debut_cel1 & "jeu angulaire (°)" & fin_cel1)
          PrintLine(F, debut_cel2 & "j1=" & fin_cel2)
-            PrintLine(F, debut_cel3 & Format(angle_battement1 / 3.14159265358979 * 180, "0.000") & fin_cel3)
+            PrintLine(F, debut_cel3 & Format(angle_battement1 / pi * 180, "0.000") & fin_cel3)
             PrintLine(F, debut_cel4 & "" & fin_cel4)
             PrintLine(F, debut_cel5 & "j2=" & fin_cel5)
-            PrintLine(F, debut_cel6 & Format(angle_battement2 / 3.14159265358979 * 180, "0.000") & fin_cel6)
+            PrintLine(F, debut_cel6 & Format(angle_battement2 / pi * 180, "0.000") & fin_cel6)
          PrintLine(F, "</tr>")
 
       End If

@@ -660,7 +660,7 @@ Partial Module fichiers
         ' This is the tangent length of the tip round: the distance from the flank/tip corner to
         ' where the arc meets the tip line. The half-angle is (90° − alpha_t)/2. With alpha_t =
         ' 20° that is 35°, tan 0.700, so ra = 0.5 gives b = 0.350.
-        b = CSng(ra * Math.Tan((3.14159265358979 / 2 - alpha_t) / 2))
+        b = CSng(ra * Math.Tan((pi / 2 - alpha_t) / 2))
 
         ' P2 is where the flat tip ends and the tip round begins. The flank leans in toward the
         ' tooth centre by a and then b as the radius grows. For example, pasAxial 6.283, st 3.142,
@@ -695,7 +695,7 @@ Partial Module fichiers
         c = CSng((rprimitif - rpied) * Math.Tan(alpha_t))
         ' Root-round tangent length, using the same half-angle rule as b. With rf = 0.4 at 20°, d
         ' = 0.280.
-        d = CSng(rf * Math.Tan((3.14159265358979 / 2 - alpha_t) / 2))
+        d = CSng(rf * Math.Tan((pi / 2 - alpha_t) / 2))
 
         ' P7 is where the root round ends on the root circle. With the same example numbers, X7 =
         ' 3.1415 − (1.571 + 0.910 + 0.280) ≈ 0.381.
@@ -725,7 +725,7 @@ Partial Module fichiers
             X3D_Y = CSng(Y1 * Math.Sin(X3D_angle))
             ' Z rises by one full lead per turn. For example, after 30 of the 59 steps the angle
             ' is 30·2π/59, so the offset is 30/59 of pasHelice (5.085 for a lead of 10).
-            X3D_Z = CSng(X1 + X3D_angle / (2 * 3.14159265358979) * pasHelice)
+            X3D_Z = CSng(X1 + X3D_angle / (2 * pi) * pasHelice)
             ' Print zones separate the three values, and the file reader only needs whitespace
             ' between them. Values are rounded to three decimals.
             PrintLine(F, Format$(X3D_X, "0.000"), Format$(X3D_Y, "0.000"), Format$(X3D_Z, "0.000"))
@@ -735,13 +735,13 @@ Partial Module fichiers
             ' Swapping them flips every quad in the strip.
             X3D_X = CSng(Y2 * Math.Cos(X3D_angle))
             X3D_Y = CSng(Y2 * Math.Sin(X3D_angle))
-            X3D_Z = CSng(X2 + X3D_angle / (2 * 3.14159265358979) * pasHelice)
+            X3D_Z = CSng(X2 + X3D_angle / (2 * pi) * pasHelice)
             PrintLine(F, Format$(X3D_X, "0.000"), Format$(X3D_Y, "0.000"), Format$(X3D_Z, "0.000"))
 
             ' The 60 iterations take 59 steps of 2π/59. The strip therefore runs from angle 0 to
             ' exactly 2π, so its first and last rings share X/Y and differ in Z by one lead. The
             ' increment after the last iteration is never written.
-            X3D_angle = X3D_angle + (2 * 3.14159265358979 / 59)
+            X3D_angle = X3D_angle + (2 * pi / 59)
         Next
 
         ' Each loop must reset the angle to 0. Otherwise the next strip would start where the
@@ -755,15 +755,15 @@ Partial Module fichiers
 
             X3D_X = CSng(Y2 * Math.Cos(X3D_angle))
             X3D_Y = CSng(Y2 * Math.Sin(X3D_angle))
-            X3D_Z = CSng(X2 + X3D_angle / (2 * 3.14159265358979) * pasHelice)
+            X3D_Z = CSng(X2 + X3D_angle / (2 * pi) * pasHelice)
             PrintLine(F, Format$(X3D_X, "0.000"), Format$(X3D_Y, "0.000"), Format$(X3D_Z, "0.000"))
 
             X3D_X = CSng(Y3 * Math.Cos(X3D_angle))
             X3D_Y = CSng(Y3 * Math.Sin(X3D_angle))
-            X3D_Z = CSng(X3 + X3D_angle / (2 * 3.14159265358979) * pasHelice)
+            X3D_Z = CSng(X3 + X3D_angle / (2 * pi) * pasHelice)
             PrintLine(F, Format$(X3D_X, "0.000"), Format$(X3D_Y, "0.000"), Format$(X3D_Z, "0.000"))
 
-            X3D_angle = X3D_angle + (2 * 3.14159265358979 / 59)
+            X3D_angle = X3D_angle + (2 * pi / 59)
         Next
 
         PrintLine(F, "")
@@ -777,15 +777,15 @@ Partial Module fichiers
 
             X3D_X = CSng(Y3 * Math.Cos(X3D_angle))
             X3D_Y = CSng(Y3 * Math.Sin(X3D_angle))
-            X3D_Z = CSng(X3 + X3D_angle / (2 * 3.14159265358979) * pasHelice)
+            X3D_Z = CSng(X3 + X3D_angle / (2 * pi) * pasHelice)
             PrintLine(F, Format$(X3D_X, "0.000"), Format$(X3D_Y, "0.000"), Format$(X3D_Z, "0.000"))
 
             X3D_X = CSng(Y6 * Math.Cos(X3D_angle))
             X3D_Y = CSng(Y6 * Math.Sin(X3D_angle))
-            X3D_Z = CSng(X6 + X3D_angle / (2 * 3.14159265358979) * pasHelice)
+            X3D_Z = CSng(X6 + X3D_angle / (2 * pi) * pasHelice)
             PrintLine(F, Format$(X3D_X, "0.000"), Format$(X3D_Y, "0.000"), Format$(X3D_Z, "0.000"))
 
-            X3D_angle = X3D_angle + (2 * 3.14159265358979 / 59)
+            X3D_angle = X3D_angle + (2 * pi / 59)
         Next
 
         PrintLine(F, "")
@@ -797,15 +797,15 @@ Partial Module fichiers
 
             X3D_X = CSng(Y6 * Math.Cos(X3D_angle))
             X3D_Y = CSng(Y6 * Math.Sin(X3D_angle))
-            X3D_Z = CSng(X6 + X3D_angle / (2 * 3.14159265358979) * pasHelice)
+            X3D_Z = CSng(X6 + X3D_angle / (2 * pi) * pasHelice)
             PrintLine(F, Format$(X3D_X, "0.000"), Format$(X3D_Y, "0.000"), Format$(X3D_Z, "0.000"))
 
             X3D_X = CSng(Y7 * Math.Cos(X3D_angle))
             X3D_Y = CSng(Y7 * Math.Sin(X3D_angle))
-            X3D_Z = CSng(X7 + X3D_angle / (2 * 3.14159265358979) * pasHelice)
+            X3D_Z = CSng(X7 + X3D_angle / (2 * pi) * pasHelice)
             PrintLine(F, Format$(X3D_X, "0.000"), Format$(X3D_Y, "0.000"), Format$(X3D_Z, "0.000"))
 
-            X3D_angle = X3D_angle + (2 * 3.14159265358979 / 59)
+            X3D_angle = X3D_angle + (2 * pi / 59)
         Next
 
         PrintLine(F, "")
@@ -817,15 +817,15 @@ Partial Module fichiers
 
             X3D_X = CSng(Y7 * Math.Cos(X3D_angle))
             X3D_Y = CSng(Y7 * Math.Sin(X3D_angle))
-            X3D_Z = CSng(X7 + X3D_angle / (2 * 3.14159265358979) * pasHelice)
+            X3D_Z = CSng(X7 + X3D_angle / (2 * pi) * pasHelice)
             PrintLine(F, Format$(X3D_X, "0.000"), Format$(X3D_Y, "0.000"), Format$(X3D_Z, "0.000"))
 
             X3D_X = CSng(Y9 * Math.Cos(X3D_angle))
             X3D_Y = CSng(Y9 * Math.Sin(X3D_angle))
-            X3D_Z = CSng(X9 + X3D_angle / (2 * 3.14159265358979) * pasHelice)
+            X3D_Z = CSng(X9 + X3D_angle / (2 * pi) * pasHelice)
             PrintLine(F, Format$(X3D_X, "0.000"), Format$(X3D_Y, "0.000"), Format$(X3D_Z, "0.000"))
 
-            X3D_angle = X3D_angle + (2 * 3.14159265358979 / 59)
+            X3D_angle = X3D_angle + (2 * pi / 59)
         Next
         ' The extra blank lines only mark the change of flank in the file. Point 601 is the first
         ' point of the second flank.
@@ -845,15 +845,15 @@ Partial Module fichiers
             X3D_Y = CSng(Y1 * Math.Sin(X3D_angle))
             ' Only the profile X is negated, not the helix term. Both flanks therefore wind with
             ' the same lead and hand and stay one gap width apart along the thread.
-            X3D_Z = CSng(-X1 + X3D_angle / (2 * 3.14159265358979) * pasHelice)
+            X3D_Z = CSng(-X1 + X3D_angle / (2 * pi) * pasHelice)
             PrintLine(F, Format$(X3D_X, "0.000"), Format$(X3D_Y, "0.000"), Format$(X3D_Z, "0.000"))
 
             X3D_X = CSng(Y2 * Math.Cos(X3D_angle))
             X3D_Y = CSng(Y2 * Math.Sin(X3D_angle))
-            X3D_Z = CSng(-X2 + X3D_angle / (2 * 3.14159265358979) * pasHelice)
+            X3D_Z = CSng(-X2 + X3D_angle / (2 * pi) * pasHelice)
             PrintLine(F, Format$(X3D_X, "0.000"), Format$(X3D_Y, "0.000"), Format$(X3D_Z, "0.000"))
 
-            X3D_angle = X3D_angle + (2 * 3.14159265358979 / 59)
+            X3D_angle = X3D_angle + (2 * pi / 59)
         Next
 
         PrintLine(F, "")
@@ -865,15 +865,15 @@ Partial Module fichiers
 
             X3D_X = CSng(Y2 * Math.Cos(X3D_angle))
             X3D_Y = CSng(Y2 * Math.Sin(X3D_angle))
-            X3D_Z = CSng(-X2 + X3D_angle / (2 * 3.14159265358979) * pasHelice)
+            X3D_Z = CSng(-X2 + X3D_angle / (2 * pi) * pasHelice)
             PrintLine(F, Format$(X3D_X, "0.000"), Format$(X3D_Y, "0.000"), Format$(X3D_Z, "0.000"))
 
             X3D_X = CSng(Y3 * Math.Cos(X3D_angle))
             X3D_Y = CSng(Y3 * Math.Sin(X3D_angle))
-            X3D_Z = CSng(-X3 + X3D_angle / (2 * 3.14159265358979) * pasHelice)
+            X3D_Z = CSng(-X3 + X3D_angle / (2 * pi) * pasHelice)
             PrintLine(F, Format$(X3D_X, "0.000"), Format$(X3D_Y, "0.000"), Format$(X3D_Z, "0.000"))
 
-            X3D_angle = X3D_angle + (2 * 3.14159265358979 / 59)
+            X3D_angle = X3D_angle + (2 * pi / 59)
         Next
 
         PrintLine(F, "")
@@ -885,15 +885,15 @@ Partial Module fichiers
 
             X3D_X = CSng(Y3 * Math.Cos(X3D_angle))
             X3D_Y = CSng(Y3 * Math.Sin(X3D_angle))
-            X3D_Z = CSng(-X3 + X3D_angle / (2 * 3.14159265358979) * pasHelice)
+            X3D_Z = CSng(-X3 + X3D_angle / (2 * pi) * pasHelice)
             PrintLine(F, Format$(X3D_X, "0.000"), Format$(X3D_Y, "0.000"), Format$(X3D_Z, "0.000"))
 
             X3D_X = CSng(Y6 * Math.Cos(X3D_angle))
             X3D_Y = CSng(Y6 * Math.Sin(X3D_angle))
-            X3D_Z = CSng(-X6 + X3D_angle / (2 * 3.14159265358979) * pasHelice)
+            X3D_Z = CSng(-X6 + X3D_angle / (2 * pi) * pasHelice)
             PrintLine(F, Format$(X3D_X, "0.000"), Format$(X3D_Y, "0.000"), Format$(X3D_Z, "0.000"))
 
-            X3D_angle = X3D_angle + (2 * 3.14159265358979 / 59)
+            X3D_angle = X3D_angle + (2 * pi / 59)
         Next
 
         PrintLine(F, "")
@@ -905,15 +905,15 @@ Partial Module fichiers
 
             X3D_X = CSng(Y6 * Math.Cos(X3D_angle))
             X3D_Y = CSng(Y6 * Math.Sin(X3D_angle))
-            X3D_Z = CSng(-X6 + X3D_angle / (2 * 3.14159265358979) * pasHelice)
+            X3D_Z = CSng(-X6 + X3D_angle / (2 * pi) * pasHelice)
             PrintLine(F, Format$(X3D_X, "0.000"), Format$(X3D_Y, "0.000"), Format$(X3D_Z, "0.000"))
 
             X3D_X = CSng(Y7 * Math.Cos(X3D_angle))
             X3D_Y = CSng(Y7 * Math.Sin(X3D_angle))
-            X3D_Z = CSng(-X7 + X3D_angle / (2 * 3.14159265358979) * pasHelice)
+            X3D_Z = CSng(-X7 + X3D_angle / (2 * pi) * pasHelice)
             PrintLine(F, Format$(X3D_X, "0.000"), Format$(X3D_Y, "0.000"), Format$(X3D_Z, "0.000"))
 
-            X3D_angle = X3D_angle + (2 * 3.14159265358979 / 59)
+            X3D_angle = X3D_angle + (2 * pi / 59)
         Next
 
         PrintLine(F, "")
@@ -925,15 +925,15 @@ Partial Module fichiers
 
             X3D_X = CSng(Y7 * Math.Cos(X3D_angle))
             X3D_Y = CSng(Y7 * Math.Sin(X3D_angle))
-            X3D_Z = CSng(-X7 + X3D_angle / (2 * 3.14159265358979) * pasHelice)
+            X3D_Z = CSng(-X7 + X3D_angle / (2 * pi) * pasHelice)
             PrintLine(F, Format$(X3D_X, "0.000"), Format$(X3D_Y, "0.000"), Format$(X3D_Z, "0.000"))
 
             X3D_X = CSng(Y9 * Math.Cos(X3D_angle))
             X3D_Y = CSng(Y9 * Math.Sin(X3D_angle))
-            X3D_Z = CSng(-X9 + X3D_angle / (2 * 3.14159265358979) * pasHelice)
+            X3D_Z = CSng(-X9 + X3D_angle / (2 * pi) * pasHelice)
             PrintLine(F, Format$(X3D_X, "0.000"), Format$(X3D_Y, "0.000"), Format$(X3D_Z, "0.000"))
 
-            X3D_angle = X3D_angle + (2 * 3.14159265358979 / 59)
+            X3D_angle = X3D_angle + (2 * pi / 59)
         Next
 
         PrintLine(F, "")

@@ -90,7 +90,7 @@ Public Sub XHTML_calculs_points_crem()
     ' b is the distance from the sharp tip corner to where the fillet touches each side,
     ' r·tan(θ/2) with turning angle θ = π/2 − alpha_t. For example, alpha_t = 20° and ra = 1 give
     ' tan 35° ≈ 0.700.
-    b = ra * System.Math.Tan((3.14159265358979 / 2 - alpha_t) / 2)
+    b = ra * System.Math.Tan((pi / 2 - alpha_t) / 2)
     ' X2 is where the tip fillet meets the tip line. X4, Y4 is the fillet centre, one ra below it,
     ' and X3, Y3 is where the fillet meets the flank.
     X2 = pasAxial / 2 - (st / 2 - a - b)
@@ -107,7 +107,7 @@ Public Sub XHTML_calculs_points_crem()
     c = (rprimitif - rpied) * System.Math.Tan(alpha_t)
     ' d is the root fillet's tangent length, worked out as b is for the tip. The root corner lies
     ' c + d further from the tooth centre than the flank at the pitch radius.
-    d = rf * System.Math.Tan((3.14159265358979 / 2 - alpha_t) / 2)
+    d = rf * System.Math.Tan((pi / 2 - alpha_t) / 2)
     X7 = (pasAxial / 2 - (st / 2 + c + d))
     Y7 = (rpied)
     X6 = (X7 + rf * System.Math.Cos(alpha_t))
@@ -156,7 +156,7 @@ Public Sub XHTML_calculs_points_crem()
     X3D_ra_X = X4
     X3D_ra_Y = Y4
     X3D_ra_angdepart = 0
-    X3D_ra_angfin = 3.14159265358979 / 2 - alpha_t
+    X3D_ra_angfin = pi / 2 - alpha_t
     valeur = 0
 
     For j = 1 To 2
@@ -314,7 +314,7 @@ Public Sub XHTML_calculs_points_crem()
     X3D_ra_X = X4
     X3D_ra_Y = Y4
     X3D_ra_angdepart = 0
-    X3D_ra_angfin = 3.14159265358979 / 2 - alpha_t
+    X3D_ra_angfin = pi / 2 - alpha_t
     valeur = 0
 
     For j = 1 To 2

@@ -44,9 +44,9 @@ Module fichiers
 		PrintLine(F, R_DXF) 'valeur 40
 		PrintLine(F, 50) 'tag 50
 		' Angles arrive in radians and DXF wants degrees, e.g. 1.5708 becomes 90.
-		PrintLine(F, AngDepart_DXF * 180 / 3.14159265358979) 'valeur 50
+		PrintLine(F, AngDepart_DXF * 180 / pi) 'valeur 50
 		PrintLine(F, 51) 'tag 51
-		PrintLine(F, AngFin_DXF * 180 / 3.14159265358979) 'valeur 51
+		PrintLine(F, AngFin_DXF * 180 / pi) 'valeur 51
 		PrintLine(F, 0) 'valeur 0
 	End Sub
 	Public Sub F_DXF_circle(ByVal FileNameDXF As String, ByVal X1_DXF As Single, ByVal Y1_DXF As Single, ByVal R_DXF As Single)

@@ -40,14 +40,14 @@ Partial Module fichiers
         frm_reference.DateTimePicker.Value = valeur
         Input(F, valeur)
         ' Stored in radians; 0.5 becomes 28.648 degrees.
-        frm0_carter.aff_epsilon.Text = Format(valeur * 180 / 3.14159265358979, "0.000")
+        frm0_carter.aff_epsilon.Text = Format(valeur * 180 / pi, "0.000")
         Input(F, valeur)
         ' One stored module fills both pinion and wheel.
         frm1_pignon.aff_mn.Text = valeur
         frm2_roue.aff_mn.Text = valeur
         Input(F, valeur)
         ' Radians to degrees at four decimals; 0.349066 gives 20.0000.
-        frm1_pignon.aff_An.Text = Format(valeur * 180 / 3.14159265358979, "0.0000")
+        frm1_pignon.aff_An.Text = Format(valeur * 180 / pi, "0.0000")
         ' These reads discard fields but must stay to keep later fields aligned.
         Input(F, valeur)
         Input(F, valeur)

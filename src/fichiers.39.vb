@@ -25,11 +25,11 @@ Partial Module fichiers
         Input(F, valeur)
         ' Angles are stored in radians and shown in degrees. For example, 0.349066 × 180 /
         ' 3.14159265358979 gives 20.0000.
-        frm1_pignon.aff_An.Text = Format(valeur * 180 / 3.14159265358979, "0.0000")
+        frm1_pignon.aff_An.Text = Format(valeur * 180 / pi, "0.0000")
         Input(F, valeur)
-        frm1_pignon.aff_beta.Text = Format(valeur * 180 / 3.14159265358979, "0.0000")
+        frm1_pignon.aff_beta.Text = Format(valeur * 180 / pi, "0.0000")
         ' One helix angle value feeds both the pinion and the wheel screens.
-        frm2_roue.aff_beta.Text = Format(valeur * 180 / 3.14159265358979, "0.0000")
+        frm2_roue.aff_beta.Text = Format(valeur * 180 / pi, "0.0000")
         Input(F, valeur)
         frm1_pignon.aff_sens1.Text = valeur
         Input(F, valeur)

@@ -20,17 +20,17 @@ Partial Friend Class frm1_pignon
             If valeur <> module_n Then module_n = valeur : Modif = True
 
             'controle la valeur de l'angle de pression NORMAL
-            valeur = F_ContValNum(aff_An.Text, aff_An) * 3.14159265358979 / 180
+            valeur = F_ContValNum(aff_An.Text, aff_An) * pi / 180
             If valeur <> Alpha_n Then Alpha_n = valeur : Modif = True
 
             Select Case type_engrenage
                 Case "exter", "inter", "roue-vis", "cremaillere", "epicycloidal"
                     'controle la valeur de l'angle d'hélice en DEGRE
-                    valeur = F_ContValNum(aff_beta.Text, aff_beta) * 3.14159265358979 / 180
+                    valeur = F_ContValNum(aff_beta.Text, aff_beta) * pi / 180
                     If valeur <> beta Then beta = valeur : Modif = True
                 Case "gauche"
                     'controle la valeur de l'angle d'hélice en DEGRE
-                    valeur = F_ContValNum(aff_beta.Text, aff_beta) * 3.14159265358979 / 180
+                    valeur = F_ContValNum(aff_beta.Text, aff_beta) * pi / 180
                     If valeur <> beta1 Then beta1 = valeur : Modif = True
                 Case "conique"
 
@@ -95,9 +95,9 @@ Partial Friend Class frm1_pignon
                     ' A zero helix angle is replaced by 2 degrees, because Tan(pi/2 - 0) would
                     ' give a huge pitch diameter. The replacement is written back into beta, so
                     ' everything after this sees 2 degrees.
-                    If beta = 0 Then beta = 2 * 3.14159265358979 / 180
+                    If beta = 0 Then beta = 2 * pi / 180
                     module_t = module_n / Cos(beta)
-                    dprimitif1 = module_t * nbdent1 * Tan(3.14159265358979 / 2 - beta)
+                    dprimitif1 = module_t * nbdent1 * Tan(pi / 2 - beta)
                     dtete1 = dprimitif1 + 2 * module_n * ha1
                     dpied1 = dprimitif1 - 2 * module_n * hf1
 

@@ -86,9 +86,9 @@ Partial Friend Class frm1_pignon
 				' Inverts the span measurement over k_p teeth, W = m·cos αn((k − 0.5)π + z·inv αt)
 				' + 2x·m·sin αn. The "gauche" type takes invalpha_t1, and all other types take
 				' invalpha_t.
-				deport1 = (wkn - (((k_p - 0.5) * 3.14159265358979 + nbdent1 * invalpha_t1) * module_n * Math.Cos(alpha_n))) / (2 * module_n * Math.Sin(alpha_n))
+				deport1 = (wkn - (((k_p - 0.5) * pi + nbdent1 * invalpha_t1) * module_n * Math.Cos(alpha_n))) / (2 * module_n * Math.Sin(alpha_n))
 			Else
-				deport1 = (wkn - (((k_p - 0.5) * 3.14159265358979 + nbdent1 * invalpha_t) * module_n * Math.Cos(alpha_n))) / (2 * module_n * Math.Sin(alpha_n))
+				deport1 = (wkn - (((k_p - 0.5) * pi + nbdent1 * invalpha_t) * module_n * Math.Cos(alpha_n))) / (2 * module_n * Math.Sin(alpha_n))
 			End If 
 		End If 
 		

@@ -32,7 +32,7 @@ Partial Friend Class frm2_roue
         End If
 
         ' Degrees are converted to radians, for example 20° becomes 0.3491.
-        valeur = F_ContValNum(aff_An.Text, aff_An) * 3.14159265358979 / 180
+        valeur = F_ContValNum(aff_An.Text, aff_An) * pi / 180
         If valeur <> alpha_n Then
             alpha_n = valeur
             modifie = True
@@ -48,14 +48,14 @@ Partial Friend Class frm2_roue
             Case "exter", "inter", "roue-vis", "cremaillere", "epicycloidal"
 
 
-                valeur = F_ContValNum(aff_beta.Text, aff_beta) * (3.14159265358979 / 180)
+                valeur = F_ContValNum(aff_beta.Text, aff_beta) * (pi / 180)
                 If valeur <> beta Then
                     beta = valeur
                     modifie = True
                 End If
 
             Case "gauche"
-                valeur = F_ContValNum(aff_beta.Text, aff_beta) * 3.14159265358979 / 180
+                valeur = F_ContValNum(aff_beta.Text, aff_beta) * pi / 180
                 If valeur <> beta2 Then
                     beta2 = valeur
                     modifie = True
@@ -154,7 +154,7 @@ Partial Friend Class frm2_roue
                     module_t = module_n / Math.Cos(beta)
                     ' tan(pi/2 - beta) equals 1/tan(beta), so this has no finite value at beta =
                     ' 0.
-                    dprimitif1 = module_t * nbdent1 * Math.Tan(3.14159265358979 / 2 - beta)
+                    dprimitif1 = module_t * nbdent1 * Math.Tan(pi / 2 - beta)
                     dtete1 = dprimitif1 + 2 * module_n * ha1
                     dpied1 = dprimitif1 - 2 * module_n * hf1
                 Case "cremaillere"

@@ -108,7 +108,7 @@ Partial Friend Class frm2_roue
             End If
             ' Inverts Wk = m*cos(alpha_n)*((k-0.5)*pi + z*inv(alpha_t)) + 2*x*m*sin(alpha_n) for
             ' x.
-            deport2 = (wkn - ((k_p - 0.5) * 3.14159265358979 + nbdent2 * invalpha_t) * module_n * Cos(alpha_n)) / (2 * module_n * Sin(alpha_n))
+            deport2 = (wkn - ((k_p - 0.5) * pi + nbdent2 * invalpha_t) * module_n * Cos(alpha_n)) / (2 * module_n * Sin(alpha_n))
         End If
 
         ' Option4 keeps the stored diameters and re-derives the heights for the new shift. Option5

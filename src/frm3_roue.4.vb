@@ -98,7 +98,7 @@ Partial Friend Class frm3_roue
             ' Span over k_p teeth, W = m·cos αn·[(k−½)π + z·inv αt + 2x·tan αn], solved for x,
             ' since m·cos αn·2x·tan αn = 2x·m·sin αn. Uses the transverse involute already held in
             ' invalpha_t.
-            deport3 = (wkn - ((((k_p - 0.5) * 3.14159265358979) + (nbdent3 * invalpha_t)) * module_n * Cos(alpha_n))) / (2 * module_n * Sin(alpha_n))
+            deport3 = (wkn - ((((k_p - 0.5) * pi) + (nbdent3 * invalpha_t)) * module_n * Cos(alpha_n))) / (2 * module_n * Sin(alpha_n))
         End If
         Select Case type_engrenage
             Case "exter", "roue-vis", "cremaillere"

@@ -224,7 +224,7 @@ affichage_texte3_3040.Click, affichage_texte3_3042.Click, affichage_texte3_3044.
     defaut_rayon1 = (2 * ((dtete1_M) / 2) * (1.0# - Math.Cos(angle_entre_profils_haut_bas1 / 2)))
     ' Degrees are obtained with a literal π. Every result is shown negated and rounded to three
     ' decimals.
-    aff_teta_1.Text = VB.Format(angle_entre_profils_haut_bas1 * 180 / 3.14159265358979, "0.000")
+    aff_teta_1.Text = VB.Format(angle_entre_profils_haut_bas1 * 180 / pi, "0.000")
     aff_delta1_1.Text = VB.Format(-defaut_tangentiel_da1, "0.000")
     aff_delta2_1.Text = VB.Format(-defaut_tangentiel_d1, "0.000")
     aff_delta3_1.Text = VB.Format(-defaut_tangentiel_df1, "0.000")
@@ -241,7 +241,7 @@ affichage_texte3_3040.Click, affichage_texte3_3042.Click, affichage_texte3_3044.
     defaut_tangentiel_d2 = ((dprimitif2_M / 2) * (1 - Math.Cos(angle_entre_profils_haut_bas2 / 2)) * Math.Sin(alpha_t))
     defaut_tangentiel_df2 = (((dpied2_M / 2) + rf2) * (1 - Math.Cos(angle_entre_profils_haut_bas2 / 2)) * Math.Sin(alpha_defaut_df2))
     defaut_rayon2 = (2 * ((dtete2_M) / 2) * (1.0# - Math.Cos(angle_entre_profils_haut_bas2 / 2)))
-    aff_teta_2.Text = VB.Format(angle_entre_profils_haut_bas2 * 180 / 3.14159265358979, "0.000")
+    aff_teta_2.Text = VB.Format(angle_entre_profils_haut_bas2 * 180 / pi, "0.000")
     aff_delta1_2.Text = VB.Format(-defaut_tangentiel_da2, "0.000")
     aff_delta2_2.Text = VB.Format(-defaut_tangentiel_d2, "0.000")
     aff_delta3_2.Text = VB.Format(-defaut_tangentiel_df2, "0.000")
@@ -257,7 +257,7 @@ affichage_texte3_3040.Click, affichage_texte3_3042.Click, affichage_texte3_3044.
     defaut_tangentiel_d3 = ((dprimitif3_M / 2) * (1 - Math.Cos(angle_entre_profils_haut_bas3 / 2)) * Math.Sin(alpha_t))
     defaut_tangentiel_df3 = (((dpied3_M / 2) + rf3) * (1 - Math.Cos(angle_entre_profils_haut_bas3 / 2)) * Math.Sin(alpha_defaut_df3))
     defaut_rayon3 = (2 * ((dtete3_M) / 2) * (1.0# - Math.Cos(angle_entre_profils_haut_bas3 / 2)))
-    aff_teta_3.Text = VB.Format(angle_entre_profils_haut_bas3 * 180 / 3.14159265358979, "0.000")
+    aff_teta_3.Text = VB.Format(angle_entre_profils_haut_bas3 * 180 / pi, "0.000")
     aff_delta1_3.Text = VB.Format(-defaut_tangentiel_da3, "0.000")
     aff_delta2_3.Text = VB.Format(-defaut_tangentiel_d3, "0.000")
     aff_delta3_3.Text = VB.Format(-defaut_tangentiel_df3, "0.000")

@@ -185,11 +185,11 @@ Partial Public Class frm_outils_divers
                 ' The transverse contact ratio is the path of contact over the base pitch.
                 ' Example: AI + IB = 9.5 with module_t = 2 and alpha_t = 20° gives 9.5 /
                 ' (π·2·0.9397) ≈ 1.61.
-                epsilonA = (AI + IB) / (3.14159265358979 * module_t * Math.Cos(alpha_t))
+                epsilonA = (AI + IB) / (pi * module_t * Math.Cos(alpha_t))
 
                 ' The angles go through Math.Tan and Math.Cos, so beta and alpha_n are in radians
                 ' here.
-                epsilonB = largdent_min * Math.Tan(beta) / (3.14159265358979 * module_t)
+                epsilonB = largdent_min * Math.Tan(beta) / (pi * module_t)
 
                 ' With no transverse contact, the overlap ratio is dropped so the total ratio is
                 ' zero too.
@@ -336,7 +336,7 @@ ErrorHandler:
             secondes = (minutes - Int(minutes)) * 60
             angle_min.Text = Format(Int(minutes), "0")
             angle_sec.Text = Format(secondes, "0")
-            angle_rad.Text = Format(valeur * 3.14159265358979 / 180, "0.000000")
+            angle_rad.Text = Format(valeur * pi / 180, "0.000000")
 
         End If
 
@@ -358,7 +358,7 @@ ErrorHandler:
             ' Example: 12° 30' 45" gives 12 + 0.5 + 0.0125 = 12.5125.
             angle_degres = valeur_deg + valeur_min / 60 + valeur_sec / 3600
             angle_dec.Text = Format(angle_degres, "0.0000")
-            angle_rad.Text = Format(angle_degres * 3.14159265358979 / 180, "0.000000")
+            angle_rad.Text = Format(angle_degres * pi / 180, "0.000000")
 
         End If
 
@@ -378,7 +378,7 @@ ErrorHandler:
             valeur_sec = F_ContValNum(angle_sec.Text, angle_sec)
             angle_degres = valeur_deg + valeur_min / 60 + valeur_sec / 3600
             angle_dec.Text = Format(angle_degres, "0.0000")
-            angle_rad.Text = Format(angle_degres * 3.14159265358979 / 180, "0.000000")
+            angle_rad.Text = Format(angle_degres * pi / 180, "0.000000")
 
         End If
 
@@ -396,8 +396,8 @@ ErrorHandler:
         If KeyAscii = 13 Then
 
             valeur = F_ContValNum(angle_rad.Text, angle_rad)
-            angle_deg.Text = Format(Int(valeur * 180 / 3.14159265358979), "0.0000")
-            minutes = (valeur * 180 / 3.14159265358979 - Int(valeur * 180 / 3.14159265358979)) * 60
+            angle_deg.Text = Format(Int(valeur * 180 / pi), "0.0000")
+            minutes = (valeur * 180 / pi - Int(valeur * 180 / pi)) * 60
             ' The same rounding guard applies as in the decimal-degree conversion.
             If Int(minutes) + 1 - minutes < 0.000001 Then
                 minutes = Int(minutes) + 1
@@ -405,7 +405,7 @@ ErrorHandler:
             secondes = (minutes - Int(minutes)) * 60
             angle_min.Text = Format(Int(minutes), "0")
             angle_sec.Text = Format(secondes, "0")
-            angle_dec.Text = Format(valeur * 180 / 3.14159265358979, "0.000000")
+            angle_dec.Text = Format(valeur * 180 / pi, "0.000000")
 
         End If
 
@@ -425,7 +425,7 @@ ErrorHandler:
             valeur_sec = F_ContValNum(angle_sec.Text, angle_sec)
             angle_degres = valeur_deg + valeur_min / 60 + valeur_sec / 3600
             angle_dec.Text = Format(angle_degres, "0.0000")
-            angle_rad.Text = Format(angle_degres * 3.14159265358979 / 180, "0.000000")
+            angle_rad.Text = Format(angle_degres * pi / 180, "0.000000")
 
         End If
 

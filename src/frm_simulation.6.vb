@@ -251,8 +251,8 @@ Partial Class frm_simulation
         nbdent2 = F_ContValNum(aff_Z2.Text, aff_Z2)
         module_n = F_ContValNum(aff_mn.Text, aff_mn)
         ' Angles are typed in degrees and stored in radians: 20 becomes about 0.3491.
-        alpha_n = F_ContValNum(aff_alphan.Text, aff_alphan) * 3.14159265358979 / 180
-        beta = F_ContValNum(aff_beta.Text, aff_beta) * 3.14159265358979 / 180
+        alpha_n = F_ContValNum(aff_alphan.Text, aff_alphan) * pi / 180
+        beta = F_ContValNum(aff_beta.Text, aff_beta) * pi / 180
 
         '***********************
         Select Case type_engrenage

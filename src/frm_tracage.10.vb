@@ -91,7 +91,7 @@ Partial Friend Class frm_tracage
         rtete = dtete / 2
         rpied = dpied / 2
         rprimitif = dprimitif / 2
-        pasAxial = module_t * 3.14159265358979
+        pasAxial = module_t * pi
         ' The loop runs from -nb_dts_tracees to +nb_dts_tracees, drawing 2n+1 teeth. With LgTrace
         ' 100 and module 2 this gives Int(7.96) = 7, so 15 teeth.
         nb_dts_tracees = Int(LgTrace / (2 * pasAxial))
@@ -126,7 +126,7 @@ Partial Friend Class frm_tracage
                 a = CSng((rtete - rprimitif) * Math.Tan(alpha_t))
                 ' Distance from the corner to each tangent point of the tip fillet, ra * tan((90
                 ' deg - alpha_t) / 2). With alpha_t of 20 degrees and ra of 1 this is 0.700.
-                b = CSng(ra * Math.Tan((3.14159265358979 / 2 - alpha_t) / 2))
+                b = CSng(ra * Math.Tan((pi / 2 - alpha_t) / 2))
                 ' The tooth is centred at pasAxial / 2, so this tangent point lies st / 2 - a - b
                 ' back from that centre.
                 X2 = pasAxial / 2 - (st / 2 - a - b)
@@ -139,10 +139,10 @@ Partial Friend Class frm_tracage
                 Y4 = rtete - ra
                 ' Both tip fillet arcs sweep 90 deg - alpha_t. With alpha_t of 20 degrees the arcs
                 ' run from 90 and from 20, each sweeping 70.
-                angdepart41 = (3.14159265358979 / 2)
-                ang_rayon41 = (3.14159265358979 - alpha_t) - angdepart41
+                angdepart41 = (pi / 2)
+                ang_rayon41 = (pi - alpha_t) - angdepart41
                 angdepart42 = alpha_t
-                ang_rayon42 = (3.14159265358979 / 2) - angdepart42
+                ang_rayon42 = (pi / 2) - angdepart42
                 If nom_epure.Text = texte_objets(5650) Then
                     X2 = rtete
                     Y2 = pasAxial / 2 - (st / 2 - a - b)
@@ -150,7 +150,7 @@ Partial Friend Class frm_tracage
                     Y3 = Y2 - ra * Math.Cos(alpha_t)
                     X4 = rtete - ra
                     Y4 = Y2
-                    angdepart41 = alpha_t - 3.14159265358979 / 2
+                    angdepart41 = alpha_t - pi / 2
                     angdepart42 = 0
                 End If
             Case "vif"
@@ -172,7 +172,7 @@ Partial Friend Class frm_tracage
         Select Case FormePied
             Case "rayon"
                 c = CSng((rprimitif - rpied) * Math.Tan(alpha_t))
-                d = CSng(rf * Math.Tan((3.14159265358979 / 2 - alpha_t) / 2))
+                d = CSng(rf * Math.Tan((pi / 2 - alpha_t) / 2))
                 X7 = pasAxial / 2 - (st / 2 + c + d)
                 Y7 = rpied
                 X6 = X7 + rf * Math.Cos(alpha_t)
@@ -181,10 +181,10 @@ Partial Friend Class frm_tracage
                 Y8 = rpied + rf
                 ' Root fillet arcs start at 270 deg and at 180 deg + alpha_t, each sweeping 90 deg
                 ' - alpha_t.
-                angdepart81 = (1.5 * 3.14159265358979)
-                ang_rayon81 = (2 * 3.14159265358979) - alpha_t - angdepart81
-                angdepart82 = 3.14159265358979 + alpha_t
-                ang_rayon82 = (3 * 3.14159265358979 / 2) - angdepart82
+                angdepart81 = (1.5 * pi)
+                ang_rayon81 = (2 * pi) - alpha_t - angdepart81
+                angdepart82 = pi + alpha_t
+                ang_rayon82 = (3 * pi / 2) - angdepart82
                 If nom_epure.Text = texte_objets(5650) Then
                     X7 = rpied
                     Y7 = pasAxial / 2 - (st / 2 + c + d)
@@ -192,8 +192,8 @@ Partial Friend Class frm_tracage
                     Y6 = Y7 + rf * Math.Cos(alpha_t)
                     X8 = rpied + rf
                     Y8 = Y7
-                    angdepart81 = 3.14159265358979 / 2 + alpha_t
-                    angdepart82 = 3.14159265358979
+                    angdepart81 = pi / 2 + alpha_t
+                    angdepart82 = pi
                 End If
             Case "vif"
                 c = Math.Abs((rprimitif - rpied) * Math.Tan(alpha_t))
@@ -226,7 +226,7 @@ Partial Friend Class frm_tracage
             ' Turns the rotation decal_rot into a screen shift along the rack: pasAxial * nbdent /
             ' (2 * pi) is the pitch radius of the mating wheel. With module 2 and 20 teeth that
             ' radius is 20, so decal_rot 0.1 at sca 6.8 gives -13.6 pixels.
-            decal_trans = (-(decal_rot * pasAxial * nbdent * sca) / (2 * 3.14159265358979)) 'définition du décalage translateur dans le cas crémaillere en rotation
+            decal_trans = (-(decal_rot * pasAxial * nbdent * sca) / (2 * pi)) 'définition du décalage translateur dans le cas crémaillere en rotation
         End If
         If nom_epure.Text = texte_objets(5650) Then
             nombre1 = scry
@@ -234,23 +234,23 @@ Partial Friend Class frm_tracage
             ' When element_moteur is neither 1 nor 2, decal_trans keeps whatever value it already
             ' held.
             If element_moteur = 1 Then
-                decal_trans = (-decal_rot * (pasAxial * nbdent * sca / (2 * 3.14159265358979)))
+                decal_trans = (-decal_rot * (pasAxial * nbdent * sca / (2 * pi)))
             End If
             If element_moteur = 2 Then
-                decal_trans = (decal_rot * (pasAxial * sca / (2 * 3.14159265358979)))
+                decal_trans = (decal_rot * (pasAxial * sca / (2 * pi)))
             End If
         End If
 
         ' GDI+ DrawArc takes degrees, so only the screen arc angles are converted. The DXF arcs
         ' below recompute their angles in radians.
-        angdepart41 = angdepart41 * (180 / 3.14159265358979)
-        ang_rayon41 = ang_rayon41 * (180 / 3.14159265358979)
-        angdepart42 = angdepart42 * (180 / 3.14159265358979)
-        ang_rayon42 = ang_rayon42 * (180 / 3.14159265358979)
-        angdepart81 = angdepart81 * (180 / 3.14159265358979)
-        ang_rayon81 = ang_rayon81 * (180 / 3.14159265358979)
-        angdepart82 = angdepart82 * (180 / 3.14159265358979)
-        ang_rayon82 = ang_rayon82 * (180 / 3.14159265358979)
+        angdepart41 = angdepart41 * (180 / pi)
+        ang_rayon41 = ang_rayon41 * (180 / pi)
+        angdepart42 = angdepart42 * (180 / pi)
+        ang_rayon42 = ang_rayon42 * (180 / pi)
+        angdepart81 = angdepart81 * (180 / pi)
+        ang_rayon81 = ang_rayon81 * (180 / pi)
+        angdepart82 = angdepart82 * (180 / pi)
+        ang_rayon82 = ang_rayon82 * (180 / pi)
         If nom_epure.Text <> texte_objets(5650) Then
             ' A second pass (j = 1) draws the other face of a helical rack, dotted and shifted.
             ' Forcing j = 1 after the first pass ends the loop when beta is 0, CheckBox26 is
@@ -274,8 +274,8 @@ Partial Friend Class frm_tracage
                         dessinBufferred.Graphics.DrawArc(crayonRaccord, (X4 - ra) * sca + scrx, (Y4 - ra) * sca + scry, ra * 2 * sca, ra * 2 * sca, angdepart41, ang_rayon41)
                         dessinBufferred.Graphics.DrawArc(crayonRaccord, (-X4 - ra) * sca + scrx, (Y4 - ra) * sca + scry, ra * 2 * sca, ra * 2 * sca, angdepart42, ang_rayon42)
                         If trace_DXF = True Then
-                            F_DXF_arc(fileDXF, X4 + i * pasAxial, Y4, ra, (3.14159265358979 / 2), (3.14159265358979 - alpha_t))
-                            F_DXF_arc(fileDXF, -X4 + i * pasAxial, Y4, ra, alpha_t, 3.14159265358979 / 2)
+                            F_DXF_arc(fileDXF, X4 + i * pasAxial, Y4, ra, (pi / 2), (pi - alpha_t))
+                            F_DXF_arc(fileDXF, -X4 + i * pasAxial, Y4, ra, alpha_t, pi / 2)
                         End If
                     End If
 
@@ -290,8 +290,8 @@ Partial Friend Class frm_tracage
                         dessinBufferred.Graphics.DrawArc(crayonRaccordPied1, (X8 - rf) * sca + scrx, (Y8 - rf) * sca + scry, rf * 2 * sca, rf * 2 * sca, angdepart81, ang_rayon81)
                         dessinBufferred.Graphics.DrawArc(crayonRaccordPied1, (-X8 - rf) * sca + scrx, (Y8 - rf) * sca + scry, rf * 2 * sca, rf * 2 * sca, angdepart82, ang_rayon82)
                         If trace_DXF = True Then
-                            F_DXF_arc(fileDXF, X8 + i * pasAxial, Y8, rf, (-3.14159265358979 / 2), -alpha_t)
-                            F_DXF_arc(fileDXF, -X8 + i * pasAxial, Y8, rf, 3.14159265358979 + alpha_t, (-3.14159265358979 / 2))
+                            F_DXF_arc(fileDXF, X8 + i * pasAxial, Y8, rf, (-pi / 2), -alpha_t)
+                            F_DXF_arc(fileDXF, -X8 + i * pasAxial, Y8, rf, pi + alpha_t, (-pi / 2))
                         End If
                     End If
 

@@ -110,15 +110,15 @@ Partial Friend Class frm_tracage
                 ' Worked example: with module_n = 2, a coefficient of 0.5 and beta = 0, this gives
                 ' 2 × 3.14159 × 0.5 / 1 ≈ 3.1416. A larger beta raises the value through
                 ' 1/cos(beta).
-                coef_rep_st_moyen = module_n * 3.14159265358979 * coef_rep_st_moy(i) / Math.Cos(beta)
+                coef_rep_st_moyen = module_n * pi * coef_rep_st_moy(i) / Math.Cos(beta)
 
                 dtete_min = dtete1_arith_min(i)
                 dpied_min = dpied1_arith_min(i)
-                coef_rep_st_min = module_n * 3.14159265358979 * coef_rep_st_arith_min(i) / Math.Cos(beta)
+                coef_rep_st_min = module_n * pi * coef_rep_st_arith_min(i) / Math.Cos(beta)
 
                 dtete_max = dtete1_arith_max(i)
                 dpied_max = dpied1_arith_max(i)
-                coef_rep_st_max = module_n * 3.14159265358979 * coef_rep_st_arith_max(i) / Math.Cos(beta)
+                coef_rep_st_max = module_n * pi * coef_rep_st_arith_max(i) / Math.Cos(beta)
 
             Case texte_objets(5150)
                 Call data_element1_crem()
@@ -126,17 +126,17 @@ Partial Friend Class frm_tracage
                 dtete_moy = dtete1_moy(i) * 2 ' rayon dans le cas d'une crémaillère
                 dpied_moy = dpied1_moy(i) * 2
 
-                coef_rep_st_moyen = module_n * 3.14159265358979 * coef_rep_st_moy(i) / Math.Cos(beta)
+                coef_rep_st_moyen = module_n * pi * coef_rep_st_moy(i) / Math.Cos(beta)
 
                 dtete_min = dtete1_arith_min(i) * 2
                 dpied_min = dpied1_arith_min(i) * 2
 
-                coef_rep_st_min = module_n * 3.14159265358979 * coef_rep_st_arith_min(i) / Math.Cos(beta)
+                coef_rep_st_min = module_n * pi * coef_rep_st_arith_min(i) / Math.Cos(beta)
 
                 dtete_max = dtete1_arith_max(i) * 2
                 dpied_max = dpied1_arith_max(i) * 2
 
-                coef_rep_st_max = module_n * 3.14159265358979 * coef_rep_st_arith_max(i) / Math.Cos(beta)
+                coef_rep_st_max = module_n * pi * coef_rep_st_arith_max(i) / Math.Cos(beta)
 
         End Select
 

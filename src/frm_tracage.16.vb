@@ -229,7 +229,7 @@ Partial Friend Class frm_tracage
                     ' (pi/z2) so a tooth sits in a gap of gear 1. Example: input 0, z1=20, z2=40.
                     ' decal_rot is -pi/2 here, giving pi/40 + pi/2 - pi/4 + pi/4 ≈ 1.649 rad. The
                     ' resulting decal_rot becomes the starting angle of the next stage.
-                    decal_rot = (3.14159265358979 / nbdent) + 1.570796326794895 - (1.570796326794895 * (nb_dent1(i) / nb_dent2(i))) - decal_rot * (nb_dent1(i) / nb_dent2(i))
+                    decal_rot = (pi / nbdent) + 1.570796326794895 - (1.570796326794895 * (nb_dent1(i) / nb_dent2(i))) - decal_rot * (nb_dent1(i) / nb_dent2(i))
                     tracage_profil_denture()
                 Case "inter"
                     If element_moteur_(i) = 1 Then
@@ -326,7 +326,7 @@ Partial Friend Class frm_tracage
                                 ' rotation du sun et du porte satellite et couronne fixe
                                 If (nb_dent2(i) / 2 - Int(nb_dent2(i) / 2)) = 0 Then
                                     'pour une satellite  pair
-                                    decal_rot = (-decal_rot_porte_sat * (nb_dent3(i) / nb_dent2(i) * (1 + nb_dent1(i) / nb_dent3(i)) + (1 - nb_dent3(i) / nb_dent2(i)))) - (6.28318530717958 * (j - 1)) * (nb_dent3(i) / nb_dent2(i) * (1 + nb_dent1(i) / nb_dent3(i)) + (1 - nb_dent3(i) / nb_dent2(i))) / NbSatellites + 3.14159265358979 / nb_dent2(i)
+                                    decal_rot = (-decal_rot_porte_sat * (nb_dent3(i) / nb_dent2(i) * (1 + nb_dent1(i) / nb_dent3(i)) + (1 - nb_dent3(i) / nb_dent2(i)))) - (6.28318530717958 * (j - 1)) * (nb_dent3(i) / nb_dent2(i) * (1 + nb_dent1(i) / nb_dent3(i)) + (1 - nb_dent3(i) / nb_dent2(i))) / NbSatellites + pi / nb_dent2(i)
                                 End If
                                 ' A fractional part of z2/2 means the planet has an odd tooth
                                 ' count. Even counts get an extra half pitch pi/z2 so they mesh.
@@ -357,7 +357,7 @@ Partial Friend Class frm_tracage
                                 ' rotation du sun et du  porte satellite et couronne tourne
                                 If (nb_dent2(i) / 2 - Int(nb_dent2(i) / 2)) = 0 Then
                                     'pour une satellite  pair
-                                    decal_rot = (-decal_rot_sav * (nb_dent1(i) / nb_dent2(i)) - (6.28318530717958 * (j - 1)) * (1 - nb_dent3(i) / nb_dent2(i)) / NbSatellites + 3.14159265358979 / nb_dent2(i))
+                                    decal_rot = (-decal_rot_sav * (nb_dent1(i) / nb_dent2(i)) - (6.28318530717958 * (j - 1)) * (1 - nb_dent3(i) / nb_dent2(i)) / NbSatellites + pi / nb_dent2(i))
                                 End If
                                 If (nb_dent2(i) / 2 - Int(nb_dent2(i) / 2)) <> 0 Then
                                     'pour une satellite  impair
@@ -387,7 +387,7 @@ Partial Friend Class frm_tracage
                                 ' rotation du sun et du porte satellite et couronne fixe
                                 If (nb_dent2(i) / 2 - Int(nb_dent2(i) / 2)) = 0 Then
                                     'pour une satellite  pair
-                                    decal_rot = (-decal_rot_porte_sat * (1 - nb_dent3(i) / nb_dent2(i)) - (6.28318530717958 * (j - 1)) * (1 - nb_dent3(i) / nb_dent2(i)) / NbSatellites + 3.14159265358979 / nb_dent2(i))
+                                    decal_rot = (-decal_rot_porte_sat * (1 - nb_dent3(i) / nb_dent2(i)) - (6.28318530717958 * (j - 1)) * (1 - nb_dent3(i) / nb_dent2(i)) / NbSatellites + pi / nb_dent2(i))
                                 End If
                                 If (nb_dent2(i) / 2 - Int(nb_dent2(i) / 2)) <> 0 Then
                                     'pour une satellite  impair
@@ -421,20 +421,20 @@ Partial Friend Class frm_tracage
                                 decal_rot_porte_sat = -decal_rot_sav
                                 ' The planet tooth parity decides whether this gear gets a
                                 ' half-pitch offset of pi/z3.
-                                If (nb_dent2(i) / 2 - Int(nb_dent2(i) / 2)) = 0 Then decal_rot = -decal_rot_porte_sat / (1 + nb_dent1(i) / nb_dent3(i)) + 3.14159265358979 / nb_dent3(i)
+                                If (nb_dent2(i) / 2 - Int(nb_dent2(i) / 2)) = 0 Then decal_rot = -decal_rot_porte_sat / (1 + nb_dent1(i) / nb_dent3(i)) + pi / nb_dent3(i)
                                 If (nb_dent2(i) / 2 - Int(nb_dent2(i) / 2)) <> 0 Then decal_rot = -decal_rot_porte_sat / (1 + nb_dent1(i) / nb_dent3(i))
                             End If
                             If element_moteur_epi(i) = 3 Then decal_rot = -decal_rot
                         Case 2
                             decal_rot_porte_sat = 0
                             If element_moteur_epi(i) = 1 Or element_moteur_epi(i) = 3 Then
-                                If (nb_dent2(i) / 2 - Int(nb_dent2(i) / 2)) = 0 Then decal_rot = -decal_rot_sav * (nb_dent1(i) / nb_dent3(i)) + 3.14159265358979 / nb_dent3(i)
+                                If (nb_dent2(i) / 2 - Int(nb_dent2(i) / 2)) = 0 Then decal_rot = -decal_rot_sav * (nb_dent1(i) / nb_dent3(i)) + pi / nb_dent3(i)
                                 If (nb_dent2(i) / 2 - Int(nb_dent2(i) / 2)) <> 0 Then decal_rot = -decal_rot_sav * (nb_dent1(i) / nb_dent3(i))
                             End If
 
                         Case 3
                             decal_rot_porte_sat = (-decal_rot_base / (1 + nb_dent3(i) / nb_dent1(i)))
-                            If (nb_dent2(i) / 2 - Int(nb_dent2(i) / 2)) = 0 Then decal_rot = 3.14159265358979 / nb_dent3(i)
+                            If (nb_dent2(i) / 2 - Int(nb_dent2(i) / 2)) = 0 Then decal_rot = pi / nb_dent3(i)
                             If (nb_dent2(i) / 2 - Int(nb_dent2(i) / 2)) <> 0 Then decal_rot = 0
                     End Select
 

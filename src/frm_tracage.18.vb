@@ -159,7 +159,7 @@ Partial Class frm_tracage
                             For i = -nb_dent_gauche To nb_dent_droite Step 1
                                 ' Equals π/2 - π/nbdent; for 20 teeth that is about 1.414 rad, the
                                 ' start point on the root circle.
-                                betapied = (3.14159265358979 / 2) - (2 * 3.14159265358979 / 2) / nbdent
+                                betapied = (pi / 2) - (2 * pi / 2) / nbdent
                                 X11B1 = rpied * Math.Cos(betapied + decal_rot - i * pasangul)
                                 Y11B1 = rpied * Math.Sin(betapied + decal_rot - i * pasangul)
                                 X11B2 = rpied * Math.Cos(betapied - decal_rot - i * pasangul)
@@ -170,14 +170,14 @@ Partial Class frm_tracage
                                 ' With S = P = 0 this is π·m_t/4 - H·tan(alpha_t) -
                                 ' ra_w/cos(alpha_t) - deport·m_t·tan(alpha_t), since the bracketed
                                 ' term equals H on the next line.
-                                E = 3.14159265358979 / 4 * module_t - S / Math.Cos(alpha_t) - (rprimitif - rpied - ra_w) * Math.Tan(alpha_t) - (ra_w - P) / Math.Cos(alpha_t) - deport * module_t * Math.Tan(alpha_t)
+                                E = pi / 4 * module_t - S / Math.Cos(alpha_t) - (rprimitif - rpied - ra_w) * Math.Tan(alpha_t) - (ra_w - P) / Math.Cos(alpha_t) - deport * module_t * Math.Tan(alpha_t)
 
                                 H = rprimitif - rpied - ra_w
 
                                 deltaphi1 = 0
                                 ' Rolls from 0 down to -π/4 in steps of π/2000, about 500 points
                                 ' per tooth.
-                                While deltaphi1 >= (-3.14159265358979 / 4)
+                                While deltaphi1 >= (-pi / 4)
                                     ' calculer le point T1(XT1,YT1)
                                     XT = (rprimitif * deltaphi1 - E) * Math.Cos(deltaphi1) - (rprimitif - H) * Math.Sin(deltaphi1)
                                     YT = (rprimitif * deltaphi1 - E) * Math.Sin(deltaphi1) + (rprimitif - H) * Math.Cos(deltaphi1)
@@ -203,13 +203,13 @@ Partial Class frm_tracage
                                         ' Puts the point back on tooth i: offset by π/nbdent and
                                         ' decal_rot, and the opposite flank (next lines) is built
                                         ' with +decal_rot and drawn with X negated.
-                                        Y11A1 = rayon * Math.Cos(angle - decal_rot + 3.14159265358979 / nbdent + i * pasangul)
-                                        X11A1 = rayon * Math.Sin(angle - decal_rot + 3.14159265358979 / nbdent + i * pasangul)
+                                        Y11A1 = rayon * Math.Cos(angle - decal_rot + pi / nbdent + i * pasangul)
+                                        X11A1 = rayon * Math.Sin(angle - decal_rot + pi / nbdent + i * pasangul)
                                         ' Screen Y grows downwards, so every model Y is negated
                                         ' before adding scry.
                                         dessinBufferred.Graphics.DrawLine(Pens.Black, X11A1 * sca + scrx, -Y11A1 * sca + scry, X11B1 * sca + scrx, -Y11B1 * sca + scry)
-                                        Y11A2 = rayon * Math.Cos(angle + decal_rot + 3.14159265358979 / nbdent + i * pasangul)
-                                        X11A2 = rayon * Math.Sin(angle + decal_rot + 3.14159265358979 / nbdent + i * pasangul)
+                                        Y11A2 = rayon * Math.Cos(angle + decal_rot + pi / nbdent + i * pasangul)
+                                        X11A2 = rayon * Math.Sin(angle + decal_rot + pi / nbdent + i * pasangul)
                                         dessinBufferred.Graphics.DrawLine(Pens.Black, -X11A2 * sca + scrx, -Y11A2 * sca + scry, -X11B2 * sca + scrx, -Y11B2 * sca + scry)
 
                                     End If
@@ -222,7 +222,7 @@ Partial Class frm_tracage
                                     X11B2 = X11A2
                                     Y11B2 = Y11A2
 
-                                    deltaphi1 = deltaphi1 - (3.14159265358979 / 2000)
+                                    deltaphi1 = deltaphi1 - (pi / 2000)
                                 End While
 
                             Next i
@@ -233,7 +233,7 @@ Partial Class frm_tracage
                     Select Case type_engrenage
                         Case "exter", "gauche", "roue-vis", "cremaillere", "epicycloidal"
                             For i = -nb_dent_gauche To nb_dent_droite Step 1
-                                betapied = (3.14159265358979 / 2) - (2 * 3.14159265358979 / 2) / nbdent
+                                betapied = (pi / 2) - (2 * pi / 2) / nbdent
                                 X11B1 = rpied * Math.Cos(betapied + decal_rot - i * pasangul)
                                 Y11B1 = rpied * Math.Sin(betapied + decal_rot - i * pasangul)
                                 X11B2 = rpied * Math.Cos(betapied - decal_rot - i * pasangul)
@@ -241,12 +241,12 @@ Partial Class frm_tracage
 
                                 S = 0
                                 P = 0
-                                E = 3.14159265358979 / 4 * module_t - S / Math.Cos(alpha_t) - (rprimitif - rpied - ra_w) * Math.Tan(alpha_t) - (ra_w - P) / Math.Cos(alpha_t) - deport * module_t * Math.Tan(alpha_t)
+                                E = pi / 4 * module_t - S / Math.Cos(alpha_t) - (rprimitif - rpied - ra_w) * Math.Tan(alpha_t) - (ra_w - P) / Math.Cos(alpha_t) - deport * module_t * Math.Tan(alpha_t)
 
                                 H = rprimitif - rpied - ra_w
 
                                 deltaphi1 = 0
-                                While deltaphi1 >= (-3.14159265358979 / 4)
+                                While deltaphi1 >= (-pi / 4)
                                     ' calculer le point T1(XT1,YT1)
                                     XT = (rprimitif * deltaphi1 - E) * Math.Cos(deltaphi1) - (rprimitif - H) * Math.Sin(deltaphi1)
                                     YT = (rprimitif * deltaphi1 - E) * Math.Sin(deltaphi1) + (rprimitif - H) * Math.Cos(deltaphi1)
@@ -265,11 +265,11 @@ Partial Class frm_tracage
                                     rayon = Math.Sqrt(X11A1 ^ 2 + Y11A1 ^ 2)
                                     If rayon <= rtete Then
 
-                                        Y11A1 = rayon * Math.Cos(angle - decal_rot + 3.14159265358979 / nbdent + i * pasangul)
-                                        X11A1 = rayon * Math.Sin(angle - decal_rot + 3.14159265358979 / nbdent + i * pasangul)
+                                        Y11A1 = rayon * Math.Cos(angle - decal_rot + pi / nbdent + i * pasangul)
+                                        X11A1 = rayon * Math.Sin(angle - decal_rot + pi / nbdent + i * pasangul)
                                         dessinBufferred.Graphics.DrawLine(Pens.Black, X11A1 * sca + scrx, -Y11A1 * sca + scry, X11B1 * sca + scrx, -Y11B1 * sca + scry)
-                                        Y11A2 = rayon * Math.Cos(angle + decal_rot + 3.14159265358979 / nbdent + i * pasangul)
-                                        X11A2 = rayon * Math.Sin(angle + decal_rot + 3.14159265358979 / nbdent + i * pasangul)
+                                        Y11A2 = rayon * Math.Cos(angle + decal_rot + pi / nbdent + i * pasangul)
+                                        X11A2 = rayon * Math.Sin(angle + decal_rot + pi / nbdent + i * pasangul)
 
                                         dessinBufferred.Graphics.DrawLine(Pens.Black, -X11A2 * sca + scrx, -Y11A2 * sca + scry, -X11B2 * sca + scrx, -Y11B2 * sca + scry)
 
@@ -280,7 +280,7 @@ Partial Class frm_tracage
                                     X11B2 = X11A2
                                     Y11B2 = Y11A2
 
-                                    deltaphi1 = deltaphi1 - (3.14159265358979 / 2000)
+                                    deltaphi1 = deltaphi1 - (pi / 2000)
                                 End While
 
                             Next i
@@ -316,10 +316,10 @@ Partial Class frm_tracage
 
                                 '***** ** angle polaire de reference de phi-bar de la denture de l'outil
 
-                                anglephib_outil = (1 / nbdent_outil) * ((3.14159265358979 / 2) + 2 * deport_outil * Math.Tan(alpha_n)) + invalpha_t
+                                anglephib_outil = (1 / nbdent_outil) * ((pi / 2) + 2 * deport_outil * Math.Tan(alpha_n)) + invalpha_t
                                 '*****calcul de l'épaisseur de la denture de l'outil sur (p1)
 
-                                sn1_outil = (module_n * (3.14159265358979 / 2) + 2 * module_n * deport_outil * Math.Tan(alpha_n))
+                                sn1_outil = (module_n * (pi / 2) + 2 * module_n * deport_outil * Math.Tan(alpha_n))
                                 st1_outil = sn1_outil / (Math.Cos(beta))
 
                                 '-----------------------------------------------------------------------------------
@@ -342,7 +342,7 @@ Partial Class frm_tracage
 
                                 invPhi = Math.Tan(anglePhi) - anglePhi
 
-                                angleteta = (3.14159265358979 / 2) - anglephib_outil + invPhi
+                                angleteta = (pi / 2) - anglephib_outil + invPhi
                                 deltaPhi = anglePhi2 - anglePhi1
 
                                 ' Centre of the cutter tip rounding in the cutter's own frame, at
@@ -354,7 +354,7 @@ Partial Class frm_tracage
                                 ' straight up (π/2) before rotation.
                                 For i = -nb_dent_gauche To nb_dent_droite Step 1
                                     '*****  Point B1
-                                    betapied = (3.14159265358979 / 2)
+                                    betapied = (pi / 2)
 
                                     X11B1 = rtete * Math.Cos(betapied + decal_rot - i * pasangul)
                                     Y11B1 = rtete * Math.Sin(betapied + decal_rot - i * pasangul)
@@ -366,7 +366,7 @@ Partial Class frm_tracage
                                     '**************************************************************
                                     increment = 0.00785398163
 
-                                    For deltaphi1 = 0 To (3.14159265358979 / 4) Step increment
+                                    For deltaphi1 = 0 To (pi / 4) Step increment
 
                                         XT = (entraxe_min_outil) * Math.Sin(deltaphi1) - (dtete_outil / 2) * Math.Sin(mu * deltaphi1)
                                         YT = (entraxe_min_outil) * Math.Cos(deltaphi1) + (dtete_outil / 2) * Math.Cos(mu * deltaphi1)
@@ -448,17 +448,17 @@ Partial Class frm_tracage
                         Case "exter", "inter", "gauche"
                             S = 0
                             P = 0
-                            E = 3.14159265358979 / 4 * module_t - S / Math.Cos(alpha_t) - (rprimitif - rpied - ra_w) * Math.Tan(alpha_t) - (ra_w - P) / Math.Cos(alpha_t) - deport * module_t * Math.Tan(alpha_t)
+                            E = pi / 4 * module_t - S / Math.Cos(alpha_t) - (rprimitif - rpied - ra_w) * Math.Tan(alpha_t) - (ra_w - P) / Math.Cos(alpha_t) - deport * module_t * Math.Tan(alpha_t)
                             H = rprimitif - rpied - ra_w
 
                             ' Start point on the circle rpied + ra_w, where the rounding centres
                             ' lie.
-                            X11B3 = (rpied + ra_w) * Math.Sin(decal_rot - 3.14159265358979 / nbdent)
-                            Y11B3 = (rpied + ra_w) * Math.Cos(decal_rot - 3.14159265358979 / nbdent)
+                            X11B3 = (rpied + ra_w) * Math.Sin(decal_rot - pi / nbdent)
+                            Y11B3 = (rpied + ra_w) * Math.Cos(decal_rot - pi / nbdent)
 
                             deltaphi1 = 0
                             ' Coarser step π/200 gives about 50 rounding circles.
-                            While deltaphi1 >= (-3.14159265358979 / 4)
+                            While deltaphi1 >= (-pi / 4)
 
                                 'calcul du point T1
                                 XT = (rprimitif * deltaphi1 - E) * Math.Cos(deltaphi1) - (rprimitif - H) * Math.Sin(deltaphi1)
@@ -470,8 +470,8 @@ Partial Class frm_tracage
 
                                 If rayon <= rtete Then
 
-                                    X11A3 = rayon * Math.Sin(angle - decal_rot + 3.14159265358979 / nbdent)
-                                    Y11A3 = rayon * Math.Cos(angle - decal_rot + 3.14159265358979 / nbdent)
+                                    X11A3 = rayon * Math.Sin(angle - decal_rot + pi / nbdent)
+                                    Y11A3 = rayon * Math.Cos(angle - decal_rot + pi / nbdent)
                                     ' The box corner is (X - ra_w, Y + ra_w) before the Y flip, so
                                     ' the circle is centred on the point; with ra_w = 0 ("vif") it
                                     ' collapses to a point.
@@ -480,8 +480,8 @@ Partial Class frm_tracage
                                     ' X11A3 is overwritten with the mirrored flank's point; only
                                     ' this side gets the red centre line and is kept as the
                                     ' previous point.
-                                    X11A3 = rayon * Math.Sin(angle + decal_rot - 3.14159265358979 / nbdent)
-                                    Y11A3 = rayon * Math.Cos(angle + decal_rot - 3.14159265358979 / nbdent)
+                                    X11A3 = rayon * Math.Sin(angle + decal_rot - pi / nbdent)
+                                    Y11A3 = rayon * Math.Cos(angle + decal_rot - pi / nbdent)
                                     dessinBufferred.Graphics.DrawEllipse(Pens.Chartreuse, ((-X11A3 - ra_w) * sca + scrx), (-(Y11A3 + ra_w) * sca + scry), ((ra_w) * (sca)) * 2, ((ra_w) * (sca)) * 2)
 
                                     dessinBufferred.Graphics.DrawLine(Pens.Red, -X11A3 * sca + scrx, -Y11A3 * sca + scry, -X11B3 * sca + scrx, -Y11B3 * sca + scry)
@@ -492,7 +492,7 @@ Partial Class frm_tracage
 
                                 End If
 
-                                deltaphi1 = deltaphi1 - 3.14159265358979 / 200
+                                deltaphi1 = deltaphi1 - pi / 200
                             End While
                         Case "roue-vis", "cremaillere", "conique"
                     End Select
@@ -502,14 +502,14 @@ Partial Class frm_tracage
                         Case "exter", "gauche", "roue-vis", "cremaillere"
                             S = 0
                             P = 0
-                            E = 3.14159265358979 / 4 * module_t - S / Math.Cos(alpha_t) - (rprimitif - rpied - ra_w) * Math.Tan(alpha_t) - (ra_w - P) / Math.Cos(alpha_t) - deport * module_t * Math.Tan(alpha_t)
+                            E = pi / 4 * module_t - S / Math.Cos(alpha_t) - (rprimitif - rpied - ra_w) * Math.Tan(alpha_t) - (ra_w - P) / Math.Cos(alpha_t) - deport * module_t * Math.Tan(alpha_t)
                             H = rprimitif - rpied - ra_w
 
-                            X11B3 = (rpied + ra_w) * Math.Sin(decal_rot - 3.14159265358979 / nbdent)
-                            Y11B3 = (rpied + ra_w) * Math.Cos(decal_rot - 3.14159265358979 / nbdent)
+                            X11B3 = (rpied + ra_w) * Math.Sin(decal_rot - pi / nbdent)
+                            Y11B3 = (rpied + ra_w) * Math.Cos(decal_rot - pi / nbdent)
 
                             deltaphi1 = 0
-                            While deltaphi1 >= (-3.14159265358979 / 4)
+                            While deltaphi1 >= (-pi / 4)
 
                                 'calcul du point T1
                                 XT = (rprimitif * deltaphi1 - E) * Math.Cos(deltaphi1) - (rprimitif - H) * Math.Sin(deltaphi1)
@@ -521,12 +521,12 @@ Partial Class frm_tracage
 
                                 If rayon <= rtete Then
 
-                                    X11A3 = rayon * Math.Sin(angle - decal_rot + 3.14159265358979 / nbdent)
-                                    Y11A3 = rayon * Math.Cos(angle - decal_rot + 3.14159265358979 / nbdent)
+                                    X11A3 = rayon * Math.Sin(angle - decal_rot + pi / nbdent)
+                                    Y11A3 = rayon * Math.Cos(angle - decal_rot + pi / nbdent)
                                     dessinBufferred.Graphics.DrawEllipse(Pens.Chartreuse, ((X11A3 - ra_w) * sca + scrx), (-(Y11A3 + ra_w) * sca + scry), ((ra_w) * (sca)) * 2, ((ra_w) * (sca)) * 2)
 
-                                    X11A3 = rayon * Math.Sin(angle + decal_rot - 3.14159265358979 / nbdent)
-                                    Y11A3 = rayon * Math.Cos(angle + decal_rot - 3.14159265358979 / nbdent)
+                                    X11A3 = rayon * Math.Sin(angle + decal_rot - pi / nbdent)
+                                    Y11A3 = rayon * Math.Cos(angle + decal_rot - pi / nbdent)
                                     dessinBufferred.Graphics.DrawEllipse(Pens.Chartreuse, ((-X11A3 - ra_w) * sca + scrx), (-(Y11A3 + ra_w) * sca + scry), ((ra_w) * (sca)) * 2, ((ra_w) * (sca)) * 2)
 
                                     dessinBufferred.Graphics.DrawLine(Pens.Red, -X11A3 * sca + scrx, -Y11A3 * sca + scry, -X11B3 * sca + scrx, -Y11B3 * sca + scry)
@@ -536,7 +536,7 @@ Partial Class frm_tracage
 
                                 End If
 
-                                deltaphi1 = deltaphi1 - 3.14159265358979 / 200
+                                deltaphi1 = deltaphi1 - pi / 200
                             End While
 
                         Case "inter"
@@ -552,7 +552,7 @@ Partial Class frm_tracage
                                 entraxe_min_outil = (module_t * (nbdent2 - nbdent_outil) / (2) * (Math.Cos(alpha_t) / Math.Cos(alpha_w_outil)))
                                 dtete_outil = (dpied2 / 2 - entraxe_min_outil) * 2
                                 mu = (-((dprimitif_outil / 2) / (dprimitif2 / 2) - 1)) / ((dprimitif_outil / 2) / (dprimitif2 / 2))
-                                anglephib_outil = (1 / nbdent_outil) * ((3.14159265358979 / 2) + 2 * deport_outil * Math.Tan(alpha_n)) + invalpha_t
+                                anglephib_outil = (1 / nbdent_outil) * ((pi / 2) + 2 * deport_outil * Math.Tan(alpha_n)) + invalpha_t
                                 long_P0_P8 = dtete_outil / 2 - ra_w
                                 anglePhi1 = Math.Acos(dbase_outil / 2 / long_P0_P8)
                                 longb = long_P0_P8 * Math.Sin(anglePhi1)
@@ -560,7 +560,7 @@ Partial Class frm_tracage
                                 anglePhi2 = Math.Atan(longa / (dbase_outil / 2))
                                 anglePhi = Math.Acos(dbase_outil / 2 / (dbase_outil / 2 / Math.Cos(anglePhi2)))
                                 invPhi = Math.Tan(anglePhi) - anglePhi
-                                angleteta = (3.14159265358979 / 2) - anglephib_outil + invPhi
+                                angleteta = (pi / 2) - anglephib_outil + invPhi
                                 deltaPhi = anglePhi2 - anglePhi1
                                 X8 = ((dtete_outil / 2) - ra_w) * Math.Cos(angleteta + deltaPhi)
                                 Y8 = ((dtete_outil / 2) - ra_w) * Math.Sin(angleteta + deltaPhi)
@@ -571,7 +571,7 @@ Partial Class frm_tracage
                                 deltaphi1 = 0
                                 ' Here the cutter rolls forward from 0 to π/4, and points are kept
                                 ' at or outside rpied.
-                                While deltaphi1 <= (3.14159265358979 / 4)
+                                While deltaphi1 <= (pi / 4)
 
                                     XT = (entraxe_min_outil) * Math.Sin(deltaphi1) - (Y8) * Math.Sin(mu * deltaphi1) - (X8) * Math.Cos(mu * deltaphi1)
                                     YT = (entraxe_min_outil) * Math.Cos(deltaphi1) + (Y8) * Math.Cos(mu * deltaphi1) - (X8) * Math.Sin(mu * deltaphi1)
@@ -595,7 +595,7 @@ Partial Class frm_tracage
                                         Y11B3 = Y11A3
                                     End If
 
-                                    deltaphi1 = deltaphi1 + 3.14159265358979 / 200
+                                    deltaphi1 = deltaphi1 + pi / 200
                                 End While
 
                             End If
@@ -682,7 +682,7 @@ Partial Class frm_tracage
                         X4_sfn = 0
                         ' Point where 30° lines from ±SFn/2 meet the axis; SFn = 4 gives
                         ' 2/tan(30°) ≈ 3.46 above Y2.
-                        Y4_sfn = (Y2_sfn + (SFn / 2) / Math.Tan(30 * 3.14159265358979 / 180))
+                        Y4_sfn = (Y2_sfn + (SFn / 2) / Math.Tan(30 * pi / 180))
 
 
                         'point alpha_fen passant par la point 6 du trace du profil de la denture
@@ -710,8 +710,8 @@ Partial Class frm_tracage
 
                         'PIED:    point 4 (point pour tracer l'arc de la valeur de SFn du coté de la droite avec h_fe)
                         X4_sfn = 0
-                        If nom_epure.Text = texte_objets(5010) Then Y4_sfn = (Y2_sfn + (SFn / 2) / Math.Tan(30 * 3.14159265358979 / 180))
-                        If nom_epure.Text = texte_objets(5020) Then Y4_sfn = (Y2_sfn - ((SFn / 2) / Math.Tan(3.14159265358979 / 3)))
+                        If nom_epure.Text = texte_objets(5010) Then Y4_sfn = (Y2_sfn + (SFn / 2) / Math.Tan(30 * pi / 180))
+                        If nom_epure.Text = texte_objets(5020) Then Y4_sfn = (Y2_sfn - ((SFn / 2) / Math.Tan(pi / 3)))
 
                         'point alpha_fen passant par la point 6 du trace du profil de la denture
                         X6_SFn = rbase * Math.Sin(alpha_Fen)
@@ -762,7 +762,7 @@ Partial Class frm_tracage
                 If (type_engrenage = "inter" And nom_epure.Text = texte_objets(5020)) Then
                     ' Extra rotation of π/nbdent for the internal second-gear view, e.g. 0.157 rad
                     ' for 20 teeth.
-                    decal_rot1 = (3.14159265358979) / nbdent
+                    decal_rot1 = (pi) / nbdent
                 Else
                     decal_rot1 = 0
                 End If
@@ -830,8 +830,8 @@ Partial Class frm_tracage
         If CheckBox24.CheckState = CheckState.Checked Then
 
             ' Point on the pitch circle at angle decal_rot + π/2, the tooth axis.
-            b_1 = rprimitif * Math.Cos(decal_rot + 3.14159265358979 / 2)
-            c_1 = rprimitif * Math.Sin(decal_rot + 3.14159265358979 / 2)
+            b_1 = rprimitif * Math.Cos(decal_rot + pi / 2)
+            c_1 = rprimitif * Math.Sin(decal_rot + pi / 2)
 
             ' Disk radius st1/4, so its diameter is half of st1.
             a = st1 / 4
