@@ -104,8 +104,8 @@ Partial Friend Class frm_tracage
                 echelle = echelle_demande
                 ' Rectangle centre in X, times 3.4, minus scr_base_X. Pressing at 100 and
                 ' releasing at 400 gives a centre of 250 and 850 - scr_base_X.
-                If PtEcranX1 < PtEcranX2 Then largeur1 = ((PtEcranX1 + lgW / 2) * 3.4F) - (scr_base_X)
-                If PtEcranX1 > PtEcranX2 Then largeur1 = ((PtEcranX1 - lgW / 2) * 3.4F) - (scr_base_X)
+                If PtEcranX1 < PtEcranX2 Then largeur1 = ((PtEcranX1 + lgW / 2) * correcteur_graphique) - (scr_base_X)
+                If PtEcranX1 > PtEcranX2 Then largeur1 = ((PtEcranX1 - lgW / 2) * correcteur_graphique) - (scr_base_X)
                 ' echelle was just set to echelle_demande, so the ratio is 1 and valeur is
                 ' -largeur1.
                 valeur = -(largeur1 * (echelle_demande / echelle))
@@ -114,7 +114,7 @@ Partial Friend Class frm_tracage
                 End If
                 ' Centre in Y, less 270, times 3.4. A centre at y 370 gives 340, so VScroll1 goes
                 ' to -340 if that is in range.
-                hauteur1 = (((PtEcranY1 + PtEcranY2) / 2) - 270) * 3.4F
+                hauteur1 = (((PtEcranY1 + PtEcranY2) / 2) - 270) * correcteur_graphique
                 valeur = -(hauteur1 * 1)
                 If valeur < VScroll1.Maximum And valeur > VScroll1.Minimum Then
                     VScroll1.Value = valeur

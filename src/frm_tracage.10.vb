@@ -24,15 +24,15 @@ Partial Friend Class frm_tracage
                 Exit Sub
             End If
             If nom_epure.Text <> texte_objets(5650) Then
-                sca = echelle * 3.4F
-                scrx = largeur * 3.4F
+                sca = echelle * correcteur_graphique
+                scrx = largeur * correcteur_graphique
                 ' Puts the pitch line (Y = rprimitif) at hauteur * 3.4. With hauteur 100,
                 ' dprimitif 40 and echelle 2, sca = 6.8, scry = 204 and the pitch line sits at
                 ' 340.
-                scry = hauteur * 3.4F - dprimitif / 2 * sca
+                scry = hauteur * correcteur_graphique - dprimitif / 2 * sca
             End If
             If nom_epure.Text = texte_objets(5650) Then
-                sca = echelle * 3.4F
+                sca = echelle * correcteur_graphique
             End If
         End If
 

@@ -11,9 +11,9 @@ Partial Class frm_tracage
         ' Screen position is model value * sca + offset; with scry, a pitch-circle point at zero
         ' rotation lands on row hauteur*3.4, and the rotation centre sits dprimitif/2 model units
         ' below it.
-        sca = echelle * 3.4F
-        scrx = largeur * 3.4F
-        scry = hauteur * 3.4F - (dprimitif / 2 * sca)
+        sca = echelle * correcteur_graphique
+        scrx = largeur * correcteur_graphique
+        scry = hauteur * correcteur_graphique - (dprimitif / 2 * sca)
 
         ' With no tip or root diameter nothing is computed, displayed or drawn.
         If dtete = 0 Or dpied = 0 Then Exit Sub

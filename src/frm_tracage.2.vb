@@ -48,8 +48,8 @@ Partial Friend Class frm_tracage
         End If
 
         ' For example, a picture 680 wide gives 680 / 3.4 / 2 = 100.
-        scr_base_X = image_dent.Width / (3.4F) / 2
-        scr_base_Y = image_dent.Height / (3.4F) / 2
+        scr_base_X = image_dent.Width / (correcteur_graphique) / 2
+        scr_base_Y = image_dent.Height / (correcteur_graphique) / 2
         ' A zero module would make the scale on the next line infinite or undefined, so 1 is used
         ' in its place.
         If module_t = 0 Then module_t = 1 '' ajout suite cas roue max et v1

@@ -217,12 +217,12 @@ Partial Friend Class frm_tracage
                     If RadioButton02.Checked Then echelle = CType(F_ContValNum(echelle_initiale.Text, echelle_initiale) / module_t, Single) 'on garde l'échelle du dessin initiale
                     ' This fits the rack to the sheet. With a height of 680 and dpied3 = 196: 680
                     ' / 3.4 / (196 + 4) = 1.
-                    If RadioButton03.Checked Then echelle = CType(image_dent.Height / 3.4F / (dpied3 + 4), Single)  'on ajuste à la feuille
+                    If RadioButton03.Checked Then echelle = CType(image_dent.Height / correcteur_graphique / (dpied3 + 4), Single)  'on ajuste à la feuille
             End Select
 
             'coordonnées du point origine (en pixels de l'écran), là ou j'affiche le point central du pignon
-            scr_base_X = image_dent.Width / 3.4F / 2
-            scr_base_Y = image_dent.Height / 3.4F / 2
+            scr_base_X = image_dent.Width / correcteur_graphique / 2
+            scr_base_Y = image_dent.Height / correcteur_graphique / 2
 
 
         Else ' Fraise module mais idem autres types 
@@ -240,13 +240,13 @@ Partial Friend Class frm_tracage
 
                     ' 25 is added as a margin to the largest tip diameter. A height of 340 with
                     ' dmax = 75 gives 100 / 100 = 1.
-                    echelle = CType((image_dent.Height / 3.4F) / (dmax + 25), Single)
+                    echelle = CType((image_dent.Height / correcteur_graphique) / (dmax + 25), Single)
 
                     ' This puts the driver's tip circle 25 px from the left edge. With da = 50 and
                     ' echelle = 1: 25 × 3.4 + 25 = 110. If element_moteur_(1) is neither 1 nor 2,
                     ' scr_base_X keeps its previous value.
-                    If element_moteur_(1) = 1 Then scr_base_X = da1(1) / 2 * echelle * 3.4F + 25
-                    If element_moteur_(1) = 2 Then scr_base_X = da2(1) / 2 * echelle * 3.4F + 25
+                    If element_moteur_(1) = 1 Then scr_base_X = da1(1) / 2 * echelle * correcteur_graphique + 25
+                    If element_moteur_(1) = 2 Then scr_base_X = da2(1) / 2 * echelle * correcteur_graphique + 25
                     scr_base_Y = image_dent.Height / 2
 
                 Case "epicycloidal"
@@ -254,14 +254,14 @@ Partial Friend Class frm_tracage
                         If da3(i) > dmax Then dmax = da3(i)
                     Next
 
-                    echelle = CType((image_dent.Height / 3.4F) / (dmax + 25), Single)
+                    echelle = CType((image_dent.Height / correcteur_graphique) / (dmax + 25), Single)
 
                     ' The horizontal centre depends on the type of the first stage only.
                     Select Case type_engrenage_par_etage(1)
                         Case "exter", "inter", "cremaillere", "roue-vis", "gauche", "conique"
-                            scr_base_X = da1(1) / 2 * echelle * 3.4F + 25
+                            scr_base_X = da1(1) / 2 * echelle * correcteur_graphique + 25
                         Case "epicycloidal"
-                            scr_base_X = dmax / 2 * echelle * 3.4F + 50
+                            scr_base_X = dmax / 2 * echelle * correcteur_graphique + 50
                     End Select
 
                     scr_base_Y = image_dent.Height / 2

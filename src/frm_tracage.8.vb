@@ -29,11 +29,11 @@ Partial Friend Class frm_tracage
                         If nom_epure.Text <> texte_objets(5650) Then
                             ' Scale and origin are set here only for screen drawing; DXF export
                             ' and 3D keep the previous sca, scrx and scry.
-                            sca = echelle * 3.4!
-                            scrx = largeur * 3.4!
-                            scry = hauteur * 3.4!
+                            sca = echelle * correcteur_graphique
+                            scrx = largeur * correcteur_graphique
+                            scry = hauteur * correcteur_graphique
                         Else
-                            sca = echelle * 3.4!
+                            sca = echelle * correcteur_graphique
                         End If
                     Case frm1_pignon.Name
                         If (module_t > 0) Then

@@ -36,15 +36,15 @@ Partial Class frm_tracage
             ' stepped along y. In that case only the scale is set here, and scrx and scry keep
             ' their earlier values.
             If nom_epure.Text <> texte_objets(5650) Then
-                sca = echelle * 3.4!
-                scrx = largeur * 3.4!
+                sca = echelle * correcteur_graphique
+                scrx = largeur * correcteur_graphique
                 ' The origin is chosen so that the pitch line below the axis (scry +
                 ' rprimitif*sca) lands at hauteur*3.4.
-                scry = (hauteur * 3.4! - dprimitif / 2 * sca)
+                scry = (hauteur * correcteur_graphique - dprimitif / 2 * sca)
             End If
 
             If nom_epure.Text = texte_objets(5650) Then
-                sca = echelle * 3.4!
+                sca = echelle * correcteur_graphique
             End If
 
         End If
