@@ -203,7 +203,7 @@ Partial Friend Class frm_tolerance
         ' so nothing below changes for it.
         Select Case type_engrenage
 
-            Case "exter"
+            Case "exter", "conique"
                 PictureBox1.Image = My.Resources.POSITION_EXTREME_EXTER
                 PictureBox2.Image = My.Resources.POSITION_POLARISE_EXTER
 
@@ -474,34 +474,6 @@ Partial Friend Class frm_tolerance
                 aff_jrap2_arith_max.Visible = False
 
 
-            ' Visual Basic Select Case does not fall through, so "conique" takes none of the
-            ' epicycloidal settings below. Like the other two-gear types, it hides the ring-gear
-            ' column and the third-column rows and places the group boxes itself.
-            Case "conique"
-                PictureBox1.Image = My.Resources.POSITION_EXTREME_EXTER
-                PictureBox2.Image = My.Resources.POSITION_POLARISE_EXTER
-                RbtGraph_Conduite.Text = texte_objets(3060)
-                affichage_texte1_3020.Text = texte_objets(3020)
-
-                affichage_texte3_3755.Visible = False
-                affichage_texte3_1_3755.Visible = False
-                aff_dilatation_3.Visible = False
-
-                affichage_texte3_3760.Visible = False
-                affichage_texte3_1_3760.Visible = False
-                aff_reprise_humidite_3_RH50.Visible = False
-
-                affichage_texte3_3790.Visible = False
-                affichage_texte3_1_3790.Visible = False
-                aff_reprise_humidite_3_RH100.Visible = False
-
-                GroupBox1_0.Top = 10
-                GroupBox1_0.Left = (TabControl1.Width / 2) - (GroupBox1_0.Width / 2)
-                GroupBox1_2.Left = TabControl1.Width - (GroupBox1_2.Width + 10)
-
-                GroupBox1_3.Visible = False
-                Panel3_2.Visible = False
-                Panel4_2.Visible = False
             Case "epicycloidal"
                 PictureBox1.Image = My.Resources.POSITION_EXTREME_EXTER
                 PictureBox2.Image = My.Resources.POSITION_POLARISE_EXTER
