@@ -3,8 +3,6 @@ Option Explicit On
 Partial Friend Class frm_tracage
     Inherits System.Windows.Forms.Form
 
-    Private grapheDent1 As Graphics
-
 #Region "tracé du profil de denture de la crémallière"
     Sub tracage_profil_cremaillere()
 
@@ -54,9 +52,9 @@ Partial Friend Class frm_tracage
             ' The buffer is drawn on image_dent1 of frm1_pignon and cleared to white before any
             ' tooth is traced.
             If dessinBufferred IsNot Nothing Then dessinBufferred.Dispose()
-            If grapheDent1 IsNot Nothing Then grapheDent1.Dispose()
-            grapheDent1 = frm1_pignon.image_dent1.CreateGraphics()
-            dessinBufferred = currentContext.Allocate(grapheDent1, frm1_pignon.image_dent1.DisplayRectangle)
+            If graphique_panneau IsNot Nothing Then graphique_panneau.Dispose()
+            graphique_panneau = frm1_pignon.image_dent1.CreateGraphics()
+            dessinBufferred = currentContext.Allocate(graphique_panneau, frm1_pignon.image_dent1.DisplayRectangle)
             dessinBufferred.Graphics.Clear(Color.White)
             dessinBufferred.Render()
         End If

@@ -2,8 +2,6 @@ Imports System
 Partial Class frm_tracage
     Inherits System.Windows.Forms.Form
 
-    Private grapheCible As Graphics
-
     ''' <summary>
     ''' This draws the axial profile of the worm or rack, tooth by tooth, into the shared buffer.
     ''' When trace_DXF is set it also writes the same outline to FileDXF.
@@ -74,9 +72,9 @@ Partial Class frm_tracage
             ' A new buffer is allocated on image_dent1 every call, sized to its display rectangle.
             ' The Render below shows it blank before the profile is drawn.
             If dessinBufferred IsNot Nothing Then dessinBufferred.Dispose()
-            If grapheCible IsNot Nothing Then grapheCible.Dispose()
-            grapheCible = frm1_pignon.image_dent1.CreateGraphics()
-            dessinBufferred = currentContext.Allocate(grapheCible, frm1_pignon.image_dent1.DisplayRectangle)
+            If graphique_panneau IsNot Nothing Then graphique_panneau.Dispose()
+            graphique_panneau = frm1_pignon.image_dent1.CreateGraphics()
+            dessinBufferred = currentContext.Allocate(graphique_panneau, frm1_pignon.image_dent1.DisplayRectangle)
             dessinBufferred.Graphics.Clear(Color.White)
 
             dessinBufferred.Render()
