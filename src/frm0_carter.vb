@@ -555,11 +555,6 @@ Friend Class frm0_carter
                     MsgBox(message, MsgBoxStyle.Information, titre_logiciel)
                 End If
 
-                If dtete1 > 0 And dtete2 > 0 And _
-                entraxe_demande >= entraxe_min And entraxe_demande <= (dtete2 + dtete1) / 2 Then
-                    aff_aw.Text = Format(entraxe_demande, "0.000")
-                End If
-
                 If dtete2 = 0 Or dtete3 = 0 Then
                     message = texte_objets(6510)
                     MsgBox(message, MsgBoxStyle.Information, titre_logiciel)
@@ -578,7 +573,8 @@ Friend Class frm0_carter
                     MsgBox(message, MsgBoxStyle.Information, titre_logiciel)
                 End If
 
-                If dtete2 > 0 And dtete3 > 0 And _
+                If dtete1 > 0 And dtete2 > 0 And dtete3 > 0 And _
+                entraxe_demande >= entraxe_min And entraxe_demande <= (dtete2 + dtete1) / 2 And _
                 entraxe_demande <= Math.Round(entraxe_min_couronne, 3, MidpointRounding.AwayFromZero) And _
                 entraxe_demande > (dbase3 - dbase2) / 2 And _
                 entraxe_demande >= (dtete3 - dtete2) / 2 Then

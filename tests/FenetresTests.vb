@@ -285,6 +285,14 @@ Public Class FenetresTests
                       Assert.DoesNotContain(texte_objets(6530), String.Join(" ## ", BoitesFermees.Skip(n)))
                       Assert.Equal(25.132, entraxe_w, 6)
                       Assert.Equal(Color.White, c.aff_aw.BackColor)
+                      ' 25.5 suits sun-planet (up to (da1 + da2) / 2 = 28.13) but not planet-ring, and
+                      ' 25.0 the reverse: each is refused and aff_aw keeps 25.132.
+                      For Each v As String In New String() {"25.5", "25.0"}
+                          Appel(c, "AfficherBoiteEntraxe", c.aff_aw)
+                          c.aff2_aw.Text = v
+                          Appel(c, "CalculerBoiteEntraxe", c.Command8)
+                          Assert.Equal("25.132", c.aff_aw.Text)
+                      Next
                   Finally
                       MDI.SelectionEngrenageParEtage(MDI.ToolStripMenuItem101, EventArgs.Empty)
                       MDI.mnuFileNew(Nothing, EventArgs.Empty)
