@@ -203,7 +203,7 @@ Partial Module calculs
                     ' Codes 1 and 3 in element_fixe_epi and element_moteur_epi address the _1 and
                     ' _3 arrays. Code 2 addresses the _4 arrays (shown as planet carrier), not the
                     ' _2 arrays. In this block the _2 values are always derived from the other
-                    ' speeds or set to zero. A combination not listed here, such as the same code
+                    ' speeds or turns or set to zero. A combination not listed here, such as the same code
                     ' for the fixed and the driving element, runs no branch. That stage's _1 to _4
                     ' values then stay as the previous calculation left them.
                     Select Case element_fixe_epi(i)
@@ -232,7 +232,7 @@ Partial Module calculs
                                     NbTours_4(i) = NbTours_entree(i)
                                     NbTours_3(i) = NbTours_entree(i) / (1 / (1 + (nb_dent1(i) / nb_dent3(i))))
                                     NbTours_1(i) = 0
-                                    NbTours_2(i) = nb_dent3(i) / nb_dent2(i) * (VitRotation_3(i) - VitRotation_4(i))
+                                    NbTours_2(i) = nb_dent3(i) / nb_dent2(i) * (NbTours_3(i) - NbTours_4(i))
 
                                     'NbCycle » planettte
                                     NbCycles_4(i) = NbTours_entree(i) * Nb_Satellites(i)
@@ -259,7 +259,7 @@ Partial Module calculs
                                     NbTours_3(i) = NbTours_entree(i)
                                     NbTours_4(i) = NbTours_entree(i) / (1 + (nb_dent1(i) / nb_dent3(i)))
                                     NbTours_1(i) = 0
-                                    NbTours_2(i) = nb_dent3(i) / nb_dent2(i) * (VitRotation_3(i) - VitRotation_4(i))
+                                    NbTours_2(i) = nb_dent3(i) / nb_dent2(i) * (NbTours_3(i) - NbTours_4(i))
 
                                     'NbCycle » planettte
                                     NbCycles_3(i) = NbTours_entree(i) * Nb_Satellites(i)
@@ -290,7 +290,7 @@ Partial Module calculs
                                     NbTours_1(i) = NbTours_entree(i)
                                     NbTours_3(i) = NbTours_entree(i) / (nb_dent3(i) / nb_dent1(i))
                                     NbTours_4(i) = 0
-                                    NbTours_2(i) = nb_dent3(i) / nb_dent2(i) * (VitRotation_3(i) - VitRotation_4(i))
+                                    NbTours_2(i) = nb_dent3(i) / nb_dent2(i) * (NbTours_3(i) - NbTours_4(i))
 
                                     'NbCycle » planettte
                                     NbCycles_1(i) = NbTours_entree(i)
@@ -315,7 +315,7 @@ Partial Module calculs
                                     NbTours_3(i) = NbTours_entree(i)
                                     NbTours_1(i) = NbTours_entree(i) / (1 / (nb_dent3(i) / nb_dent1(i)))
                                     NbTours_4(i) = 0
-                                    NbTours_2(i) = nb_dent3(i) / nb_dent2(i) * (VitRotation_3(i) - VitRotation_4(i))
+                                    NbTours_2(i) = nb_dent3(i) / nb_dent2(i) * (NbTours_3(i) - NbTours_4(i))
 
                                     'NbCycle » planettte
                                     NbCycles_3(i) = NbTours_entree(i) * Nb_Satellites(i)
@@ -351,7 +351,7 @@ Partial Module calculs
                                     NbTours_1(i) = NbTours_entree(i)
                                     NbTours_4(i) = NbTours_entree(i) / (1 + (nb_dent3(i) / (nb_dent1(i))))
                                     NbTours_3(i) = 0
-                                    NbTours_2(i) = (nb_dent3(i) / nb_dent2(i) * (VitRotation_3(i) - VitRotation_4(i)))
+                                    NbTours_2(i) = (nb_dent3(i) / nb_dent2(i) * (NbTours_3(i) - NbTours_4(i)))
 
                                     'NbCycle » planettte
                                     NbCycles_1(i) = NbTours_entree(i) * Nb_Satellites(i)
@@ -376,7 +376,7 @@ Partial Module calculs
                                     NbTours_4(i) = NbTours_entree(i)
                                     NbTours_1(i) = NbTours_entree(i) / (1 / (1 + (nb_dent3(i) / nb_dent1(i))))
                                     NbTours_3(i) = 0
-                                    NbTours_2(i) = (nb_dent3(i) / nb_dent2(i) * (VitRotation_3(i) - VitRotation_4(i)))
+                                    NbTours_2(i) = (nb_dent3(i) / nb_dent2(i) * (NbTours_3(i) - NbTours_4(i)))
 
                                     'NbCycle » planettte
                                     NbCycles_4(i) = NbTours_entree(i)

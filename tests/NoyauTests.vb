@@ -85,17 +85,21 @@ Public Class NoyauTests
         SurType(Function(m) m.ToolStripMenuItem107,
                 Sub()
                     ' Carrier fixed, ring driving, z 18/18/54 (defaults): the planet turns z3/z2 = 3
-                    ' times per ring turn (Willis, carrier speed 0).
+                    ' times per ring turn (Willis, carrier speed 0), so 2000 ring turns give 6000.
                     Dim vitesse As Double = vitesse_global_entree
+                    Dim tours As Double = NbTours_global_entree
                     Try
                         vitesse_global_entree = 1000
+                        NbTours_global_entree = 2000
                         Fo.frm0_carter.Rbt_1_porte_sat.Checked = True
                         Fo.frm0_carter.Rbt_2_couronne.Checked = True
                         calcul_engrenage()
                         Assert.Equal(1000.0, vitesse_entree(1))
                         Assert.Equal(3000.0, VitRotation_2(1), 6)
+                        Assert.Equal(6000.0, NbTours_2(1), 6)
                     Finally
                         vitesse_global_entree = vitesse
+                        NbTours_global_entree = tours
                         Fo.frm0_carter.Rbt_1_couronne.Checked = True
                         Fo.frm0_carter.Rbt_2_pignon.Checked = True
                     End Try
