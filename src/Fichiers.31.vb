@@ -6,14 +6,16 @@ Partial Module fichiers
     ''' Writes one IndexedFaceSet for one tooth: the index lists first, then 602 points. Vertex 0 is
     ''' the axis at z = 0, vertices 1 to 600 are the profile, and vertex 601 is the axis at z =
     ''' largdent. The profile is printed as ten blocks of 60 points in a fixed order. Side one is
-    ''' root arc, fillet or trochoid, flank, tip rounding or chamfer, and tip land; side two repeats
-    ''' that order mirrored. Each block is six layers of ten points, so a point's index is 60·block
-    ''' + 10·layer + j, with block 0..9, layer 0..5 and j 1..10. The index lists are hard-coded to
-    ''' that numbering, so each block has to print exactly 60 points in this order.
+    ''' root arc, fillet or trochoid, flank, tip rounding, chamfer or trochoid, and tip land; side
+    ''' two repeats that order mirrored. Each block is six layers of ten points, so a point's index
+    ''' is 60·block + 10·layer + j, with block 0..9, layer 0..5 and j 1..10. The index lists are
+    ''' hard-coded to that numbering, so each block has to print exactly 60 points in this order.
     ''' </summary>
     Public Sub XHTML_calculs_points_exter_inter()
 
         Dim premiere_etape As Boolean = True
+        ' End parameter of a trochoid tip, where it meets the flank; the tip blocks print up to it.
+        Dim fin_trocoide_tete As Double
 
         ' A statement that raises an error is skipped and the next one runs. The export therefore
         ' still reaches the closing tags, and any variable whose assignment failed keeps its
@@ -1054,7 +1056,8 @@ Partial Module fichiers
                         If Abs(X5) - Abs(XTe) <= module_n / 1000 And Abs(YTe) - Abs(Y5) <= module_n / 1000 Then
                             ' Setting the loop variable past π/4 ends the For after this pass. X5,
                             ' Y5 and long_P0_P6 keep this pass's values, and long_P0_P6 becomes
-                            ' the flank's end radius.
+                            ' the flank's end radius. The parameter is kept for the tip blocks.
+                            fin_trocoide_tete = deltaphi1
                             deltaphi1 = pi  ' Sortie de la boucle
                         End If
 
@@ -1372,8 +1375,35 @@ Partial Module fichiers
                 PrintLine(F, "")
                 PrintLine(F, "")
 
-            ' A "trocoide" tip prints no points in this block.
+            ' Trochoid tip: the curve of the search loop, from its contact with the flank back to
+            ' deltaphi1 = 0 in nine steps, turned onto this side through Atan(−x/y). The tip land
+            ' then starts at the angle of its last point.
             Case "trocoide"
+
+                X3D_Z = 0
+                For i = 1 To 6
+                    deltaphi1 = fin_trocoide_tete
+                    For j = 1 To 10
+                        XT = entraxe_min_outil * Sin(deltaphi1) - Y8 * Sin(mu * deltaphi1) - X8 * Cos(mu * deltaphi1)
+                        YT = entraxe_min_outil * Cos(deltaphi1) + Y8 * Cos(mu * deltaphi1) - X8 * Sin(mu * deltaphi1)
+                        XT_tmp1 = entraxe_min_outil * Sin(deltaphi1 - increment) - Y8 * Sin(mu * (deltaphi1 - increment)) - X8 * Cos(mu * (deltaphi1 - increment))
+                        YT_tmp1 = entraxe_min_outil * Cos(deltaphi1 - increment) + Y8 * Cos(mu * (deltaphi1 - increment)) - X8 * Sin(mu * (deltaphi1 - increment))
+                        XT_tmp2 = entraxe_min_outil * Sin(deltaphi1 + increment) - Y8 * Sin(mu * (deltaphi1 + increment)) - X8 * Cos(mu * (deltaphi1 + increment))
+                        YT_tmp2 = entraxe_min_outil * Cos(deltaphi1 + increment) + Y8 * Cos(mu * (deltaphi1 + increment)) - X8 * Sin(mu * (deltaphi1 + increment))
+                        angle_e = Math.Atan(Math.Abs(XT_tmp1 - XT_tmp2) / Math.Abs(YT_tmp2 - YT_tmp1))
+                        XTe = XT - ra_w * Cos(angle_e)
+                        YTe = YT + ra_w * Sin(angle_e)
+                        X3D_X = Sqrt(XTe ^ 2 + YTe ^ 2) * Sin((2 * (pi) * X3D_Z) / pasHelice + Atan(-XTe / YTe))
+                        X3D_Y = Sqrt(XTe ^ 2 + YTe ^ 2) * Cos((2 * (pi) * X3D_Z) / pasHelice + Atan(-XTe / YTe))
+                        PrintLine(F, Format(X3D_X, "0.000"), Format(X3D_Y, "0.000"), Format(X3D_Z, "0.000"))
+                        deltaphi1 = deltaphi1 - fin_trocoide_tete / 9
+                    Next
+                    X3D_Z = X3D_Z + largdent / 5
+                    PrintLine(F, "")
+                Next
+                teta7 = (pi) / 2 + Atan(XTe / YTe)
+                PrintLine(F, "")
+                PrintLine(F, "")
 
         End Select
 
@@ -1685,7 +1715,32 @@ Partial Module fichiers
                 PrintLine(F, "")
                 PrintLine(F, "")
 
+            ' Same trochoid tip as side one, without the negation in the angle.
             Case "trocoide"
+
+                X3D_Z = 0
+                For i = 1 To 6
+                    deltaphi1 = fin_trocoide_tete
+                    For j = 1 To 10
+                        XT = entraxe_min_outil * Sin(deltaphi1) - Y8 * Sin(mu * deltaphi1) - X8 * Cos(mu * deltaphi1)
+                        YT = entraxe_min_outil * Cos(deltaphi1) + Y8 * Cos(mu * deltaphi1) - X8 * Sin(mu * deltaphi1)
+                        XT_tmp1 = entraxe_min_outil * Sin(deltaphi1 - increment) - Y8 * Sin(mu * (deltaphi1 - increment)) - X8 * Cos(mu * (deltaphi1 - increment))
+                        YT_tmp1 = entraxe_min_outil * Cos(deltaphi1 - increment) + Y8 * Cos(mu * (deltaphi1 - increment)) - X8 * Sin(mu * (deltaphi1 - increment))
+                        XT_tmp2 = entraxe_min_outil * Sin(deltaphi1 + increment) - Y8 * Sin(mu * (deltaphi1 + increment)) - X8 * Cos(mu * (deltaphi1 + increment))
+                        YT_tmp2 = entraxe_min_outil * Cos(deltaphi1 + increment) + Y8 * Cos(mu * (deltaphi1 + increment)) - X8 * Sin(mu * (deltaphi1 + increment))
+                        angle_e = Math.Atan(Math.Abs(XT_tmp1 - XT_tmp2) / Math.Abs(YT_tmp2 - YT_tmp1))
+                        XTe = XT - ra_w * Cos(angle_e)
+                        YTe = YT + ra_w * Sin(angle_e)
+                        X3D_X = Sqrt(XTe ^ 2 + YTe ^ 2) * Sin((2 * (pi) * X3D_Z) / pasHelice + Atan(XTe / YTe))
+                        X3D_Y = Sqrt(XTe ^ 2 + YTe ^ 2) * Cos((2 * (pi) * X3D_Z) / pasHelice + Atan(XTe / YTe))
+                        PrintLine(F, Format(X3D_X, "0.000"), Format(X3D_Y, "0.000"), Format(X3D_Z, "0.000"))
+                        deltaphi1 = deltaphi1 - fin_trocoide_tete / 9
+                    Next
+                    X3D_Z = X3D_Z + largdent / 5
+                    PrintLine(F, "")
+                Next
+                PrintLine(F, "")
+                PrintLine(F, "")
 
         End Select
 

@@ -159,7 +159,11 @@ Public Class TracesTests
         Assert.True(rayons.Max() <= 11.001 And rayons.Max() > 10.5, "tip " & rayons.Max())
     End Sub
 
-    ''' <summary>3D page from its button: DOCS\X3D\dessin3D.xhtml is written with an X3D scene.</summary>
+    ''' <summary>
+    ''' 3D page from its button: DOCS\X3D\dessin3D.xhtml is written with an X3D scene. Each tooth
+    ''' has the 602 points its face indices count on, also for an internal wheel whose root is a
+    ''' trochoid (as an imported V4 .int file leaves it), which the wheel's tooth has as its tip.
+    ''' </summary>
     <Fact>
     Public Sub Page3D()
         Dim nom = IO.Path.Combine(Demarrage.Dossier(), "DOCS", "X3D", "dessin3D.xhtml")
@@ -168,6 +172,16 @@ Public Class TracesTests
         Dim texte = IO.File.ReadAllText(nom)
         Assert.Contains("<x3d", texte.ToLower())
         Assert.Contains("</html>", texte.ToLower())
+        AvecFenetre(Sub()
+                        M.SelectionEngrenageParEtage(M.ToolStripMenuItem102, EventArgs.Empty)
+                        FormePied2 = "trocoide"
+                        M.mnuTraceElement(M.ToolStripButtonAccueilTrace3D, EventArgs.Empty)
+                    End Sub)
+        Dim dents = Text.RegularExpressions.Regex.Matches(IO.File.ReadAllText(nom), "<Coordinate point ='([^']*)'")
+        Assert.Equal(2, dents.Count)
+        For Each dent As Text.RegularExpressions.Match In dents
+            Assert.Equal(602 * 3, dent.Groups(1).Value.Split({" "c, vbCr(0), vbLf(0)}, StringSplitOptions.RemoveEmptyEntries).Length)
+        Next
     End Sub
 
     ''' <summary>Save as BMP (Button3): the drawing is captured to DOCS\print\image.bmp before the dialog.</summary>
