@@ -250,7 +250,7 @@ errorHandler:
         If type_version = 160459 Or type_version = 21158 Then
             ' A drawing is printed by saving it as a bitmap and loading that image into the report
             ' browser, so both printing paths share WebBrowser1.
-            If (frm_actif.name = frm_tracage.Name) Then
+            If frm_actif IsNot Nothing AndAlso (frm_actif.name = frm_tracage.Name) Then
                 HTML_creation_image()
                 FileFichier = My.Application.Info.DirectoryPath + "\DOCS\print\image.bmp"
                 frm_information.affichage_fichier(FileFichier, New System.EventArgs)
@@ -261,14 +261,14 @@ errorHandler:
             End If
 
             ' The report is rebuilt before preview so it reflects the sections currently checked.
-            If (frm_actif.name = frm_information.Name) Then
+            If frm_actif IsNot Nothing AndAlso (frm_actif.name = frm_information.Name) Then
                 frm_information.affichage_rapport_HTML_Custom(Nothing, New System.EventArgs)
                 frm_information.WebBrowser1.ShowPrintPreviewDialog()
             End If
 
-            ' Only the drawing and report windows can be printed; any other active child gets
-            ' message 6570.
-            If (frm_actif.name <> frm_tracage.Name) And (frm_actif.name <> frm_information.Name) Then
+            ' Only the drawing and report windows can be printed; any other active child, or none,
+            ' gets message 6570.
+            If frm_actif Is Nothing OrElse ((frm_actif.name <> frm_tracage.Name) And (frm_actif.name <> frm_information.Name)) Then
                 message = texte_objets(6570)
                 MsgBox(message, vbInformation, titre_logiciel)
             End If
