@@ -1140,8 +1140,9 @@ Partial Module fichiers
                 PrintLine(F, "")
             Case "trocoide"
 
-                ' For "inter", these two trochoid root blocks print nothing.
-                If type_engrenage <> "inter" Then
+                ' For "inter", only the pinion (element 1) prints these two trochoid root blocks, as
+                ' the drawing does in its pinion views.
+                If type_engrenage <> "inter" Or X3D_element = 1 Then
 
                     '' XHTML 45
 
@@ -1504,8 +1505,8 @@ Partial Module fichiers
 
             Case "trocoide"
 
-                ' As on side one, "inter" prints nothing for these two blocks.
-                If type_engrenage <> "inter" Then
+                ' As on side one, "inter" prints these two blocks for the pinion only.
+                If type_engrenage <> "inter" Or X3D_element = 1 Then
 
                     X3D_rp_R = rpied
                     X3D_rp_X = X0

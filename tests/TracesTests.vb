@@ -161,8 +161,9 @@ Public Class TracesTests
 
     ''' <summary>
     ''' 3D page from its button: DOCS\X3D\dessin3D.xhtml is written with an X3D scene. Each tooth
-    ''' has the 602 points its face indices count on, also for an internal wheel whose root is a
-    ''' trochoid (as an imported V4 .int file leaves it), which the wheel's tooth has as its tip.
+    ''' has the 602 points its face indices count on, also for an internal gear whose pinion root
+    ''' is a trochoid and whose wheel root is one too (as an imported V4 .int file leaves it),
+    ''' which the wheel's tooth has as its tip.
     ''' </summary>
     <Fact>
     Public Sub Page3D()
@@ -174,7 +175,7 @@ Public Class TracesTests
         Assert.Contains("</html>", texte.ToLower())
         AvecFenetre(Sub()
                         M.SelectionEngrenageParEtage(M.ToolStripMenuItem102, EventArgs.Empty)
-                        FormePied2 = "trocoide"
+                        FormePied1 = "trocoide" : FormePied2 = "trocoide"
                         M.mnuTraceElement(M.ToolStripButtonAccueilTrace3D, EventArgs.Empty)
                     End Sub)
         Dim dents = Text.RegularExpressions.Regex.Matches(IO.File.ReadAllText(nom), "<Coordinate point ='([^']*)'")
