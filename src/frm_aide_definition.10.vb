@@ -74,13 +74,15 @@ Partial Friend Class frm_aide_definition
                 ' alpha_wt1 equals alpha_wt0.
                 alpha_wt1 = Acos(Cos(alpha_wt0) * entraxe_min / entraxe_w)
                 ' The square roots and the contact ratio only make sense when both tips lie
-                ' outside their base circles and the gears still overlap.
+                ' outside their base circles and the gears still overlap; otherwise the point has
+                ' no contact ratio (0).
                 If dtete1 > dbase1 And dtete2 > dbase2 And entraxe_w >= entraxe_min And entraxe_w <= (dtete1 + dtete2) / 2 Then
                     ' Transverse contact ratio: length of the line of action divided by the
                     ' transverse base pitch (valeur2 is twice that pitch, valeur1 twice the
                     ' length).
                     valeur1 = Sqrt(dtete1 ^ 2 - dbase1 ^ 2) + Sqrt(dtete2 ^ 2 - dbase2 ^ 2) - 2 * entraxe_w * Sin(alpha_wt1)
                     valeur2 = 2 * PI * module_n * (Cos(alpha_t) / Cos(beta))
+                Else : valeur1 = 0 : valeur2 = 0
                 End If
 
                 If valeur2 <> 0 Then
