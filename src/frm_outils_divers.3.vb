@@ -237,16 +237,20 @@ affichage_texte2_3010.Click, affichage_texte_3630.Click, affichage_texte_3635.Cl
 
             Case "roue-vis"
                 Dim beta_temp As Double
+                Dim dtete1_saisi As Double
                 ' The search starts at 90 degrees (PI/2 rad). It then steps down in passes of
                 ' 0.001, 0.0001, 0.00001 and 0.000001 rad, and each pass restarts one step above
-                ' where the previous one stopped.
+                ' where the previous one stopped. Each pass stops at the first angle whose tip
+                ' diameter reaches the typed one, kept in dtete1_saisi since each try overwrites
+                ' dtete1_option.
+                dtete1_saisi = dtete1_option
                 beta_temp = PI / 2
                 Do
                     beta_option = beta_temp
                     module_t_option = (module_n) / Cos(beta_option)
                     dprimitif1_option = module_t_option * nbdent1 * Tan(PI / 2 - beta_option)
                     dtete1_option = dprimitif1_option + 2 * module_n * saillie1_option
-                    If dtete1_option < dtete1_option Then
+                    If dtete1_option < dtete1_saisi Then
                         beta_temp = beta_temp - 0.001 'dans le menu principal, le deport d'outil est ajuste pour obtenir l'engrenage le plus performant possible, donc on part de 90 degres pour calculer le deport minimum
                     Else
                         Exit Do
@@ -259,7 +263,7 @@ affichage_texte2_3010.Click, affichage_texte_3630.Click, affichage_texte_3635.Cl
                     module_t_option = (module_n) / Cos(beta_option)
                     dprimitif1_option = module_t_option * nbdent1 * Tan(PI / 2 - beta_option)
                     dtete1_option = dprimitif1_option + 2 * module_n * saillie1_option
-                    If dtete1_option < dtete1_option Then Exit For
+                    If dtete1_option >= dtete1_saisi Then Exit For
                 Next
 
                 beta_temp = beta_temp + 0.0001
@@ -268,7 +272,7 @@ affichage_texte2_3010.Click, affichage_texte_3630.Click, affichage_texte_3635.Cl
                     module_t_option = (module_n) / Cos(beta_option)
                     dprimitif1_option = module_t_option * nbdent1 * Tan(PI / 2 - beta_option)
                     dtete1_option = dprimitif1_option + 2 * module_n * saillie1_option
-                    If dtete1_option < dtete1_option Then Exit For
+                    If dtete1_option >= dtete1_saisi Then Exit For
                 Next
                 beta_temp = beta_temp + 0.00001
                 For beta_temp = beta_temp To 0 Step -0.000001
@@ -276,7 +280,7 @@ affichage_texte2_3010.Click, affichage_texte_3630.Click, affichage_texte_3635.Cl
                     module_t_option = (module_n) / Cos(beta_option)
                     dprimitif1_option = module_t_option * nbdent1 * Tan(PI / 2 - beta_option)
                     dtete1_option = dprimitif1_option + 2 * module_n * saillie1_option
-                    If dtete1_option < dtete1_option Then Exit For
+                    If dtete1_option >= dtete1_saisi Then Exit For
                 Next
 
                 ' Radians to degrees. For a worm gear, aff2_x1 shows this angle instead of a

@@ -38,6 +38,14 @@ Public Class OutilsDiversTests
         f.aff2_da1.Text = "44.8"
         ' x1 = (da1 - mn.z1/cos(beta)) / (2.mn) - ha1 = (44.8 - 40) / 4 - 1 = 0.2
         Assert.Equal("0.2000", f.aff2_x1.Text)
+        ' Worm, mn 1, z1 1, ha1 1: da1 = 1 / sin(gamma) + 2 = 13.4737 gives the angle gamma = 5 deg.
+        Globale("type_engrenage", "roue-vis") : Globale("module_n", 1.0) : Globale("nbdent1", 1)
+        Try
+            f.aff2_da1.Text = "13.4737"
+            Assert.Equal(5.0, Double.Parse(f.aff2_x1.Text, CultureInfo.InvariantCulture), 3)
+        Finally
+            Globale("type_engrenage", "exter")
+        End Try
         f.Dispose()
     End Sub
 
