@@ -375,15 +375,15 @@ affichage_texte2_3010.Click, affichage_texte_3630.Click, affichage_texte_3635.Cl
         valeur = F_ContValNum(aff2_d_pitch.Text, aff2_d_pitch)
         ' Module in mm from diametral pitch in teeth per inch: mn = 25.4/P. Example: P=10 gives
         ' 2.54. Zero or negative entries leave the other box unchanged.
-        If valeur > 0 Then aff2_mn.Text = 25.4 / valeur
+        If valeur > 0 And aff2_d_pitch.Focused Then aff2_mn.Text = 25.4 / valeur
     End Sub
 
     Private Sub Calculer_Module_Dpitch(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles aff2_mn.TextChanged
 
         valeur = F_ContValNum(aff2_mn.Text, aff2_mn)
-        ' Each box's handler writes the other box, so editing one box also raises the other box's
-        ' TextChanged.
-        If valeur > 0 Then aff2_d_pitch.Text = 25.4 / valeur
+        ' Each box's handler writes the other box only while it is the box being typed in, so the
+        ' other box's TextChanged does not write back into the typed text.
+        If valeur > 0 And aff2_mn.Focused Then aff2_d_pitch.Text = 25.4 / valeur
     End Sub
 
     Private Sub Valider_Calculs_Dpitch(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Button21.Click

@@ -150,6 +150,12 @@ Public Class OutilsDiversTests
                                         m.ToolStripButtonAccueilRoue.PerformClick()
                                         m.ToolStripButtonAccueilCalculsPartic.PerformClick()
                                         Dim o = fo.frm_outils_divers
+                                        ' Pitch, then module, typed key by key: the other box follows (25.4 / 0.5
+                                        ' = 50.8, 25.4 / 0.8 = 31.75) and the typed text stays as typed.
+                                        o.aff2_d_pitch.Focus() : o.aff2_d_pitch.Text = "." : o.aff2_d_pitch.Text = ".5"
+                                        Assert.Equal(".5|50.8", o.aff2_d_pitch.Text & "|" & o.aff2_mn.Text)
+                                        o.aff2_mn.Focus() : o.aff2_mn.Text = "." : o.aff2_mn.Text = ".8"
+                                        Assert.Equal("31.75|.8", o.aff2_d_pitch.Text & "|" & o.aff2_mn.Text)
                                         o.aff2_da1.Text = "22.6" : o.aff2_da2.Text = "51.4"
                                         o.Button22.PerformClick()
                                         Assert.Same(fo.frm2_roue, m.ActiveMdiChild)
