@@ -155,10 +155,11 @@ Partial Friend Class frm_matiere
 		End If
 		
 		FileFichier = My.Application.Info.DirectoryPath & "\DOCS\matiere\aciers_ISO6336_5.txt"
-		' Without the data file, the message is shown and neither chart is redrawn.
+		' Without the data file, neither chart is redrawn. The message is shown on a button change
+		' only, not from Paint (no sender): closing it would repaint the form and open it again.
 		If Dir(FileFichier) = "" Then
 			message = texte_objets(6230)
-			MsgBox(message, MsgBoxStyle.Exclamation, titre_logiciel)
+			If eventSender IsNot Nothing Then MsgBox(message, MsgBoxStyle.Exclamation, titre_logiciel)
 			Exit Sub
 		End If
 		F = FreeFile

@@ -45,6 +45,31 @@ Public Class DonneesTests
               End Sub)
     End Sub
 
+    ' Steel curves with DOCS\matiere\aciers_ISO6336_5.txt missing: a chart panel's repaint draws
+    ' nothing and opens no box (closing it would repaint and open it again); changing the class
+    ' still shows message 6230.
+    <Fact>
+    Public Sub Matiere_CourbesAciers_FichierAbsent()
+        Demarrer()
+        SurUI(Sub()
+                  Dim F = Global.SelleLia.My.MyProject.Forms
+                  F.MDIdenture.mnuInfosMatiere(F.MDIdenture.ToolStripButtonOutilsCourbesMatiere, EventArgs.Empty)
+                  Dim m = F.frm_matiere
+                  Dim fichier As String = Dossier() & "/DOCS/matiere/aciers_ISO6336_5.txt"
+                  Try
+                      IO.File.Move(fichier, fichier & ".absent")
+                      Dim n As Integer = BoitesFermees.Count
+                      m.graphique_SigmaF.DrawToBitmap(New Bitmap(m.graphique_SigmaF.Width, m.graphique_SigmaF.Height), m.graphique_SigmaF.ClientRectangle)
+                      Assert.Equal(n, BoitesFermees.Count)
+                      m.RadioButton1_A2.Checked = True
+                      Assert.Contains(texte_objets(6230), String.Join(" ## ", BoitesFermees.Skip(n)))
+                  Finally
+                      If IO.File.Exists(fichier & ".absent") Then IO.File.Move(fichier & ".absent", fichier)
+                      m.Close()
+                  End Try
+              End Sub)
+    End Sub
+
     ' The chart point (hardness, stress) placed with the reader's scales, read in the chart buffer.
     Private Shared Function EstRouge(m As frm_matiere, durete As Single, sigma As Single) As Boolean
         Const prive As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
