@@ -257,6 +257,7 @@ Partial Friend Class frm_matiere
 		Dim pcrayonnoir, pcrayongris, pcrayonrouge As System.Drawing.Pen
 		Dim pstypo, pstypo2 As System.Drawing.Font
 		Dim xx1, xx2, yy1, yy2 As Single
+		Dim graphique_panneau As System.Drawing.Graphics
 		
 		' Pass 1 draws the contact chart (graphique_SigmaH) from groups 1-3. Pass 2 draws the
 		' bending chart (graphique_SigmaF) from groups 4-6.
@@ -264,11 +265,16 @@ Partial Friend Class frm_matiere
 			
 			currentContext1 = BufferedGraphicsManager.Current
 			
+			' The buffer of the previous pass or redraw is disposed before a new one is allocated;
+			' the panel surface is disposed once the buffer has been rendered on it.
+			If dessinBufferred1 IsNot Nothing Then dessinBufferred1.Dispose()
 			If j = 1 Then
-				dessinBufferred1 = currentContext1.Allocate(graphique_SigmaH.CreateGraphics, graphique_SigmaH.DisplayRectangle)
+				graphique_panneau = graphique_SigmaH.CreateGraphics
+				dessinBufferred1 = currentContext1.Allocate(graphique_panneau, graphique_SigmaH.DisplayRectangle)
 			End If
 			If j = 2 Then
-				dessinBufferred1 = currentContext1.Allocate(graphique_SigmaF.CreateGraphics, graphique_SigmaH.DisplayRectangle)
+				graphique_panneau = graphique_SigmaF.CreateGraphics
+				dessinBufferred1 = currentContext1.Allocate(graphique_panneau, graphique_SigmaH.DisplayRectangle)
 			End If
 			' Drawing the steel charts always hides the plastic images, including when it is
 			' triggered from Paint.
@@ -379,6 +385,7 @@ Partial Friend Class frm_matiere
 			' The buffer is drawn onto a CreateGraphics surface, which does not persist, so the
 			' form's Paint handler redraws it.
 			dessinBufferred1.Render()
+			graphique_panneau.Dispose()
 			
 		Next 
 		

@@ -47,16 +47,23 @@ Public Class DonneesTests
 
     ' Steel curves with DOCS\matiere\aciers_ISO6336_5.txt missing: a chart panel's repaint draws
     ' nothing and opens no box (closing it would repaint and open it again); changing the class
-    ' still shows message 6230.
+    ' still shows message 6230. A redraw disposes the previous buffer and its panel surface.
     <Fact>
-    Public Sub Matiere_CourbesAciers_FichierAbsent()
+    Public Sub Matiere_CourbesAciers_FichierAbsentEtTampons()
         Demarrer()
         SurUI(Sub()
                   Dim F = Global.SelleLia.My.MyProject.Forms
                   F.MDIdenture.mnuInfosMatiere(F.MDIdenture.ToolStripButtonOutilsCourbesMatiere, EventArgs.Empty)
                   Dim m = F.frm_matiere
                   Dim fichier As String = Dossier() & "/DOCS/matiere/aciers_ISO6336_5.txt"
+                  Const prive As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+                  Dim champ = GetType(frm_matiere).GetField("dessinBufferred1", prive)
                   Try
+                      Dim ancien As Object = champ.GetValue(m)
+                      m.RadioButton2.Checked = True
+                      Assert.Null(GetType(BufferedGraphics).GetField("membmp", prive).GetValue(ancien))
+                      Dim surface As Object = GetType(BufferedGraphics).GetField("target", prive).GetValue(champ.GetValue(m))
+                      Assert.True(CBool(GetType(Graphics).GetField("disposed", prive).GetValue(surface)))
                       IO.File.Move(fichier, fichier & ".absent")
                       Dim n As Integer = BoitesFermees.Count
                       m.graphique_SigmaF.DrawToBitmap(New Bitmap(m.graphique_SigmaF.Width, m.graphique_SigmaF.Height), m.graphique_SigmaF.ClientRectangle)
