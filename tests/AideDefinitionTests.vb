@@ -103,43 +103,20 @@ Public Class AideDefinitionTests
                       a.aff_jeu_entraxe.Text = "0"
                       a.calcul_x1_x2(Nothing, EventArgs.Empty)
                       Dim gs2Graphique As Double = (Vr1 - Vr2) / Vr2
+                      Assert.InRange(valeur1 / valeur2, 1.5, 1.8) ' the chart's contact ratio there (teeth mesh)
                       fo.frm1_pignon.aff_x1.Text = "0.2" : fo.frm1_pignon.aff_da1.Text = "22.4"
                       fo.frm2_roue.aff_x2.Text = "-0.2" : fo.frm2_roue.aff_da2.Text = "51.6"
                       calcul_engrenage()
                       Assert.Equal(0.2, deport1, 9)
                       Assert.Equal(35.0, entraxe_w, 9)
                       Assert.True(Math.Abs(gs2 - gs2Graphique) < 0.001, gs2 & " / " & gs2Graphique) ' the chart inverts the involute numerically (F_involute)
-                  Finally
-                      a.aff_X1_min.Text = "-1" : a.aff_X1_max.Text = "1" : a.aff_X2_min.Text = "-1" : a.aff_X2_max.Text = "1"
-                      ha1 = ha(0) : ha2 = ha(1) : a.aff_jeu_entraxe.Text = jeu
-                  End Try
-              End Sub)
-    End Sub
-
-    ''' <summary>
-    ''' Shift optimisation chart at x1 = 0.2, x2 = -0.2 of the start project (m 1, z 20/50, tips 22.4
-    ''' and 51.6): with no clearance the teeth mesh and the chart's contact ratio there, valeur1 /
-    ''' valeur2 (calcul_engrenage then recomputes epsilonA for the project), is about 1.6, above the
-    ''' 1.4 of the red marks; a clearance of 3 mm puts the centres 38 apart, beyond (22.4 + 51.6) / 2
-    ''' = 37, so the tips no longer meet and the point has no contact ratio (valeur2 0 gives 0).
-    ''' </summary>
-    <Fact>
-    Public Sub OptimisationDeports_SansRecouvrementPasDeConduite()
-        Demarrer()
-        SurUI(Sub()
-                  Dim fo = Formes()
-                  fo.MDIdenture.mnuOutilDeports(Nothing, EventArgs.Empty)
-                  Dim a = fo.frm_aide_definition
-                  Dim jeu As String = a.aff_jeu_entraxe.Text
-                  a.aff_X1_min.Text = "0.2" : a.aff_X1_max.Text = "0.2" : a.aff_X2_min.Text = "-0.2" : a.aff_X2_max.Text = "-0.2"
-                  Try
-                      a.aff_jeu_entraxe.Text = "0"
-                      Assert.InRange(valeur1 / valeur2, 1.5, 1.8)
+                      ' A 3 mm clearance puts the centres 38 apart, beyond (22.4 + 51.6) / 2 = 37: the tips no
+                      ' longer meet and the point has no contact ratio (valeur2 0).
                       a.aff_jeu_entraxe.Text = "3"
                       Assert.Equal(0.0, valeur2)
                   Finally
                       a.aff_X1_min.Text = "-1" : a.aff_X1_max.Text = "1" : a.aff_X2_min.Text = "-1" : a.aff_X2_max.Text = "1"
-                      a.aff_jeu_entraxe.Text = jeu
+                      ha1 = ha(0) : ha2 = ha(1) : a.aff_jeu_entraxe.Text = jeu
                   End Try
               End Sub)
     End Sub
